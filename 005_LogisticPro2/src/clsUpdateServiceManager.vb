@@ -1,0 +1,3 @@
+Public Class clsUpdateServiceManager
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class frmAWB
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Line36 As Logistic.Controls.Line
+    Friend WithEvents Line37 As Logistic.Controls.Line
+    Friend WithEvents Line38 As Logistic.Controls.Line
+    Friend WithEvents Line39 As Logistic.Controls.Line
+    Friend WithEvents Line40 As Logistic.Controls.Line
+    Friend WithEvents Line41 As Logistic.Controls.Line
+    Friend WithEvents Line42 As Logistic.Controls.Line
+    Friend WithEvents Line43 As Logistic.Controls.Line
+    Friend WithEvents Line44 As Logistic.Controls.Line
+    Friend WithEvents Line45 As Logistic.Controls.Line
+    Friend WithEvents Line46 As Logistic.Controls.Line
+    Friend WithEvents Line47 As Logistic.Controls.Line
+    Friend WithEvents Line48 As Logistic.Controls.Line
+    Friend WithEvents Label27 As Label
+    Friend WithEvents Label28 As Label
+    Friend WithEvents Line49 As Logistic.Controls.Line
+    Friend WithEvents Label29 As Label
+    Friend WithEvents Label30 As Label
+    Friend WithEvents Label31 As Label
+    Friend WithEvents Label32 As Label
+    Friend WithEvents Label33 As Label
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Label38 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents Label40 As Label
+    Friend WithEvents Label41 As Label
+    Friend WithEvents Label42 As Label
+    Friend WithEvents Label43 As Label
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Label45 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Label47 As Label
+    Friend WithEvents Label48 As Label
+    Friend WithEvents Label49 As Label
+    Friend WithEvents ShipperR1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ShipperR2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ShipperR3 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ShipperR5 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ShipperR6 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ShipperR4 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ConsigneeR5 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ConsigneeR2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ConsigneeR3 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ConsigneeR6 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ConsigneeR4 As Logistic.Controls.TextBoxEx
+    Friend WithEvents ConsigneeR1 As Logistic.Controls.TextBoxEx
+End Class

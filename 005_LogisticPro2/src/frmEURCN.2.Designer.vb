@@ -1,0 +1,49 @@
+Partial Class frmEURCN
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents R13P4 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R13P3 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R13P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R8P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R113P4 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R112P7 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R112P6 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R113P3 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R112P5 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R112P4 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R112P3 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R112P2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R112P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R113P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R111P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R110P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R19P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R17P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R16P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R18P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents cmdPrethodni As Logistic.Controls.ButtonEx
+    Friend WithEvents cmdSledeci As Logistic.Controls.ButtonEx
+    Friend WithEvents txtBrojBIS As Logistic.Controls.TextBoxEx
+    Friend WithEvents cmdDodaj As Logistic.Controls.ButtonEx
+    Friend WithEvents cmdOduzmi As Logistic.Controls.ButtonEx
+    Friend WithEvents cmdPoslednji As Logistic.Controls.ButtonEx
+    Friend WithEvents cmdPrvi As Logistic.Controls.ButtonEx
+    Friend WithEvents R13P5 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R13P2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R113P5 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R113P2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Line13 As Logistic.Controls.Line
+    Friend WithEvents R14P7 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R14P6 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R14P5 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R14P4 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R14P3 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R14P2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R14P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Line3 As Logistic.Controls.Line
+    Friend WithEvents R3P1 As Logistic.Controls.TextBoxEx
+End Class

@@ -1,0 +1,340 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmIzborPodesavanjeStampaDCV
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then
+            If Not (components Is Nothing) Then
+                components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+    Friend WithEvents Line2 As Logistic.Controls.Line
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cboObrazacDCV As System.Windows.Forms.ComboBox
+    Friend WithEvents cboStampac As System.Windows.Forms.ComboBox
+    Friend WithEvents cmdIzlaz As Logistic.Controls.ButtonEx
+    Friend WithEvents cmdOK As Logistic.Controls.ButtonEx
+    Friend WithEvents Line1 As Logistic.Controls.Line
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblStrana As System.Windows.Forms.Label
+    Friend WithEvents cboStranaStampanje As System.Windows.Forms.ComboBox
+    Friend WithEvents cboObrazacDCVDCVBIS As System.Windows.Forms.ComboBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtPageNumbers As Logistic.Controls.TextBoxEx
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TTip As System.Windows.Forms.ToolTip
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmIzborPodesavanjeStampaDCV))
+        Me.Line2 = New Logistic.Controls.Line()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.cboObrazacDCV = New System.Windows.Forms.ComboBox()
+        Me.cboStampac = New System.Windows.Forms.ComboBox()
+        Me.cmdIzlaz = New Logistic.Controls.ButtonEx()
+        Me.cmdOK = New Logistic.Controls.ButtonEx()
+        Me.Line1 = New Logistic.Controls.Line()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.TTip = New System.Windows.Forms.ToolTip(Me.components)
+        Me.cboStranaStampanje = New System.Windows.Forms.ComboBox()
+        Me.cboObrazacDCVDCVBIS = New System.Windows.Forms.ComboBox()
+        Me.lblStrana = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtPageNumbers = New Logistic.Controls.TextBoxEx()
+        Me.Label6 = New System.Windows.Forms.Label()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Line2
+        '
+        Me.Line2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Line2.ForeColor = System.Drawing.Color.SteelBlue
+        Me.Line2.Horizontalna = True
+        Me.Line2.Location = New System.Drawing.Point(0, 225)
+        Me.Line2.Name = "Line2"
+        Me.Line2.Sirina = 2
+        Me.Line2.Size = New System.Drawing.Size(316, 2)
+        Me.Line2.Style = System.Drawing.Drawing2D.DashStyle.Solid
+        Me.Line2.TabIndex = 159
+        Me.Line2.TabStop = False
+        Me.Line2.Text = "Line1"
+        '
+        'Label4
+        '
+        Me.Label4.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.Label4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label4.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label4.Location = New System.Drawing.Point(0, 227)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(316, 23)
+        Me.Label4.TabIndex = 158
+        Me.Label4.Text = "(Enter) Ok     (Esc) Izlaz"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label1
+        '
+        Me.Label1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label1.ForeColor = System.Drawing.Color.DimGray
+        Me.Label1.Location = New System.Drawing.Point(66, 4)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(248, 44)
+        Me.Label1.TabIndex = 160
+        Me.Label1.Text = "Izaberite šablon za štampanje obrasca i štampač na kome će obrazac biti odštampan." &
+    ""
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Label2
+        '
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label2.Location = New System.Drawing.Point(2, 94)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(64, 14)
+        Me.Label2.TabIndex = 161
+        Me.Label2.Text = "DCV:"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label3
+        '
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label3.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label3.Location = New System.Drawing.Point(2, 145)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(64, 14)
+        Me.Label3.TabIndex = 161
+        Me.Label3.Text = "Štampač:"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'cboObrazacDCV
+        '
+        Me.cboObrazacDCV.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboObrazacDCV.Location = New System.Drawing.Point(68, 88)
+        Me.cboObrazacDCV.Name = "cboObrazacDCV"
+        Me.cboObrazacDCV.Size = New System.Drawing.Size(246, 23)
+        Me.cboObrazacDCV.TabIndex = 1
+        Me.TTip.SetToolTip(Me.cboObrazacDCV, "Izaberi podešavanje po kome će se izvršiti štampanje.")
+        '
+        'cboStampac
+        '
+        Me.cboStampac.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboStampac.Location = New System.Drawing.Point(68, 140)
+        Me.cboStampac.Name = "cboStampac"
+        Me.cboStampac.Size = New System.Drawing.Size(246, 23)
+        Me.cboStampac.TabIndex = 3
+        Me.TTip.SetToolTip(Me.cboStampac, "Izaberi štampač na kome će se izvršiti štampanje.")
+        '
+        'cmdIzlaz
+        '
+        Me.cmdIzlaz.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.cmdIzlaz.BackColorButtonDown = System.Drawing.Color.LightSteelBlue
+        Me.cmdIzlaz.BackColorOvr = System.Drawing.Color.SteelBlue
+        Me.cmdIzlaz.BorderColor = System.Drawing.Color.SlateGray
+        Me.cmdIzlaz.BorderColorOvr = System.Drawing.Color.LightSlateGray
+        Me.cmdIzlaz.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.cmdIzlaz.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.cmdIzlaz.Curvature = 4
+        Me.cmdIzlaz.DefaulSize = New System.Drawing.Size(0, 0)
+        Me.cmdIzlaz.DropDownMenu = Nothing
+        Me.cmdIzlaz.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.cmdIzlaz.ForeColorOvr = System.Drawing.Color.WhiteSmoke
+        Me.cmdIzlaz.Icon = Nothing
+        Me.cmdIzlaz.IconSize = New System.Drawing.Size(32, 32)
+        Me.cmdIzlaz.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.cmdIzlaz.Location = New System.Drawing.Point(236, 198)
+        Me.cmdIzlaz.Name = "cmdIzlaz"
+        Me.cmdIzlaz.Size = New System.Drawing.Size(78, 24)
+        Me.cmdIzlaz.TabIndex = 5
+        Me.cmdIzlaz.Text = "Izlaz"
+        Me.cmdIzlaz.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TTip.SetToolTip(Me.cmdIzlaz, "Odustani od štampanja.")
+        '
+        'cmdOK
+        '
+        Me.cmdOK.BackColor = System.Drawing.Color.LightSteelBlue
+        Me.cmdOK.BackColorButtonDown = System.Drawing.Color.LightSteelBlue
+        Me.cmdOK.BackColorOvr = System.Drawing.Color.SteelBlue
+        Me.cmdOK.BorderColor = System.Drawing.Color.SlateGray
+        Me.cmdOK.BorderColorOvr = System.Drawing.Color.LightSlateGray
+        Me.cmdOK.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.cmdOK.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.cmdOK.Curvature = 4
+        Me.cmdOK.DefaulSize = New System.Drawing.Size(0, 0)
+        Me.cmdOK.DropDownMenu = Nothing
+        Me.cmdOK.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.cmdOK.ForeColorOvr = System.Drawing.Color.WhiteSmoke
+        Me.cmdOK.Icon = Nothing
+        Me.cmdOK.IconSize = New System.Drawing.Size(32, 32)
+        Me.cmdOK.ImageAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.cmdOK.Location = New System.Drawing.Point(154, 198)
+        Me.cmdOK.Name = "cmdOK"
+        Me.cmdOK.Size = New System.Drawing.Size(78, 24)
+        Me.cmdOK.TabIndex = 4
+        Me.cmdOK.Text = "Ok"
+        Me.cmdOK.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.TTip.SetToolTip(Me.cmdOK, "Potvrdi izbor.")
+        '
+        'Line1
+        '
+        Me.Line1.ForeColor = System.Drawing.Color.SteelBlue
+        Me.Line1.Horizontalna = True
+        Me.Line1.Location = New System.Drawing.Point(0, 193)
+        Me.Line1.Name = "Line1"
+        Me.Line1.Sirina = 1
+        Me.Line1.Size = New System.Drawing.Size(316, 1)
+        Me.Line1.Style = System.Drawing.Drawing2D.DashStyle.Dot
+        Me.Line1.TabIndex = 165
+        Me.Line1.TabStop = False
+        Me.Line1.Text = "Line1"
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.Image = CType(resources.GetObject("PictureBox1.Image"), System.Drawing.Image)
+        Me.PictureBox1.Location = New System.Drawing.Point(6, 4)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(52, 48)
+        Me.PictureBox1.TabIndex = 166
+        Me.PictureBox1.TabStop = False
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.White
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.PictureBox1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(316, 60)
+        Me.Panel1.TabIndex = 167
+        '
+        'cboStranaStampanje
+        '
+        Me.cboStranaStampanje.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboStranaStampanje.Location = New System.Drawing.Point(68, 62)
+        Me.cboStranaStampanje.Name = "cboStranaStampanje"
+        Me.cboStranaStampanje.Size = New System.Drawing.Size(246, 23)
+        Me.cboStranaStampanje.TabIndex = 0
+        Me.TTip.SetToolTip(Me.cboStranaStampanje, "Izaberi štampač na kome će se izvršiti štampanje.")
+        '
+        'cboObrazacDCVDCVBIS
+        '
+        Me.cboObrazacDCVDCVBIS.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboObrazacDCVDCVBIS.Location = New System.Drawing.Point(68, 114)
+        Me.cboObrazacDCVDCVBIS.Name = "cboObrazacDCVDCVBIS"
+        Me.cboObrazacDCVDCVBIS.Size = New System.Drawing.Size(246, 23)
+        Me.cboObrazacDCVDCVBIS.TabIndex = 2
+        Me.TTip.SetToolTip(Me.cboObrazacDCVDCVBIS, "Izaberi podešavanje po kome će se izvršiti štampanje.")
+        '
+        'lblStrana
+        '
+        Me.lblStrana.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblStrana.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.lblStrana.Location = New System.Drawing.Point(2, 66)
+        Me.lblStrana.Name = "lblStrana"
+        Me.lblStrana.Size = New System.Drawing.Size(64, 14)
+        Me.lblStrana.TabIndex = 168
+        Me.lblStrana.Text = "Strana:"
+        Me.lblStrana.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Label5
+        '
+        Me.Label5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label5.Location = New System.Drawing.Point(2, 120)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(64, 14)
+        Me.Label5.TabIndex = 170
+        Me.Label5.Text = "DCV DCVBIS:"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'txtPageNumbers
+        '
+        Me.txtPageNumbers.AcceptsEnter = False
+        Me.txtPageNumbers.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.txtPageNumbers.BackColor = System.Drawing.Color.White
+        Me.txtPageNumbers.Blokirano = False
+        Me.txtPageNumbers.BojaBlokirano = System.Drawing.Color.Empty
+        Me.txtPageNumbers.BojaGreska = System.Drawing.Color.Red
+        Me.txtPageNumbers.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtPageNumbers.BrojDecimala = 0
+        Me.txtPageNumbers.FocusColor = System.Drawing.Color.Khaki
+        Me.txtPageNumbers.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.txtPageNumbers.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtPageNumbers.Greska = False
+        Me.txtPageNumbers.Location = New System.Drawing.Point(68, 167)
+        Me.txtPageNumbers.MaxLength = 15
+        Me.txtPageNumbers.Name = "txtPageNumbers"
+        Me.txtPageNumbers.NumberOnly = False
+        Me.txtPageNumbers.SelectOnEnter = True
+        Me.txtPageNumbers.Size = New System.Drawing.Size(246, 22)
+        Me.txtPageNumbers.TabIndex = 543
+        Me.txtPageNumbers.TabStop = False
+        Me.txtPageNumbers.TotalnoBlokirano = False
+        Me.txtPageNumbers.UseFocusColor = True
+        '
+        'Label6
+        '
+        Me.Label6.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label6.ForeColor = System.Drawing.Color.MidnightBlue
+        Me.Label6.Location = New System.Drawing.Point(2, 170)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(64, 14)
+        Me.Label6.TabIndex = 542
+        Me.Label6.Text = "Strane:"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmIzborPodesavanjeStampaDCV
+        '
+        Me.AutoScaleBaseSize = New System.Drawing.Size(6, 14)
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(227, Byte), Integer), CType(CType(239, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(316, 250)
+        Me.Controls.Add(Me.txtPageNumbers)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.cboObrazacDCVDCVBIS)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.cboStranaStampanje)
+        Me.Controls.Add(Me.lblStrana)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Line1)
+        Me.Controls.Add(Me.cmdIzlaz)
+        Me.Controls.Add(Me.cmdOK)
+        Me.Controls.Add(Me.cboObrazacDCV)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Line2)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.cboStampac)
+        Me.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmIzborPodesavanjeStampaDCV"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "ŠTAMPANJE"
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmJCI
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents R333P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R333P5II As Logistic.Controls.TextBoxEx
+    Friend WithEvents R333P4II As Logistic.Controls.TextBoxEx
+    Friend WithEvents R333P5I As Logistic.Controls.TextBoxEx
+    Friend WithEvents R333P4I As Logistic.Controls.TextBoxEx
+    Friend WithEvents R333P3 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R333P2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Line123 As Logistic.Controls.Line
+    Friend WithEvents Line124 As Logistic.Controls.Line
+    Friend WithEvents Line125 As Logistic.Controls.Line
+    Friend WithEvents Line129 As Logistic.Controls.Line
+    Friend WithEvents Line132 As Logistic.Controls.Line
+    Friend WithEvents Line133 As Logistic.Controls.Line
+    Friend WithEvents Line135 As Logistic.Controls.Line
+    Friend WithEvents Line136 As Logistic.Controls.Line
+    Friend WithEvents Line137 As Logistic.Controls.Line
+    Friend WithEvents Line138 As Logistic.Controls.Line
+    Friend WithEvents Line139 As Logistic.Controls.Line
+    Friend WithEvents Line140 As Logistic.Controls.Line
+    Friend WithEvents Line141 As Logistic.Controls.Line
+    Friend WithEvents Line142 As Logistic.Controls.Line
+    Friend WithEvents Line144 As Logistic.Controls.Line
+    Friend WithEvents Line145 As Logistic.Controls.Line
+    Friend WithEvents Line146 As Logistic.Controls.Line
+    Friend WithEvents Line147 As Logistic.Controls.Line
+    Friend WithEvents Line148 As Logistic.Controls.Line
+    Friend WithEvents Line149 As Logistic.Controls.Line
+    Friend WithEvents Line150 As Logistic.Controls.Line
+    Friend WithEvents Line152 As Logistic.Controls.Line
+    Friend WithEvents Line153 As Logistic.Controls.Line
+    Friend WithEvents Line154 As Logistic.Controls.Line
+    Friend WithEvents Line155 As Logistic.Controls.Line
+    Friend WithEvents Line143 As Logistic.Controls.Line
+    Friend WithEvents Line151 As Logistic.Controls.Line
+    Friend WithEvents Line156 As Logistic.Controls.Line
+    Friend WithEvents Line157 As Logistic.Controls.Line
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents cmdPrethodni As Logistic.Controls.ButtonEx
+    Friend WithEvents cmdSledeci As Logistic.Controls.ButtonEx
+    Friend WithEvents R232P1 As Logistic.Controls.TextBoxEx
+    Friend WithEvents lblStatusSnimanja As Logistic.Controls.LabelEx
+    Friend WithEvents txtBrojBIS As Logistic.Controls.TextBoxEx
+    Friend WithEvents R347P8 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R139P2 As Logistic.Controls.TextBoxEx
+    Friend WithEvents R239P2 As Logistic.Controls.TextBoxEx
+End Class

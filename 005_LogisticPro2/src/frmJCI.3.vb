@@ -1,0 +1,4 @@
+Partial Class frmJCI
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmPodesavanjeStampe
+    Inherits System.Windows.Forms.Form
+
+End Class

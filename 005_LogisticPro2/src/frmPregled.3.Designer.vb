@@ -1,0 +1,4 @@
+Partial Class frmPregled
+    Inherits System.Windows.Forms.Form
+
+End Class
