@@ -34,7 +34,7 @@ namespace Fusion.RalsaTo.EPD.ClientSecurity
                         // An empty URI references the whole document. The enveloped transform
                         // leaves out the Signature element itself, so the digest still matches
                         // after the element is appended under the root.
-                        Reference reference = new Reference("", new SHA1CryptoServiceProvider());
+                        Reference reference = new Reference("") { DigestMethod = SignedXml.XmlDsigSHA1Url };
                         reference.AddTransform(new XmlDsigEnvelopedSignatureTransform(false));
                         reference.AddTransform(new XmlDsigExcC14NTransform());
                         signedXml.AddReference(reference);

@@ -336,12 +336,17 @@ namespace Fusion.RalsaTo.EPD.EpdCommonSecurity
     public enum CertificateErrorType
     {
         None,
+        Success = None,
         Unknown,
         CannotFindCertificateInUserStore,
         CannotFindSmartCardReader,
         CannotFindSmartCard,
         DocumentIsNotSigned,
         SignatureIsNotValid,
-        UserHaveZeroCerificates
+        UserHaveZeroCerificates,
+        UnableToSelectCertificate,
+        FindCertificateUsingSmartCardAPIFailed,
+        PinCodeIncorrect,
+        SmartCardCSPError
     }
 }

@@ -4,6 +4,10 @@ Imports Logistic.General
 ''' dataset or an EU annex trims that dataset in place at once.
 ''' </summary>
 Public Class clsSifarnik
+    Public Enum TipSifarnika
+        Nista = 0
+        postupci = 1
+    End Enum
 #Region "Properties"
     ''' <summary>
     ''' Each lookup reads its field directly, so the dataset must be assigned before the lookup

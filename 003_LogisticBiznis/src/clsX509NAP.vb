@@ -39,7 +39,7 @@ Public Class clsX509NAP
     Dim splitted As String() = Certificate.Subject.Split(","c)
     For Each split As String In splitted
       If split.Contains("SERIALNUMBER=PNORS-") Then
-        Dim jmbgIndex As Integer = split.EndIndexOf("SERIALNUMBER=PNORS-")
+        Dim jmbgIndex As Integer = split.IndexOf("SERIALNUMBER=PNORS-") + "SERIALNUMBER=PNORS-".Length
         signature = split.Substring(jmbgIndex)
       End If
     Next

@@ -85,8 +85,8 @@ Public Class frmPodesavanje
 
             fajlovi.Dispose()
 
-        Catch sqlEx As System.Data.SqlClient.SqlException
-            ' A SqlException is taken to mean that no database matches the current parameters. It
+        Catch sqlEx As MySqlConnector.MySqlException
+            ' A MySqlException is taken to mean that no database matches the current parameters. It
             ' is shown only as the red label, with no message box.
             lblUpozorenjeBaza.Visible = True
 
@@ -302,7 +302,7 @@ Public Class frmPodesavanje
                 .RestoreDirectory = True
 
                 ' Default fajl je zbirno ime baze plus tekuci datum
-                .FileName = GeneralFunctions.NazivBaze() & "_" & Date.Now.ToShortDateString() & ".bak"
+                .FileName = GeneralFunctions.NazivBaze() & "_" & Date.Now.ToString("dd.MM.yyyy") & ".bak"
 
                 ' Prikazi dijalog koji omogucava korisniku da izabere fajl baze
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -9,45 +9,6 @@ Imports Logistic.Documents
 Partial Public Class frmNalogCarinjenje
     Inherits System.Windows.Forms.Form
 
-    Private _Nalog As DSNalogCarinjenje
-    Private _filtering As Boolean
-
-    Friend WithEvents txtNazivPreduzeca As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtAdresaPreduzeca As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtPIBPreduzeca As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtPozicija As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtValuta As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtNapomena As Logistic.Controls.TextBoxEx
-    Friend WithEvents cmbPosaoVrsta As System.Windows.Forms.ComboBox
-    Friend WithEvents txtParitet As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtMestoPariteta As Logistic.Controls.TextBoxEx
-    Friend WithEvents dtDatum As System.Windows.Forms.DateTimePicker
-    Friend WithEvents txtMetodVrednovanja As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtNamenaUvoza As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtKontrolnik As Logistic.Controls.TextBoxEx
-    Friend WithEvents dtgvStavke As System.Windows.Forms.DataGridView
-    Friend WithEvents txtBrojFaktureFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtRBFaktureFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtSifraFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtTOznakaFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtZPFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtJMFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtNazivFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtCenaFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtTezinaFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtKolFilter As Logistic.Controls.TextBoxEx
-    Friend WithEvents txtEURFilter As Logistic.Controls.TextBoxEx
-    Private WithEvents colBrojFakture As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents colSifraRobe As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents colNazivRobe As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents colTarifnaOznaka As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents colZemljaPorekla As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents colJM As System.Windows.Forms.DataGridViewTextBoxColumn
-    Private WithEvents colKolicina As Logistic.Controls.DataGridViewNumericTextBoxColumn
-    Private WithEvents colTezina As Logistic.Controls.DataGridViewNumericTextBoxColumn
-    Private WithEvents colCena As Logistic.Controls.DataGridViewNumericTextBoxColumn
-    Private WithEvents colRBFaktura As Logistic.Controls.DataGridViewNumericTextBoxColumn
-    Private WithEvents colEUR As System.Windows.Forms.DataGridViewImageColumn
 
 #Region " Izvoz carinjenje "
 

@@ -8,11 +8,6 @@ Imports System.ComponentModel
 Partial Public Class frmEURCN
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' When True, closing the form asks whether to save.
-    ''' </summary>
-    Private Property NijeSnimljen As Boolean
-
 #Region " Rubrike"
     Private Sub Rubrika_KeyDown(sender As Object, e As KeyEventArgs) Handles _
             R0P1.KeyDown,

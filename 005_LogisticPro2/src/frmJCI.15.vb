@@ -9,15 +9,6 @@ Imports System.Data.SqlClient
 Partial Public Class frmJCI
     Inherits System.Windows.Forms.Form
 
-    Public Property JCI() As clsDeklaracija
-        Get
-            Return _JCI
-        End Get
-        Set(ByVal Value As clsDeklaracija)
-            _JCI = Value
-        End Set
-    End Property
-
     Private Sub PrikaziAdresar(txtPIB As TextBoxEx, txtNaziv As TextBoxEx, txtAdresa As TextBoxEx, txtZP As TextBoxEx)
         Dim frmA As New frmAdresar
         Dim strAdresa As String = ""

@@ -4,12 +4,6 @@ Imports Logistic.Documents
 Partial Public Class frmJCI
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Must be assigned before PrikaziPodatkePrvoNaimenovanje runs, since every field is read
-    ''' through it.
-    ''' </summary>
-    Public Property JCI As clsDeklaracija
-
     Private Sub PrikaziPodatkePrvoNaimenovanje()
         ' Fills the form from the first item only, so JCI must be set and Naimenovanja must hold
         ' at least one item. Ucitavanje stays True for the whole fill and is cleared only as the

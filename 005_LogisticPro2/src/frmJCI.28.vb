@@ -6,12 +6,6 @@ Imports Logistic.User
 Partial Public Class frmJCI
     Inherits System.Windows.Forms.Form
 
-    Public Property JCI() As clsDeklaracija
-
-    ''' <summary>
-    ''' True means there are changes not yet saved, which triggers the prompt on close.
-    ''' </summary>
-    Public Property NijeSnimljen As Boolean
     '=================================================================================================
     Private Sub KreirajEUR()
 

@@ -9,6 +9,39 @@ namespace DRADENOR
         private static char[] alphabet;
         private static sbyte[] decodeMap;
 
+        static Base64Codec()
+        {
+            alphabet = new char[64];
+            int index = 0;
+            for (char c = 'A'; c <= 'Z'; c++)
+            {
+                alphabet[index++] = c;
+            }
+
+            for (char c = 'a'; c <= 'z'; c++)
+            {
+                alphabet[index++] = c;
+            }
+
+            for (char c = '0'; c <= '9'; c++)
+            {
+                alphabet[index++] = c;
+            }
+
+            alphabet[index++] = '+';
+            alphabet[index] = '/';
+            decodeMap = new sbyte[128];
+            for (index = 0; index < decodeMap.Length; index++)
+            {
+                decodeMap[index] = -1;
+            }
+
+            for (index = 0; index < alphabet.Length; index++)
+            {
+                decodeMap[alphabet[index]] = (sbyte)index;
+            }
+        }
+
         [com.ms.vjsharp.cor.JavaFlags(0)]
         public Base64Codec()
         {

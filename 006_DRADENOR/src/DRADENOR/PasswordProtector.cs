@@ -58,6 +58,37 @@ namespace DRADENOR
             return builder.append("_").append(checksum).ToString();
         }
 
+        /// <summary>
+        /// The reverse of ProtectPassword: the text before the "_" checksum, decrypted with the key.
+        /// </summary>
+        public static string UncipherText(string input, string key)
+        {
+            ResetMessage();
+            if (input == null || com.ms.vjsharp.lang.StringImpl.length(input) == 0)
+            {
+                lastMessage = "UNC_IAS_0";
+                return "";
+            }
+
+            if (key == null || com.ms.vjsharp.lang.StringImpl.length(key) == 0)
+            {
+                lastMessage = "UNC_IAS_1";
+                return "";
+            }
+
+            int end = com.ms.vjsharp.lang.StringImpl.indexOf(input, "_");
+            string cipherText = end < 0 ? input : com.ms.vjsharp.lang.StringImpl.substring(input, 0, end);
+            try
+            {
+                return CryptoHelper.DecryptText(key, cipherText);
+            }
+            catch (System.Exception)
+            {
+                lastMessage = "UNC_IAS_0";
+                return "";
+            }
+        }
+
         [com.ms.vjsharp.cor.JavaFlags(4227072)]
         public override string ToString()
         {

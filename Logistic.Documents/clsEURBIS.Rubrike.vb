@@ -1,0 +1,146 @@
+Partial Public Class clsEURBIS
+
+#Region "Podaci"
+    Private _BrojDokumenta As String = ""
+    Private _RedniBroj As Integer
+
+    Public Property BrojDokumenta() As String
+        Get
+            Return _BrojDokumenta
+        End Get
+        Set(ByVal value As String)
+            _BrojDokumenta = value
+        End Set
+    End Property
+    Public Property RedniBroj() As Integer
+        Get
+            Return _RedniBroj
+        End Get
+        Set(ByVal value As Integer)
+            _RedniBroj = value
+        End Set
+    End Property
+#End Region
+
+#Region "Rubrike"
+    Private _RUB1P1 As String = ""
+    Private _RUB1P2 As String = ""
+    Private _RUB1P3 As String = ""
+    Private _RUB1P4 As String = ""
+    Private _RUB1P5 As String = ""
+    Private _RUB2P1 As String = ""
+    Private _RUB2P2 As String = ""
+    Private _RUB2P3 As String = ""
+    Private _RUB2P4 As String = ""
+    Private _RUB2P5 As String = ""
+    Private _RUB2P6 As String = ""
+    Private _RUBSIG1 As String = ""
+    Private _RUBSIG2 As String = ""
+
+    Public Property RUB1P1() As String
+        Get
+            Return _RUB1P1
+        End Get
+        Set(ByVal value As String)
+            _RUB1P1 = value
+        End Set
+    End Property
+    Public Property RUB1P2() As String
+        Get
+            Return _RUB1P2
+        End Get
+        Set(ByVal value As String)
+            _RUB1P2 = value
+        End Set
+    End Property
+    Public Property RUB1P3() As String
+        Get
+            Return _RUB1P3
+        End Get
+        Set(ByVal value As String)
+            _RUB1P3 = value
+        End Set
+    End Property
+    Public Property RUB1P4() As String
+        Get
+            Return _RUB1P4
+        End Get
+        Set(ByVal value As String)
+            _RUB1P4 = value
+        End Set
+    End Property
+    Public Property RUB1P5() As String
+        Get
+            Return _RUB1P5
+        End Get
+        Set(ByVal value As String)
+            _RUB1P5 = value
+        End Set
+    End Property
+    Public Property RUB2P1() As String
+        Get
+            Return _RUB2P1
+        End Get
+        Set(ByVal value As String)
+            _RUB2P1 = value
+        End Set
+    End Property
+    Public Property RUB2P2() As String
+        Get
+            Return _RUB2P2
+        End Get
+        Set(ByVal value As String)
+            _RUB2P2 = value
+        End Set
+    End Property
+    Public Property RUB2P3() As String
+        Get
+            Return _RUB2P3
+        End Get
+        Set(ByVal value As String)
+            _RUB2P3 = value
+        End Set
+    End Property
+    Public Property RUB2P4() As String
+        Get
+            Return _RUB2P4
+        End Get
+        Set(ByVal value As String)
+            _RUB2P4 = value
+        End Set
+    End Property
+    Public Property RUB2P5() As String
+        Get
+            Return _RUB2P5
+        End Get
+        Set(ByVal value As String)
+            _RUB2P5 = value
+        End Set
+    End Property
+    Public Property RUB2P6() As String
+        Get
+            Return _RUB2P6
+        End Get
+        Set(ByVal value As String)
+            _RUB2P6 = value
+        End Set
+    End Property
+    Public Property RUBSIG1() As String
+        Get
+            Return _RUBSIG1
+        End Get
+        Set(ByVal value As String)
+            _RUBSIG1 = value
+        End Set
+    End Property
+    Public Property RUBSIG2() As String
+        Get
+            Return _RUBSIG2
+        End Get
+        Set(ByVal value As String)
+            _RUBSIG2 = value
+        End Set
+    End Property
+#End Region
+
+End Class

@@ -1,0 +1,741 @@
+-- Dokumenti: registar dokumenata (glavna lista, EPD), JCI i sažeta deklaracija (EPD, pretraga), šabloni
+-- štampe i podešavanja rubrika, dažbine po postupku, garancije, nalozi spoljnoj službi, specifikacije,
+-- ugovori, ERP primaoci, propisi, formulari, NAP poruke. Nazivi tabela i kolona su oni koje program koristi (typed DataSet-ovi
+-- Logistic.General DS*, SQL delovi u frmFilter/frmNaprednaPretraga).
+
+-- Registar svih dokumenata (JCI, sažeta, EUR, CMR, ...): jedan red po dokumentu, upisuje ga snimanje
+-- dokumenta. VrstaDokumentaID: 1 JCI, 2 sažeta deklaracija, ... EPDStatus: 0 ništa, 1 za kontrolu,
+-- 2 za prosleđivanje, 3/13 prihvaćen (standard/sertifikat), 11/12 označen za NAP.
+CREATE TABLE Dokumentacija (
+    BrojDokumenta VARCHAR(30) NOT NULL PRIMARY KEY,
+    VrstaDokumentaID INT NOT NULL DEFAULT 1,
+    TipDokumenta INT NOT NULL DEFAULT 0,
+    Opis VARCHAR(255) NOT NULL DEFAULT '',
+    Pozicija VARCHAR(50) NOT NULL DEFAULT '',
+    Primalac VARCHAR(255) NOT NULL DEFAULT '',
+    Posiljalac VARCHAR(255) NOT NULL DEFAULT '',
+    BrojNaimenovanja INT NOT NULL DEFAULT 0,
+    Datum DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+    DatumIzmene DATETIME NULL,
+    SifraPosla VARCHAR(10) NOT NULL DEFAULT '',
+    OrgJedID VARCHAR(3) NOT NULL DEFAULT '',
+    KorisnikID VARCHAR(13) NOT NULL DEFAULT '',
+    CarinskaOznaka VARCHAR(50) NOT NULL DEFAULT '',
+    CI VARCHAR(10) NOT NULL DEFAULT '',
+    CGT INT NOT NULL DEFAULT 0,
+    Napomena INT NOT NULL DEFAULT 0,
+    SP INT NOT NULL DEFAULT 0,
+    EPDStatus INT NOT NULL DEFAULT 0,
+    Poslat INT NOT NULL DEFAULT 0,
+    Prosledjen INT NOT NULL DEFAULT 0,
+    ListaGresaka INT NOT NULL DEFAULT 0,
+    XMLDokument LONGTEXT NULL,
+    XMLOdgovor LONGTEXT NULL,
+    KCStatus INT NOT NULL DEFAULT 0,
+    KCDatum DATETIME NULL,
+    NAP INT NOT NULL DEFAULT 0,
+    NAPStatus VARCHAR(20) NOT NULL DEFAULT '',
+    NAPPoruka VARCHAR(1000) NOT NULL DEFAULT '',
+    NAPBrojKontrolnik VARCHAR(50) NOT NULL DEFAULT '',
+    NAPDatumKontrole DATETIME NULL,
+    DatumKontrolnik DATETIME NULL,
+    DatumSlanjaPoruke DATETIME NULL,
+    DatumPollingPoruke DATETIME NULL,
+    KEY IX_Dokumentacija_Datum (Datum)
+);
+
+-- Glavna lista dokumenata (frmPregled) i lista za EPD (frmEPD: Broj, Sifra, ImePrezime).
+CREATE VIEW vDokumentacija AS
+    SELECT d.BrojDokumenta, d.BrojDokumenta AS Broj, d.VrstaDokumentaID, d.TipDokumenta, d.Opis, d.Pozicija,
+           d.Primalac, d.Posiljalac, d.BrojNaimenovanja, d.Datum, d.DatumIzmene, d.SifraPosla,
+           d.SifraPosla AS Sifra, d.OrgJedID, COALESCE(o.Naziv, d.OrgJedID) AS OrgJed, d.KorisnikID,
+           COALESCE(k.ImePrezime, '') AS ImePrezime, COALESCE(k.ImePrezime, '') AS Korisnik,
+           d.CarinskaOznaka, d.CI, d.CGT, d.Napomena, d.SP, d.EPDStatus, d.Poslat, d.Prosledjen,
+           d.ListaGresaka, d.XMLDokument, d.XMLOdgovor, d.KCStatus, d.KCDatum, d.NAP, d.NAPStatus,
+           d.NAPPoruka, d.NAPBrojKontrolnik, d.NAPDatumKontrole, d.DatumKontrolnik, d.DatumSlanjaPoruke,
+           d.DatumPollingPoruke
+    FROM Dokumentacija d
+    LEFT JOIN vKorisnik k ON k.KorisnikID = d.KorisnikID
+    LEFT JOIN OrgJed o ON o.OrgJedID = d.OrgJedID;
+
+-- JCI (DSDeklaracijaEPD): zaglavlje sa rubrikama RUBxPy (polje RxPy na obrascu), naimenovanja
+-- (rubrike 31-46) i obračun (rubrika 47: po naimenovanju redovi 1-9 Vrsta/Osnovica/Stopa/Iznos/NP).
+CREATE TABLE Deklaracija (
+    BrojDokumenta VARCHAR(30) NOT NULL PRIMARY KEY,
+    Postupak INT NOT NULL DEFAULT 0,
+    EPDStatus INT NOT NULL DEFAULT 0,
+    NacinPlacanja VARCHAR(10) NOT NULL DEFAULT '',
+    BrojOriginalDokumenta VARCHAR(30) NOT NULL DEFAULT '',
+    Datum DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+    Opis VARCHAR(255) NOT NULL DEFAULT '',
+    Pozicija VARCHAR(50) NOT NULL DEFAULT '',
+    Napomena TEXT NOT NULL DEFAULT '',
+    KorisnikID VARCHAR(13) NOT NULL DEFAULT '',
+    OrgJedID VARCHAR(3) NOT NULL DEFAULT '',
+    VrstaDokumentaID INT NOT NULL DEFAULT 1,
+    TipDokumenta INT NOT NULL DEFAULT 1,
+    Posao INT NOT NULL DEFAULT 0,
+    BrojKontrolnik VARCHAR(50) NOT NULL DEFAULT '',
+    Izmena INT NOT NULL DEFAULT 0,
+    KCStatus INT NOT NULL DEFAULT 0,
+    KCDatum DATETIME NULL,
+    SpecifikacijaVozila TINYINT(1) NOT NULL DEFAULT 0,
+    SpisakPosiljke TINYINT(1) NOT NULL DEFAULT 0,
+    RUB1P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB1P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB1P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB1P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB2P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB2P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB2P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB2P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB2P5 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB3P1 INT NOT NULL DEFAULT 0,
+    RUB3P2 INT NOT NULL DEFAULT 0,
+    RUB4P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB5P1 INT NOT NULL DEFAULT 0,
+    RUB6P1 INT NOT NULL DEFAULT 0,
+    RUB7P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB7P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB8P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB8P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB8P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB8P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB8P5 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB9P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB9P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB9P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB10P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB10P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB11P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB12P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB13P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB14P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB14P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB14P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB15P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB15P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB15P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB16P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB16P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB17P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB17P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB17P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB18P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB18P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB18P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB19P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB20P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB20P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB20P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB21P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB21P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB21P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB22P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB22P2 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB23P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB24P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB24P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB25P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB26P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB27P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB28P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB28P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB29P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB30P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB48P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB48P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB48P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB48P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB48P5 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB49P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB49P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB49P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB49P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB50P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB50P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB50P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB50P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB50P5 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB50P6 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB51P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB51P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB51P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB51P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB51P5 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB51P6 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB52P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB52P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB52P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB52P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB53P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB54P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB54P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB54P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB54P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB54P5 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB54P6 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBAP1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBAP2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBAP3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBBP1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBCP1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBCP2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBCP3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDP1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDP2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDP3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDP4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB14P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB14P5 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB14PP VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDJP1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDJP2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDJP3 INT NOT NULL DEFAULT 0,
+    RUBDJP4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUBDJP5 VARCHAR(100) NOT NULL DEFAULT '',
+    MRN VARCHAR(50) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE DeklaracijaNaimenovanje (
+    NaimenovanjeID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    BrojDokumenta VARCHAR(30) NOT NULL,
+    RedniBroj INT NOT NULL,
+    Izabran INT NOT NULL DEFAULT 0,
+    ImaEUR TINYINT(1) NOT NULL DEFAULT 0,
+    SpecEUR INT NOT NULL DEFAULT 0,
+    SpecifikacijaIsprava TINYINT(1) NOT NULL DEFAULT 0,
+    SpecifikacijaR44 TINYINT(1) NOT NULL DEFAULT 0,
+    StopaCarine DECIMAL(18,4) NOT NULL DEFAULT 0,
+    SifraAkciza VARCHAR(20) NOT NULL DEFAULT '',
+    KorigovanaCena DECIMAL(18,4) NOT NULL DEFAULT 0,
+    ObracunajKorigovanu TINYINT(1) NOT NULL DEFAULT 0,
+    RUB31P1 INT NOT NULL DEFAULT 0,
+    RUB31P2 VARCHAR(500) NOT NULL DEFAULT '',
+    RUB31P3 VARCHAR(500) NOT NULL DEFAULT '',
+    RUB31P4 VARCHAR(500) NOT NULL DEFAULT '',
+    RUB32P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB33P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB33P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB33P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB33P4I VARCHAR(100) NOT NULL DEFAULT '',
+    RUB33P4II VARCHAR(100) NOT NULL DEFAULT '',
+    RUB33P5I VARCHAR(100) NOT NULL DEFAULT '',
+    RUB33P5II VARCHAR(100) NOT NULL DEFAULT '',
+    RUB34P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB34P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB35P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB36P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB37P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB37P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB37P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB38P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB39P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB39P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB40P1 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB40P2 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB40P3 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB40P4 VARCHAR(100) NOT NULL DEFAULT '',
+    RUB40P5 INT NOT NULL DEFAULT 0,
+    RUB41P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB42P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB43P1 INT NOT NULL DEFAULT 0,
+    RUB44P1 VARCHAR(500) NOT NULL DEFAULT '',
+    RUB45P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB46P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB37P1I VARCHAR(100) NOT NULL DEFAULT '',
+    RUB37P1II VARCHAR(100) NOT NULL DEFAULT '',
+    MRN VARCHAR(50) NOT NULL DEFAULT '',
+    UNIQUE KEY UK_DeklaracijaNaimenovanje (BrojDokumenta, RedniBroj)
+);
+
+CREATE TABLE DeklaracijaObracun (
+    ObracunID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    BrojDokumenta VARCHAR(30) NOT NULL,
+    NaimRBr INT NOT NULL,
+    RedniBroj INT NOT NULL,
+    Vrsta VARCHAR(10) NOT NULL DEFAULT '',
+    Osnovica VARCHAR(30) NOT NULL DEFAULT '',
+    Stopa VARCHAR(30) NOT NULL DEFAULT '',
+    Iznos VARCHAR(30) NOT NULL DEFAULT '',
+    NacinPlacanja VARCHAR(10) NOT NULL DEFAULT '',
+    KEY IX_DeklaracijaObracun (BrojDokumenta, NaimRBr, RedniBroj)
+);
+
+-- Priložene isprave po naimenovanju (rubrika 44, clsPrilozeneIsprave): šifra isprave i broj
+-- originalnog dokumenta (pretraga po Sifra i OriginalDok).
+CREATE TABLE NaimPrilozeneIsprave (
+    PrilozenaIspravaID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    BrojDeklaracije VARCHAR(30) NOT NULL,
+    NaimRBr INT NOT NULL DEFAULT 1,
+    RedniBroj INT NOT NULL DEFAULT 1,
+    Sifra VARCHAR(10) NOT NULL DEFAULT '',
+    Zbirni VARCHAR(10) NOT NULL DEFAULT '',
+    OriginalDok VARCHAR(255) NOT NULL DEFAULT '',
+    BrojDok VARCHAR(100) NOT NULL DEFAULT '',
+    Datum VARCHAR(20) NOT NULL DEFAULT '',
+    Godina VARCHAR(4) NOT NULL DEFAULT '',
+    CI VARCHAR(10) NOT NULL DEFAULT '',
+    PIB VARCHAR(13) NOT NULL DEFAULT '',
+    Proizvod VARCHAR(255) NOT NULL DEFAULT '',
+    Valuta VARCHAR(3) NOT NULL DEFAULT '',
+    Iznos VARCHAR(30) NOT NULL DEFAULT '',
+    VrstaIsprave VARCHAR(10) NOT NULL DEFAULT '',
+    Izabrana INT NOT NULL DEFAULT 0,
+    KEY IX_NaimPrilozeneIsprave (BrojDeklaracije, NaimRBr)
+);
+
+-- Napredna pretraga (frmNaprednaPretraga): jedan red po naimenovanju, sa poljima zaglavlja koje traži.
+CREATE VIEW vNaimenovanjaPretraga AS
+    SELECT d.BrojDokumenta, d.RUB2P1, d.RUB2P2, d.RUB8P1, d.RUB8P2, d.RUB14P1, d.RUB14P2, d.RUB18P1, d.RUB18P2,
+           d.RUB25P1, d.RUBAP2, n.RedniBroj, CONCAT(n.RUB33P1, n.RUB33P2) AS TarifnaOznaka, n.RUB31P4,
+           CONCAT_WS('/', n.RUB40P1, n.RUB40P2, n.RUB40P3, n.RUB40P4, n.RUB40P5) AS RUB40, n.MRN,
+           CONCAT_WS('/', d.RUB49P1, d.RUB49P2, d.RUB49P3, d.RUB49P4) AS RUB49
+    FROM Deklaracija d
+    INNER JOIN DeklaracijaNaimenovanje n ON n.BrojDokumenta = d.BrojDokumenta;
+
+-- Sažeta deklaracija (DSSazetaEPD, clsSazetaDeklaracija): zaglavlje i naimenovanja (RUBxPy = polje RxPy).
+CREATE TABLE SazetaDeklaracija (
+    BrojDokumenta VARCHAR(30) NOT NULL PRIMARY KEY,
+    BrojOriginalDokumenta VARCHAR(30) NOT NULL DEFAULT '',
+    Datum DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+    Opis VARCHAR(255) NOT NULL DEFAULT '',
+    Pozicija VARCHAR(50) NOT NULL DEFAULT '',
+    Napomena TEXT NOT NULL DEFAULT '',
+    Postupak INT NOT NULL DEFAULT 0,
+    KorisnikID VARCHAR(13) NOT NULL DEFAULT '',
+    OrgJedID VARCHAR(3) NOT NULL DEFAULT '',
+    VrstaDokumentaID INT NOT NULL DEFAULT 2,
+    TipDokumenta INT NOT NULL DEFAULT 1,
+    EPDStatus INT NOT NULL DEFAULT 0,
+    Izmena INT NOT NULL DEFAULT 0,
+    SpecifikacijaVozila TINYINT(1) NOT NULL DEFAULT 0,
+    RUB1P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB1P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB1P3 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB2P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB2P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB2P3 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB2P4 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB2P5 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB2P6 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB3P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB3P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB3P3 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB4P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB4P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB5P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB5P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB6P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB6P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB6P3 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB6P4 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB6P5 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB12P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB12P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB12P3 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB12P4 VARCHAR(255) NOT NULL DEFAULT '',
+    RUBAP1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUBAP2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUBCP1 VARCHAR(255) NOT NULL DEFAULT '',
+    MRN VARCHAR(50) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE SazetaNaimenovanje (
+    NaimenovanjeID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    BrojDokumenta VARCHAR(30) NOT NULL,
+    RedniBroj INT NOT NULL,
+    RUB8P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB8P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB9P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB9P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB9P3 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB10P1 DECIMAL(18,4) NOT NULL DEFAULT 0,
+    RUB11P1 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB11P2 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB11P3 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB11P4 VARCHAR(255) NOT NULL DEFAULT '',
+    RUB11P5 VARCHAR(255) NOT NULL DEFAULT '',
+    RUBBP1 VARCHAR(255) NOT NULL DEFAULT '',
+    MRN VARCHAR(50) NOT NULL DEFAULT '',
+    UNIQUE KEY UK_SazetaNaimenovanje (BrojDokumenta, RedniBroj)
+);
+
+-- NAP poruke po deklaraciji (donji tab glavnog prozora).
+CREATE TABLE NAPPoruka (
+    IDPoruke VARCHAR(50) NOT NULL PRIMARY KEY,
+    BrojDokumenta VARCHAR(30) NOT NULL DEFAULT '',
+    SifraPoruke VARCHAR(20) NOT NULL DEFAULT '',
+    Operacija VARCHAR(50) NOT NULL DEFAULT '',
+    Rezultat VARCHAR(50) NOT NULL DEFAULT '',
+    Opis VARCHAR(1000) NOT NULL DEFAULT '',
+    DatumKreiranja DATETIME NULL,
+    DatumPreuzimanja DATETIME NULL,
+    KEY IX_NAPPoruka_BrojDokumenta (BrojDokumenta)
+);
+
+-- Šabloni štampe: ObrazacID je obrazac koji se štampa (1 JCI, 2 JCI BIS, 3 sažeta deklaracija, 4 DCV,
+-- 6 DCV BIS, 7 spisak pošiljke, 8 EUR.1, 9 EUR.1 BIS, 10 CIM, 11 AWB, 15 EUR CN). Standard = 1 je
+-- podrazumevani šablon obrasca; Korisnik je spisak KorisnikID-ova kojima je šablon dodeljen.
+CREATE TABLE PodesavanjeStampa (
+    PodesavanjeID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    ObrazacID INT NOT NULL,
+    Naziv VARCHAR(100) NOT NULL DEFAULT '',
+    Standard INT NOT NULL DEFAULT 0,
+    Korisnik VARCHAR(1000) NULL,
+    Stampac VARCHAR(255) NOT NULL DEFAULT '',
+    KEY IX_PodesavanjeStampa_ObrazacID (ObrazacID)
+);
+
+-- Polja šablona: Oznaka je naziv polja (RxPy, BrojDokumenta, KontrolniBroj, ...); Polja je spisak
+-- oznaka spojenih znakom ZnakSpajanje ("13" = novi red). Uravnanje: StringAlignment (0 levo,
+-- 1 centar, 2 desno); StilFonta: FontStyle (0 obično, 1 bold, 2 italic).
+CREATE TABLE RubrikeStampa (
+    RubrikaID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    PodesavanjeID INT NULL,
+    Oznaka VARCHAR(50) NOT NULL,
+    Polja VARCHAR(500) NOT NULL DEFAULT '',
+    ZnakSpajanje VARCHAR(10) NOT NULL DEFAULT '',
+    PozicijaX INT NOT NULL DEFAULT 0,
+    PozicijaY INT NOT NULL DEFAULT 0,
+    Sirina INT NOT NULL DEFAULT 0,
+    Visina INT NOT NULL DEFAULT 0,
+    NazivFonta VARCHAR(50) NOT NULL DEFAULT 'Arial',
+    VelicinaFonta INT NOT NULL DEFAULT 8,
+    StilFonta INT NOT NULL DEFAULT 0,
+    Uravnanje INT NOT NULL DEFAULT 0,
+    KEY IX_RubrikeStampa_PodesavanjeID (PodesavanjeID)
+);
+
+-- Podešavanje rubrika po postupku (frmPodesavanjeRubrika): zaključavanje, dužina, predefinisan
+-- tekst, šifarnik (SifarnikTip, 0 = bez), polja šifre i naziva, kalkulator (1), pravilnik (F1).
+CREATE TABLE PodesavanjeRubrika (
+    PodesavanjeRubrikaID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    PostupakID INT NOT NULL,
+    Oznaka VARCHAR(20) NOT NULL,
+    Blokirana INT NOT NULL DEFAULT 0,
+    DuzinaTeksta INT NOT NULL DEFAULT 0,
+    Tekst VARCHAR(500) NOT NULL DEFAULT '',
+    SifarnikTip INT NOT NULL DEFAULT 0,
+    Sifra VARCHAR(20) NOT NULL DEFAULT '',
+    Naziv VARCHAR(20) NOT NULL DEFAULT '',
+    Kalkulator INT NOT NULL DEFAULT 0,
+    Pravilnik TEXT NOT NULL DEFAULT '',
+    UNIQUE KEY UK_PodesavanjeRubrika (PostupakID, Oznaka)
+);
+
+-- Dažbine po postupku (frmPostupakDazbine, clsProracun): šifra 01 carina, 02 sezonska, 08 koletarina, ...
+CREATE TABLE PostupakDazbine (
+    PostupakID INT NOT NULL,
+    SifraDazbine VARCHAR(2) NOT NULL,
+    NazivDazbine VARCHAR(100) NOT NULL DEFAULT '',
+    ObracunavaSe TINYINT(1) NOT NULL DEFAULT 0,
+    Vrsta TINYINT(1) NOT NULL DEFAULT 0,
+    Osnovica TINYINT(1) NOT NULL DEFAULT 0,
+    Stopa TINYINT(1) NOT NULL DEFAULT 0,
+    Iznos TINYINT(1) NOT NULL DEFAULT 0,
+    SamoPrvoNaim TINYINT(1) NOT NULL DEFAULT 0,
+    IznosDazbina DECIMAL(18,2) NOT NULL DEFAULT 0,
+    PRIMARY KEY (PostupakID, SifraDazbine)
+);
+
+-- Garancije (rubrika 48 / frmIzborGarancije).
+CREATE TABLE Garancija (
+    GarancijaID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    TipGarancije INT NOT NULL DEFAULT 0,
+    PIB VARCHAR(13) NOT NULL DEFAULT '',
+    SifraCO VARCHAR(10) NOT NULL DEFAULT '',
+    BrojGarancije VARCHAR(30) NOT NULL DEFAULT '',
+    Godina VARCHAR(4) NOT NULL DEFAULT '',
+    Opis VARCHAR(255) NOT NULL DEFAULT '',
+    Svrha VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+-- Nalog spoljnoj službi (frmNalogSS). StatusNaloga: 0 kreiran, ...; TipNaloga 1 lokalno kreiran.
+CREATE TABLE NalogSS (
+    BrojNaloga VARCHAR(30) NOT NULL PRIMARY KEY,
+    TipNaloga INT NOT NULL DEFAULT 1,
+    VrstaNalogaID INT NOT NULL DEFAULT 1,
+    StatusNaloga INT NOT NULL DEFAULT 0,
+    Opis VARCHAR(255) NOT NULL DEFAULT '',
+    Pozicija VARCHAR(50) NOT NULL DEFAULT '',
+    OJKom VARCHAR(3) NOT NULL DEFAULT '',
+    OJCar VARCHAR(3) NOT NULL DEFAULT '',
+    OJIzvrs VARCHAR(3) NOT NULL DEFAULT '',
+    ReferentKomID VARCHAR(13) NOT NULL DEFAULT '',
+    ReferentKomIme VARCHAR(100) NOT NULL DEFAULT '',
+    DatumKreiranja DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+    Postupak INT NOT NULL DEFAULT 0,
+    BrojJCI VARCHAR(30) NOT NULL DEFAULT '',
+    BrojSpecifikacije VARCHAR(30) NOT NULL DEFAULT '',
+    ERPStatus INT NOT NULL DEFAULT 0,
+    AzuriranERP INT NOT NULL DEFAULT 0,
+    SpecIsprava TINYINT(1) NOT NULL DEFAULT 0,
+    SpecVozila TINYINT(1) NOT NULL DEFAULT 0,
+    NaTockovima TINYINT(1) NOT NULL DEFAULT 0,
+    BrojPrijaveVozila VARCHAR(50) NULL,
+    PrimedbaCR TEXT NOT NULL DEFAULT '',
+    PrimedbaIzvrsilac TEXT NOT NULL DEFAULT '',
+    Napomena TEXT NOT NULL DEFAULT '',
+    ProdavacPIB VARCHAR(13) NOT NULL DEFAULT '',
+    ProdavacNaziv VARCHAR(255) NOT NULL DEFAULT '',
+    ProdavacAdresa VARCHAR(255) NOT NULL DEFAULT '',
+    ProdavacZemlja VARCHAR(3) NOT NULL DEFAULT '',
+    KorisnikPIB VARCHAR(13) NOT NULL DEFAULT '',
+    KorisnikNaziv VARCHAR(255) NOT NULL DEFAULT '',
+    KorisnikAdresa VARCHAR(255) NOT NULL DEFAULT '',
+    KorisnikZemlja VARCHAR(3) NOT NULL DEFAULT '',
+    UvoznikPIB VARCHAR(13) NOT NULL DEFAULT '',
+    UvoznikNaziv VARCHAR(255) NOT NULL DEFAULT '',
+    UvoznikAdresa VARCHAR(255) NOT NULL DEFAULT '',
+    UvoznikZemlja VARCHAR(3) NOT NULL DEFAULT '',
+    ZemljaOtpreme VARCHAR(3) NOT NULL DEFAULT '',
+    ZemljaPorekla VARCHAR(3) NOT NULL DEFAULT '',
+    PSredstvo VARCHAR(50) NOT NULL DEFAULT '',
+    PSPrikolica VARCHAR(50) NOT NULL DEFAULT '',
+    PSZemlja VARCHAR(3) NOT NULL DEFAULT '',
+    PSVrsta VARCHAR(3) NOT NULL DEFAULT '',
+    ParitetSifra VARCHAR(3) NOT NULL DEFAULT '',
+    ParitetMesto VARCHAR(100) NOT NULL DEFAULT '',
+    VrednostValuta VARCHAR(3) NOT NULL DEFAULT '',
+    VrednostIznos DECIMAL(18,2) NOT NULL DEFAULT 0,
+    PakovanjeBroj INT NOT NULL DEFAULT 0,
+    PakovanjeVrsta VARCHAR(50) NOT NULL DEFAULT '',
+    VrstaRobe VARCHAR(255) NOT NULL DEFAULT '',
+    TarifnaOznaka VARCHAR(12) NOT NULL DEFAULT '',
+    JM VARCHAR(10) NOT NULL DEFAULT '',
+    Kolicina DECIMAL(18,3) NOT NULL DEFAULT 0,
+    BrutoTezina DECIMAL(18,3) NOT NULL DEFAULT 0,
+    NetoTezina DECIMAL(18,3) NOT NULL DEFAULT 0,
+    Kontrolnik VARCHAR(50) NOT NULL DEFAULT '',
+    NamenaUvoza VARCHAR(50) NOT NULL DEFAULT '',
+    VrstaSTP VARCHAR(2) NOT NULL DEFAULT '',
+    SifraGaran VARCHAR(10) NOT NULL DEFAULT '',
+    PIBGaran VARCHAR(13) NOT NULL DEFAULT '',
+    CIGaran VARCHAR(10) NOT NULL DEFAULT '',
+    BrojGaran VARCHAR(30) NOT NULL DEFAULT '',
+    GodinaGaran VARCHAR(4) NOT NULL DEFAULT '',
+    PrethIsprava1 VARCHAR(50) NOT NULL DEFAULT '',
+    PrethIsprava2 VARCHAR(50) NOT NULL DEFAULT '',
+    PrethIsprava3 VARCHAR(50) NOT NULL DEFAULT '',
+    PrethIsprava4 VARCHAR(50) NOT NULL DEFAULT '',
+    PrethIsprava5 VARCHAR(50) NOT NULL DEFAULT '',
+    Skladiste1 VARCHAR(50) NOT NULL DEFAULT '',
+    Skladiste2 VARCHAR(50) NOT NULL DEFAULT '',
+    Skladiste3 VARCHAR(50) NOT NULL DEFAULT '',
+    Skladiste4 VARCHAR(50) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE NalogSSIsprave (
+    BrojNaloga VARCHAR(30) NOT NULL,
+    RedniBroj INT NOT NULL,
+    SifraIsprave VARCHAR(10) NOT NULL DEFAULT '',
+    BrojIsprave VARCHAR(100) NOT NULL DEFAULT '',
+    Napomena VARCHAR(255) NOT NULL DEFAULT '',
+    PRIMARY KEY (BrojNaloga, RedniBroj)
+);
+
+CREATE TABLE SpecIspravaNalogSS (
+    BrojNaloga VARCHAR(30) NOT NULL,
+    RedniBroj INT NOT NULL,
+    CarinskaIspostava VARCHAR(10) NOT NULL DEFAULT '',
+    VrstaIsprave VARCHAR(10) NOT NULL DEFAULT '',
+    BrojIsprave VARCHAR(50) NOT NULL DEFAULT '',
+    Godina VARCHAR(4) NOT NULL DEFAULT '',
+    BrutoMasa DECIMAL(18,3) NOT NULL DEFAULT 0,
+    PRIMARY KEY (BrojNaloga, RedniBroj)
+);
+
+CREATE TABLE SpecVozilaNalogSS (
+    BrojNaloga VARCHAR(30) NOT NULL,
+    RedniBroj INT NOT NULL,
+    RegBroj VARCHAR(30) NOT NULL DEFAULT '',
+    RegBrojPrikolice VARCHAR(30) NOT NULL DEFAULT '',
+    Zemlja VARCHAR(3) NOT NULL DEFAULT '',
+    PRIMARY KEY (BrojNaloga, RedniBroj)
+);
+
+-- Vrste naloga spoljnoj službi (frmNoviNalogSS.cboVrstaNaloga).
+CREATE TABLE VrstaNaloga (
+    VrstaNalogaID INT NOT NULL PRIMARY KEY,
+    Naziv VARCHAR(100) NOT NULL DEFAULT ''
+);
+
+-- Lista naloga SS u glavnom prozoru (colNalogSS*).
+CREATE VIEW vNalogSS AS
+    SELECT n.BrojNaloga, n.TipNaloga, n.VrstaNalogaID, COALESCE(v.Naziv, '') AS Vrsta, n.StatusNaloga, n.ERPStatus,
+           n.AzuriranERP, n.OJKom, n.OJCar, n.OJIzvrs, n.Opis, n.Pozicija,
+           CASE WHEN COALESCE(n.PrimedbaCR, '') <> '' THEN 1 ELSE 0 END AS ImaPrimedbuCar,
+           CASE WHEN COALESCE(n.PrimedbaIzvrsilac, '') <> '' THEN 1 ELSE 0 END AS ImaPrimedbuIzvr,
+           CASE WHEN n.BrojSpecifikacije <> '' THEN 1 ELSE 0 END AS ImaSpec,
+           n.DatumKreiranja, n.ReferentKomID, n.ReferentKomIme, n.Postupak, n.BrojJCI, n.BrojSpecifikacije
+    FROM NalogSS n
+    LEFT JOIN VrstaNaloga v ON v.VrstaNalogaID = n.VrstaNalogaID;
+
+-- Specifikacija za carinjenje (frmNalogCarinjenje): zaglavlje i stavke. NalogID je broj naloga (tekst).
+CREATE TABLE NalogCarinjenje (
+    NalogID VARCHAR(30) NOT NULL PRIMARY KEY,
+    NazivFirme VARCHAR(255) NOT NULL DEFAULT '',
+    AdresaFirme VARCHAR(255) NOT NULL DEFAULT '',
+    PIB VARCHAR(13) NOT NULL DEFAULT '',
+    BrojJCI VARCHAR(30) NOT NULL DEFAULT '',
+    Datum DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+    Napomena TEXT NOT NULL DEFAULT '',
+    OrgJed VARCHAR(3) NOT NULL DEFAULT '',
+    Pozicija VARCHAR(50) NOT NULL DEFAULT '',
+    Status INT NOT NULL DEFAULT 0,
+    TipNaloga INT NOT NULL DEFAULT 1,
+    VrstaNalogaID INT NOT NULL DEFAULT 1,
+    VrstaPoslaID INT NOT NULL DEFAULT 1,
+    Valuta VARCHAR(3) NOT NULL DEFAULT '',
+    Paritet VARCHAR(3) NOT NULL DEFAULT '',
+    MestoPariteta VARCHAR(100) NOT NULL DEFAULT '',
+    MetodVrednovanja VARCHAR(2) NOT NULL DEFAULT '',
+    Kontrolnik VARCHAR(50) NOT NULL DEFAULT '',
+    NamenaUvoza VARCHAR(50) NOT NULL DEFAULT '',
+    Sortirano TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE NalogCarinjenjeStavka (
+    NalogID VARCHAR(30) NOT NULL,
+    RedniBroj INT NOT NULL,
+    BrojFakture VARCHAR(50) NOT NULL DEFAULT '',
+    RBFaktura INT NOT NULL DEFAULT 0,
+    TovarniList VARCHAR(50) NOT NULL DEFAULT '',
+    SifraRobe VARCHAR(50) NOT NULL DEFAULT '',
+    NazivRobe VARCHAR(500) NOT NULL DEFAULT '',
+    TarifnaOznaka VARCHAR(12) NOT NULL DEFAULT '',
+    TarifnaOznakaK VARCHAR(12) NOT NULL DEFAULT '',
+    ZemljaPorekla VARCHAR(3) NOT NULL DEFAULT '',
+    JM VARCHAR(10) NOT NULL DEFAULT '',
+    Kolicina DECIMAL(18,3) NOT NULL DEFAULT 0,
+    Tezina DECIMAL(18,3) NOT NULL DEFAULT 0,
+    BrutoTezina DECIMAL(18,3) NOT NULL DEFAULT 0,
+    Cena DECIMAL(18,2) NOT NULL DEFAULT 0,
+    Isprave VARCHAR(500) NOT NULL DEFAULT '',
+    EUR TINYINT(1) NOT NULL DEFAULT 0,
+    PrethIsprava VARCHAR(100) NOT NULL DEFAULT '',
+    ImaGreske TINYINT(1) NOT NULL DEFAULT 0,
+    Greska VARCHAR(1000) NOT NULL DEFAULT '',
+    PRIMARY KEY (NalogID, RedniBroj)
+);
+
+-- Lista specifikacija u glavnom prozoru (colSpec*).
+CREATE VIEW vNalogCarinjenje AS
+    SELECT NalogID, Status, TipNaloga, VrstaNalogaID, VrstaPoslaID, NazivFirme, PIB, Pozicija, BrojJCI, Datum, OrgJed
+    FROM NalogCarinjenje;
+
+-- Specifikacija prethodnih isprava i vozila uz JCI (frmSpecfikacijaPrethodnihIsprava,
+-- frmSpecifikacijaVozila).
+CREATE TABLE SpecifikacijaIsprava (
+    SpecifikacijaIspravaID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    BrojDeklaracije VARCHAR(30) NOT NULL,
+    RBNaimenovanje INT NOT NULL DEFAULT 1,
+    Naimenovanje INT NOT NULL DEFAULT 1,
+    RedniBroj INT NOT NULL,
+    CarinskaIspostava VARCHAR(10) NOT NULL DEFAULT '',
+    VrstaIsprave VARCHAR(10) NOT NULL DEFAULT '',
+    BrojIsprave VARCHAR(50) NOT NULL DEFAULT '',
+    Godina VARCHAR(4) NOT NULL DEFAULT '',
+    BrutoMasa DECIMAL(18,3) NOT NULL DEFAULT 0,
+    BrojKoleta INT NOT NULL DEFAULT 0,
+    MRN VARCHAR(50) NOT NULL DEFAULT '',
+    KEY IX_SpecifikacijaIsprava (BrojDeklaracije, RBNaimenovanje)
+);
+
+CREATE TABLE SpecifikacijaVozila (
+    SpecifikacijaVozilaID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    BrojDeklaracije VARCHAR(30) NOT NULL,
+    RedniBroj INT NOT NULL,
+    RegBroj VARCHAR(30) NOT NULL DEFAULT '',
+    RegBrojPrikolice VARCHAR(30) NOT NULL DEFAULT '',
+    Zemlja VARCHAR(3) NOT NULL DEFAULT '',
+    KEY IX_SpecifikacijaVozila (BrojDeklaracije)
+);
+
+-- Ugovori (frmPregledUgovora, frmUgovor). TipUgovoraID 2 = aneks; Granicni 'G' = granični ugovor.
+CREATE TABLE Ugovor (
+    UgovorID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    TipUgovoraID INT NOT NULL DEFAULT 1,
+    TipNaziv VARCHAR(50) NOT NULL DEFAULT '',
+    TipSK VARCHAR(5) NOT NULL DEFAULT '',
+    RBAneks INT NOT NULL DEFAULT 0,
+    BrojUgovora VARCHAR(50) NOT NULL DEFAULT '',
+    DelvBr VARCHAR(50) NOT NULL DEFAULT '',
+    PIB VARCHAR(13) NOT NULL DEFAULT '',
+    KomintentNaziv VARCHAR(255) NOT NULL DEFAULT '',
+    KomintentAdresa VARCHAR(255) NOT NULL DEFAULT '',
+    KomintentMesto VARCHAR(100) NOT NULL DEFAULT '',
+    OrgJedNaziv VARCHAR(100) NOT NULL DEFAULT '',
+    DatumPotpisivanja DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+    DatumVazenja DATETIME NULL,
+    DepSredstva TINYINT(1) NOT NULL DEFAULT 0,
+    RokCarina INT NOT NULL DEFAULT 0,
+    RokUsluga INT NOT NULL DEFAULT 0,
+    RokFinansiranja INT NOT NULL DEFAULT 0,
+    IznosFinansiranja DECIMAL(18,2) NOT NULL DEFAULT 0,
+    NacinPlacanjaNaziv VARCHAR(100) NOT NULL DEFAULT '',
+    Granicni VARCHAR(1) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE UgovorCene (
+    UgovorID INT NOT NULL,
+    SifraUsluge VARCHAR(10) NOT NULL,
+    NazivUsluge VARCHAR(255) NOT NULL DEFAULT '',
+    Iznos DECIMAL(18,2) NOT NULL DEFAULT 0,
+    PRIMARY KEY (UgovorID, SifraUsluge)
+);
+
+CREATE TABLE UgovorenaKamata (
+    UgovorID INT NOT NULL,
+    `OD` DECIMAL(18,2) NOT NULL DEFAULT 0,
+    `DO` DECIMAL(18,2) NOT NULL DEFAULT 0,
+    Iznos DECIMAL(18,2) NOT NULL DEFAULT 0,
+    KEY IX_UgovorenaKamata (UgovorID)
+);
+
+CREATE TABLE Ugovor_OrgJed (
+    UgovorID INT NOT NULL,
+    OrgJedID VARCHAR(3) NOT NULL,
+    NazivOrgJed VARCHAR(100) NOT NULL DEFAULT '',
+    PRIMARY KEY (UgovorID, OrgJedID)
+);
+
+CREATE TABLE Ugovor_VrstaUsluge (
+    UgovorID INT NOT NULL,
+    VrstaUslugeID INT NOT NULL,
+    VrstaUslugeNaziv VARCHAR(100) NOT NULL DEFAULT '',
+    PRIMARY KEY (UgovorID, VrstaUslugeID)
+);
+
+-- Primaoci dokumenta ili naloga u ERP razmeni (frmERPPrimalac): po nalogu (NalogID) ili po dokumentu.
+CREATE TABLE ERPPrimalac (
+    ERPPrimalacID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    NalogID VARCHAR(30) NOT NULL DEFAULT '',
+    BrojDokumenta VARCHAR(30) NOT NULL DEFAULT '',
+    VrstaDokumenta INT NOT NULL DEFAULT 0,
+    OrgJedID VARCHAR(3) NOT NULL
+);
+
+CREATE VIEW vERPPrimalac AS
+    SELECT p.ERPPrimalacID, p.NalogID, p.BrojDokumenta, p.VrstaDokumenta, p.OrgJedID,
+           COALESCE(o.Naziv, '') AS Naziv, COALESCE(o.Mesto, '') AS Mesto
+    FROM ERPPrimalac p
+    LEFT JOIN OrgJed o ON o.OrgJedID = p.OrgJedID;
+
+-- Propisi (PDF u PropisDATA) i formulari u glavnom prozoru.
+CREATE TABLE Propisi (
+    PropisID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    NazivPropisa VARCHAR(255) NOT NULL DEFAULT '',
+    VrstaPropisaID INT NOT NULL DEFAULT 0,
+    DatumOD DATETIME NULL,
+    DatumDO DATETIME NULL,
+    DatumIzmene DATETIME NULL,
+    TipPropisa VARCHAR(50) NOT NULL DEFAULT '',
+    PropisDATA LONGBLOB NULL
+);
+
+CREATE TABLE Formulari (
+    FormularID INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+    NazivFormulara VARCHAR(255) NOT NULL DEFAULT ''
+);
