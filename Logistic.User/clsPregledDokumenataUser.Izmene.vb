@@ -32,18 +32,33 @@ Partial Public Class clsPregledDokumenataUser
     End Sub
 
     ''' <summary>
-    ''' Briše dokument iz registra; JCI (VrstaDokumentaID 1) i sa zaglavljem, naimenovanjima,
-    ''' obračunom i priloženim ispravama.
+    ''' Tabele dokumenta po vrsti (VrstaDokumentaID: 1 JCI, 2 sažeta, 3 DCV, 5 CMR, 6 EUR, 7 CIM,
+    ''' 8 AWB, 9 FBL, 10 CT2, 11 EUR CN) sa kolonom broja dokumenta; listovi i stavke pre zaglavlja.
     ''' </summary>
+    Private Shared Function TabeleDokumenta(ByVal VrstaDokumentaID As Integer) As String(,)
+        Select Case VrstaDokumentaID
+            Case 1 : Return New String(,) {{"NaimPrilozeneIsprave", "BrojDeklaracije"}, {"DeklaracijaObracun", "BrojDokumenta"}, {"DeklaracijaNaimenovanje", "BrojDokumenta"}, {"Deklaracija", "BrojDokumenta"}}
+            Case 2 : Return New String(,) {{"SazetaNaimenovanje", "BrojDokumenta"}, {"SazetaDeklaracija", "BrojDokumenta"}}
+            Case 3 : Return New String(,) {{"DCVBIS", "BrojDokumenta"}, {"DCV", "BrojDokumenta"}}
+            Case 5 : Return New String(,) {{"CMR", "BrojDokumenta"}}
+            Case 6 : Return New String(,) {{"EURBIS", "BrojDokumenta"}, {"EUR", "BrojDokumenta"}}
+            Case 7 : Return New String(,) {{"CIM", "BrojDokumenta"}}
+            Case 8 : Return New String(,) {{"AWB", "BrojDokumenta"}}
+            Case 9 : Return New String(,) {{"FBL", "BrojDokumenta"}}
+            Case 10 : Return New String(,) {{"CT2BIS", "BrojDokumenta"}, {"CT2", "BrojDokumenta"}}
+            Case 11 : Return New String(,) {{"EURCNBIS", "BrojDokumenta"}, {"EURCN", "BrojDokumenta"}}
+        End Select
+        Return New String(-1, 1) {}
+    End Function
+
+    ''' <summary>Briše dokument sa svim njegovim delovima i njegov red u registru, u jednoj transakciji.</summary>
     Public Sub ObrisiDokument(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer)
+        Dim tabele(,) As String = TabeleDokumenta(VrstaDokumentaID)
         Using kon As MySqlConnection = DBPristup.OtvoriKonekciju()
             Using tr As MySqlTransaction = kon.BeginTransaction()
-                If VrstaDokumentaID = 1 Then
-                    DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM NaimPrilozeneIsprave WHERE BrojDeklaracije = @Broj", "@Broj", BrojDokumenta)
-                    DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM DeklaracijaObracun WHERE BrojDokumenta = @Broj", "@Broj", BrojDokumenta)
-                    DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM DeklaracijaNaimenovanje WHERE BrojDokumenta = @Broj", "@Broj", BrojDokumenta)
-                    DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM Deklaracija WHERE BrojDokumenta = @Broj", "@Broj", BrojDokumenta)
-                End If
+                For i As Integer = 0 To tabele.GetUpperBound(0)
+                    DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM " & tabele(i, 0) & " WHERE " & tabele(i, 1) & " = @Broj", "@Broj", BrojDokumenta)
+                Next
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM Dokumentacija WHERE BrojDokumenta = @Broj", "@Broj", BrojDokumenta)
                 tr.Commit()
             End Using

@@ -101,7 +101,7 @@ Public Class clsNAPUtil
       Throw New Exception(ex.Message)
     Finally
       ' Runs whether or not the transform succeeded.
-      File.Delete("TRANSF.xml")
+      File.Delete("TRANSFDEC.xml")
       File.Delete("DECFILE.xml")
     End Try
     Return xml_doc.InnerXml

@@ -140,3 +140,10 @@ Public Enum Ukljuceno
     Ne = 0
     Da = 1
 End Enum
+
+''' <summary>
+''' Tip opšteg šifarnika (SifarnikTip) za clsSifarnik.VratiNazivZaSifru.
+''' </summary>
+Public Enum eTipSifre
+    Zemlje = 2
+End Enum

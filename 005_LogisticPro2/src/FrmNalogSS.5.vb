@@ -438,7 +438,7 @@ Partial Public Class frmNalogSS
 
   Private Sub PrikaziCarinskuTarifu()
 
-    Dim frmCT As New Logistic.Biznis.frmCarinskaTarifa
+    Dim frmCT As New frmCarinskaTarifa
     ' Postupak 0 means no procedure has been entered.
     If _Nalog.NalogSS(0).Postupak = 0 Then
       MessageBox.Show("Niste upisali postupak!", "Greška", MessageBoxButtons.OK, MessageBoxIcon.Warning)

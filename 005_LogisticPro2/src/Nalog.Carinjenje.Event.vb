@@ -104,15 +104,15 @@ Partial Public Class frmNalogCarinjenje
 
     Private Sub Export(ByVal nazivFajla As String, ByVal decimalniSeparator As String, ByVal separatorPolja As String, ByVal kodnaStrana As Integer)
         Dim separator As Char
-        ' Cuts everything from the last backslash onward to get the folder. For example,
+        ' Cuts everything from the last directory separator onward to get the folder. For example,
         ' "C:\Exports\spec.csv" gives "C:\Exports".
-        Dim putanja As String = nazivFajla.Replace(nazivFajla.Substring(nazivFajla.LastIndexOf("\"), nazivFajla.Length - nazivFajla.LastIndexOf("\")), "")
+        Dim putanja As String = nazivFajla.Replace(nazivFajla.Substring(nazivFajla.LastIndexOf(Path.DirectorySeparatorChar), nazivFajla.Length - nazivFajla.LastIndexOf(Path.DirectorySeparatorChar)), "")
         If Not Directory.Exists(putanja) Then
             MessageBox.Show("Neispravna putanja za snimanje fajla!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return
         End If
         ' Overwrites any existing file, using the code page chosen in the dialog.
-        Dim Fajl As New StreamWriter(nazivFajla, False, Text.Encoding.GetEncoding(kodnaStrana))
+        Dim Fajl As New StreamWriter(nazivFajla, False, System.Text.Encoding.GetEncoding(kodnaStrana))
         Try
             Select Case separatorPolja
                 Case "Tab" : separator = vbTab

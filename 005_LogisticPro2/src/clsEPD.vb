@@ -77,6 +77,7 @@ Public Class clsEPD
 
         Try
             For Each docRow As DSDokumentacija.vDokumentacijaRow In _Dokumentacija
+                If _bgrWorker.CancellationPending Then Exit Sub
 
                 docRow.Poslat = 2
 

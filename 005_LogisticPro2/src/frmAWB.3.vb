@@ -289,6 +289,10 @@ Partial Public Class frmAWB
                 End If
 
             Case Keys.F4
+                Select Case CType(sender, TextBoxEx).Name
+                    Case ShipperR1.Name, ShipperR2.Name, ShipperR3.Name : PrikaziAdresar(ShipperR1, ShipperR2, ShipperR3)
+                    Case ConsigneeR1.Name, ConsigneeR2.Name, ConsigneeR3.Name : PrikaziAdresar(ConsigneeR1, ConsigneeR2, ConsigneeR3)
+                End Select
 
             Case Keys.F8
                 ' The lock is kept twice, as a Boolean on the control and as 0/1 on the
@@ -404,7 +408,7 @@ Partial Public Class frmAWB
         frmSif.Sifarnik = SharedModule._Shared.Sifarnici.Sifarnik.Sifarnik
         frmSif.SifarnikTip = objPoljeOpis.TipSifarnika
         ' The dialog title is the name of the code list type, in upper case.
-        frmSif.Text = VratiNazivZaTipSifarnika(objPoljeOpis.TipSifarnika).ToUpper
+        frmSif.Text = _Shared.Sifarnici.VratiNazivZaTipSifarnika(objPoljeOpis.TipSifarnika).ToUpper
         If frmSif.ShowDialog = Windows.Forms.DialogResult.OK Then
             For Each contr As Control In Me.pnlAWB.Controls
                 If contr.Name = objPoljeOpis.Sifra Then

@@ -10,7 +10,7 @@ Partial Public Class frmCIM
     ''' NijeSnimljen to True and writes the same values back into _CIM. The order of the Handles
     ''' list has no effect, since one handler serves every box and sorts them out by Name.
     ''' </summary>
-    Private Sub Rubrika_TextChanged(sender As Object, e As EventArgs) Handles R1P4.TextChanged, R1P6.TextChanged, R1P9.TextChanged, R1P8.TextChanged, R1P7.TextChanged,
+    Private Sub Rubrika_TextChanged(sender As Object, e As EventArgs) Handles R1P1.TextChanged, R1P2.TextChanged, R1P3.TextChanged, R1P5.TextChanged, R1P4.TextChanged, R1P6.TextChanged, R1P9.TextChanged, R1P8.TextChanged, R1P7.TextChanged,
         R2P1.TextChanged, R3P1.TextChanged, R4P4.TextChanged, R5P1.TextChanged, R4P6.TextChanged, R4P9.TextChanged, R4P7.TextChanged, R4P3.TextChanged,
         R4P5.TextChanged, R4P2.TextChanged, R6P1.TextChanged, R4P1.TextChanged, R4P8.TextChanged, R11P1.TextChanged, R10P1.TextChanged, R10P3.TextChanged,
         R16P7.TextChanged, R17P1.TextChanged, R12P8.TextChanged, R12P7.TextChanged, R12P6.TextChanged, R12P5.TextChanged, R12P4.TextChanged, R12P3.TextChanged,

@@ -78,9 +78,9 @@ Partial Class frmCrnaLista
         '
         Me.colStatus.DataPropertyName = "Status"
         Me.colStatus.DisplayStyle = System.Windows.Forms.DataGridViewComboBoxDisplayStyle.Nothing
-        Me.colStatus.HeaderText = "Status"
+        Me.colStatus.HeaderText = "Status (1 siva, 2 crna)"
         Me.colStatus.Name = "colStatus"
-        Me.colStatus.Width = 110
+        Me.colStatus.Width = 150
         '
         'cmdSnimi
         '

@@ -1009,6 +1009,7 @@ Public Class frmEPD
 
 
     Private Sub objSlanjeThread_GreskaUPrenosu(ByVal sender As Object, ByVal e As PrenosGreskaEventArgs) Handles objEPD.GreskaUPrenosu
+        If Me.InvokeRequired Then Me.Invoke(New clsEPD.mojGreskaUPrenosu(AddressOf objSlanjeThread_GreskaUPrenosu), sender, e) : Exit Sub
         ' The idle buttons are restored before the question, so the form is usable whether or not
         ' the log is saved.
         PodesiStatusPrekidSlanja()
@@ -1048,6 +1049,7 @@ Public Class frmEPD
         End If
     End Sub
     Private Sub objSlanjeThread_PrenosObavljen(ByVal sender As Object, ByVal e As System.EventArgs) Handles objEPD.PrenosObavljen
+        If Me.InvokeRequired Then Me.Invoke(New clsEPD.mojPrenosObavljen(AddressOf objSlanjeThread_PrenosObavljen), sender, e) : Exit Sub
         PodesiStatusPrekidSlanja()
     End Sub
     Private Sub objSlanjeThread_PrenosZaustavljen(ByVal sender As Object, ByVal e As System.EventArgs) Handles objEPD.PrenosZaustavljen

@@ -157,6 +157,7 @@ Partial Public Class frmEURCN
         R14P5.Text = _EURCN.RUB14P5
         R14P6.Text = _EURCN.RUB14P6
         R14P7.Text = _EURCN.RUB14P7
+        _EURCNBISNDX = -1 : PodesiNavigaciju()
 
         _Ucitavanje = False
 

@@ -260,26 +260,26 @@ Partial Public Class frmEURCN
     End Sub
 
     Private Sub cmdPrvi_Click(sender As Object, e As EventArgs) Handles cmdPrvi.Click
-
+        PrikaziStranu(-1)
     End Sub
 
     Private Sub cmdDodaj_Click(sender As Object, e As EventArgs) Handles cmdDodaj.Click
-
+        DodajNovuStranu()
     End Sub
 
     Private Sub cmdPoslednji_Click(sender As Object, e As EventArgs) Handles cmdPoslednji.Click
-
+        PrikaziStranu(_EURCN.EURCNBIS.Count - 1)
     End Sub
 
     Private Sub cmdSledeci_Click(sender As Object, e As EventArgs) Handles cmdSledeci.Click
-
+        PrikaziStranu(_EURCNBISNDX + 1)
     End Sub
 
     Private Sub cmdPrethodni_Click(sender As Object, e As EventArgs) Handles cmdPrethodni.Click
-
+        PrikaziStranu(_EURCNBISNDX - 1)
     End Sub
 
     Private Sub cmdOduzmi_Click(sender As Object, e As EventArgs) Handles cmdOduzmi.Click
-
+        ObrisiStranu()
     End Sub
 End Class

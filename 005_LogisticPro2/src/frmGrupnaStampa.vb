@@ -169,6 +169,7 @@ Public Class frmGrupnaStampa
         endPage = DajIndeksPoslednjeStrane()
 
         _BrojStrana = 0
+        Me._PrnDoc.PrintController = New clsKontrolerStampe
         Me._PrnDoc.Print()
     End Sub
 

@@ -223,6 +223,7 @@ Public Class frmIzborGarancije
             objfrmGarancijaUnos.txtBrojGarancije.Text = objGarancijaRed.BrojGarancije
             objfrmGarancijaUnos.txtGodina.Text = objGarancijaRed.Godina
             objfrmGarancijaUnos.txtOpis.Text = objGarancijaRed.Opis
+            objfrmGarancijaUnos.txtSvrha.Text = objGarancijaRed.Svrha
 
             If objfrmGarancijaUnos.ShowDialog() = DialogResult.OK Then
                 With objGarancijaRed

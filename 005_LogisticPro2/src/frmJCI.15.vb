@@ -166,6 +166,7 @@ Partial Public Class frmJCI
             ' Izmena is carried over from the declaration being replaced.
             frm.JCI.Izmena = _JCI.Izmena
             _JCI = frm.JCI
+            NijeSnimljen = True
             _timerSnimanje.Start()
             ' 0 means the main page is on screen. Otherwise the continuation page starting at that
             ' item is redrawn.

@@ -52,9 +52,9 @@ Partial Public Class frmJCI
             ' One clsPoljeOpis describes a code/description pair. The box being left may be either
             ' half, so its name is matched against Sifra and then against Naziv.
             If polje.Sifra = CType(sender, Logistic.Controls.TextBoxEx).Name Then
-                ' Only direct children of pnlJCI are searched. A partner box inside a nested
+                ' Only direct children of pnlBIS are searched. A partner box inside a nested
                 ' container is never found.
-                For Each c As Control In pnlJCI.Controls
+                For Each c As Control In pnlBIS.Controls
                     If c.Name = polje.Naziv Then
                         Naziv = Sifarnici.VratiNazivZaSifru(CType(sender, TextBox).Text, polje.TipSifarnika)
                         ' A description is written only when the lookup found one and the target
@@ -67,7 +67,7 @@ Partial Public Class frmJCI
             ElseIf polje.Naziv = CType(sender, Logistic.Controls.TextBoxEx).Name Then
                 ' A code typed into the description box is moved into the empty code box and
                 ' replaced by its description. Both halves then end up filled correctly.
-                For Each c As Control In pnlJCI.Controls
+                For Each c As Control In pnlBIS.Controls
                     If c.Name = polje.Sifra Then
                         Naziv = Sifarnici.VratiNazivZaSifru(CType(sender, TextBox).Text, polje.TipSifarnika)
                         If Naziv.Trim <> "" And c.Text.Trim = "" Then

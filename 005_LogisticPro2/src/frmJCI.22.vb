@@ -7,6 +7,7 @@ Partial Public Class frmJCI
         ' Copies the loaded declaration onto the form: header boxes first, then only the first
         ' item line (index 0), then the refresh calls. Assumes JCI and at least one item line are
         ' already loaded.
+        JCI.Ucitavanje = True
         R1P1.Text = JCI.RUB1P1
         R1P2.Text = JCI.RUB1P2
         R1P3.Text = JCI.RUB1P3

@@ -250,7 +250,7 @@ Partial Public Class frmJCI
         objFormaSP.Show()
     End Sub
     Private Sub KreirajCMR()
-        If JCI.TipDokumenta = TipDokumenta.Lokalni Then
+        If JCI.TipDokumenta <> TipDokumenta.Lokalni Then
             MessageBox.Show("CMR možete kreirati samo za lokalne dokumente!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return
         End If

@@ -106,7 +106,8 @@ Public Class frmKalkulator
             If _Operacija <> "" AndAlso Not _NoviBroj Then
                 DodajUTraku(txtDisplej.Text & " =")
                 Izracunaj()
-                DodajUTraku(txtDisplej.Text & " *")
+                DodajUTraku(txtDisplej.Text)
+                DodajUTraku("----------")
             End If
             _Operacija = ""
             _NoviBroj = True

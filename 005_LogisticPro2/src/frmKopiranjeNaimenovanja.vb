@@ -154,7 +154,7 @@ Public Class frmKopiranjeNaimenovanja
             Case Keys.Escape
                 Me.DialogResult = DialogResult.Cancel
             Case Keys.F8
-                If Me.dtgNaimenovanja.Focus Then
+                If Me.dtgNaimenovanja.Focused Then
                     ObrisiNaimenovanje()
                 End If
         End Select

@@ -61,7 +61,7 @@ Partial Public Class frmNalogSS
         Dim objSifarnici As New frmSifarnik
         Try
             objSifarnici.Sifarnik = _Shared.Sifarnici.Sifarnik.Sifarnik
-            objSifarnici.SifarnikTip = clsSifranici.TipSifarnika.postupci
+            objSifarnici.SifarnikTip = clsSifarnik.TipSifarnika.postupci
             If objSifarnici.ShowDialog = DialogResult.OK Then
                 _Nalog.NalogSS(0).Postupak = CInt(objSifarnici.Sifra)
                 txtPostupak.Text = objSifarnici.Sifra

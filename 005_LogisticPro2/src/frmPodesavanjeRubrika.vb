@@ -173,7 +173,7 @@ Public Class frmPodesavanjeRubrika
         End Try
     End Sub
 
-    Private Sub cmbPostupak_DropDown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmbPostupak_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPostupak.DropDown
         cmbPostupak.DropDownWidth = IzracunajSirinuPostupak()
     End Sub
 

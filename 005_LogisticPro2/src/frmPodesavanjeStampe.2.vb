@@ -63,7 +63,7 @@ Partial Public Class frmPodesavanjeStampe
         OznaciSvaPolja()
     End Sub
 
-    Private Sub KolonaStandard_SetCellFormat(ByVal sender As System.Object, ByVal e As Logistic.Controls.DataGridIconColumnStyle.DataGridIconCellEventArgs)
+    Private Sub KolonaStandard_SetCellFormat(ByVal sender As System.Object, ByVal e As Logistic.Controls.DataGridIconColumnStyle.DataGridIconCellEventArgs) Handles KolonaStandard.SetCellFormat
         Dim vrednost As Object = e.CurrentCellValue
 
         ' Only a value of 1 shows the icon. Any other value leaves the cell blank.
@@ -74,7 +74,7 @@ Partial Public Class frmPodesavanjeStampe
         End If
     End Sub
 
-    Private Sub KolonaKorisnici_SetCellFormat(ByVal sender As System.Object, ByVal e As Logistic.Controls.DataGridIconColumnStyle.DataGridIconCellEventArgs)
+    Private Sub KolonaKorisnici_SetCellFormat(ByVal sender As System.Object, ByVal e As Logistic.Controls.DataGridIconColumnStyle.DataGridIconCellEventArgs) Handles KolonaKorisnici.SetCellFormat
         Dim vrednost As Object = e.CurrentCellValue
 
         ' DBNull is tested first because AndAlso short-circuits, so the String cast never sees it.

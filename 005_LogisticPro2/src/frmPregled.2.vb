@@ -150,11 +150,11 @@ Partial Public Class frmPregled
         If bytes.Length >= 4 AndAlso bytes(0) = &HFF AndAlso bytes(1) = &HFE AndAlso bytes(2) = &H0 AndAlso bytes(3) = &H0 Then
             enc = New Text.UTF32Encoding(False, True)   ' UTF-32 LE
         ElseIf bytes.Length >= 2 AndAlso bytes(0) = &HFF AndAlso bytes(1) = &HFE Then
-            enc = Text.Encoding.Unicode                 ' UTF-16 LE
+            enc = System.Text.Encoding.Unicode                 ' UTF-16 LE
         ElseIf bytes.Length >= 2 AndAlso bytes(0) = &HFE AndAlso bytes(1) = &HFF Then
-            enc = Text.Encoding.BigEndianUnicode        ' UTF-16 BE
+            enc = System.Text.Encoding.BigEndianUnicode        ' UTF-16 BE
         ElseIf bytes.Length >= 3 AndAlso bytes(0) = &HEF AndAlso bytes(1) = &HBB AndAlso bytes(2) = &HBF Then
-            enc = Text.Encoding.UTF8                    ' UTF-8 sa BOM
+            enc = System.Text.Encoding.UTF8                    ' UTF-8 sa BOM
         ElseIf bytes.Length >= 4 AndAlso bytes(0) = &H0 AndAlso bytes(1) = &H0 AndAlso bytes(2) = &HFE AndAlso bytes(3) = &HFF Then
             enc = New Text.UTF32Encoding(True, True)    ' UTF-32 BE
         Else
@@ -171,7 +171,7 @@ Partial Public Class frmPregled
             ' below strips ChrW(65279).
             xmlText = enc.GetString(bytes)
         Catch
-            xmlText = Text.Encoding.GetEncoding(1250).GetString(bytes)
+            xmlText = System.Text.Encoding.GetEncoding(1250).GetString(bytes)
         End Try
 
         ' Ukloni uvodne whitespace/BOM glifove i sve što je pre '<'

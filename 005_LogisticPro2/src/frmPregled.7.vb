@@ -264,8 +264,15 @@ Partial Public Class frmPregled
         IzmeniKCDatum()
     End Sub
 
-    Private Sub cmnuPrintGroup_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuPrintGroup.Click, cmnuPrintGroupDCV.Click, _
-            cmnuStampajDokument.Click, cmuStampajRacun.Click, cmnuStampajNAPJCI.Click, cmnuSnimiNAPJCIGrupno.Click, _
+    Private Sub cmnuPrintGroup_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuPrintGroup.Click
+        StampajGrupno(False)
+    End Sub
+
+    Private Sub cmnuPrintGroupDCV_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuPrintGroupDCV.Click
+        StampajGrupno(True)
+    End Sub
+
+    Private Sub NijeDostupno_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuStampajDokument.Click, cmuStampajRacun.Click, cmnuStampajNAPJCI.Click, cmnuSnimiNAPJCIGrupno.Click, _
             cmnuSnimiNAPRacunGrupno.Click, cmnuPosaljiNAPMail.Click, cmnuPotvrdiNalogSS.Click, cmnuStornirajNalogSS.Click, cmnuOznaciPregledanNalogSS.Click, _
             mnuOtrovi.Click, mnuPregledPrometa.Click
         MessageBox.Show("Opcija """ & CType(sender, ToolStripItem).Text & """ nije dostupna u ovoj verziji programa!", "Obaveštenje", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -334,7 +341,7 @@ Partial Public Class frmPregled
         UcitajPodatke()
     End Sub
 
-    ''' <summary>Brzi filter: traži tekst u broju, opisu, poziciji, primaocu i pošiljaocu već učitane liste.</summary>
+    ''' <summary>Brzi filter: traži tekst u broju, opisu, poziciji, primaocu, pošiljaocu i carinskoj oznaci već učitane liste.</summary>
     Private Sub txtFilter_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtFilter.TextChanged
         If _Pogled <> 0 OrElse _Dokumentacija Is Nothing Then Exit Sub
         Dim tekst As String = txtFilter.Text.Trim.Replace("'", "''").Replace("[", "[[]").Replace("%", "[%]").Replace("*", "[*]")
@@ -391,7 +398,8 @@ Partial Public Class frmPregled
         If e.RowIndex < 0 OrElse Not TypeOf dtgvDokumentacija.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then Exit Sub
         Dim red As DataRowView = TryCast(dtgvDokumentacija.Rows(e.RowIndex).DataBoundItem, DataRowView)
         If red Is Nothing Then Exit Sub
-        e.Value = VratiSliku(dtgvDokumentacija.Columns(e.ColumnIndex).Name, red.Row)
+        ' Bez ikone ide prazna slika, da ćelija ne prikaže sliku greške.
+        e.Value = If(VratiSliku(dtgvDokumentacija.Columns(e.ColumnIndex).Name, red.Row), _PraznaSlika)
         e.FormattingApplied = True
     End Sub
 
@@ -422,7 +430,8 @@ Partial Public Class frmPregled
     End Sub
 
     Private Sub timerBrKopija_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timerBrKopija.Tick
-        pnlRedniBrojKopije.Text = "Kopija: " & _Shared.BrojKlijenta & "-" & _Shared.OrgJedSN
+        ' Broj klijenta i serijski broj OJ iz aktivacionog koda (actv.key).
+        pnlRedniBrojKopije.Text = IIf(_Shared.BrojKlijenta = "", "", "Kopija: " & _Shared.BrojKlijenta & "-" & _Shared.OrgJedSN)
     End Sub
 
 #End Region
@@ -433,6 +442,7 @@ Partial Public Class frmPregled
     Private _Pogled As Integer = 0
     Private _Inicijalizovano As Boolean = False
     Private _KoloneDokumenta() As DataGridViewColumn
+    Private _PraznaSlika As Image = New Bitmap(1, 1)
 
     ''' <summary>
     ''' Vrste dokumenata u stablu (Tag = VrstaDokumentaID, 0 = sva dokumenta), stilovi kolona,
@@ -443,7 +453,7 @@ Partial Public Class frmPregled
         Dim koren As TreeNode = trwGlavna.Nodes.Add("Sva dokumenta")
         koren.Tag = 0
         Dim vrste(,) As Object = {{1, "JCI"}, {2, "Sažeta deklaracija"}, {3, "DCV"}, {4, "Spisak pošiljke"}, {5, "CMR"}, {6, "EUR.1"}, _
-                                   {7, "CIM"}, {8, "AWB"}, {9, "FBL"}, {10, "CT-2"}}
+                                   {7, "CIM"}, {8, "AWB"}, {9, "FBL"}, {10, "CT-2"}, {11, "EUR CN"}}
         For i As Integer = 0 To vrste.GetUpperBound(0)
             koren.Nodes.Add(New TreeNode(CStr(vrste(i, 1))) With {.Tag = vrste(i, 0)})
         Next
@@ -852,22 +862,20 @@ Partial Public Class frmPregled
                     Dim f As New frmSazetaDeklaracija
                     f.SazetaDeklaracija = sd
                     PrikaziObrazac(f)
-                Case 6
-                    Dim eur As New clsEUR
-                    With eur
-                        .Opis = frm.txtOpis.Text
-                        .Pozicija = frm.txtPozicija.Text
-                        .Postupak = postupak
-                        .KorisnikID = _Shared.UlogovaniKorisnik.KorisnikID
-                        .OrgJedID = _Shared.UlogovanaOrgJed.OrgJedID
-                        .VrstaDokumentaID = vrsta
-                        .TipDokumenta = TipDokumenta.Pocetni
-                        .Datum = Date.Now
-                    End With
-                    Call New clsEURUser().SnimiEUR(eur)
-                    Dim f As New frmEUR
-                    f.EUR = eur
-                    PrikaziObrazac(f)
+                Case 5, 6, 7, 8, 9, 10, 11
+                    ' Obrasci bez rubrika zaglavlja koje treba popuniti: isti podaci zaglavlja, snimanje
+                    ' kroz klasu te vrste, pa obrazac.
+                    Dim dok As Object = NoviObrazacDokumenta(vrsta)
+                    dok.Opis = frm.txtOpis.Text
+                    dok.Pozicija = frm.txtPozicija.Text
+                    dok.Postupak = postupak
+                    dok.KorisnikID = _Shared.UlogovaniKorisnik.KorisnikID
+                    dok.OrgJedID = _Shared.UlogovanaOrgJed.OrgJedID
+                    dok.VrstaDokumentaID = vrsta
+                    dok.TipDokumenta = TipDokumenta.Lokalni
+                    dok.Datum = Date.Now
+                    SnimiObrazacDokumenta(vrsta, dok)
+                    OtvoriDokument(CStr(dok.BrojDokumenta), vrsta)
                 Case Else
                     MessageBox.Show("Unos ove vrste dokumenta nije podržan iz pregleda!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
@@ -878,6 +886,30 @@ Partial Public Class frmPregled
         Finally
             Me.Cursor = Cursors.Default
         End Try
+    End Sub
+
+    Private Shared Function NoviObrazacDokumenta(ByVal vrsta As Integer) As Object
+        Select Case vrsta
+            Case 5 : Return New clsCMR
+            Case 6 : Return New clsEUR
+            Case 7 : Return New clsCIM
+            Case 8 : Return New clsAWB
+            Case 9 : Return New clsFBL
+            Case 10 : Return New clsCT2
+        End Select
+        Return New clsEURCN
+    End Function
+
+    Private Shared Sub SnimiObrazacDokumenta(ByVal vrsta As Integer, ByVal dok As Object)
+        Select Case vrsta
+            Case 5 : Call New clsCMRUser().SnimiCMR(dok)
+            Case 6 : Call New clsEURUser().SnimiEUR(dok)
+            Case 7 : Call New clsCIMUser().SnimiCIM(dok)
+            Case 8 : Call New clsAWBUser().SnimiAWB(dok)
+            Case 9 : Call New clsFBLUser().SnimiFBL(dok)
+            Case 10 : Call New clsCT2User().SnimiCT2(dok)
+            Case 11 : Call New clsEURCNUser().SnimiEURCN(dok)
+        End Select
     End Sub
 
     ''' <summary>Obrazac dokumenta skoro cele visine ekrana, upisan u listu otvorenih dokumenata.</summary>
@@ -932,7 +964,7 @@ Partial Public Class frmPregled
         End Try
     End Sub
 
-    ''' <summary>VrstaDokumentaID: 1 JCI, 2 sažeta deklaracija, 6 EUR.1.</summary>
+    ''' <summary>VrstaDokumentaID: 1 JCI, 2 sažeta, 3 DCV, 5 CMR, 6 EUR.1, 7 CIM, 8 AWB, 9 FBL, 10 CT-2, 11 EUR CN.</summary>
     Private Sub OtvoriDokument(ByVal BrojDokumenta As String, ByVal VrstaDokumentaID As Integer)
         For Each otvoren As Form In _Shared.ListaOtvorenihDokumenata
             If CStr(otvoren.Tag) = BrojDokumenta Then
@@ -951,9 +983,38 @@ Partial Public Class frmPregled
                 Dim f As New frmSazetaDeklaracija
                 f.SazetaDeklaracija = New clsSazetaUser().UcitajSazetuDeklaraciju(BrojDokumenta)
                 PrikaziObrazac(f)
+            Case 3
+                Dim f As New frmDCV
+                f.DCV = New clsDCVUser().UcitajDCV(BrojDokumenta)
+                f.Tag = BrojDokumenta
+                PrikaziObrazac(f)
+            Case 5
+                Dim f As New frmCMR
+                f.CMR = New clsCMRUser().UcitajCMR(BrojDokumenta)
+                PrikaziObrazac(f)
             Case 6
                 Dim f As New frmEUR
                 f.EUR = New clsEURUser().UcitajEUR(BrojDokumenta)
+                PrikaziObrazac(f)
+            Case 7
+                Dim f As New frmCIM
+                f.CIM = New clsCIMUser().UcitajCIM(BrojDokumenta)
+                PrikaziObrazac(f)
+            Case 8
+                Dim f As New frmAWB
+                f.AWB = New clsAWBUser().UcitajAWB(BrojDokumenta)
+                PrikaziObrazac(f)
+            Case 9
+                Dim f As New frmFBL
+                f.FBL = New clsFBLUser().UcitajFBL(BrojDokumenta)
+                PrikaziObrazac(f)
+            Case 10
+                Dim f As New frmCT2
+                f.CT2 = New clsCT2User().UcitajCT2(BrojDokumenta)
+                PrikaziObrazac(f)
+            Case 11
+                Dim f As New frmEURCN
+                f.EURCN = New clsEURCNUser().UcitajEURCN(BrojDokumenta)
                 PrikaziObrazac(f)
             Case Else
                 MessageBox.Show("Otvaranje ove vrste dokumenta nije podržano iz pregleda!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -1091,7 +1152,10 @@ Partial Public Class frmPregled
         UcitajDokumenta()
     End Sub
 
-    ''' <summary>Izvoz izabranog dokumenta u XML fajl (JCI, sažeta deklaracija, EUR.1, CT-2).</summary>
+    ''' <summary>
+    ''' Izvoz izabranog dokumenta u XML fajl, u obliku koji uvoz (ImportujDokument) čita: JCI,
+    ''' sažeta deklaracija, CMR, EUR.1, CIM, AWB, FBL, CT-2.
+    ''' </summary>
     Private Sub EksportujDokument()
         Dim red As DataRowView = IzabraniRed()
         If _Pogled <> 0 OrElse red Is Nothing Then
@@ -1100,7 +1164,7 @@ Partial Public Class frmPregled
         End If
         Dim broj As String = CStr(red("BrojDokumenta"))
         Dim vrsta As Integer = CInt(red("VrstaDokumentaID"))
-        If vrsta <> 1 AndAlso vrsta <> 2 AndAlso vrsta <> 6 AndAlso vrsta <> 10 Then
+        If Array.IndexOf(New Integer() {1, 2, 5, 6, 7, 8, 9, 10}, vrsta) < 0 Then
             MessageBox.Show("Izvoz ove vrste dokumenta nije podržan!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -1132,8 +1196,14 @@ Partial Public Class frmPregled
                     tip = GetType(clsSazetaDeklaracija)
                     dodatni = New Type() {GetType(clsSazetaNaimenovanje)}
                 Case Else
-                    dok = New clsEURUser().UcitajEUR(broj)
-                    tip = GetType(clsEUR)
+                    Select Case vrsta
+                        Case 5 : dok = New clsCMRUser().UcitajCMR(broj)
+                        Case 6 : dok = New clsEURUser().UcitajEUR(broj)
+                        Case 7 : dok = New clsCIMUser().UcitajCIM(broj)
+                        Case 8 : dok = New clsAWBUser().UcitajAWB(broj)
+                        Case Else : dok = New clsFBLUser().UcitajFBL(broj)
+                    End Select
+                    tip = dok.GetType()
                     dodatni = New Type() {}
             End Select
             Using pisac As New IO.StreamWriter(dlg.FileName)
@@ -1248,9 +1318,68 @@ Partial Public Class frmPregled
             Case 8 : Return "AWB"
             Case 9 : Return "FBL"
             Case 10 : Return "CT-2"
+            Case 11 : Return "EUR CN"
         End Select
         Return VrstaDokumentaID.ToString
     End Function
+
+#End Region
+
+#Region "Grupna štampa"
+
+    ''' <summary>
+    ''' Grupna štampa izabranih JCI (VrstaDokumentaID 1) ili DCV (3) na obrascima: šablon, štampač
+    ''' i raspon strana iz dijaloga izbora podešavanja, pa pregled i štampa u frmGrupnaStampa.
+    ''' </summary>
+    Private Sub StampajGrupno(ByVal dcv As Boolean)
+        Dim vrsta As Integer = IIf(dcv, 3, 1)
+        Dim brojevi As New List(Of String)
+        If _Pogled = 0 Then
+            For Each R As DataGridViewRow In dtgvDokumentacija.SelectedRows
+                Dim red As DataRowView = TryCast(R.DataBoundItem, DataRowView)
+                If red IsNot Nothing AndAlso CInt(red("VrstaDokumentaID")) = vrsta Then brojevi.Insert(0, CStr(red("BrojDokumenta")))
+            Next
+        End If
+        If brojevi.Count = 0 Then
+            MessageBox.Show("Niste izabrali nijedan " & IIf(dcv, "DCV", "JCI") & " dokument!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+
+        Try
+            Dim dokumenti As New List(Of clsDokumentZaStampu)
+            Dim stampac As String
+            Dim strane As String
+            If dcv Then
+                Dim frm As New frmIzborPodesavanjeStampaDCV(4)
+                If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
+                Dim mapper As New DCVPrintMapper(frm.PodesavanjeIDDCV, frm.PodesavanjeIDDCVBIS)
+                Dim user As New clsDCVUser
+                For Each broj As String In brojevi
+                    dokumenti.AddRange(mapper.MapirajDCV(user.UcitajDCV(broj)))
+                Next
+                stampac = frm.Stampac
+                strane = frm.PageNumbers
+            Else
+                Dim frm As New frmIzborPodesavanjeStampaJCI(1)
+                If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
+                Dim mapper As New DeclarationPrintMapper(frm.PodesavanjeIDJCI, frm.PodesavanjeIDBIS)
+                Dim user As New clsJCIUser
+                For Each broj As String In brojevi
+                    dokumenti.AddRange(mapper.MapirajJCI(user.OtvoriDeklraciju(broj)))
+                Next
+                stampac = frm.Stampac
+                strane = frm.PageNumbers
+            End If
+
+            Dim frmStampa As New frmGrupnaStampa
+            frmStampa.PageNumbers = strane
+            frmStampa.DokumentiZaStampu = dokumenti
+            frmStampa.NazivStampaca = stampac
+            frmStampa.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
 
 #End Region
 

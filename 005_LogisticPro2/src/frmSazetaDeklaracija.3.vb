@@ -14,7 +14,7 @@ Partial Public Class frmSazetaDeklaracija
         R2P4.TextChanged, R2P5.TextChanged, R2P6.TextChanged, R5P2.TextChanged, R5P1.TextChanged, R3P1.TextChanged,
         R4P1.TextChanged, R4P2.TextChanged, R6P5.TextChanged, R6P3.TextChanged, R6P2.TextChanged, R6P1.TextChanged,
         R6P4.TextChanged, RCP1.TextChanged, R12P1.TextChanged, R12P2.TextChanged, R12P3.TextChanged, R3P2.TextChanged,
-        R3P3.TextChanged
+        R3P3.TextChanged, R12P4.TextChanged
         ' While Ucitavanje is set, text changes are neither copied back into _SazetaDeklaracija
         ' nor mark the form as unsaved, so filling the boxes from stored data leaves NijeSnimljen
         ' as it was.
@@ -50,6 +50,7 @@ Partial Public Class frmSazetaDeklaracija
             Case R12P1.Name : _SazetaDeklaracija.RUB12P1 = R12P1.Text
             Case R12P2.Name : _SazetaDeklaracija.RUB12P2 = R12P2.Text
             Case R12P3.Name : _SazetaDeklaracija.RUB12P3 = R12P3.Text
+            Case R12P4.Name : _SazetaDeklaracija.RUB12P4 = R12P4.Text
         End Select
     End Sub
     Private Sub SazetaNaimenovanje_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles R7P1.TextChanged, R8P1.TextChanged, R9P1.TextChanged, R9P2.TextChanged, R11P1.TextChanged, R11P2.TextChanged, R11P3.TextChanged, R11P4.TextChanged, R11P5.TextChanged, R9P3.TextChanged, R10P1.TextChanged, R8P2.TextChanged, RBP1.TextChanged, MRN.TextChanged
@@ -96,7 +97,7 @@ Partial Public Class frmSazetaDeklaracija
         R8P2.KeyDown, RBP1.KeyDown, R2P1.KeyDown, R2P2.KeyDown, R2P3.KeyDown, R2P4.KeyDown, R2P5.KeyDown,
         R2P6.KeyDown, R5P2.KeyDown, R5P1.KeyDown, R3P1.KeyDown, R4P1.KeyDown, R4P2.KeyDown, R6P5.KeyDown,
         R6P3.KeyDown, R6P2.KeyDown, R6P1.KeyDown, R6P4.KeyDown, RCP1.KeyDown, R12P1.KeyDown, R12P2.KeyDown,
-        R12P3.KeyDown, R3P2.KeyDown, R3P3.KeyDown, MRN.KeyDown
+        R12P3.KeyDown, R12P4.KeyDown, R3P2.KeyDown, R3P3.KeyDown, MRN.KeyDown
         ' Every box wired to these handlers needs a clsPoljeOpis in its Tag, because the key cases
         ' read its members directly.
         Dim objPoljeOpis As clsPoljeOpis = CType(DirectCast(sender, TextBoxEx).Tag, clsPoljeOpis)
@@ -114,6 +115,7 @@ Partial Public Class frmSazetaDeklaracija
                     Case R5P2.Name : R5P2.Text = _Shared.OsnovnaPodesavanja.Vreme : R5P2.SelectAll()
                     Case R12P1.Name : UpisiMesto(R12P1)
                     Case R12P2.Name : R12P2.Text = _Shared.OsnovnaPodesavanja.Datum
+                    Case R6P1.Name, R6P2.Name, R6P3.Name, R6P4.Name, R6P5.Name : PrikaziGarancije()
                     Case Else : Exit Select
                 End Select
             Case Keys.F5 : UnosBrojaBISObrasca(sender)
@@ -136,7 +138,7 @@ Partial Public Class frmSazetaDeklaracija
         R8P2.Enter, RBP1.Enter, R2P1.Enter, R2P2.Enter, R2P3.Enter, R2P4.Enter, R2P5.Enter,
         R2P6.Enter, R5P2.Enter, R5P1.Enter, R3P1.Enter, R4P1.Enter, R4P2.Enter, R6P5.Enter,
         R6P3.Enter, R6P2.Enter, R6P1.Enter, R6P4.Enter, RCP1.Enter, R12P1.Enter, R12P2.Enter,
-        R12P3.Enter, R3P2.Enter, R3P3.Enter, MRN.Enter
+        R12P3.Enter, R12P4.Enter, R3P2.Enter, R3P3.Enter, MRN.Enter
         Dim objPoljeOpis As clsPoljeOpis = CType(DirectCast(sender, TextBoxEx).Tag, clsPoljeOpis)
         lblOznakaRubrike.Text = DirectCast(sender, TextBoxEx).Name
         lblStatusnaPoruka.Text = objPoljeOpis.StatusnaPoruka
@@ -158,7 +160,7 @@ Partial Public Class frmSazetaDeklaracija
         R8P2.Leave, RBP1.Leave, R2P1.Leave, R2P2.Leave, R2P3.Leave, R2P4.Leave, R2P5.Leave,
         R2P6.Leave, R5P2.Leave, R5P1.Leave, R3P1.Leave, R4P1.Leave, R4P2.Leave, R6P5.Leave,
         R6P3.Leave, R6P2.Leave, R6P1.Leave, R6P4.Leave, RCP1.Leave, R12P1.Leave, R12P2.Leave,
-        R12P3.Leave, R3P2.Leave, R3P3.Leave, MRN.Leave
+        R12P3.Leave, R12P4.Leave, R3P2.Leave, R3P3.Leave, MRN.Leave
         Select Case DirectCast(sender, TextBoxEx).Name
             ' Spaces and hyphens are stripped when focus leaves the field. Setting Text raises
             ' TextChanged again, so the declaration receives the cleaned value.

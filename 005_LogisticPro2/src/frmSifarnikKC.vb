@@ -545,10 +545,8 @@ Public Class frmSifarnikKC
     Private Sub Export(ByVal nazivFajla As String, ByVal decimalniSeparator As String, ByVal separatorPolja As String, ByVal kodnaStrana As Integer)
         Dim separator As Char
 
-        ' The folder is everything before the last backslash, e.g. "C:\izvoz\Sifarnik.csv" gives
-        ' "C:\izvoz". The name must be a full path, because with no backslash LastIndexOf returns
-        ' -1 and Substring throws before the Try.
-        Dim putanja As String = nazivFajla.Replace(nazivFajla.Substring(nazivFajla.LastIndexOf("\"), nazivFajla.Length - nazivFajla.LastIndexOf("\")), "")
+        ' The folder of the file, e.g. "C:\izvoz\Sifarnik.csv" gives "C:\izvoz".
+        Dim putanja As String = Path.GetDirectoryName(nazivFajla)
         If Not Directory.Exists(putanja) Then
             MessageBox.Show("Neispravna putanja za snimanje fajla!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub

@@ -482,9 +482,8 @@ Public Class frmSifarnikRobe
         Dim sw As StreamWriter
         Dim myString As String
         Dim separator As Char
-        ' Directory part of the full name, e.g. "C:\Izvoz\Sifarnik.123.csv" gives "C:\Izvoz". The
-        ' name must contain at least one backslash.
-        Dim putanjaFajla As String = nazivFajla.Replace(nazivFajla.Substring(nazivFajla.LastIndexOf("\"), nazivFajla.Length - nazivFajla.LastIndexOf("\")), "")
+        ' Directory part of the full name, e.g. "C:\Izvoz\Sifarnik.123.csv" gives "C:\Izvoz".
+        Dim putanjaFajla As String = Path.GetDirectoryName(nazivFajla)
 
         If Not Directory.Exists(putanjaFajla) Then
             MessageBox.Show("Neispravna putanja za snimanje fajla!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -153,6 +153,7 @@ Public Class frmStampa
     Private Sub Stampaj()
         indeksListePolja = 0
         _BrojStrana = 0
+        _PrnDoc.PrintController = New clsKontrolerStampe
         _PrnDoc.Print()
     End Sub
 

@@ -116,6 +116,7 @@ Public Class frmStampaTabele
         If Not String.IsNullOrEmpty(cboStampac.Text) Then
             _PrnDoc.DefaultPageSettings.PrinterSettings.PrinterName = Me.cboStampac.Text
         End If
+        _PrnDoc.PrintController = New clsKontrolerStampe
         _PrnDoc.Print()
     End Sub
 

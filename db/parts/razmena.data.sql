@@ -9,3 +9,7 @@ UPDATE OsnovnaPodesavanja SET
     CDExchangeURL = 'http://127.0.0.1:8092/LPSCDWS.asmx',
     UpdateServiceURL = 'http://127.0.0.1:8091/LM2007UpdateWS.asmx'
 WHERE OsnovnaPodesavanjaID = 1;
+
+-- NAP: oznaka aplikacije u kredencijalima poruka (ExternalUserCredential.ApplicationID); lokalna
+-- zamena NAP servisa odbija poruke bez nje.
+UPDATE OsnovnaPodesavanja SET NAPApplicationID = 'LOGISTIC-LOKALNO' WHERE OsnovnaPodesavanjaID = 1;

@@ -65,7 +65,7 @@ INSERT INTO ZemljeEAEU (Zemlja, Sifra, Naziv) VALUES
   ('RU', 'U1', 'Ruska Federacija'), ('BY', 'U1', 'Belorusija'), ('KZ', 'U1', 'Kazahstan'),
   ('AM', 'U2', 'Jermenija'), ('KG', 'U2', 'Kirgistan');
 
--- VrstaDokumentaID: 1 JCI, 2 sažeta deklaracija, 6 EUR.1, 7 CIM, 8 AWB. Every PosaoVrsta needs a podvrsta and
+-- VrstaDokumentaID: 1 JCI, 2 sažeta deklaracija, 6 EUR.1, 7 CIM, 8 AWB, 11 EUR.1 CN. Every PosaoVrsta needs a podvrsta and
 -- a postupak: frmNoviDokument picks index 0 of each filtered list.
 INSERT INTO PosaoVrsta (PosaoVrstaID, Naziv, VrstaDokumentaID) VALUES
   (1, 'Izvoz', 1),
@@ -74,7 +74,7 @@ INSERT INTO PosaoVrsta (PosaoVrstaID, Naziv, VrstaDokumentaID) VALUES
   (6, 'EUR.1', 6),
   (7, 'CIM tovarni list', 7),
   (8, 'AWB', 8),
-  (11, 'EUR.1 CN', 6);
+  (11, 'EUR.1 CN', 11);
 
 INSERT INTO PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES
   (1, 1, 'Izvoz'),

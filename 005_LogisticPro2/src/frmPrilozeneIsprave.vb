@@ -1,0 +1,158 @@
+Imports Logistic.Documents
+
+''' <summary>
+''' Priložene isprave (rubrika 44) jednog naimenovanja: unos u tabeli, OK ih prenosi u
+''' naimenovanje. Valuta i PIB se nude kao podrazumevane vrednosti novih redova.
+''' </summary>
+Public Class frmPrilozeneIsprave
+    Inherits System.Windows.Forms.Form
+
+#Region "Polja"
+    Private _Naimenovanje As clsNaimenovanje
+    Private _JCI As clsDeklaracija
+    Private _Valuta As String = ""
+    Private _PIB As String = ""
+    Private _Postupak As String = ""
+    Private _ImaResenjeKC As Boolean = False
+    Private _TarifniTekst As String = ""
+    Private _TarifniBroj As String = ""
+    Private _Tabela As DataTable
+    Private Shared ReadOnly _Kolone() As String = {"Sifra", "Zbirni", "OriginalDok", "BrojDok", "Datum", "Godina", "CI", "PIB", "Proizvod", "Valuta", "Iznos", "VrstaIsprave"}
+    Friend WithEvents dtgvIsprave As DataGridView
+    Friend WithEvents cmdOk As Button
+    Friend WithEvents cmdIzlaz As Button
+#End Region
+
+#Region "Properties"
+    Public Property Naimenovanje() As clsNaimenovanje
+        Get
+            Return _Naimenovanje
+        End Get
+        Set(ByVal value As clsNaimenovanje)
+            _Naimenovanje = value
+        End Set
+    End Property
+
+    Public Property JCI() As clsDeklaracija
+        Get
+            Return _JCI
+        End Get
+        Set(ByVal value As clsDeklaracija)
+            _JCI = value
+        End Set
+    End Property
+
+    Public Property Valuta() As String
+        Get
+            Return _Valuta
+        End Get
+        Set(ByVal value As String)
+            _Valuta = value
+        End Set
+    End Property
+
+    Public Property PIB() As String
+        Get
+            Return _PIB
+        End Get
+        Set(ByVal value As String)
+            _PIB = value
+        End Set
+    End Property
+
+    Public Property Postupak() As String
+        Get
+            Return _Postupak
+        End Get
+        Set(ByVal value As String)
+            _Postupak = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Ostaje False: ova forma ne preuzima rešenje o svrstavanju robe (TarifniBroj, TarifniTekst).
+    ''' </summary>
+    Public ReadOnly Property ImaResenjeKC() As Boolean
+        Get
+            Return _ImaResenjeKC
+        End Get
+    End Property
+
+    Public ReadOnly Property TarifniTekst() As String
+        Get
+            Return _TarifniTekst
+        End Get
+    End Property
+
+    Public ReadOnly Property TarifniBroj() As String
+        Get
+            Return _TarifniBroj
+        End Get
+    End Property
+#End Region
+
+    Public Sub New()
+        dtgvIsprave = New DataGridView With {.Dock = DockStyle.Fill}
+        Dim pnlDugmad As New Panel With {.Dock = DockStyle.Bottom, .Height = 36}
+        cmdOk = New Button With {.Text = "OK", .Width = 90, .Left = 8, .Top = 6}
+        cmdIzlaz = New Button With {.Text = "Izlaz", .Width = 90, .Left = 104, .Top = 6, .DialogResult = DialogResult.Cancel}
+        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz})
+        Me.Controls.Add(dtgvIsprave)
+        Me.Controls.Add(pnlDugmad)
+        Me.Text = "PRILOŽENE ISPRAVE (RUBRIKA 44)"
+        Me.Size = New Size(900, 400)
+        Me.StartPosition = FormStartPosition.CenterParent
+        Me.KeyPreview = True
+        Me.CancelButton = cmdIzlaz
+    End Sub
+
+    Private Sub frmPrilozeneIsprave_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        _Tabela = New DataTable("PrilozeneIsprave")
+        For Each k As String In _Kolone
+            _Tabela.Columns.Add(k, GetType(String)).DefaultValue = ""
+        Next
+        _Tabela.Columns("Valuta").DefaultValue = _Valuta
+        _Tabela.Columns("PIB").DefaultValue = _PIB
+        For Each pi As clsPrilozeneIsprave In _Naimenovanje.PrilozeneIsprave
+            _Tabela.Rows.Add(pi.Sifra, pi.Zbirni, pi.OriginalDok, pi.BrojDok, pi.Datum, pi.Godina, pi.CI, pi.PIB, pi.Proizvod, pi.Valuta, pi.Iznos, pi.VrstaIsprave)
+        Next
+        dtgvIsprave.DataSource = _Tabela
+    End Sub
+
+    Private Sub Prenesi()
+        dtgvIsprave.EndEdit()
+        _Naimenovanje.PrilozeneIsprave.Clear()
+        Dim rb As Integer = 1
+        For Each red As DataRow In _Tabela.Rows
+            If red.RowState = DataRowState.Deleted Then Continue For
+            If red("Sifra").ToString.Trim = "" Then Continue For
+            Dim pi As New clsPrilozeneIsprave
+            pi.BrojDeklaracije = _Naimenovanje.BrojDeklaracije
+            pi.NaimRBr = _Naimenovanje.RedniBroj
+            pi.RedniBroj = rb
+            pi.Sifra = red("Sifra").ToString.Trim
+            pi.Zbirni = red("Zbirni").ToString
+            pi.OriginalDok = red("OriginalDok").ToString
+            pi.BrojDok = red("BrojDok").ToString
+            pi.Datum = red("Datum").ToString
+            pi.Godina = red("Godina").ToString
+            pi.CI = red("CI").ToString
+            pi.PIB = red("PIB").ToString
+            pi.Proizvod = red("Proizvod").ToString
+            pi.Valuta = red("Valuta").ToString
+            pi.Iznos = red("Iznos").ToString
+            pi.VrstaIsprave = red("VrstaIsprave").ToString
+            _Naimenovanje.PrilozeneIsprave.Add(pi)
+            rb += 1
+        Next
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    Private Sub cmdOk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdOk.Click
+        Prenesi()
+    End Sub
+
+    Private Sub frmPrilozeneIsprave_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F9 Then Prenesi()
+    End Sub
+End Class

@@ -1,0 +1,534 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Reflection
+Imports System.Threading
+Imports System.Xml
+Imports Logistic.Data
+Imports Logistic.General
+Imports Logistic.User
+Imports Xunit
+
+''' <summary>
+''' Razmene programa (EPD, NAP, CD razmena, ERP) kroz njegove klase, prema lokalnim zamenama servisa
+''' (stubs/Servisi) pokrenutim u procesu testa na slobodnom portu, nad test bazom. Događaji klasa
+''' razmene stižu na nit koja ih je napravila; test ih pravi bez SynchronizationContext-a, pa događaji
+''' dolaze sa pozadinske niti, redom.
+''' </summary>
+Public Class RazmenaTests
+    Implements IDisposable
+
+    Private Const PIB As String = "100200300"
+    Private _servisi As New List(Of LogisticServisi.HttpServis)
+
+    Public Sub New()
+        TestBaza.Povezi()
+        Dim op As New clsOsnovnaPodesavanja
+        op.PIBPreduzeca = PIB
+        op.NazivPreduzeca = "Test d.o.o. "
+        op.AdresaPreduzeca = "Beograd"
+        Postavi("OsnovnaPodesavanja", op)
+        Dim korisnik As New clsKorisnik With {.KorisnikID = "0101990710011", .BrojAgenta = "A-77", .PristupniKod = "PK-1"}
+        Postavi("UlogovaniKorisnik", korisnik)
+        Postavi("UlogovanaOrgJed", New clsOrgJed With {.OrgJedID = "RZ1", .Naziv = "Razmena", .OJNAPID = Guid.NewGuid().ToString()})
+        DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'RZ1'")
+        DBPristup.IzvrsiKomandu("INSERT INTO OrgJed (OrgJedID, Naziv, Mesto, OJNAPID) VALUES ('RZ1', 'Razmena', 'Beograd', '')")
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each s As LogisticServisi.HttpServis In _servisi
+            s.Zaustavi()
+        Next
+        For Each tabela As String In New String() {"Dokumentacija", "Deklaracija", "DeklaracijaNaimenovanje", "DeklaracijaObracun", "NAPPoruka", "CDRazmena", "ERPDokument", "ERPPrimalac"}
+            DBPristup.IzvrsiKomandu("DELETE FROM " & tabela & " WHERE BrojDokumenta LIKE 'RZ-%'")
+        Next
+        DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'RZ1'")
+    End Sub
+
+#Region "Pomoćne"
+
+    Private Shared ReadOnly Property Podesavanja() As clsOsnovnaPodesavanja
+        Get
+            Return CType(SharedPolje("OsnovnaPodesavanja").GetValue(Nothing), clsOsnovnaPodesavanja)
+        End Get
+    End Property
+
+    ''' <summary>Skladište sertifikata testova (jedno za ceo proces, pravi ga SigningTests pri prvoj upotrebi).</summary>
+    Private Shared Sub OdvojenoSkladiste()
+        Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(GetType(SigningTests).TypeHandle)
+    End Sub
+
+    Private Shared Function SharedModul() As Type
+        Return GetType(LogisticPro2.clsERP).Assembly.GetType("LogisticPro2.SharedModule._Shared")
+    End Function
+
+    ''' <summary>Polje modula LogisticPro2.SharedModule._Shared (modul nije javan).</summary>
+    Private Shared Function SharedPolje(ByVal naziv As String) As FieldInfo
+        Return GetType(LogisticPro2.clsERP).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField(naziv, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static)
+    End Function
+
+    Private Shared Sub Postavi(ByVal naziv As String, ByVal vrednost As Object)
+        SharedPolje(naziv).SetValue(Nothing, vrednost)
+    End Sub
+
+    Private Function Pokreni(Of T As LogisticServisi.HttpServis)(ByVal napravi As Func(Of String, T)) As T
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Dim servis As T = napravi("http://127.0.0.1:" & port & "/")
+        servis.Pokreni()
+        _servisi.Add(servis)
+        Return servis
+    End Function
+
+    ''' <summary>Adresa na kojoj ništa ne sluša (zaustavljena zamena).</summary>
+    Private Shared Function MrtvaAdresa() As String
+        Dim l As New TcpListener(IPAddress.Loopback, 0)
+        l.Start()
+        Dim port As Integer = CType(l.LocalEndpoint, IPEndPoint).Port
+        l.Stop()
+        Return "http://127.0.0.1:" & port & "/"
+    End Function
+
+    ''' <summary>JCI u registru dokumenata, sa jednim naimenovanjem i devet redova obračuna (rubrika 47).</summary>
+    Private Shared Sub NapraviJCI(ByVal broj As String)
+        ObrisiDokument(broj)
+        DBPristup.IzvrsiKomandu("INSERT INTO Dokumentacija (BrojDokumenta, VrstaDokumentaID, TipDokumenta, Opis, OrgJedID, KorisnikID) VALUES (@Broj, 1, 0, 'Test razmene', 'RZ1', '0101990710011')", "@Broj", broj)
+        DBPristup.IzvrsiKomandu("INSERT INTO Deklaracija (BrojDokumenta, Postupak) VALUES (@Broj, 40)", "@Broj", broj)
+        DBPristup.IzvrsiKomandu("INSERT INTO DeklaracijaNaimenovanje (BrojDokumenta, RedniBroj, RUB31P2) VALUES (@Broj, 1, 'Roba')", "@Broj", broj)
+        For i As Integer = 1 To 9
+            DBPristup.IzvrsiKomandu("INSERT INTO DeklaracijaObracun (BrojDokumenta, NaimRBr, RedniBroj, Vrsta, Osnovica, Iznos, NacinPlacanja) VALUES (@Broj, 1, @RB, @Vrsta, @Osnovica, @Iznos, 'G')",
+                                    "@Broj", broj, "@RB", i, "@Vrsta", IIf(i = 1, "10", ""), "@Osnovica", IIf(i = 1, "1000", ""), "@Iznos", IIf(i = 1, "100", ""))
+        Next
+    End Sub
+
+    Private Shared Sub ObrisiDokument(ByVal broj As String)
+        For Each tabela As String In New String() {"Dokumentacija", "Deklaracija", "DeklaracijaNaimenovanje", "DeklaracijaObracun", "NAPPoruka", "CDRazmena", "ERPDokument", "ERPPrimalac"}
+            DBPristup.IzvrsiKomandu("DELETE FROM " & tabela & " WHERE BrojDokumenta = @Broj", "@Broj", broj)
+        Next
+    End Sub
+
+    Private Shared Function Polje(ByVal broj As String, ByVal kolona As String) As Object
+        Return DBPristup.VratiVrednost("SELECT " & kolona & " FROM Dokumentacija WHERE BrojDokumenta = @Broj", "@Broj", broj)
+    End Function
+
+    ''' <summary>Lista za EPD samo sa datim dokumentom (baza može imati i druge označene dokumente).</summary>
+    Private Shared Function ListaZaEPD(ByVal broj As String, Optional ByVal sertifikat As Boolean = False) As DSDokumentacija.vDokumentacijaDataTable
+        Dim lista As DSDokumentacija.vDokumentacijaDataTable = IIf(sertifikat, New clsEPDUser().UcitajDeklaracijeZaEPDCert(""), New clsEPDUser().UcitajDeklaracijeZaEPDStandard(""))
+        For Each red As DSDokumentacija.vDokumentacijaRow In lista.Select("BrojDokumenta <> '" & broj & "'")
+            lista.Rows.Remove(red)
+        Next
+        lista.AcceptChanges()
+        Return lista
+    End Function
+
+    Private Shared Function Token(ByVal odgovor As String) As String
+        Dim dok As New XmlDocument
+        dok.LoadXml(odgovor)
+        Return dok.SelectSingleNode("//CusResMessage/Body/Response/Token").InnerText
+    End Function
+
+#End Region
+
+#Region "EPD"
+
+    <Fact>
+    Public Sub EPD_OznacavanjeILista()
+        NapraviJCI("RZ-EPD-0")
+        Dim user As New clsEPDUser
+        user.ObeleziZaEPD("RZ-EPD-0", 1, 1)
+        Assert.Equal(1, CInt(Polje("RZ-EPD-0", "EPDStatus")))
+        Assert.Equal(1, user.UcitajDeklaracijuZaEPD("RZ-EPD-0").Deklaracija(0).EPDStatus)
+        Assert.Equal(1, ListaZaEPD("RZ-EPD-0").Rows.Count)
+        Assert.Equal(0, user.UcitajDeklaracijeZaEPDStandard("drugi korisnik").Select("BrojDokumenta = 'RZ-EPD-0'").Length)
+        Assert.Equal(0, user.UcitajDeklaracijeZaEPDCert("").Select("BrojDokumenta = 'RZ-EPD-0'").Length)
+
+        user.ObeleziZaEPD("RZ-EPD-0", 1, 0)
+        Assert.Equal(0, ListaZaEPD("RZ-EPD-0").Rows.Count)
+        Assert.Throws(Of DataValidationException)(Sub() user.ObeleziZaEPD("RZ-NEMA", 1, 1))
+    End Sub
+
+    ''' <summary>
+    ''' Prijava na EPD servis (posle provere licence, koja ovde ne učestvuje), pa slanje JCI označene za
+    ''' prosleđivanje kroz clsEPD: odgovor servisa je na redu liste, dokument je u bazi poslat.
+    ''' </summary>
+    <Fact>
+    Public Sub EPD_SlanjeDeklaracije()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.EPDServis(a))
+        Podesavanja.EPDAdresa = servis.Adresa & "ElSubWS.asmx"
+        NapraviJCI("RZ-EPD-1")
+        Call New clsEPDUser().ObeleziZaEPD("RZ-EPD-1", 1, 2)
+
+        Dim tok As String = Token(New LogisticPro2.ElSub.ElSubWS(Podesavanja.EPDAdresa).Login("LIC-1", "lozinka", PIB))
+        Dim lista As DSDokumentacija.vDokumentacijaDataTable = ListaZaEPD("RZ-EPD-1")
+        Dim epd As New LogisticPro2.clsEPD(lista, "agent", "A-77", tok, PIB)
+        Dim kraj As New ManualResetEvent(False)
+        Dim greska As LogisticPro2.PrenosGreskaEventArgs = Nothing
+        AddHandler epd.PrenosObavljen, Sub(s, e) kraj.Set()
+        AddHandler epd.GreskaUPrenosu, Sub(s, e)
+                                           greska = e
+                                           kraj.Set()
+                                       End Sub
+        epd.SaljiPodatkeStandard()
+        Assert.True(kraj.WaitOne(30000))
+        Assert.Null(greska)
+
+        Dim red As DSDokumentacija.vDokumentacijaRow = lista(0)
+        Dim odgovor As New XmlDocument
+        odgovor.LoadXml(red.XMLOdgovor)
+        Assert.Equal("RZ-EPD-1", odgovor.SelectSingleNode("//Response/@DocumentNumber").InnerText)
+        Assert.Equal("12003", odgovor.SelectSingleNode("//Response/Code").InnerText)
+        Assert.Contains("ActionControlCode=""KP""", red.XMLDokument)
+        Assert.Equal(3, CInt(Polje("RZ-EPD-1", "EPDStatus")))
+
+        ' Kontrolni broj za štampu: ista isprava učitana posle prihvatanja (status 3) daje broj.
+        Dim user As New clsEPDUser
+        Dim ds As DSDeklaracijaEPD = user.UcitajDeklaracijuZaEPD("RZ-EPD-1")
+        ds.Deklaracija(0).NacinPlacanja = ds.DeklaracijaObracun(0).NacinPlacanja
+        Dim xml As New XmlDocument
+        xml.LoadXml(New Logistic.Biznis.clsEPDUtil().TransformisiDeklaraciju(ds, "", "Firma", PIB))
+        Dim tekst As String = CStr(SharedModul().GetMethod("NadjiDeklaraciju").Invoke(Nothing, New Object() {xml, "RZ-EPD-1"}))
+        Assert.NotEqual("", DRADENOR.JALVOLIABox.GetJALVOLIASignetUponString(tekst, "RZ-EPD-1"))
+        Assert.Equal(1, red.Poslat)
+        Assert.Equal(1, CInt(Polje("RZ-EPD-1", "Poslat")))
+
+        ' Izveštaj o slanju (frmEPDIzvestaj) prikazuje šifru i opis odgovora.
+        Using izvestaj As New LogisticPro2.frmEPDIzvestaj
+            Dim dokument As New XmlDocument
+            dokument.LoadXml(red.XMLDokument)
+            izvestaj.BrojDeklaracije = red.BrojDokumenta
+            izvestaj.XMLDokument = dokument
+            izvestaj.XMLOdgovor = odgovor
+            Assert.StartsWith("12003", izvestaj.Controls.Find("lblSifra", True)(0).Text)
+            Assert.Equal("Kontrola bez grešaka, isprava prosleđena.", izvestaj.Controls.Find("lblOpis", True)(0).Text)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Prijava, promena lozinke i odjava iz prozora frmEPD, od koraka posle provere licence
+    ''' (IzvrsiLogovanje, IzvrsiPromenuLozinke, IzvrsiLogOut sa licencnim brojem kao korisnikom).
+    ''' </summary>
+    <Fact>
+    Public Sub EPD_PrijavaLozinkaOdjava()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.EPDServis(a))
+        Podesavanja.EPDAdresa = servis.Adresa & "ElSubWS.asmx"
+        Using forma As New LogisticPro2.frmEPD
+            Dim odgovor As Func(Of String, String) = Function(t) CStr(SharedModul().GetMethod("VratiOdgovorLogIn").Invoke(Nothing, New Object() {t}))
+            Dim tok As String = CStr(Metod(forma, "IzvrsiLogovanje", "LIC-9", "lozinka", PIB))
+            Assert.Equal("OK", odgovor(tok))
+            Assert.Equal("Nekorektna lozinka.", odgovor(CStr(Metod(forma, "IzvrsiLogovanje", "LIC-9", "pogresna", PIB))))
+            Assert.Equal("Greška prilikom izmene lozinke - pogrešna stara lozinka.", odgovor(CStr(Metod(forma, "IzvrsiPromenuLozinke", "LIC-9", "x", "nova", PIB))))
+            Assert.Equal("OK", odgovor(CStr(Metod(forma, "IzvrsiPromenuLozinke", "LIC-9", "lozinka", "nova", PIB))))
+            Metod(forma, "IzvrsiLogOut", "LIC-9", tok)
+            Dim ws As New LogisticPro2.ElSub.ElSubWS(Podesavanja.EPDAdresa)
+            Assert.Equal("-2", ws.SendData("LIC-9", PIB, tok, "<CusDecMessage />"))
+        End Using
+    End Sub
+
+    Private Shared Function Metod(ByVal objekat As Object, ByVal naziv As String, ByVal ParamArray argumenti As Object()) As Object
+        Try
+            Return objekat.GetType().GetMethod(naziv, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(objekat, argumenti)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Function
+
+    ''' <summary>Slanje elektronski potpisane isprave (kartica sertifikata): potpis sertifikatom korisnika, odgovor na redu.</summary>
+    <Fact>
+    Public Sub EPD_SlanjePotpisaneDeklaracije()
+        OdvojenoSkladiste()
+        Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
+            s.UbaciUSkladiste(False)
+            Logistic.Biznis.XAdESSigner.Current.Certificate = s.IzSkladista()
+            Dim servis = Pokreni(Function(a) New LogisticServisi.EPDCertServis(a))
+            Podesavanja.EPDCertAdresa = servis.Adresa & "ElSubWS.asmx"
+            NapraviJCI("RZ-EPD-4")
+            Call New clsEPDUser().ObeleziZaEPD("RZ-EPD-4", 1, 12)
+            Dim lista As DSDokumentacija.vDokumentacijaDataTable = ListaZaEPD("RZ-EPD-4", True)
+            Dim epd As New LogisticPro2.clsEPD(lista, "", "A-77", "", PIB)
+            Dim kraj As New ManualResetEvent(False)
+            Dim greska As LogisticPro2.PrenosGreskaEventArgs = Nothing
+            AddHandler epd.PrenosObavljen, Sub(p, e) kraj.Set()
+            AddHandler epd.GreskaUPrenosu, Sub(p, e)
+                                               greska = e
+                                               kraj.Set()
+                                           End Sub
+            epd.SaljiPodatkeCert()
+            Assert.True(kraj.WaitOne(30000))
+            Logistic.Biznis.XAdESSigner.Current.Certificate = Nothing
+            Assert.Null(greska)
+            Assert.Contains("<Code>12003</Code>", lista(0).XMLOdgovor)
+            Assert.Equal(13, CInt(Polje("RZ-EPD-4", "EPDStatus")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EPD_ZaustavljenServisDajeGresku()
+        Podesavanja.EPDAdresa = MrtvaAdresa() & "ElSubWS.asmx"
+        NapraviJCI("RZ-EPD-2")
+        Call New clsEPDUser().ObeleziZaEPD("RZ-EPD-2", 1, 2)
+        Dim epd As New LogisticPro2.clsEPD(ListaZaEPD("RZ-EPD-2"), "agent", "A-77", "token", PIB)
+        Dim kraj As New ManualResetEvent(False)
+        Dim greska As LogisticPro2.PrenosGreskaEventArgs = Nothing
+        AddHandler epd.GreskaUPrenosu, Sub(s, e)
+                                           greska = e
+                                           kraj.Set()
+                                       End Sub
+        AddHandler epd.PrenosObavljen, Sub(s, e) kraj.Set()
+        epd.SaljiPodatkeStandard()
+        Assert.True(kraj.WaitOne(30000))
+        Assert.NotNull(greska)
+        Assert.NotEqual("", greska.Opis)
+        Assert.Equal(0, CInt(Polje("RZ-EPD-2", "Poslat")))
+    End Sub
+
+    <Fact>
+    Public Sub EPD_PorukaSadrziIspravuISifruAkcije()
+        NapraviJCI("RZ-EPD-3")
+        Dim user As New clsEPDUser
+        user.ObeleziZaEPD("RZ-EPD-3", 1, 2)
+        Dim xml As New XmlDocument
+        xml.LoadXml(New Logistic.Biznis.clsEPDUtil().TransformisiDeklaraciju(user.UcitajDeklaracijuZaEPD("RZ-EPD-3"), "A-77", "Firma", PIB))
+        Dim isprava As XmlNode = xml.SelectSingleNode("//CusDecMessage/Body/MessageFunction/*[1]")
+        Assert.Equal("KP", isprava.Attributes("ActionControlCode").Value)
+        Assert.Equal("RZ-EPD-3", isprava.Attributes("DocumentNumber").Value)
+        Assert.Equal(PIB, xml.SelectSingleNode("//ResponsiblePartyCode").InnerText)
+        Assert.Equal(9, isprava.SelectNodes("Naimenovanje/Obracun").Count)
+        ' Status dokumenta i podnosilac nisu deo isprave: isti tekst pre i posle prihvatanja.
+        Assert.Null(isprava.SelectSingleNode(".//EPDStatus"))
+        Assert.DoesNotContain("A-77", isprava.OuterXml)
+    End Sub
+
+#End Region
+
+#Region "NAP"
+
+    <Fact>
+    Public Sub NAP_RazmenaSaCarinom()
+        OdvojenoSkladiste()
+        Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
+            s.UbaciUSkladiste(False)
+            Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
+            Dim servis = Pokreni(Function(a) New LogisticServisi.NAPServis(a))
+            Podesavanja.NAPServiceURL = servis.Adresa.TrimEnd("/"c)
+            Podesavanja.NAPApplicationID = "APP-1"
+            NapraviJCI("RZ-NAP-1")
+            Dim napUser As New clsEPDNAPUser
+            Assert.Throws(Of DataValidationException)(Sub() napUser.ObeleziZaEPD("RZ-NAP-1", 1, 12, ""))
+            napUser.ObeleziZaEPD("RZ-NAP-1", 1, 12, "A-77")
+            Assert.Equal("PROS", CStr(Polje("RZ-NAP-1", "NAPStatus")))
+
+            SynchronizationContext.SetSynchronizationContext(Nothing)
+            Dim klijent As New LogisticPro2.CarinaNAPKlijent
+            Dim poruke As New List(Of String)
+            Dim greske As New List(Of String)
+            Dim promene As New List(Of String)
+            Dim kraj As New ManualResetEvent(False)
+            AddHandler klijent.StatusnaPoruka, Sub(p, e) poruke.Add(CStr(p))
+            AddHandler klijent.GreskaUPrenosu, Sub(p, e) greske.Add(e.Info & " " & e.Opis)
+            AddHandler klijent.PromenjenStatusDeklaracije, Sub(p, e) promene.Add(CStr(p))
+            AddHandler klijent.PrenosZaustavljen, Sub(p, e) kraj.Set()
+            klijent.PodesiNAPKlijenta("A-77", PIB)
+            klijent.RazmeniPodatkeSaCarinom()
+            Assert.True(kraj.WaitOne(60000))
+
+            Assert.Empty(greske)
+            Assert.Contains("Dokument RZ-NAP-1: poslat (PROS).", poruke)
+            Assert.Contains("KRAJ PRENOSA", poruke)
+            Assert.Single(promene)
+            Assert.StartsWith("RZ-NAP-1|PRIMLJEN|", promene(0))
+            Assert.Equal("PRIMLJEN", CStr(Polje("RZ-NAP-1", "NAPStatus")))
+            Assert.Equal(1, CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM NAPPoruka WHERE BrojDokumenta = 'RZ-NAP-1' AND Rezultat = 'OK' AND DatumPreuzimanja IS NOT NULL")))
+
+            napUser.ResetujStatusNAP("RZ-NAP-1", 1)
+            Assert.Equal(0, CInt(Polje("RZ-NAP-1", "NAP")))
+            Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
+        End Using
+    End Sub
+
+    ''' <summary>Prihvatanje NAP EULA: tekst potpisan sertifikatom korisnika ide servisu kao poruka 401.</summary>
+    <Fact>
+    Public Sub NAP_SlanjeEULA()
+        OdvojenoSkladiste()
+        Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
+            s.UbaciUSkladiste(False)
+            Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
+            Dim servis = Pokreni(Function(a) New LogisticServisi.NAPServis(a))
+            Podesavanja.NAPServiceURL = servis.Adresa.TrimEnd("/"c)
+            Podesavanja.NAPApplicationID = "APP-1"
+
+            Dim signer As New LogisticPro2.NAPEULASigner
+            Dim odgovor As EPDStatusnaPoruka = Nothing
+            Dim kraj As New ManualResetEvent(False)
+            signer.EPDStatusMessage = Sub(p)
+                                          odgovor = p
+                                          kraj.Set()
+                                      End Sub
+            AddHandler signer.PrenosZaustavljen, Sub(p, e) kraj.Set()
+            signer.PosaljiEULA("Prihvatam uslove korišćenja.", "EULA")
+            Assert.True(kraj.WaitOne(30000))
+            Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
+            Assert.NotNull(odgovor)
+            Assert.Equal("401", odgovor.TipPoruke)
+            Assert.Equal("OK", odgovor.Rezultat)
+        End Using
+    End Sub
+
+#End Region
+
+#Region "CD razmena"
+
+    ''' <summary>Nevažeća JCI: razmena je javlja servisu, koji je posle toga više ne autorizuje.</summary>
+    <Fact>
+    Public Sub CDRazmena_VazenjeDokumenta()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.CDExchangeServis(a))
+        Podesavanja.CDExchangeURL = servis.Adresa & "LPSCDWS.asmx"
+        NapraviJCI("RZ-CD-1")
+        Dim user As New clsCDExchangeUser
+        Assert.Equal(2, user.GetCustDocType(40))
+        Assert.Equal(1, user.GetCustDocType(10))
+        user.CancelCustDoc("RZ-CD-1")
+        Assert.Throws(Of DataValidationException)(Sub() user.CancelCustDoc("RZ-NEMA"))
+
+        Dim menadzer As LogisticPro2.clsCDExchangeManager = LogisticPro2.clsCDExchangeManager.GetInstance()
+        Dim stanje As LogisticPro2.CDExchangeMessages = LogisticPro2.CDExchangeMessages.Error
+        Dim kraj As New ManualResetEvent(False)
+        Dim javi As LogisticPro2.clsCDExchangeManager.ServiceErrorEventEventHandler = Sub(p)
+                                                                                         stanje = p
+                                                                                         kraj.Set()
+                                                                                     End Sub
+        AddHandler menadzer.ServiceErrorEvent, javi
+        Try
+            menadzer.StartExchange()
+            Assert.True(kraj.WaitOne(30000))
+        Finally
+            menadzer.StopExchange()
+            RemoveHandler menadzer.ServiceErrorEvent, javi
+        End Try
+        Assert.Equal(LogisticPro2.CDExchangeMessages.OK, stanje)
+        Assert.Equal(1, CInt(DBPristup.VratiVrednost("SELECT Poslat FROM CDRazmena WHERE BrojDokumenta = 'RZ-CD-1'")))
+        Dim ws As New LogisticPro2.sollenex.cd.ws.LPSCDWS With {.Url = Podesavanja.CDExchangeURL}
+        Assert.Equal(0, ws.AuthorizeCustDoc(PIB, "RZ-CD-1", "RZ1", "40"))
+    End Sub
+
+    <Fact>
+    Public Sub CDRazmena_BezVeze()
+        Podesavanja.CDExchangeURL = MrtvaAdresa() & "LPSCDWS.asmx"
+        Dim klijent As New LogisticPro2.clsCDExchangeClient
+        Assert.False(klijent.TestConnection())
+        Assert.Equal(LogisticPro2.CDExchangeMessages.NoConnection, klijent.CheckClient())
+    End Sub
+
+#End Region
+
+#Region "ERP"
+
+    Private Shared Function PokreniERP(ByVal dnevnik As List(Of String)) As Boolean
+        SynchronizationContext.SetSynchronizationContext(Nothing)
+        Dim erp As New LogisticPro2.clsERP
+        Dim kraj As New ManualResetEvent(False)
+        Dim greska As Boolean = False
+        AddHandler erp.PocetakPrenosa, Sub(s, e) dnevnik.Add(e.Odgovor)
+        AddHandler erp.PosaoZapocet, Sub(s, e) dnevnik.Add(e.Odgovor)
+        AddHandler erp.PosaoUspesnoObavljen, Sub(s, e) dnevnik.Add(e.Odgovor)
+        AddHandler erp.PosaoGreska, Sub(s, e) dnevnik.Add(e.Odgovor)
+        AddHandler erp.LogovanjeGreska, Sub(s, e)
+                                            dnevnik.Add(e.Odgovor)
+                                            greska = True
+                                        End Sub
+        AddHandler erp.ZavrsetakPrenosa, Sub(s, e) kraj.Set()
+        erp.StartujPrenos()
+        Assert.True(kraj.WaitOne(30000))
+        Return Not greska
+    End Function
+
+    <Fact>
+    Public Sub ERP_PrenosDokumenata()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.ERPServis(a))
+        Podesavanja.ERPAdresa = servis.Adresa & "LogisticERP.asmx"
+        Podesavanja.ERPLozinka = New LogisticPro2.CryptoClass().Encrypt("erp-lozinka", "<KEY_PLACEHOLDER>")
+        NapraviJCI("RZ-ERP-1")
+        Dim user As New clsERPUser
+        Dim izmena As Integer = CInt(DBPristup.VratiVrednost("SELECT Izmena FROM Deklaracija WHERE BrojDokumenta = 'RZ-ERP-1'"))
+        Assert.Equal(izmena + 1, user.ObeleziDokumentZaERP("RZ-ERP-1", 1, izmena))
+        Assert.Throws(Of DataValidationException)(Function() user.ObeleziDokumentZaERP("RZ-ERP-1", 1, izmena))
+
+        Dim dnevnik As New List(Of String)
+        Assert.True(PokreniERP(dnevnik))
+        Assert.Contains(dnevnik, Function(l) l.Contains("Dokument RZ-ERP-1 poslat."))
+        Assert.Equal(1, CInt(DBPristup.VratiVrednost("SELECT Poslat FROM ERPDokument WHERE BrojDokumenta = 'RZ-ERP-1'")))
+    End Sub
+
+    ''' <summary>Prozor ERP prenosa pokreće prenos pri otvaranju i ispisuje dnevnik sa niti prozora.</summary>
+    <Fact>
+    Public Sub ERP_ProzorPrenosa()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.ERPServis(a))
+        Podesavanja.ERPAdresa = servis.Adresa & "LogisticERP.asmx"
+        Podesavanja.ERPLozinka = New LogisticPro2.CryptoClass().Encrypt("erp-lozinka", "<KEY_PLACEHOLDER>")
+        NapraviJCI("RZ-ERP-3")
+        Call New clsERPUser().ObeleziDokumentZaERP("RZ-ERP-3", 1, CInt(DBPristup.VratiVrednost("SELECT Izmena FROM Deklaracija WHERE BrojDokumenta = 'RZ-ERP-3'")))
+
+        Using forma As New LogisticPro2.frmERP
+            forma.Show()
+            Dim naslov As Control = forma.Controls.Find("lblNaslov", True)(0)
+            Dim kraj As Date = Date.Now.AddSeconds(30)
+            While naslov.Text <> "PRENOS PODATAKA ZAVRŠEN." AndAlso Date.Now < kraj
+                Application.DoEvents()
+                Thread.Sleep(20)
+            End While
+            Dim dnevnik As String = forma.Controls.Find("rchIzvestajERP", True)(0).Text
+            Assert.Equal("PRENOS PODATAKA ZAVRŠEN.", naslov.Text)
+            Assert.Contains("Dokument RZ-ERP-3 poslat.", dnevnik)
+            Assert.Contains("KRAJ PRENOSA PODATAKA", dnevnik)
+            Assert.True(forma.Controls.Find("cmdIzlaz", True)(0).Enabled)
+            forma.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ERP_BezLozinkeIBezServisa()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.ERPServis(a))
+        Podesavanja.ERPAdresa = servis.Adresa & "LogisticERP.asmx"
+        Podesavanja.ERPLozinka = ""
+        Dim dnevnik As New List(Of String)
+        Assert.False(PokreniERP(dnevnik))
+        Assert.Contains(dnevnik, Function(l) l.Contains("GRESKA: Lozinka nije zadata."))
+
+        Podesavanja.ERPAdresa = MrtvaAdresa() & "LogisticERP.asmx"
+        dnevnik.Clear()
+        Assert.False(PokreniERP(dnevnik))
+        Assert.Contains(dnevnik, Function(l) l.StartsWith("Prijava na ERP servis nije uspela!"))
+    End Sub
+
+    <Fact>
+    Public Sub ERP_PrimaociDokumenta()
+        NapraviJCI("RZ-ERP-2")
+        Dim user As New clsERPUser
+        user.SnimiPrimaocaZaDokument("RZ-ERP-2", "RZ1", 1)
+        user.SnimiPrimaocaZaDokument("RZ-ERP-2", "RZ1", 1)
+        Dim primaoci As DSERPPrimalac = user.UcitajPrimaoceZaDokument("RZ-ERP-2")
+        Assert.Equal(1, primaoci.vERPPrimalac.Count)
+        Assert.Equal("Razmena", primaoci.vERPPrimalac(0).Naziv)
+        Assert.Equal(0, user.UcitajPrimaoceZaNalog("RZ-ERP-2").vERPPrimalac.Count)
+    End Sub
+
+#End Region
+
+#Region "Ažuriranje"
+
+    ''' <summary>Provera nove verzije kroz klijenta servisa za ažuriranje (adresa iz podešavanja).</summary>
+    <Fact>
+    Public Sub Azuriranje_ProveraVerzije()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.UpdateServis(a))
+        Podesavanja.UpdateServiceURL = servis.Adresa & "LM2007UpdateWS.asmx"
+        Dim klijent As New LogisticPro2.clsUpdateServiceClient
+        Assert.Equal(1, klijent.LMUpdateWS.GetClientType(PIB, "RZ1", "K1"))
+        Assert.Equal(0, klijent.LMUpdateWS.GetClientType(PIB, "RZ1", ""))
+        Assert.Equal("", klijent.LMUpdateWS.GetUpdateFileName(1, "999.0.0.0"))
+        Podesavanja.UpdateServiceURL = MrtvaAdresa() & "LM2007UpdateWS.asmx"
+        Assert.Throws(Of WebException)(Function() klijent.LMUpdateWS.GetClientType(PIB, "RZ1", "K1"))
+    End Sub
+
+#End Region
+
+End Class
