@@ -39,22 +39,13 @@ Partial Public Class frmNalogCarinjenje
         StilTekstDesno = New DataGridViewCellStyle With {.Alignment = DataGridViewContentAlignment.MiddleRight, .Format = "n"}
         StilTekstLevo = New DataGridViewCellStyle With {.Alignment = DataGridViewContentAlignment.MiddleLeft}
 
-        colBrojFakture = NovaKolona("colBrojFakture", "BrojFakture", "Broj fakture", 90)
-        colRBFaktura = New DataGridViewNumericTextBoxColumn With {.Name = "colRBFaktura", .DataPropertyName = "RBFaktura", .HeaderText = "Stavka", .Width = 50, .DefaultCellStyle = StilTekstCentar}
-        colSifraRobe = NovaKolona("colSifraRobe", "SifraRobe", "Šifra robe", 80)
-        colNazivRobe = NovaKolona("colNazivRobe", "NazivRobe", "Naziv robe", 220)
-        colTarifnaOznaka = NovaKolona("colTarifnaOznaka", "TarifnaOznaka", "Tarifna oznaka", 95)
-        colZemljaPorekla = NovaKolona("colZemljaPorekla", "ZemljaPorekla", "ZP", 35)
-        colEUR = New DataGridViewImageColumn With {.Name = "colEUR", .DataPropertyName = "EUR", .HeaderText = "EUR", .Width = 35}
-        colJM = NovaKolona("colJM", "JM", "JM", 40)
-        colKolicina = New DataGridViewNumericTextBoxColumn With {.Name = "colKolicina", .DataPropertyName = "Kolicina", .HeaderText = "Količina", .Width = 75, .DefaultCellStyle = StilTekstDesno}
-        colTezina = New DataGridViewNumericTextBoxColumn With {.Name = "colTezina", .DataPropertyName = "Tezina", .HeaderText = "Neto", .Width = 75, .DefaultCellStyle = StilTekstDesno}
-        colCena = New DataGridViewNumericTextBoxColumn With {.Name = "colCena", .DataPropertyName = "Cena", .HeaderText = "Cena", .Width = 85, .DefaultCellStyle = StilTekstDesno}
-        colBruto = New DataGridViewNumericTextBoxColumn With {.Name = "colBruto", .DataPropertyName = "BrutoTezina", .HeaderText = "Bruto", .Width = 75, .DefaultCellStyle = StilTekstDesno}
-        colIsprave = New DataGridViewImageColumn With {.Name = "colIsprave", .DataPropertyName = "Isprave", .HeaderText = "Isprave", .Width = 50}
-        colC7 = NovaKolona("colC7", "PrethIsprava", "Preth. isprava", 110)
-        colRedniBroj = NovaKolona("colRedniBroj", "RedniBroj", "RB", 35)
-        colRedniBroj.Visible = False
+        colRBFaktura.DefaultCellStyle = StilTekstCentar
+        For Each kolona As DataGridViewColumn In New DataGridViewColumn() {colBrojFakture, colSifraRobe, colNazivRobe, colTarifnaOznaka, colZemljaPorekla, colJM, colC7, colRedniBroj}
+            kolona.DefaultCellStyle = StilTekstLevo
+        Next
+        For Each kolona As DataGridViewColumn In New DataGridViewColumn() {colKolicina, colTezina, colCena, colBruto}
+            kolona.DefaultCellStyle = StilTekstDesno
+        Next
         colEUR.DefaultCellStyle.NullValue = Nothing
         colIsprave.DefaultCellStyle.NullValue = Nothing
 
@@ -67,9 +58,35 @@ Partial Public Class frmNalogCarinjenje
         cmbPosaoVrsta.Items.AddRange(New Object() {"Izvoz", "Uvoz"})
     End Sub
 
+    ''' <summary>
+    ''' Kolone mreže stavki. Prave se pre InitializeComponent (inicijalizator polja), jer promena
+    ''' veličine mreže u njemu već poravnava filtere po širinama kolona (PodesiSirineFilter).
+    ''' </summary>
+    Private _KoloneStavki As Boolean = NapraviKolone()
+
+    Private Function NapraviKolone() As Boolean
+        colBrojFakture = NovaKolona("colBrojFakture", "BrojFakture", "Broj fakture", 90)
+        colRBFaktura = New DataGridViewNumericTextBoxColumn With {.Name = "colRBFaktura", .DataPropertyName = "RBFaktura", .HeaderText = "Stavka", .Width = 50}
+        colSifraRobe = NovaKolona("colSifraRobe", "SifraRobe", "Šifra robe", 80)
+        colNazivRobe = NovaKolona("colNazivRobe", "NazivRobe", "Naziv robe", 220)
+        colTarifnaOznaka = NovaKolona("colTarifnaOznaka", "TarifnaOznaka", "Tarifna oznaka", 95)
+        colZemljaPorekla = NovaKolona("colZemljaPorekla", "ZemljaPorekla", "ZP", 35)
+        colEUR = New DataGridViewImageColumn With {.Name = "colEUR", .DataPropertyName = "EUR", .HeaderText = "EUR", .Width = 35}
+        colJM = NovaKolona("colJM", "JM", "JM", 40)
+        colKolicina = New DataGridViewNumericTextBoxColumn With {.Name = "colKolicina", .DataPropertyName = "Kolicina", .HeaderText = "Količina", .Width = 75}
+        colTezina = New DataGridViewNumericTextBoxColumn With {.Name = "colTezina", .DataPropertyName = "Tezina", .HeaderText = "Neto", .Width = 75}
+        colCena = New DataGridViewNumericTextBoxColumn With {.Name = "colCena", .DataPropertyName = "Cena", .HeaderText = "Cena", .Width = 85}
+        colBruto = New DataGridViewNumericTextBoxColumn With {.Name = "colBruto", .DataPropertyName = "BrutoTezina", .HeaderText = "Bruto", .Width = 75}
+        colIsprave = New DataGridViewImageColumn With {.Name = "colIsprave", .DataPropertyName = "Isprave", .HeaderText = "Isprave", .Width = 50}
+        colC7 = NovaKolona("colC7", "PrethIsprava", "Preth. isprava", 110)
+        colRedniBroj = NovaKolona("colRedniBroj", "RedniBroj", "RB", 35)
+        colRedniBroj.Visible = False
+        Return True
+    End Function
+
     Private Function NovaKolona(ByVal Ime As String, ByVal Polje As String, ByVal Naslov As String, ByVal Sirina As Integer) As DataGridViewTextBoxColumn
         Return New DataGridViewTextBoxColumn With {.Name = Ime, .DataPropertyName = Polje, .HeaderText = Naslov, .Width = Sirina,
-                                                   .DefaultCellStyle = StilTekstLevo, .SortMode = DataGridViewColumnSortMode.NotSortable}
+                                                   .SortMode = DataGridViewColumnSortMode.NotSortable}
     End Function
 
     Private Sub PrikaziNalog()

@@ -169,7 +169,7 @@ Partial Public Class frmNalogSS
         txtSkladiste4.Text = _Nalog.NalogSS(0).Skladiste4
         ' The boolean is shown as "DA" or "NE", not as True/False.
         txtNaTockovima.Text = IIf(_Nalog.NalogSS(0).NaTockovima, "DA", "NE")
-        txtBrojPrijave.Text = IIf(_Nalog.NalogSS(0).IsBrojPrijaveVozilaNull(), "", _Nalog.NalogSS(0).BrojPrijaveVozila)
+        txtBrojPrijave.Text = If(_Nalog.NalogSS(0).IsBrojPrijaveVozilaNull(), "", _Nalog.NalogSS(0).BrojPrijaveVozila)
         PodesiZaSpecifikacijuIsprava()
         PodesiZaSpecifikacijuVozila()
         _Ucitavanje = False

@@ -205,6 +205,56 @@ Public Class RazmenaTests
     End Sub
 
     ''' <summary>
+    ''' Slanje iz prozora frmEPD (Pošalji) posle prijave: LogIn.txt kakav UlogujSe piše posle provere
+    ''' licence, pa PosaljiPodatkeStandard; odgovor servisa je na redu liste, dokument prihvaćen u bazi.
+    ''' </summary>
+    <Fact>
+    Public Sub EPD_SlanjeIzProzora()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.EPDServis(a))
+        Podesavanja.EPDAdresa = servis.Adresa & "ElSubWS.asmx"
+        NapraviJCI("RZ-EPD-5")
+        Call New clsEPDUser().ObeleziZaEPD("RZ-EPD-5", 1, 2)
+        Try
+            Using forma As New LogisticPro2.frmEPD
+                forma.Show()
+                Dim tok As String = CStr(Metod(forma, "IzvrsiLogovanje", "LIC-5", "lozinka", PIB))
+                IO.File.WriteAllText("LogIn.txt", tok & "|" & PIB & "|A-77|agent")
+                Dim lista As DSDokumentacija.vDokumentacijaDataTable = forma.GetType().GetField("_DokumentacijaStandard", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(forma)
+                For Each red As DataRow In lista.Select("BrojDokumenta <> 'RZ-EPD-5'")
+                    lista.Rows.Remove(red)
+                Next
+                lista.AcceptChanges()
+
+                ' Poruka o grešci bi čekala korisnika: straža zatvara otvorene dijaloge.
+                Dim straza As New System.Windows.Forms.Timer With {.Interval = 30000}
+                AddHandler straza.Tick, Sub()
+                                            straza.Stop()
+                                            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                If f IsNot forma Then f.Close()
+                                            Next
+                                        End Sub
+                straza.Start()
+                Metod(forma, "PosaljiPodatkeStandard")
+                Dim posalji As Control = forma.Controls.Find("cmdPosalji", True)(0)
+                Dim kraj As Date = Date.Now.AddSeconds(40)
+                While Not posalji.Enabled AndAlso Date.Now < kraj
+                    Application.DoEvents()
+                    Thread.Sleep(20)
+                End While
+                straza.Stop()
+
+                Assert.True(posalji.Enabled)
+                Assert.Contains("<Code>12003</Code>", lista(0).XMLOdgovor)
+                Assert.Equal(1, CInt(Polje("RZ-EPD-5", "Poslat")))
+                Assert.Equal(3, CInt(Polje("RZ-EPD-5", "EPDStatus")))
+                forma.Close()
+            End Using
+        Finally
+            IO.File.Delete("LogIn.txt")
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Prijava, promena lozinke i odjava iz prozora frmEPD, od koraka posle provere licence
     ''' (IzvrsiLogovanje, IzvrsiPromenuLozinke, IzvrsiLogOut sa licencnim brojem kao korisnikom).
     ''' </summary>
@@ -303,9 +353,34 @@ Public Class RazmenaTests
 
 #Region "NAP"
 
+    ''' <summary>
+    ''' clsNAPUtil čita XSL iz ../Pomocni pored foldera programa; kad ga tamo nema (izlaz testova je
+    ''' drugi folder), test ga kopira iz Pomocni repozitorijuma i vraća folder koji je napravio.
+    ''' </summary>
+    Private Shared Function PostaviPomocni() As String
+        Dim cilj As String = IO.Path.GetFullPath(IO.Path.Combine(GeneralFunctions.AppPutanja, "..", "Pomocni"))
+        If IO.File.Exists(IO.Path.Combine(cilj, "DeclarationToNAPCusDec.xsl")) Then Return ""
+        Dim folder As New IO.DirectoryInfo(GeneralFunctions.AppPutanja)
+        While Not IO.File.Exists(IO.Path.Combine(folder.FullName, "Pomocni", "DeclarationToNAPCusDec.xsl"))
+            folder = folder.Parent
+        End While
+        IO.Directory.CreateDirectory(cilj)
+        IO.File.Copy(IO.Path.Combine(folder.FullName, "Pomocni", "DeclarationToNAPCusDec.xsl"), IO.Path.Combine(cilj, "DeclarationToNAPCusDec.xsl"))
+        Return cilj
+    End Function
+
     <Fact>
     Public Sub NAP_RazmenaSaCarinom()
         OdvojenoSkladiste()
+        Dim pomocni As String = PostaviPomocni()
+        Try
+            RazmenaSaCarinom()
+        Finally
+            If pomocni <> "" Then IO.Directory.Delete(pomocni, True)
+        End Try
+    End Sub
+
+    Private Sub RazmenaSaCarinom()
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
             Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
@@ -446,7 +521,7 @@ Public Class RazmenaTests
     Public Sub ERP_PrenosDokumenata()
         Dim servis = Pokreni(Function(a) New LogisticServisi.ERPServis(a))
         Podesavanja.ERPAdresa = servis.Adresa & "LogisticERP.asmx"
-        Podesavanja.ERPLozinka = New LogisticPro2.CryptoClass().Encrypt("erp-lozinka", "<KEY_PLACEHOLDER>")
+        Podesavanja.ERPLozinka = New LogisticPro2.CryptoClass().Encrypt("erp-lozinka", CStr(SharedPolje("Kljuc").GetValue(Nothing)))
         NapraviJCI("RZ-ERP-1")
         Dim user As New clsERPUser
         Dim izmena As Integer = CInt(DBPristup.VratiVrednost("SELECT Izmena FROM Deklaracija WHERE BrojDokumenta = 'RZ-ERP-1'"))
@@ -464,7 +539,7 @@ Public Class RazmenaTests
     Public Sub ERP_ProzorPrenosa()
         Dim servis = Pokreni(Function(a) New LogisticServisi.ERPServis(a))
         Podesavanja.ERPAdresa = servis.Adresa & "LogisticERP.asmx"
-        Podesavanja.ERPLozinka = New LogisticPro2.CryptoClass().Encrypt("erp-lozinka", "<KEY_PLACEHOLDER>")
+        Podesavanja.ERPLozinka = New LogisticPro2.CryptoClass().Encrypt("erp-lozinka", CStr(SharedPolje("Kljuc").GetValue(Nothing)))
         NapraviJCI("RZ-ERP-3")
         Call New clsERPUser().ObeleziDokumentZaERP("RZ-ERP-3", 1, CInt(DBPristup.VratiVrednost("SELECT Izmena FROM Deklaracija WHERE BrojDokumenta = 'RZ-ERP-3'")))
 
