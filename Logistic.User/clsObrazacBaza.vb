@@ -56,10 +56,10 @@ Friend NotInheritable Class clsObrazacBaza
         If izmenjeno = 0 Then
             DBPristup.IzvrsiKomandu(kon, tr, "INSERT INTO Dokumentacija (BrojDokumenta, VrstaDokumentaID, TipDokumenta, Opis, Pozicija, Primalac, Posiljalac, " &
                 "BrojNaimenovanja, Datum, SifraPosla, OrgJedID, KorisnikID, Napomena) VALUES (@Broj, @Vrsta, @Tip, @Opis, @Pozicija, @Primalac, @Posiljalac, " &
-                "@BrojNaim, @Datum, @SifraPosla, @OrgJedID, @KorisnikID, @Napomena)",
+                "@BrojNaim, @Datum, COALESCE((SELECT Sifra FROM Postupak WHERE PostupakID = @Postupak), ''), @OrgJedID, @KorisnikID, @Napomena)",
                 "@Broj", Dok.BrojDokumenta, "@Vrsta", VrstaDokumentaID, "@Tip", CInt(Dok.TipDokumenta), "@Opis", Dok.Opis, "@Pozicija", Dok.Pozicija,
                 "@Primalac", Primalac, "@Posiljalac", Posiljalac, "@BrojNaim", BrojNaimenovanja,
-                "@Datum", IIf(CDate(Dok.Datum) = Date.MinValue, Date.Now, Dok.Datum), "@SifraPosla", CStr(Dok.Postupak),
+                "@Datum", IIf(CDate(Dok.Datum) = Date.MinValue, Date.Now, Dok.Datum), "@Postupak", Dok.Postupak,
                 "@OrgJedID", Dok.OrgJedID, "@KorisnikID", Dok.KorisnikID, "@Napomena", Napomena)
         End If
     End Sub

@@ -1592,6 +1592,7 @@ Public Class clsProracun
         Ispis &= NazivOp & Stopa.ToString("n").PadLeft(55 - NazivOp.Length, ".")
         Ispis &= vbCrLf
 
+        Iznos = Osnovica * (Stopa / 100)
         NazivOp = "Iznos poreza"
         Ispis &= NazivOp & (Osnovica * (Stopa / 100)).ToString("n").PadLeft(55 - NazivOp.Length, ".")
         Ispis &= vbCrLf
@@ -1657,6 +1658,7 @@ Public Class clsProracun
         Ispis &= NazivOp & Stopa.ToString("n").PadLeft(55 - NazivOp.Length, ".")
         Ispis &= vbCrLf
 
+        Iznos = Osnovica * (Stopa / 100)
         NazivOp = "Iznos poreza"
         Ispis &= NazivOp & (Osnovica * (Stopa / 100)).ToString("n").PadLeft(55 - NazivOp.Length, ".")
         Ispis &= vbCrLf

@@ -428,7 +428,7 @@ Partial Public Class frmNalogCarinjenje
         JCI.RUB22P2 = JCI.SumaCenaNaimenovanja()
 
         For Each NJCI As clsNaimenovanje In JCI.Naimenovanja
-            For Each kljuc In NJCI.Pomocni
+            For Each kljuc As Object In NJCI.Pomocni
                 Dim StavkaArray As String = KorigujBrojeveStavkiSaFakture(kljuc(1).ToString)
                 ' Each invoice adds a line "Faktura: <number> Stavka: <items>" to RUB31P4 and an
                 ' F01 attached document carrying the invoice number.

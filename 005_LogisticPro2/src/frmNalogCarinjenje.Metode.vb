@@ -467,20 +467,23 @@ Partial Public Class frmNalogCarinjenje
         e.Graphics.DrawLine(Pens.Black, levo, y, x, y)
 
         Dim stavke As DataRow() = _Nalog.NalogCarinjenjeStavka.Select("", "RedniBroj")
+        Dim naStrani As Integer = 0
         While _StampaRed < stavke.Length
-            If y + slova.Height > e.MarginBounds.Bottom - 2 * slova.Height Then
+            ' Bar jedan red po strani, da štampa uvek napreduje.
+            If naStrani > 0 AndAlso y + slova.Height > e.MarginBounds.Bottom - 2 * slova.Height Then
                 e.HasMorePages = True
                 Exit Sub
             End If
             x = levo
             For i As Integer = 0 To kolone.Length - 1
                 Dim vrednost As Object = stavke(_StampaRed)(kolone(i))
-                Dim tekst As String = IIf(TypeOf vrednost Is Decimal, CDec(vrednost).ToString("n"), CStr(vrednost))
+                Dim tekst As String = If(TypeOf vrednost Is Decimal, CDec(vrednost).ToString("n"), CStr(vrednost))
                 e.Graphics.DrawString(tekst, slova, Brushes.Black, New RectangleF(x, y, sirine(i) - 2, slova.Height))
                 x += sirine(i)
             Next
             y += slova.Height + 1
             _StampaRed += 1
+            naStrani += 1
         End While
         e.Graphics.DrawLine(Pens.Black, levo, y, x, y)
         e.Graphics.DrawString("UKUPNO  količina: " & txtKolicinaUk.Text & "   neto: " & txtTezinaUk.Text & "   cena: " & txtCenaUk.Text, slova, Brushes.Black, levo, y + 2)

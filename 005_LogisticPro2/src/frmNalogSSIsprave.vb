@@ -55,6 +55,7 @@ Public Class frmNalogSSIsprave
     Private Sub DodatRed(ByVal sender As Object, ByVal e As DataTableNewRowEventArgs)
         e.Row("BrojNaloga") = _Nalog.NalogSS(0).BrojNaloga
         e.Row("RedniBroj") = _Nalog.NalogSSIsprave.Count + 1
+        e.Row("SifraIsprave") = ""
     End Sub
 
 #End Region
@@ -64,6 +65,12 @@ Public Class frmNalogSSIsprave
     Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdOK.Click
         dtgvIsprave.EndEdit()
         BindingContext(_Nalog.NalogSSIsprave).EndCurrentEdit()
+        ' Prazan red (bez šifre) nije isprava. Obrisani redovi se odmah uklanjaju, jer nalog snima
+        ' isprave iznova (svi redovi tabele) i prikaz ih čita redom.
+        For Each red As DSNalogSS.NalogSSIspraveRow In _Nalog.NalogSSIsprave.Select("SifraIsprave = ''")
+            red.Delete()
+        Next
+        _Nalog.NalogSSIsprave.AcceptChanges()
         Me.DialogResult = DialogResult.OK
     End Sub
 

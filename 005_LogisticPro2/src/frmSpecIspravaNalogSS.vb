@@ -84,6 +84,10 @@ Public Class frmSpecIspravaNalogSS
         If _SamoZaCitanje Then Exit Sub
         dtgvIsprave.EndEdit()
         BindingContext(objDSSpecifikacija.SpecIspravaNalogSS).EndCurrentEdit()
+        ' Prazan red (bez broja isprave) se ne snima.
+        For Each red As DataRow In objDSSpecifikacija.SpecIspravaNalogSS.Select("BrojIsprave = ''")
+            red.Delete()
+        Next
         Call New clsNalogSSUser().SnimiSpecifikacijuIsprava(_BrojNaloga, objDSSpecifikacija)
     End Sub
 

@@ -92,6 +92,10 @@ Public Class frmSpecVozilaNalogSS
         If _SamoZaCitanje Then Exit Sub
         dtgvVozila.EndEdit()
         BindingContext(objDSSepcifikacija.SpecVozilaNalogSS).EndCurrentEdit()
+        ' Prazan red (bez registarskog broja) se ne snima.
+        For Each red As DataRow In objDSSepcifikacija.SpecVozilaNalogSS.Select("RegBroj = ''")
+            red.Delete()
+        Next
         Call New clsNalogSSUser().SnimiSpecifikacijuVozila(_BrojNaloga, objDSSepcifikacija)
     End Sub
 

@@ -25,7 +25,6 @@ Partial Public Class frmSpecifikacijaTroskovi
 
     Private Sub cmdDodaj_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdDodaj.Click
         _Troskovi.Rows.Add(_Troskovi.NewRow())
-        dtgTroskovi.CurrentRowIndex = _Troskovi.Rows.Count - 1
     End Sub
 
     Private Sub cmdBrisi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdBrisi.Click

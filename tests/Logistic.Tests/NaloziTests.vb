@@ -220,6 +220,50 @@ Public Class NaloziTests
     End Sub
 
     <Fact>
+    Public Sub FrmNalogSS_SpecifikacijaVozilaIPrilozeneIsprave()
+        PripremiProgram()
+        Dim broj As String = ""
+        Try
+            Using frm As New frmNalogSS
+                frm.Nalog = NoviNalog()
+                broj = frm.Nalog.NalogSS(0).BrojNaloga
+                Using d As New Dijalozi(Sub(f)
+                                            Dim tabela As DataTable = CType(CType(Polje(f, "dtgvVozila"), DataGridView).DataSource, DataTable)
+                                            Dim red As DataRow = tabela.NewRow()
+                                            red("RegBroj") = "BG-123-AA" : red("RegBrojPrikolice") = "BG-456-AA" : red("Zemlja") = "RS"
+                                            tabela.Rows.Add(red)
+                                            f.Close()
+                                        End Sub)
+                    Pozovi(frm, "cmdSpecifikacijaVozila_Click", frm, EventArgs.Empty)
+                End Using
+                Assert.True(frm.Nalog.NalogSS(0).SpecVozila)
+                Assert.Equal("SPECIFIKACIJA", CType(Polje(frm, "txtPrevSredstvo"), TextBox).Text)
+
+                Using d As New Dijalozi(Sub(f)
+                                            Dim isprave As DSNalogSS.NalogSSIspraveDataTable = CType(f, frmNalogSSIsprave).Nalog.NalogSSIsprave
+                                            Dim red As DSNalogSS.NalogSSIspraveRow = isprave.NewNalogSSIspraveRow
+                                            red.SifraIsprave = "CMR" : red.BrojIsprave = "77"
+                                            isprave.AddNalogSSIspraveRow(red)
+                                            Pozovi(f, "cmdOK_Click", f, EventArgs.Empty)
+                                        End Sub)
+                    Pozovi(frm, "Rubrika_KeyDown", Polje(frm, "txtPrilozeneIsprave"), New KeyEventArgs(Keys.F2))
+                End Using
+                Assert.Equal("(CMR)(77)", CType(Polje(frm, "txtPrilozeneIsprave"), TextBox).Text)
+                Pozovi(frm, "SnimiNalog")
+            End Using
+
+            Dim vozila As DSSpecVozilaNalogSS = New clsNalogSSUser().UcitajSpecifikacijuVozila(broj)
+            Assert.Equal("BG-456-AA", vozila.SpecVozilaNalogSS(0).RegBrojPrikolice)
+            Dim ucitan As DSNalogSS = New clsNalogSSUser().UcitajNalogSS(broj)
+            Assert.True(ucitan.NalogSS(0).SpecVozila)
+            Assert.Equal("CMR", ucitan.NalogSSIsprave(0).SifraIsprave)
+        Finally
+            DBPristup.IzvrsiKomandu("DELETE FROM SpecVozilaNalogSS WHERE BrojNaloga = @B", "@B", broj)
+            Obrisi(broj)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FrmNalogSS_JCIIzNalogaNosiPodatkeNaloga()
         PripremiProgram()
         Dim broj As String = ""
@@ -230,7 +274,7 @@ Public Class NaloziTests
                 broj = frm.Nalog.NalogSS(0).BrojNaloga
                 CType(Polje(frm, "txtKorisnikNaziv"), TextBox).Text = "Beo Import d.o.o."
                 CType(Polje(frm, "txtBruto"), TextBox).Text = "300"
-                Using d As New Dijalozi(Dijalozi.Potvrdi)
+                Using d As New Dijalozi(Dijalozi.NoviDokument(2, 40))
                     Pozovi(frm, "cmdJCI_Click", frm, EventArgs.Empty)
                     Assert.DoesNotContain(d.Poruke, Function(p) p.StartsWith("Neočekivan") OrElse p.StartsWith("Greška"))
                 End Using
@@ -370,6 +414,7 @@ Public Class NaloziTests
         Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
         Dim id As String = ds.NalogCarinjenje(0).NalogID
         Dim brojJCI As String = ""
+        Dim kljuc As String = CStr(GetType(frmNalogSS).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField("Kljuc").GetValue(Nothing))
         Try
             Using frm As New frmNalogCarinjenje
                 frm.Nalog = ds
@@ -381,7 +426,7 @@ Public Class NaloziTests
                         .ZemljaPorekla = "CN" : .JM = "KG" : .Kolicina = 10D : .Tezina = 100D : .BrutoTezina = 110D : .Cena = cena
                     End With
                 Next
-                Using d As New Dijalozi(Dijalozi.Potvrdi)
+                Using d As New Dijalozi(Dijalozi.NoviDokument(2, 40))
                     Pozovi(frm, "cmdJCI_Click", frm, EventArgs.Empty)
                     Assert.DoesNotContain(d.Poruke, Function(p) p.StartsWith("Neočekivan") OrElse p.StartsWith("Greška") OrElse p.StartsWith("Upozorenje"))
                 End Using
@@ -396,10 +441,81 @@ Public Class NaloziTests
             Assert.Equal(1, jci.Naimenovanja.Count)
             Assert.Equal(4000D, jci.Naimenovanja(0).RUB42P1)
             Assert.Equal(220D, jci.Naimenovanja(0).RUB35P1)
+            ' Petlja po fakturama naimenovanja ne sme da prepiše ključ šifrovanja programa (_Shared.Kljuc).
+            Assert.Equal(kljuc, CStr(GetType(frmNalogSS).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField("Kljuc").GetValue(Nothing)))
         Finally
             ObrisiSpecifikaciju(id)
             If brojJCI <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojJCI, 1)
         End Try
+    End Sub
+    <Fact>
+    Public Sub FrmNalogCarinjenje_KontrolaOznacavaNeispravnuStavku()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                For Each jm As String In New String() {"KG", "XX"}
+                    Pozovi(frm, "DodajStavku")
+                    With ds.NalogCarinjenjeStavka(ds.NalogCarinjenjeStavka.Count - 1)
+                        .NazivRobe = "KAFA" : .TarifnaOznaka = "090121000000" : .ZemljaPorekla = "CN" : .JM = jm
+                    End With
+                Next
+                Using d As New Dijalozi(Dijalozi.Potvrdi)
+                    Pozovi(frm, "cmdKontrola_Click", frm, EventArgs.Empty)
+                    Assert.Contains(d.Poruke, Function(p) p.Contains("Postoje greške u specifikaciji"))
+                End Using
+                Assert.False(ds.NalogCarinjenjeStavka(0).ImaGreske)
+                Assert.True(ds.NalogCarinjenjeStavka(1).ImaGreske)
+                Assert.Contains("jedinica mere", ds.NalogCarinjenjeStavka(1).Greska)
+            End Using
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmNalogCarinjenje_StampaSpecifikacije()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Dim brojStrana As Integer = 0
+                Using d As New Dijalozi(Sub(f)
+                                            brojStrana = Strane(CType(f, frmStampaTabele).Document).Length
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub)
+                    For i As Integer = 1 To 80
+                        Pozovi(frm, "DodajStavku")
+                        ds.NalogCarinjenjeStavka(i - 1).NazivRobe = "ROBA " & i
+                    Next
+                    Pozovi(frm, "cmdStampaj_Click", frm, EventArgs.Empty)
+                    Assert.Equal("", String.Join("|", d.Poruke))
+                End Using
+                Assert.True(brojStrana >= 2, "80 stavki ne staje na jednu stranu.")
+            End Using
+            Assert.Equal(80, New clsNalogUser().UcitajNalog(ds.NalogCarinjenje(0).NalogID, False).NalogCarinjenjeStavka.Count)
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmSpecifikacijaTroskovi_DodajBrisiPotvrdi()
+        Using frm As New frmSpecifikacijaTroskovi
+            Pozovi(frm, "frmSpecifikacijaTroskovi_Load", frm, EventArgs.Empty)
+            Pozovi(frm, "cmdDodaj_Click", frm, EventArgs.Empty)
+            Pozovi(frm, "cmdDodaj_Click", frm, EventArgs.Empty)
+            frm.Troskovi.Rows(1)("Opis") = "Prevoz" : frm.Troskovi.Rows(1)("Iznos") = 150D
+            Pozovi(frm, "cmdBrisi_Click", frm, EventArgs.Empty)
+            Pozovi(frm, "cmdOk_Click", frm, EventArgs.Empty)
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
+            Assert.Equal(1, frm.Troskovi.Select().Length)
+            Assert.Equal("Prevoz", CStr(frm.Troskovi.Select()(0)("Opis")))
+        End Using
     End Sub
 #End Region
 
@@ -472,6 +588,16 @@ Public Class NaloziTests
 
         Public Shared ReadOnly Potvrdi As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
         Public Shared ReadOnly Da As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+
+        ''' <summary>frmNoviDokument: korisnik bira vrstu posla i postupak pa potvrđuje.</summary>
+        Public Shared Function NoviDokument(ByVal Posao As Integer, ByVal Postupak As Integer) As Action(Of Form)
+            Return Sub(f)
+                       If Not TypeOf f Is frmNoviDokument Then f.DialogResult = DialogResult.Cancel : Return
+                       CType(Polje(f, "cmbPosaoVrsta"), ComboBox).SelectedValue = Posao
+                       CType(Polje(f, "cmbPostupak"), ComboBox).SelectedValue = Postupak
+                       f.DialogResult = DialogResult.OK
+                   End Sub
+        End Function
 
         Public Sub New(ByVal ParamArray odgovori() As Action(Of Form))
             For Each odgovor As Action(Of Form) In odgovori

@@ -1,0 +1,365 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports Logistic.Data
+Imports Logistic.General
+Imports Logistic.User
+Imports LogisticPro2
+
+''' <summary>
+''' Start programa iza provere aktivacije, prijava i glavni prozor (frmPregled) nad bazom
+''' logistic_test: preduzeće, organizaciona jedinica i administrator se snimaju kao u
+''' frmInicijalizacija, dokumenta se upisuju u registar Dokumentacija. Test na kraju vraća
+''' podešavanja i briše svoje redove.
+''' </summary>
+Public Class PregledTests
+    Implements IDisposable
+
+    Private Const SifraOJ As String = "T81"
+    Private Const SifraDrugeOJ As String = "T82"
+    Private Const JMBG As String = "0101990710081"
+    Private Const DrugiJMBG As String = "0202990710082"
+
+    Private ReadOnly _stariPIB As String
+    Private ReadOnly _stariNaziv As String
+    Private ReadOnly _stariSamoKorisnik As Boolean
+
+    Public Sub New()
+        TestBaza.Povezi()
+        Pokretanje.UcitajPodesavanja()
+        Dim p As clsOsnovnaPodesavanja = Podesavanja()
+        _stariPIB = p.PIBPreduzeca
+        _stariNaziv = p.NazivPreduzeca
+        _stariSamoKorisnik = p.SamoKorisnikPregled
+        Ocisti()
+
+        ' Prvi start: preduzeće, lokalna OJ i administrator, kako ih snima frmInicijalizacija.
+        p.NazivPreduzeca = "Test špedicija d.o.o."
+        p.PIBPreduzeca = "101234567"
+        Dim oj As New clsOrgJed
+        oj.OrgJedID = SifraOJ
+        oj.Naziv = "Carinska ispostava test"
+        oj.Mesto = "Beograd"
+        Dim admin As New clsKorisnik
+        admin.KorisnikID = JMBG
+        admin.KorisnickoIme = "test.admin"
+        admin.Lozinka = "Tajna1"
+        admin.Ime = "Petar"
+        admin.Prezime = "Petrović"
+        admin.OrgJedID = SifraOJ
+        Call New clsPodesavanjeUser().SnimiInicijalnaPodesavanja(p, oj, admin)
+
+        Dim drugaOJ As New clsOrgJed
+        drugaOJ.OrgJedID = SifraDrugeOJ
+        drugaOJ.Naziv = "Druga"
+        drugaOJ.Mesto = "Niš"
+        Call New clsOrgJedUser().InsertOrgJed(drugaOJ)
+
+        DodajDokument("T81-JCI-1", 1, SifraOJ, JMBG, Date.Today, "Traktor", 1)
+        DodajDokument("T81-JCI-2", 1, SifraOJ, DrugiJMBG, Date.Today.AddDays(-2), "Kafa", 0)
+        DodajDokument("T81-SD-1", 2, SifraOJ, JMBG, Date.Today.AddDays(-1), "Sažeta", 0)
+        DodajDokument("T81-JCI-STARI", 1, SifraOJ, JMBG, Date.Today.AddDays(-100), "Stari", 0)
+        DodajDokument("T82-JCI-1", 1, SifraDrugeOJ, JMBG, Date.Today, "Druga OJ", 0)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ocisti()
+        DBPristup.IzvrsiKomandu("UPDATE OsnovnaPodesavanja SET PIBPreduzeca = @PIB, NazivPreduzeca = @Naziv, SamoKorisnikPregled = @Samo WHERE OsnovnaPodesavanjaID = 1", _
+                                "@PIB", _stariPIB, "@Naziv", _stariNaziv, "@Samo", _stariSamoKorisnik)
+        If File.Exists("actv.key") Then File.Delete("actv.key")
+    End Sub
+
+#Region "Pomoćno"
+
+    Private Shared Sub Ocisti()
+        DBPristup.IzvrsiKomandu("DELETE FROM Dokumentacija WHERE BrojDokumenta LIKE 'T8%'")
+        DBPristup.IzvrsiKomandu("DELETE FROM Korisnik WHERE KorisnikID IN (@A, @B)", "@A", JMBG, "@B", DrugiJMBG)
+        DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID IN (@A, @B)", "@A", SifraOJ, "@B", SifraDrugeOJ)
+    End Sub
+
+    Private Shared Sub DodajDokument(ByVal broj As String, ByVal vrsta As Integer, ByVal oj As String, ByVal korisnik As String, ByVal datum As Date, ByVal opis As String, ByVal epdStatus As Integer)
+        DBPristup.IzvrsiKomandu("INSERT INTO Dokumentacija (BrojDokumenta, VrstaDokumentaID, TipDokumenta, Opis, Pozicija, Datum, OrgJedID, KorisnikID, EPDStatus) " & _
+                                "VALUES (@Broj, @Vrsta, 1, @Opis, 'P1', @Datum, @OJ, @Korisnik, @EPD)", _
+                                "@Broj", broj, "@Vrsta", vrsta, "@Opis", opis, "@Datum", datum, "@OJ", oj, "@Korisnik", korisnik, "@EPD", epdStatus)
+    End Sub
+
+    ''' <summary>Modul _Shared programa (Friend) kroz refleksiju.</summary>
+    Private Shared Function Deljeno(ByVal ime As String) As Object
+        Return GetType(frmPregled).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField(ime, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+    End Function
+
+    Private Shared Function Podesavanja() As clsOsnovnaPodesavanja
+        Return CType(Deljeno("OsnovnaPodesavanja"), clsOsnovnaPodesavanja)
+    End Function
+
+    Private Shared Function Pozovi(ByVal frm As frmPregled, ByVal ime As String, ByVal ParamArray argumenti() As Object) As Object
+        Try
+            Return GetType(frmPregled).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, argumenti.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(frm, argumenti)
+        Catch ex As TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>Kontrola prozora (Friend WithEvents) kroz refleksiju.</summary>
+    Private Shared Function Kontrola(ByVal frm As Form, ByVal ime As String) As Object
+        Return frm.GetType().GetProperty(ime, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm, Nothing)
+    End Function
+
+    Private Shared Function Polje(ByVal frm As frmPregled, ByVal ime As String) As Object
+        Return GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
+    End Function
+
+    Private Shared Sub PostaviPolje(ByVal frm As frmPregled, ByVal ime As String, ByVal vrednost As Object)
+        GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, vrednost)
+    End Sub
+
+    ''' <summary>Glavni prozor sa prijavljenim administratorom.</summary>
+    Private Shared Function PrijavljenPregled() As frmPregled
+        Dim frm As New frmPregled
+        Pozovi(frm, "PrijaviKorisnika", "test.admin", "Tajna1")
+        Return frm
+    End Function
+
+    Private Shared Function Brojevi(ByVal frm As frmPregled) As String()
+        Dim tabela As DataTable = CType(Polje(frm, "_Dokumentacija"), DataTable)
+        Return tabela.DefaultView.Cast(Of DataRowView).Select(Function(r) CStr(r("BrojDokumenta"))).OrderBy(Function(b) b).ToArray()
+    End Function
+
+#End Region
+
+#Region "Aktivacija i prijava"
+
+    ''' <summary>
+    ''' Provera aktivacije odbija: bez actv.key, izmišljen kod koji se ne dešifruje, i ispravno
+    ''' šifrovan kod za drugo preduzeće (skraćeni PIB) ili drugi računar (otisak).
+    ''' </summary>
+    <Fact>
+    Public Sub ProveriAktivaciju_BezKljucaIliSaTudjimKodom_Odbija()
+        Dim modul As Type = GetType(frmPregled).Assembly.GetType("LogisticPro2.SharedModule._Shared")
+        Dim svi As BindingFlags = BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static
+        modul.GetField("sKey", svi).SetValue(Nothing, New LogisticPro2.Encryption.Data(CStr(Deljeno("sKeyString"))))
+        modul.GetField("FingerPrint", svi).SetValue(Nothing, Pokretanje.IzracunajFingerPrint())
+        Dim sifruj = Function(tekst As String) CStr(modul.GetMethod("Encrypt", svi).Invoke(Nothing, New Object() {tekst}))
+
+        If File.Exists("actv.key") Then File.Delete("actv.key")
+        Assert.False(Pokretanje.ProveriAktivaciju())
+
+        File.WriteAllText("actv.key", "0123456789ABCDEF0123456789ABCDEF")
+        Assert.False(Pokretanje.ProveriAktivaciju())
+
+        ' PIB 101234567 daje skraćeni PIB 11357: kod za drugo preduzeće se odbija.
+        File.WriteAllText("actv.key", sifruj("99999" & "01" & "001" & Pokretanje.IzracunajFingerPrint()))
+        Assert.False(Pokretanje.ProveriAktivaciju())
+
+        File.WriteAllText("actv.key", sifruj("11357" & "01" & "001" & "DRUGIRACUNAR0000"))
+        Assert.False(Pokretanje.ProveriAktivaciju())
+        ' Kod se dešifruje; odbijen je zbog otiska računara.
+        Assert.Equal("1135701001DRUGIRACUNAR0000", CStr(modul.GetMethod("Decrypt", svi).Invoke(Nothing, New Object() {File.ReadAllText("actv.key")})))
+    End Sub
+
+    <Fact>
+    Public Sub Prijava_AdministratorIzInicijalizacije_PostavljaKorisnikaIOrgJed()
+        Using frm As frmPregled = PrijavljenPregled()
+            Dim korisnik As clsKorisnik = CType(Deljeno("UlogovaniKorisnik"), clsKorisnik)
+            Dim orgJed As clsOrgJed = CType(Deljeno("UlogovanaOrgJed"), clsOrgJed)
+            Assert.Equal(JMBG, korisnik.KorisnikID)
+            Assert.Equal(0, korisnik.Uloga)
+            Assert.Equal(SifraOJ, orgJed.OrgJedID)
+            Assert.Equal("Korisnik: Petar Petrović", Kontrola(frm, "pnlUlogovaniKorisnik").Text)
+            Assert.Equal("Test špedicija d.o.o.", Kontrola(frm, "pnlPreduzece").Text)
+            Assert.True(Kontrola(frm, "mnuAdministracija").Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Prijava_PogresnaLozinka_DataValidationException()
+        Using frm As New frmPregled
+            Dim ex As DataValidationException = Assert.Throws(Of DataValidationException)(Sub() Pozovi(frm, "PrijaviKorisnika", "test.admin", "pogresna"))
+            Assert.Equal("Pogrešno korisničko ime ili lozinka!", ex.Message)
+            Assert.Throws(Of DataValidationException)(Sub() Pozovi(frm, "PrijaviKorisnika", "nepostoji", "Tajna1"))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Otvaranje glavnog prozora: Load traži prijavu (frmPrijava, ovde je popunjava tajmer), pa
+    ''' lista pokazuje dokumenta organizacione jedinice korisnika.
+    ''' </summary>
+    <Fact>
+    Public Sub Load_PrijavaKrozFormu_PrikazujeDokumenta()
+        Dim tajmer As New Timer With {.Interval = 100}
+        AddHandler tajmer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms
+                                        If TypeOf f Is frmPrijava Then
+                                            tajmer.Stop()
+                                            Kontrola(f, "txtKorisnickoIme").Text = "test.admin"
+                                            Kontrola(f, "txtLozinka").Text = "Tajna1"
+                                            Kontrola(f, "cmdOk").PerformClick()
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        tajmer.Start()
+        Using frm As New frmPregled
+            frm.Show()
+            For i As Integer = 1 To 10
+                Application.DoEvents()
+            Next
+            Assert.Equal(JMBG, CType(Deljeno("UlogovaniKorisnik"), clsKorisnik).KorisnikID)
+            Assert.Equal(New String() {"T81-JCI-1", "T81-JCI-2", "T81-SD-1"}, Brojevi(frm))
+            Assert.Equal("Stavki: 3  ", Kontrola(frm, "lblRBStavka").Text)
+            frm.Close()
+        End Using
+        tajmer.Dispose()
+    End Sub
+
+#End Region
+
+#Region "Lista dokumenata"
+
+    <Fact>
+    Public Sub UcitajDokumenta_PeriodOrgJedIVrstaIzStabla()
+        Using frm As frmPregled = PrijavljenPregled()
+            Pozovi(frm, "UcitajDokumenta")
+            ' Dokument stariji od perioda (PregledInterval dana) i dokument druge OJ se ne vide.
+            Assert.Equal(New String() {"T81-JCI-1", "T81-JCI-2", "T81-SD-1"}, Brojevi(frm))
+
+            ' Čvor "Sažeta deklaracija" (VrstaDokumentaID 2).
+            Kontrola(frm, "trwGlavna").SelectedNode = Kontrola(frm, "trwGlavna").Nodes(0).Nodes(1)
+            Pozovi(frm, "UcitajDokumenta")
+            Assert.Equal(New String() {"T81-SD-1"}, Brojevi(frm))
+
+            ' Period unazad do starog dokumenta.
+            Kontrola(frm, "trwGlavna").SelectedNode = Kontrola(frm, "trwGlavna").Nodes(0).Nodes(0)
+            Kontrola(frm, "dtDatumOD").Value = Date.Today.AddDays(-120)
+            Pozovi(frm, "UcitajDokumenta")
+            Assert.Equal(New String() {"T81-JCI-1", "T81-JCI-2", "T81-JCI-STARI"}, Brojevi(frm))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UcitajDokumenta_SamoKorisnikPregled_SamoSvojaDokumenta()
+        Using frm As frmPregled = PrijavljenPregled()
+            Podesavanja().SamoKorisnikPregled = True
+            Try
+                Pozovi(frm, "UcitajDokumenta")
+                Assert.Equal(New String() {"T81-JCI-1", "T81-SD-1"}, Brojevi(frm))
+            Finally
+                Podesavanja().SamoKorisnikPregled = False
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UcitajDokumenta_UslovPretrageIBrziFilter()
+        Using frm As frmPregled = PrijavljenPregled()
+            ' Uslov kakav gradi frmFilter (kolona operator N'vrednost').
+            PostaviPolje(frm, "_filter", "Opis LIKE N'%traktor%'")
+            PostaviPolje(frm, "_VrstaPregleda", 1)
+            Pozovi(frm, "UcitajDokumenta")
+            Assert.Equal(New String() {"T81-JCI-1"}, Brojevi(frm))
+
+            PostaviPolje(frm, "_VrstaPregleda", 0)
+            Pozovi(frm, "UcitajDokumenta")
+            Assert.Equal(3, Brojevi(frm).Length)
+
+            Kontrola(frm, "txtFilter").Text = "kafa"
+            Assert.Equal(New String() {"T81-JCI-2"}, Brojevi(frm))
+            Kontrola(frm, "txtFilter").Text = ""
+            Assert.Equal(3, Brojevi(frm).Length)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VratiSliku_IkonaEPDStatusaIKC()
+        Using frm As frmPregled = PrijavljenPregled()
+            Pozovi(frm, "UcitajDokumenta")
+            Dim tabela As DataTable = CType(Polje(frm, "_Dokumentacija"), DataTable)
+            Dim oznacen As DataRow = tabela.Select("BrojDokumenta = 'T81-JCI-1'")(0)
+            Dim neoznacen As DataRow = tabela.Select("BrojDokumenta = 'T81-JCI-2'")(0)
+            Assert.NotNull(Pozovi(frm, "VratiSliku", "colEPD", oznacen))
+            Assert.Null(Pozovi(frm, "VratiSliku", "colEPD", neoznacen))
+
+            neoznacen("KCStatus") = 1
+            neoznacen("KCDatum") = Date.Today.AddDays(5)
+            Assert.NotNull(Pozovi(frm, "VratiSliku", "colKCStatus", neoznacen))
+        End Using
+    End Sub
+
+#End Region
+
+#Region "Otvaranje dokumenta"
+
+    ''' <summary>JCI iz liste se otvara u svom obrascu i upisuje u listu otvorenih dokumenata.</summary>
+    <Fact>
+    Public Sub OtvoriDokument_JCI_OtvaraObrazacSaDeklaracijom()
+        Dim jci As New Logistic.Documents.clsDeklaracija(40, True)
+        jci.VrstaDokumentaID = 1
+        Call New clsJCIUser().SnimiDeklaraciju(jci)
+        Dim otvoreni As ArrayList = CType(Deljeno("ListaOtvorenihDokumenata"), ArrayList)
+        Try
+            ' Obrazac JCI radi sa šifarnicima: koraci starta posle provere aktivacije.
+            Assert.True(Pokretanje.PokreniPosleAktivacije())
+            Using frm As frmPregled = PrijavljenPregled()
+                Pozovi(frm, "OtvoriDokument", jci.BrojDokumenta, 1)
+                Assert.Equal(1, otvoreni.Count)
+                Dim obrazac As Object = otvoreni(0)
+                Assert.Equal("frmJCI", obrazac.GetType().Name)
+                Assert.Equal(jci.BrojDokumenta, obrazac.JCI.BrojDokumenta)
+                CType(obrazac, Form).Close()
+            End Using
+        Finally
+            otvoreni.Clear()
+            Call New clsPregledDokumenataUser().ObrisiDokument(jci.BrojDokumenta, 1)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Izmene zaglavlja i brisanje"
+
+    <Fact>
+    Public Sub IzmeneZaglavlja_UpisujuSeURegistar()
+        Dim user As New clsPregledDokumenataUser
+        user.IzmeniOpisIPoziciju("T81-JCI-1", "Traktor polovan", "P9")
+        user.IzmeniCarinskuOznaku("T81-JCI-1", "C 1234", New Date(2026, 3, 5))
+        user.IzmeniKCStatus("T81-JCI-1", 2)
+
+        Dim red As DataRow = DBPristup.VratiTabelu("SELECT * FROM vDokumentacija WHERE BrojDokumenta = 'T81-JCI-1'").Rows(0)
+        Assert.Equal("Traktor polovan", red("Opis"))
+        Assert.Equal("P9", red("Pozicija"))
+        Assert.Equal("C 1234/05.03.2026", red("CarinskaOznaka"))
+        Assert.Equal(2, CInt(red("KCStatus")))
+    End Sub
+
+    ''' <summary>JCI snimljen kroz clsJCIUser se briše sa zaglavljem, naimenovanjima i redom registra.</summary>
+    <Fact>
+    Public Sub ObrisiDokument_JCI_BriseSveDeloveDokumenta()
+        Dim jci As New Logistic.Documents.clsDeklaracija(40, True)
+        jci.VrstaDokumentaID = 1
+        jci.Opis = "Za brisanje"
+        Call New clsJCIUser().SnimiDeklaraciju(jci)
+        Dim broj As String = jci.BrojDokumenta
+        Try
+            Assert.Equal(1, DBPristup.VratiTabelu("SELECT * FROM DeklaracijaNaimenovanje WHERE BrojDokumenta = @B", "@B", broj).Rows.Count)
+
+            Call New clsPregledDokumenataUser().ObrisiDokument(broj, 1)
+
+            For Each tabela As String In New String() {"Deklaracija", "DeklaracijaNaimenovanje", "Dokumentacija"}
+                Assert.Equal(0, DBPristup.VratiTabelu("SELECT * FROM " & tabela & " WHERE BrojDokumenta = @B", "@B", broj).Rows.Count)
+            Next
+        Finally
+            Call New clsPregledDokumenataUser().ObrisiDokument(broj, 1)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ObrisiDokument_BrisiIzRegistra()
+        Call New clsPregledDokumenataUser().ObrisiDokument("T81-SD-1", 2)
+        Assert.Equal(0, DBPristup.VratiTabelu("SELECT * FROM Dokumentacija WHERE BrojDokumenta = 'T81-SD-1'").Rows.Count)
+        Assert.Equal(1, DBPristup.VratiTabelu("SELECT * FROM Dokumentacija WHERE BrojDokumenta = 'T81-JCI-1'").Rows.Count)
+    End Sub
+
+#End Region
+
+End Class
