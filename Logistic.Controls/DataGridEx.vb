@@ -54,6 +54,18 @@ Public Class DataGridEx
         RaiseEvent ItemActivated(Me, New ItemActivatedEventArgs(info.Row, stavka))
     End Sub
 
+    ''' <summary>Prazna lista nema tekući red: -1, kao u .NET-u (Mono vraća 0).</summary>
+    Public Shadows Property CurrentRowIndex() As Integer
+        Get
+            Dim cm As CurrencyManager = TrenutniManager()
+            If cm IsNot Nothing AndAlso cm.Count = 0 Then Return -1
+            Return MyBase.CurrentRowIndex
+        End Get
+        Set(ByVal value As Integer)
+            MyBase.CurrentRowIndex = value
+        End Set
+    End Property
+
     Private Function TrenutniManager() As CurrencyManager
         If DataSource Is Nothing OrElse BindingContext Is Nothing Then Return Nothing
         Try

@@ -379,7 +379,7 @@ Partial Class frmPregled
         Me.mnuPodesavanjeStampe.Name = "mnuPodesavanjeStampe"
         Me.mnuPodesavanjeStampe.Text = "Podešavanje štampe"
         Me.mnuKalkulator.Name = "mnuKalkulator"
-        Me.mnuKalkulator.Text = "Kalkulator akcize"
+        Me.mnuKalkulator.Text = "Kalkulator"
         Me.mnuLogIn.Name = "mnuLogIn"
         Me.mnuLogIn.Text = "Prijava korisnika"
         Me.mnuPodesavanje.Name = "mnuPodesavanje"
