@@ -383,6 +383,20 @@ Partial Public Class frmJCI
         Me.tlbDeklaracija.Controls.Add(Me.cmdEUR)
         Me.tlbDeklaracija.Controls.Add(Me.Separator4)
         Me.tlbDeklaracija.Controls.Add(Me.cmdBarcode)
+        Me.cmdSpisakPosiljke = New Logistic.Controls.ToolbarButtonEx()
+        Me.cmdSpisakPosiljke.Name = "cmdSpisakPosiljke"
+        Me.cmdSpisakPosiljke.Size = New System.Drawing.Size(52, 56)
+        Me.cmdSpisakPosiljke.Text = "Spisak"
+        Me.tTipJCI.SetToolTip(Me.cmdSpisakPosiljke, "Spisak pošiljke za deklaraciju.")
+        Me.cmdBrisiSP = New Logistic.Controls.ToolbarButtonEx()
+        Me.cmdBrisiSP.Name = "cmdBrisiSP"
+        Me.cmdBrisiSP.Size = New System.Drawing.Size(52, 56)
+        Me.cmdBrisiSP.Text = "Briši SP"
+        Me.tTipJCI.SetToolTip(Me.cmdBrisiSP, "Obriši spisak pošiljke deklaracije.")
+        Me.tlbDeklaracija.Buttons.Add(Me.cmdSpisakPosiljke)
+        Me.tlbDeklaracija.Buttons.Add(Me.cmdBrisiSP)
+        Me.tlbDeklaracija.Controls.Add(Me.cmdSpisakPosiljke)
+        Me.tlbDeklaracija.Controls.Add(Me.cmdBrisiSP)
         Me.tlbDeklaracija.Dock = System.Windows.Forms.DockStyle.Top
         Me.tlbDeklaracija.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
         Me.tlbDeklaracija.Image = CType(resources.GetObject("tlbDeklaracija.Image"), System.Drawing.Image)

@@ -460,7 +460,7 @@ Partial Public Class frmJCI
         KreirajCMR()
     End Sub
 
-    Private Sub cmdSpisakPosiljke_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSpisakPosiljke_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSpisakPosiljke.Click
         KreirajSpisakPosiljke()
     End Sub
 
@@ -515,7 +515,7 @@ Partial Public Class frmJCI
 
 #Region "Insert-Delete"
 
-    Private Sub cmdBrisiSP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdBrisiSP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrisiSP.Click
         ObrisiSpisakPosiljke()
     End Sub
     Private Sub ObrisiSpisakPosiljke()

@@ -158,6 +158,8 @@ Partial Public Class frmJCI
     Friend WithEvents cmdNapomena As Logistic.Controls.ToolbarButtonEx
     Friend WithEvents Separator3 As Logistic.Controls.ToolbarButtonEx
     Friend WithEvents cmdDCV As Logistic.Controls.ToolbarButtonEx
+    Friend WithEvents cmdSpisakPosiljke As Logistic.Controls.ToolbarButtonEx
+    Friend WithEvents cmdBrisiSP As Logistic.Controls.ToolbarButtonEx
     Friend WithEvents cmdCMR As Logistic.Controls.ToolbarButtonEx
 
     ''' <summary>

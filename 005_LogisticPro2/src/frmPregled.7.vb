@@ -988,6 +988,11 @@ Partial Public Class frmPregled
                 f.DCV = New clsDCVUser().UcitajDCV(BrojDokumenta)
                 f.Tag = BrojDokumenta
                 PrikaziObrazac(f)
+            Case 4
+                Dim f As New frmSpisakPosiljke
+                f.ListaSpisakPosiljke = New clsSpisakPosiljkeUser().UcitajSpisakPosiljke(BrojDokumenta)
+                f.Tag = BrojDokumenta
+                PrikaziObrazac(f)
             Case 5
                 Dim f As New frmCMR
                 f.CMR = New clsCMRUser().UcitajCMR(BrojDokumenta)

@@ -190,8 +190,7 @@ Public Class PregledTests
         Dim tajmer As New Timer With {.Interval = 100}
         AddHandler tajmer.Tick, Sub()
                                     For Each f As Form In Application.OpenForms
-                                        If TypeOf f Is frmPrijava Then
-                                            tajmer.Stop()
+                                        If TypeOf f Is frmPrijava AndAlso f.Visible Then
                                             Kontrola(f, "txtKorisnickoIme").Text = "test.admin"
                                             Kontrola(f, "txtLozinka").Text = "Tajna1"
                                             Kontrola(f, "cmdOk").PerformClick()
@@ -205,6 +204,7 @@ Public Class PregledTests
             For i As Integer = 1 To 10
                 Application.DoEvents()
             Next
+            tajmer.Stop()
             Assert.Equal(JMBG, CType(Deljeno("UlogovaniKorisnik"), clsKorisnik).KorisnikID)
             Assert.Equal(New String() {"T81-JCI-1", "T81-JCI-2", "T81-SD-1"}, Brojevi(frm))
             Assert.Equal("Stavki: 3  ", Kontrola(frm, "lblRBStavka").Text)
