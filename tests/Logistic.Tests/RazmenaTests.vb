@@ -543,6 +543,8 @@ Public Class RazmenaTests
         NapraviJCI("RZ-ERP-3")
         Call New clsERPUser().ObeleziDokumentZaERP("RZ-ERP-3", 1, CInt(DBPristup.VratiVrednost("SELECT Izmena FROM Deklaracija WHERE BrojDokumenta = 'RZ-ERP-3'")))
 
+        ' Kao u programu: prozor nastaje na niti sa kontekstom Windows Forms-a, pa događaji prenosa stižu na nju.
+        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Using forma As New LogisticPro2.frmERP
             forma.Show()
             Dim naslov As Control = forma.Controls.Find("lblNaslov", True)(0)
