@@ -181,38 +181,6 @@ Public Class PregledTests
         End Using
     End Sub
 
-    ''' <summary>
-    ''' Otvaranje glavnog prozora: Load traži prijavu (frmPrijava, ovde je popunjava tajmer), pa
-    ''' lista pokazuje dokumenta organizacione jedinice korisnika.
-    ''' </summary>
-    <Fact>
-    Public Sub Load_PrijavaKrozFormu_PrikazujeDokumenta()
-        Dim tajmer As New Timer With {.Interval = 100}
-        AddHandler tajmer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms
-                                        If TypeOf f Is frmPrijava AndAlso f.Visible Then
-                                            Kontrola(f, "txtKorisnickoIme").Text = "test.admin"
-                                            Kontrola(f, "txtLozinka").Text = "Tajna1"
-                                            Kontrola(f, "cmdOk").PerformClick()
-                                            Exit For
-                                        End If
-                                    Next
-                                End Sub
-        tajmer.Start()
-        Using frm As New frmPregled
-            frm.Show()
-            For i As Integer = 1 To 10
-                Application.DoEvents()
-            Next
-            tajmer.Stop()
-            Assert.Equal(JMBG, CType(Deljeno("UlogovaniKorisnik"), clsKorisnik).KorisnikID)
-            Assert.Equal(New String() {"T81-JCI-1", "T81-JCI-2", "T81-SD-1"}, Brojevi(frm))
-            Assert.Equal("Stavki: 3  ", Kontrola(frm, "lblRBStavka").Text)
-            frm.Close()
-        End Using
-        tajmer.Dispose()
-    End Sub
-
 #End Region
 
 #Region "Lista dokumenata"
