@@ -21,7 +21,7 @@ Partial Public Class clsDeklaracija
     ''' </summary>
     Public Sub New(ByVal Postupak As Integer, ByVal Nova As Boolean)
         Me.New()
-        _Postupak = Postupak
+        Me.Postupak = Postupak
         If Nova Then
             Dim n As New clsNaimenovanje(True)
             n.RedniBroj = 1

@@ -1,26 +1,5 @@
 Partial Public Class clsEURBIS
-
-#Region "Podaci"
-    Private _BrojDokumenta As String = ""
-    Private _RedniBroj As Integer
-
-    Public Property BrojDokumenta() As String
-        Get
-            Return _BrojDokumenta
-        End Get
-        Set(ByVal value As String)
-            _BrojDokumenta = value
-        End Set
-    End Property
-    Public Property RedniBroj() As Integer
-        Get
-            Return _RedniBroj
-        End Get
-        Set(ByVal value As Integer)
-            _RedniBroj = value
-        End Set
-    End Property
-#End Region
+    Inherits clsDodatniList
 
 #Region "Rubrike"
     Private _RUB1P1 As String = ""

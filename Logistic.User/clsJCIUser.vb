@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports MySqlConnector
 Imports Logistic.Data
 Imports Logistic.General
@@ -21,11 +20,11 @@ Partial Public Class clsJCIUser
     Public Sub SnimiDeklaraciju(ByVal JCI As clsDeklaracija)
         Using kon As MySqlConnection = DBPristup.OtvoriKonekciju()
             Using tr As MySqlTransaction = kon.BeginTransaction()
-                If String.IsNullOrEmpty(JCI.BrojDokumenta) Then JCI.BrojDokumenta = NoviBrojDokumenta(kon, tr, JCI.OrgJedID)
+                If String.IsNullOrEmpty(JCI.BrojDokumenta) Then JCI.BrojDokumenta = clsObrazacBaza.NoviBrojDokumenta(kon, tr, JCI.OrgJedID)
                 Dim Broj As String = JCI.BrojDokumenta
 
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM Deklaracija WHERE BrojDokumenta = @Broj", "@Broj", Broj)
-                UpisiRed(kon, tr, "Deklaracija", JCI, Nothing)
+                clsObrazacBaza.UpisiRed(kon, tr, "Deklaracija", JCI, Nothing)
 
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM NaimPrilozeneIsprave WHERE BrojDeklaracije = @Broj", "@Broj", Broj)
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM DeklaracijaObracun WHERE BrojDokumenta = @Broj", "@Broj", Broj)
@@ -62,24 +61,24 @@ Partial Public Class clsJCIUser
 
         Dim JCI As New clsDeklaracija
         JCI.Ucitavanje = True
-        ProcitajRed(zaglavlje.Rows(0), JCI)
+        clsObrazacBaza.ProcitajRed(zaglavlje.Rows(0), JCI)
         Dim registar As DataTable = DBPristup.VratiTabelu("SELECT EPDStatus, KCStatus, KCDatum FROM Dokumentacija WHERE BrojDokumenta = @Broj", "@Broj", BrojDokumenta)
-        If registar.Rows.Count > 0 Then ProcitajRed(registar.Rows(0), JCI)
+        If registar.Rows.Count > 0 Then clsObrazacBaza.ProcitajRed(registar.Rows(0), JCI)
 
         Dim obracuni As DataTable = DBPristup.VratiTabelu("SELECT * FROM DeklaracijaObracun WHERE BrojDokumenta = @Broj ORDER BY NaimRBr, RedniBroj", "@Broj", BrojDokumenta)
         Dim isprave As DataTable = DBPristup.VratiTabelu("SELECT * FROM NaimPrilozeneIsprave WHERE BrojDeklaracije = @Broj ORDER BY NaimRBr, RedniBroj", "@Broj", BrojDokumenta)
         Dim lista As New NamenovanjeCollection
         For Each red As DataRow In DBPristup.VratiTabelu("SELECT * FROM DeklaracijaNaimenovanje WHERE BrojDokumenta = @Broj ORDER BY RedniBroj", "@Broj", BrojDokumenta).Rows
             Dim n As New clsNaimenovanje
-            ProcitajRed(red, n)
+            clsObrazacBaza.ProcitajRed(red, n)
             n.BrojDeklaracije = BrojDokumenta
             For Each o As DataRow In obracuni.Select("NaimRBr = " & n.RedniBroj)
                 Dim i As Integer = CInt(o("RedniBroj")) - 1
-                If i >= 0 AndAlso i < n.Obracuni.Length Then ProcitajRed(o, n.Obracuni(i))
+                If i >= 0 AndAlso i < n.Obracuni.Length Then clsObrazacBaza.ProcitajRed(o, n.Obracuni(i))
             Next
             For Each p As DataRow In isprave.Select("NaimRBr = " & n.RedniBroj)
                 Dim pi As New clsPrilozeneIsprave
-                ProcitajRed(p, pi)
+                clsObrazacBaza.ProcitajRed(p, pi)
                 n.PrilozeneIsprave.Add(pi)
             Next
             lista.Add(n)
@@ -117,18 +116,6 @@ Partial Public Class clsJCIUser
                 Return CInt(izmena)
             End Using
         End Using
-    End Function
-
-    ''' <summary>
-    ''' Broj novog dokumenta: šifra org. jedinice, godina i redni broj u godini (npr. 001-2026-000012).
-    ''' </summary>
-    Private Function NoviBrojDokumenta(ByVal kon As MySqlConnection, ByVal tr As MySqlTransaction, ByVal OrgJedID As String) As String
-        Dim prefiks As String = IIf(String.IsNullOrEmpty(OrgJedID), "000", OrgJedID) & "-" & Date.Now.Year.ToString & "-"
-        Dim poslednji As Object = DBPristup.VratiVrednost(kon, tr, "SELECT MAX(CAST(SUBSTRING(BrojDokumenta, @Duzina + 1) AS UNSIGNED)) FROM Dokumentacija WHERE BrojDokumenta LIKE @Prefiks",
-            "@Duzina", prefiks.Length, "@Prefiks", prefiks & "%")
-        Dim rb As Integer = 1
-        If poslednji IsNot Nothing AndAlso poslednji IsNot DBNull.Value Then rb = CInt(poslednji) + 1
-        Return prefiks & rb.ToString("000000")
     End Function
 #End Region
 
@@ -181,15 +168,15 @@ Partial Public Class clsJCIUser
 
     Private Sub UpisiNaimenovanje(ByVal kon As MySqlConnection, ByVal tr As MySqlTransaction, ByVal n As clsNaimenovanje)
         Dim Broj As String = n.BrojDeklaracije
-        UpisiRed(kon, tr, "DeklaracijaNaimenovanje", n, New Dictionary(Of String, Object) From {{"BrojDokumenta", Broj}})
+        clsObrazacBaza.UpisiRed(kon, tr, "DeklaracijaNaimenovanje", n, New Dictionary(Of String, Object) From {{"BrojDokumenta", Broj}})
         For i As Integer = 0 To n.Obracuni.Length - 1
             Dim o As clsObracunDazbina = n.Obracuni(i)
             If o Is Nothing Then Continue For
-            UpisiRed(kon, tr, "DeklaracijaObracun", o, New Dictionary(Of String, Object) From {{"BrojDokumenta", Broj}, {"NaimRBr", n.RedniBroj}, {"RedniBroj", i + 1}})
+            clsObrazacBaza.UpisiRed(kon, tr, "DeklaracijaObracun", o, New Dictionary(Of String, Object) From {{"BrojDokumenta", Broj}, {"NaimRBr", n.RedniBroj}, {"RedniBroj", i + 1}})
         Next
         Dim rb As Integer = 1
         For Each pi As clsPrilozeneIsprave In n.PrilozeneIsprave
-            UpisiRed(kon, tr, "NaimPrilozeneIsprave", pi, New Dictionary(Of String, Object) From {{"BrojDeklaracije", Broj}, {"NaimRBr", n.RedniBroj}, {"RedniBroj", rb}})
+            clsObrazacBaza.UpisiRed(kon, tr, "NaimPrilozeneIsprave", pi, New Dictionary(Of String, Object) From {{"BrojDeklaracije", Broj}, {"NaimRBr", n.RedniBroj}, {"RedniBroj", rb}})
             rb += 1
         Next
     End Sub
@@ -285,76 +272,6 @@ Partial Public Class clsJCIUser
         If red.IsNull(kolona) Then Return podrazumevana
         Return red(kolona)
     End Function
-#End Region
-
-#Region "Kolone po imenu svojstva"
-    Private Shared _KoloneTabela As New Dictionary(Of String, List(Of String))
-
-    Private Shared Function KoloneTabele(ByVal kon As MySqlConnection, ByVal tr As MySqlTransaction, ByVal Tabela As String) As List(Of String)
-        SyncLock _KoloneTabela
-            If Not _KoloneTabela.ContainsKey(Tabela) Then
-                Dim kolone As New List(Of String)
-                Using cmd As MySqlCommand = DBPristup.NovaKomanda(kon, tr, "SELECT * FROM " & Tabela & " LIMIT 0")
-                    Using rdr As MySqlDataReader = cmd.ExecuteReader()
-                        For i As Integer = 0 To rdr.FieldCount - 1
-                            kolone.Add(rdr.GetName(i))
-                        Next
-                    End Using
-                End Using
-                _KoloneTabela(Tabela) = kolone
-            End If
-            Return _KoloneTabela(Tabela)
-        End SyncLock
-    End Function
-
-    ''' <summary>
-    ''' INSERT jednog reda: svaka kolona tabele dobija istoimeno svojstvo objekta ili vrednost iz Dodatne.
-    ''' </summary>
-    Private Shared Sub UpisiRed(ByVal kon As MySqlConnection, ByVal tr As MySqlTransaction, ByVal Tabela As String, ByVal Objekat As Object, ByVal Dodatne As Dictionary(Of String, Object))
-        Dim imena As New List(Of String)
-        Dim parametri As New List(Of Object)
-        For Each kolona As String In KoloneTabele(kon, tr, Tabela)
-            Dim vrednost As Object = Nothing
-            If Dodatne IsNot Nothing AndAlso Dodatne.ContainsKey(kolona) Then
-                vrednost = Dodatne(kolona)
-            Else
-                Dim p As PropertyInfo = Objekat.GetType().GetProperty(kolona, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
-                If p Is Nothing OrElse Not p.CanRead OrElse p.GetIndexParameters().Length > 0 Then Continue For
-                vrednost = p.GetValue(Objekat, Nothing)
-                If vrednost Is Nothing Then Continue For
-                If vrednost.GetType().IsEnum Then vrednost = Convert.ToInt32(vrednost)
-                If TypeOf vrednost Is Date AndAlso CDate(vrednost) = Date.MinValue Then Continue For
-                If Not (TypeOf vrednost Is String OrElse vrednost.GetType().IsPrimitive OrElse TypeOf vrednost Is Decimal OrElse TypeOf vrednost Is Date) Then Continue For
-            End If
-            imena.Add(kolona)
-            parametri.Add("@p" & imena.Count.ToString)
-            parametri.Add(vrednost)
-        Next
-        Dim sql As String = "INSERT INTO " & Tabela & " (" & String.Join(", ", imena.ToArray()) & ") VALUES (" &
-            String.Join(", ", Enumerable.Range(1, imena.Count).Select(Function(i) "@p" & i.ToString).ToArray()) & ")"
-        DBPristup.IzvrsiKomandu(kon, tr, sql, parametri.ToArray())
-    End Sub
-
-    ''' <summary>
-    ''' Upisuje kolone reda u istoimena svojstva objekta koja se mogu menjati.
-    ''' </summary>
-    Private Shared Sub ProcitajRed(ByVal red As DataRow, ByVal Objekat As Object)
-        For Each kolona As DataColumn In red.Table.Columns
-            If red.IsNull(kolona) Then Continue For
-            Dim p As PropertyInfo = Objekat.GetType().GetProperty(kolona.ColumnName, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase)
-            If p Is Nothing OrElse Not p.CanWrite OrElse p.GetIndexParameters().Length > 0 Then Continue For
-            Dim tip As Type = p.PropertyType
-            Dim vrednost As Object = red(kolona)
-            If tip.IsEnum Then
-                vrednost = [Enum].ToObject(tip, Convert.ToInt32(vrednost))
-            ElseIf tip Is GetType(String) OrElse tip.IsPrimitive OrElse tip Is GetType(Decimal) OrElse tip Is GetType(Date) Then
-                vrednost = Convert.ChangeType(vrednost, tip, Globalization.CultureInfo.InvariantCulture)
-            Else
-                Continue For
-            End If
-            p.SetValue(Objekat, vrednost, Nothing)
-        Next
-    End Sub
 #End Region
 
 End Class

@@ -6,7 +6,7 @@ Imports Logistic.General
 ''' <summary>
 ''' Zajednički deo snimanja i učitavanja obrazaca (EUR, EUR-CN, CT-2, CIM, AWB, CMR, DCV, FBL,
 ''' sažeta deklaracija, spisak pošiljke). Kolone tabela nose imena svojstava klasa (RUBxPy ...),
-''' pa se upisuju i čitaju po imenu. Svaki dokument ima i red u registru Dokumentacija (glavna lista).
+''' pa se upisuju i čitaju po imenu (tako i JCI, clsJCIUser). Svaki dokument ima i red u registru Dokumentacija (glavna lista).
 ''' </summary>
 Friend NotInheritable Class clsObrazacBaza
 
@@ -114,16 +114,23 @@ Friend NotInheritable Class clsObrazacBaza
 
 #Region "Redovi"
 
+    Private Shared _KoloneTabela As New Dictionary(Of String, List(Of String))
+
     Private Shared Function KoloneTabele(ByVal kon As MySqlConnection, ByVal tr As MySqlTransaction, ByVal Tabela As String) As List(Of String)
-        Dim kolone As New List(Of String)
-        Using cmd As MySqlCommand = DBPristup.NovaKomanda(kon, tr, "SHOW COLUMNS FROM " & Tabela)
-            Using r As MySqlDataReader = cmd.ExecuteReader()
-                While r.Read()
-                    kolone.Add(r.GetString(0))
-                End While
-            End Using
-        End Using
-        Return kolone
+        SyncLock _KoloneTabela
+            If Not _KoloneTabela.ContainsKey(Tabela) Then
+                Dim kolone As New List(Of String)
+                Using cmd As MySqlCommand = DBPristup.NovaKomanda(kon, tr, "SELECT * FROM " & Tabela & " LIMIT 0")
+                    Using rdr As MySqlDataReader = cmd.ExecuteReader()
+                        For i As Integer = 0 To rdr.FieldCount - 1
+                            kolone.Add(rdr.GetName(i))
+                        Next
+                    End Using
+                End Using
+                _KoloneTabela(Tabela) = kolone
+            End If
+            Return _KoloneTabela(Tabela)
+        End SyncLock
     End Function
 
     ''' <summary>

@@ -2,7 +2,8 @@ Imports Logistic.Documents
 Imports Logistic.User
 
 ''' <summary>
-''' FBL (uvezen iz XML-a): opis, pozicija i napomena dokumenta.
+''' FBL (FIATA teretnica): dokument ima samo zaglavlje; obrazac prikazuje opis i poziciju, napomena ide
+''' preko dugmeta, a štampa dodaje i broj dokumenta (polje BrojDokumenta šablona).
 ''' </summary>
 Public Class frmFBL
     Inherits frmJednostavanObrazac
@@ -27,7 +28,9 @@ Public Class frmFBL
         Dim frm As New frmIzborPodesavanjeStampa(TipDokumenta.FBL)
         If frm.ShowDialog = DialogResult.OK Then
             Dim frmStampa As New frmStampa
-            frmStampa.StampaDokumenta = New clsStampaDokumenta(_FBL, PoljaZaStampu(), frm.Stampac, frm.PodesavanjeID)
+            Dim Polja As PoljaZaStampuCollection = PoljaZaStampu()
+            Polja.Add(New clsPoljeZaStampu("BrojDokumenta", _FBL.BrojDokumenta))
+            frmStampa.StampaDokumenta = New clsStampaDokumenta(_FBL, Polja, frm.Stampac, frm.PodesavanjeID)
             frmStampa.ShowDialog()
         End If
     End Sub

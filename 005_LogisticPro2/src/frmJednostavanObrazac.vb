@@ -119,7 +119,7 @@ Public MustInherit Class frmJednostavanObrazac
         pnlPolja.SuspendLayout()
         pnlPolja.Controls.Clear()
         pnlPolja.RowCount = 0
-        For Each p As PropertyInfo In Objekat().GetType().GetProperties()
+        For Each p As PropertyInfo In Objekat().GetType().GetProperties().OrderBy(Function(x) x.Name.StartsWith("RUB"))
             If Not (p.Name.StartsWith("RUB") OrElse (Strana = 0 AndAlso (p.Name = "Opis" OrElse p.Name = "Pozicija"))) Then Continue For
             If p.PropertyType IsNot GetType(String) AndAlso p.PropertyType IsNot GetType(Decimal) Then Continue For
             Dim txt As New TextBoxEx
