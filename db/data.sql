@@ -1333,6 +1333,17 @@ INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tek
     (40, 'R15P2', 0, 2, '', 2, 'R15P2', 'R15P1', 0, ''),
     (40, 'R16P1', 0, 2, '', 2, 'R16P1', 'R16P2', 0, ''),
     (40, 'R22P2', 0, 20, '', 0, '', '', 1, '');
+-- Isto za ostale postupke JCI (10, 51, 71): frmPodesavanjeRubrika menja samo postojeće redove.
+INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tekst, SifarnikTip, Sifra, Naziv, Kalkulator, Pravilnik) VALUES
+    (10, 'R15P2', 0, 2, '', 2, 'R15P2', 'R15P1', 0, ''),
+    (10, 'R16P1', 0, 2, '', 2, 'R16P1', 'R16P2', 0, ''),
+    (10, 'R22P2', 0, 20, '', 0, '', '', 1, ''),
+    (51, 'R15P2', 0, 2, '', 2, 'R15P2', 'R15P1', 0, ''),
+    (51, 'R16P1', 0, 2, '', 2, 'R16P1', 'R16P2', 0, ''),
+    (51, 'R22P2', 0, 20, '', 0, '', '', 1, ''),
+    (71, 'R15P2', 0, 2, '', 2, 'R15P2', 'R15P1', 0, ''),
+    (71, 'R16P1', 0, 2, '', 2, 'R16P1', 'R16P2', 0, ''),
+    (71, 'R22P2', 0, 20, '', 0, '', '', 1, '');
 
 -- Dužine polja obrazaca (DuzinaTeksta) za postupke bez sopstvenih podešavanja: bez reda polje
 -- zadržava MaxLength iz dizajnera (5) i tekst se seče. Jedna linija ~ širina polja / 7, višelinijska 1000.

@@ -1,0 +1,41 @@
+Imports Xunit
+Imports Logistic.User
+
+''' <summary>Ispravke posle pregleda: podešavanje rubrika za svaki postupak JCI.</summary>
+Public Class IspravkeTests
+
+    Private Const Sve As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+
+    Private Shared Function Polje(Of T)(ByVal frm As Form, ByVal ime As String) As T
+        Return CType(frm.GetType().GetProperty(ime, Sve).GetValue(frm, Nothing), T)
+    End Function
+
+    ''' <summary>frmPodesavanjeRubrika menja samo redove koji postoje, pa svaki postupak JCI
+    ''' (izvoz i uvoz) koji forma nudi mora imati svoje rubrike.</summary>
+    <Fact>
+    Public Sub PodesavanjeRubrika_SvakiPostupakJCIImaRubrike()
+        TestBaza.Povezi()
+        GetType(LogisticPro2.frmJCI).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField("Sifarnici").SetValue(Nothing, New clsSifarnikUser().UcitajSifarnike())
+        Using frm As New LogisticPro2.frmPodesavanjeRubrika
+            frm.Show()
+            Dim vrsta As ComboBox = Polje(Of ComboBox)(frm, "cmbPosaoVrsta")
+            Dim podvrsta As ComboBox = Polje(Of ComboBox)(frm, "cmbPosaoPodvrsta")
+            Dim postupak As ComboBox = Polje(Of ComboBox)(frm, "cmbPostupak")
+            Dim grid As DataGrid = Polje(Of DataGrid)(frm, "dtgPostupak")
+            Dim provereno As New List(Of Integer)
+            For Each v As Integer In New Integer() {1, 2}
+                vrsta.SelectedValue = v
+                For i As Integer = 0 To podvrsta.Items.Count - 1
+                    podvrsta.SelectedIndex = i
+                    For j As Integer = 0 To postupak.Items.Count - 1
+                        postupak.SelectedIndex = j
+                        provereno.Add(CInt(postupak.SelectedValue))
+                        Assert.True(CType(grid.DataSource, DataTable).Rows.Count > 0, postupak.Text)
+                    Next
+                Next
+            Next
+            Assert.Equal(New Integer() {10, 40, 51, 71}, provereno.Distinct().OrderBy(Function(p) p).ToArray())
+        End Using
+    End Sub
+
+End Class
