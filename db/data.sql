@@ -1469,18 +1469,21 @@ INSERT INTO PostupakDazbine (PostupakID, SifraDazbine, NazivDazbine, ObracunavaS
 
 -- ==== dokumenti2 ====
 -- Ostali obrasci (dokumenti2.schema.sql): vrsta posla i postupak za CT-2 (kopiranje iz frmCT2 bira vrstu
--- posla 10) i standardni šabloni štampe za obrasce koji ih u dokumenti.data.sql nemaju: CT-2 (ObrazacID 12),
--- dodatni list CT-2 (13), CMR (5) i FBL (14). CT-2 polja stoje na mestima polja obrasca na ekranu; CMR i FBL
+-- posla 10), CMR i FBL (novi dokument iz pregleda) i standardni šabloni štampe za obrasce koji ih u
+-- dokumenti.data.sql nemaju: CT-2 (ObrazacID 12), dodatni list CT-2 (13), CMR (5) i FBL (14). CT-2 polja
+-- stoje na mestima polja obrasca na ekranu; CMR i FBL
 -- nemaju nacrtan obrazac, pa su polja poređana u dve kolone.
 
 INSERT INTO PosaoVrsta (PosaoVrstaID, Naziv, VrstaDokumentaID) VALUES
-  (10, 'CT-2', 10);
+  (10, 'CT-2', 10), (5, 'CMR', 5), (9, 'FBL', 9);
 
 INSERT INTO PosaoPodvrsta (PodvrstaID, PosaoVrstaID, Naziv) VALUES
-  (10, 10, 'CT-2');
+  (10, 10, 'CT-2'), (11, 5, 'CMR'), (12, 9, 'FBL');
 
 INSERT INTO Postupak (PostupakID, Sifra, PostupakNaziv, PosaoVrstaID, PodvrstaID) VALUES
-  (205, 'CT2', 'Uverenje o poreklu CT-2', 10, 10);
+  (205, 'CT2', 'Uverenje o poreklu CT-2', 10, 10),
+  (206, 'CMR', 'CMR tovarni list', 5, 11),
+  (207, 'FBL', 'FIATA teretnica', 9, 12);
 
 -- frmCT2 (PostupakID 205)
 INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tekst, SifarnikTip, Sifra, Naziv, Kalkulator, Pravilnik) VALUES

@@ -406,7 +406,7 @@ Partial Class frmEURCN
         Me.cmdPrethodni.TabIndex = 541
         Me.cmdPrethodni.TabStop = False
         Me.cmdPrethodni.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdPrethodni.Visible = False
+        Me.cmdPrethodni.Visible = True
         '
         'cmdSledeci
         '
@@ -433,7 +433,7 @@ Partial Class frmEURCN
         Me.cmdSledeci.TabIndex = 539
         Me.cmdSledeci.TabStop = False
         Me.cmdSledeci.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdSledeci.Visible = False
+        Me.cmdSledeci.Visible = True
         '
         'txtBrojBIS
         '
@@ -460,7 +460,7 @@ Partial Class frmEURCN
         Me.txtBrojBIS.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.txtBrojBIS.TotalnoBlokirano = False
         Me.txtBrojBIS.UseFocusColor = True
-        Me.txtBrojBIS.Visible = False
+        Me.txtBrojBIS.Visible = True
         '
         'cmdDodaj
         '
@@ -487,7 +487,7 @@ Partial Class frmEURCN
         Me.cmdDodaj.TabIndex = 538
         Me.cmdDodaj.TabStop = False
         Me.cmdDodaj.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdDodaj.Visible = False
+        Me.cmdDodaj.Visible = True
         '
         'cmdOduzmi
         '
@@ -514,7 +514,7 @@ Partial Class frmEURCN
         Me.cmdOduzmi.TabIndex = 536
         Me.cmdOduzmi.TabStop = False
         Me.cmdOduzmi.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdOduzmi.Visible = False
+        Me.cmdOduzmi.Visible = True
         '
         'cmdPoslednji
         '
@@ -541,7 +541,7 @@ Partial Class frmEURCN
         Me.cmdPoslednji.TabIndex = 537
         Me.cmdPoslednji.TabStop = False
         Me.cmdPoslednji.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdPoslednji.Visible = False
+        Me.cmdPoslednji.Visible = True
         '
         'cmdPrvi
         '
@@ -568,7 +568,7 @@ Partial Class frmEURCN
         Me.cmdPrvi.TabIndex = 540
         Me.cmdPrvi.TabStop = False
         Me.cmdPrvi.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdPrvi.Visible = False
+        Me.cmdPrvi.Visible = True
         '
         'lblDuzinaTeksta
         '

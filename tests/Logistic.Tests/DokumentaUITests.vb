@@ -1,0 +1,64 @@
+Imports Xunit
+Imports Logistic.Documents
+Imports Logistic.General
+Imports Logistic.User
+
+''' <summary>
+''' Obrasci kako ih korisnik koristi: dugmad dodatnih listova EUR-CN i vrste posla CMR i FBL u
+''' prozoru novog dokumenta (baza logistic_test).
+''' </summary>
+Public Class DokumentaUITests
+
+    Private Const Sve As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+
+    Private Shared Function Polje(Of T)(ByVal frm As Form, ByVal ime As String) As T
+        Return CType(frm.GetType().GetProperty(ime, Sve).GetValue(frm, Nothing), T)
+    End Function
+
+    Private Shared Function Deljeno() As Type
+        Return GetType(LogisticPro2.frmEURCN).Assembly.GetType("LogisticPro2.SharedModule._Shared")
+    End Function
+
+    Public Sub New()
+        TestBaza.Povezi()
+        Deljeno().GetField("OsnovnaPodesavanja").SetValue(Nothing, New clsPodesavanjeUser().UcitajOsnovnaPodesavanja())
+        Deljeno().GetField("Sifarnici").SetValue(Nothing, New clsSifarnikUser().UcitajSifarnike())
+        Deljeno().GetField("UlogovaniKorisnik").SetValue(Nothing, New clsKorisnik With {.KorisnikID = "test", .OrgJedID = "001", .Ime = "Test", .Prezime = "Korisnik"})
+        Deljeno().GetField("UlogovanaOrgJed").SetValue(Nothing, New clsOrgJed With {.OrgJedID = "001"})
+    End Sub
+
+    <Fact>
+    Public Sub FrmEURCN_DugmadNaDnu_DodajuIListajuListove()
+        Dim eurcn As New clsEURCN With {.Opis = "EURCN dugmad", .OrgJedID = "001", .Postupak = 204, .Datum = Date.Now}
+        Using frm As New LogisticPro2.frmEURCN
+            frm.EURCN = eurcn
+            frm.Show()
+            Polje(Of IButtonControl)(frm, "cmdDodaj").PerformClick()
+            Polje(Of Control)(frm, "R16P1").Text = "list 1"
+            Polje(Of IButtonControl)(frm, "cmdPrvi").PerformClick()
+            Assert.Equal("1 od 2", Polje(Of Control)(frm, "txtBrojBIS").Text)
+            Polje(Of IButtonControl)(frm, "cmdSledeci").PerformClick()
+            Assert.Equal("list 1", Polje(Of Control)(frm, "R16P1").Text)
+            frm.GetType().GetMethod("SnimiEURCN", Sve).Invoke(frm, Nothing)
+            frm.Close()
+        End Using
+        Assert.Equal("list 1", New clsEURCNUser().UcitajEURCN(eurcn.BrojDokumenta).EURCNBIS(0).RUB6P1)
+    End Sub
+
+    ''' <summary>Novi dokument iz pregleda: vrste posla CMR i FBL, svaka sa postupkom i vrstom dokumenta.</summary>
+    <Fact>
+    Public Sub NoviDokument_NudiCMRIFBL()
+        Dim sifarnici As Logistic.Biznis.clsSifarnik = CType(Deljeno().GetField("Sifarnici").GetValue(Nothing), Logistic.Biznis.clsSifarnik)
+        Using frm As New LogisticPro2.frmNoviDokument
+            frm.Show()
+            Dim posao As ComboBox = Polje(Of ComboBox)(frm, "cmbPosaoVrsta")
+            For Each vrsta As Integer In New Integer() {5, 9}
+                posao.SelectedValue = vrsta
+                Assert.Equal(vrsta, CInt(posao.SelectedValue))
+                Assert.Equal(vrsta, sifarnici.VrstaDokumentaZaPosao(vrsta))
+                Assert.NotNull(Polje(Of ComboBox)(frm, "cmbPostupak").SelectedValue)
+            Next
+        End Using
+    End Sub
+
+End Class
