@@ -72,6 +72,28 @@ Partial Public Class clsERPUser
         DBPristup.IzvrsiKomandu("UPDATE ERPDokument SET Poslat = 1, DatumSlanja = NOW() WHERE BrojDokumenta = @Broj", "@Broj", BrojDokumenta)
     End Sub
 
+    ''' <summary>
+    ''' Dokument primljen iz ERP-a (XML kakav prenos šalje) ulazi u registar kao eksterni dokument jedinice
+    ''' primaoca; ranije primljen se zamenjuje, a lokalni dokument istog broja ostaje (False).
+    ''' </summary>
+    Public Function SnimiPrimljeniDokument(ByVal Dokument As Xml.XmlDocument, ByVal OrgJedID As String) As Boolean
+        Dim koren As Xml.XmlElement = Dokument.DocumentElement
+        Dim vrednost = Function(naziv As String) If(koren(naziv) Is Nothing, "", koren(naziv).InnerText)
+        Dim datum As Object = DBNull.Value
+        If vrednost("Datum") <> "" Then datum = Xml.XmlConvert.ToDateTime(vrednost("Datum"), Xml.XmlDateTimeSerializationMode.Unspecified)
+        Using kon = DBPristup.OtvoriKonekciju()
+            Using tr = kon.BeginTransaction()
+                DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM Dokumentacija WHERE BrojDokumenta = @Broj AND TipDokumenta = 2", "@Broj", vrednost("BrojDokumenta"))
+                Dim upisan As Integer = DBPristup.IzvrsiKomandu(kon, tr, "INSERT IGNORE INTO Dokumentacija (BrojDokumenta, VrstaDokumentaID, TipDokumenta, Opis, Primalac, Posiljalac, Datum, OrgJedID, CarinskaOznaka, XMLDokument)" & _
+                                        " VALUES (@Broj, @Vrsta, 2, @Opis, @Primalac, @Posiljalac, COALESCE(@Datum, NOW()), @OrgJedID, @CarinskaOznaka, @XML)", _
+                                        "@Broj", vrednost("BrojDokumenta"), "@Vrsta", CInt(vrednost("VrstaDokumentaID")), "@Opis", vrednost("Opis"), "@Primalac", vrednost("Primalac"), _
+                                        "@Posiljalac", vrednost("Posiljalac"), "@Datum", datum, "@OrgJedID", OrgJedID, "@CarinskaOznaka", vrednost("CarinskaOznaka"), "@XML", Dokument.OuterXml)
+                tr.Commit()
+                Return upisan = 1
+            End Using
+        End Using
+    End Function
+
 #End Region
 
 End Class

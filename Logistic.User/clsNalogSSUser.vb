@@ -64,6 +64,10 @@ Partial Public Class clsNalogSSUser
         Return CInt(status)
     End Function
 
+    Public Sub SnimiStatusNaloga(ByVal BrojNaloga As String, ByVal Status As NalogSS.EnumStatusNaloga)
+        DBPristup.IzvrsiKomandu("UPDATE NalogSS SET StatusNaloga = @Status WHERE BrojNaloga = @Broj", "@Status", CInt(Status), "@Broj", BrojNaloga)
+    End Sub
+
     Public Sub SnimiBrojJCI(ByVal BrojNaloga As String, ByVal BrojJCI As String)
         DBPristup.IzvrsiKomandu("UPDATE NalogSS SET BrojJCI = @BrojJCI WHERE BrojNaloga = @Broj", "@BrojJCI", BrojJCI, "@Broj", BrojNaloga)
     End Sub

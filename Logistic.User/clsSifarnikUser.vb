@@ -33,7 +33,7 @@ Partial Public Class clsSifarnikUser
             .NaknadaEE = CType(Popuni(New DSNaknadaEE, "NaknadaEE", "SELECT TarifniBroj, Iznos, JM FROM NaknadaEE"), DSNaknadaEE)
             .NaknadaEkoTaksa = CType(Popuni(New DSNaknadaEkoTaksa, "NaknadaEkoTaksa", "SELECT TarifniBroj, Iznos, JM FROM NaknadaEkoTaksa"), DSNaknadaEkoTaksa)
             .Adresar = PopuniAdresar()
-            .Otrovi = New DSOtrovi
+            .Otrovi = CType(Popuni(New DSOtrovi, "Otrov", "SELECT TarifniBroj, Naziv FROM Otrov ORDER BY TarifniBroj"), DSOtrovi)
             .ZemljeEU = CType(Popuni(New DSZemljeEU, "vZemljeEU", "SELECT Sifra, Naziv FROM vZemljeEU ORDER BY Sifra"), DSZemljeEU)
             .ZemljeEAEU = CType(Popuni(New DSZemljeEAEU, "ZemljeEAEU", "SELECT Zemlja, Sifra, Naziv FROM ZemljeEAEU ORDER BY Sifra, Zemlja"), DSZemljeEAEU)
             .OrgJedinice = New clsOrgJedUser().UcitajOrgJedinice()

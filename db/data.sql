@@ -217,6 +217,13 @@ INSERT INTO KoletarnaTaksa (RedniBroj, OD, DO, NaSvakih, Iznos) VALUES
 INSERT INTO CTPosebneOznake (TarifniBroj, Oznaka) VALUES
   ('271012410000', 1);
 
+INSERT INTO Otrov (TarifniBroj, Naziv) VALUES
+  ('280610000000', 'Hlorovodonik (hlorovodonična kiselina)'),
+  ('280540100000', 'Živa'),
+  ('281111000000', 'Fluorovodonik (fluorovodonična kiselina)'),
+  ('283711000000', 'Cijanidi i oksicijanidi natrijuma'),
+  ('290313000000', 'Hloroform (trihlorometan)');
+
 INSERT INTO PPDazbina (TarifniBroj, Iznos, JM) VALUES
   ('070200000000', 25.00, 'KG'),
   ('870323199001', 2.00, 'KO');

@@ -263,6 +263,12 @@ CREATE TABLE CTPosebneOznake (
   PRIMARY KEY (TarifniBroj, Oznaka)
 );
 
+-- Otrovi (clsSifarnik.Otrovi, meni Akcize -> Otrovi): tarifni brojevi robe koja je otrov.
+CREATE TABLE Otrov (
+  TarifniBroj CHAR(12) NOT NULL PRIMARY KEY,
+  Naziv VARCHAR(200) NOT NULL
+);
+
 CREATE TABLE PPDazbina (
   TarifniBroj CHAR(12) NOT NULL PRIMARY KEY,
   Iznos DECIMAL(18,2) NOT NULL,
@@ -852,7 +858,7 @@ CREATE TABLE Garancija (
     Svrha VARCHAR(255) NOT NULL DEFAULT ''
 );
 
--- Nalog spoljnoj službi (frmNalogSS). StatusNaloga: 0 kreiran, ...; TipNaloga 1 lokalno kreiran.
+-- Nalog spoljnoj službi (frmNalogSS). StatusNaloga: 0 kreiran, 1 potvrđen, 2 storniran, 3 pregledan; TipNaloga 1 lokalno kreiran.
 CREATE TABLE NalogSS (
     BrojNaloga VARCHAR(30) NOT NULL PRIMARY KEY,
     TipNaloga INT NOT NULL DEFAULT 1,

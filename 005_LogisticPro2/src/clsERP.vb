@@ -2,13 +2,15 @@ Imports System.ComponentModel
 Imports System.Text
 Imports System.Threading
 Imports System.Xml
+Imports Logistic.General
 Imports Logistic.User
 
 ''' <summary>
 ''' Prenos podataka sa ERP servisom (LogisticERP, adresa OsnovnaPodesavanja.ERPAdresa) za organizacionu
 ''' jedinicu prijavljenog korisnika: prijava (ključ, pa lozinka iz podešavanja šifrovana ključem), slanje
-''' dokumenata označenih za ERP i provera dokumenata za prijem. Radi na pozadinskoj niti; događaji
-''' stižu na nit koja je napravila objekat (prozor frmERP), redom kojim su nastali.
+''' dokumenata označenih za ERP (sa njihovim primaocima) i prijem dokumenata koje ERP upućuje ovoj
+''' jedinici. Radi na pozadinskoj niti; događaji stižu na nit koja je napravila objekat (prozor frmERP),
+''' redom kojim su nastali.
 ''' </summary>
 Public Class clsERP
 
@@ -134,6 +136,22 @@ Public Class clsERP
         Dim lista As New XmlDocument
         lista.LoadXml(Proveri(ws.DajListuDokumenataZaPrijem(poslovnica, token)))
         Javi(Dogadjaj.PosaoUspesnoObavljen, "   Dokumenata za prijem: " & lista.DocumentElement.ChildNodes.Count & vbNewLine)
+        Javi(Dogadjaj.ResetujBrojac, lista.DocumentElement.ChildNodes.Count.ToString())
+        Dim user As New clsERPUser
+        For Each stavka As XmlElement In lista.DocumentElement.ChildNodes
+            If _bgrWorker.CancellationPending Then Exit For
+            Dim broj As String = stavka.GetAttribute("Broj")
+            Try
+                Dim dokument As New XmlDocument
+                dokument.LoadXml(Proveri(ws.DajDokument(poslovnica, broj, CInt(stavka.GetAttribute("VrstaDokumentaID")), token)))
+                Dim upisan As Boolean = user.SnimiPrimljeniDokument(dokument, poslovnica)
+                Proveri(ws.PotvrdiPrijemDokumenta(broj, poslovnica, token))
+                Javi(Dogadjaj.PosaoUspesnoObavljen, "   Dokument " & broj & IIf(upisan, " primljen.", " već postoji kao lokalni dokument.") & vbNewLine)
+            Catch ex As Exception
+                Javi(Dogadjaj.PosaoGreska, "   Dokument " & broj & ": " & ex.Message & vbNewLine)
+                Javi(Dogadjaj.UvecajBrojac, "")
+            End Try
+        Next
     End Sub
 
     Private Function DokumentXML(ByVal red As DataRow) As String
@@ -148,6 +166,10 @@ Public Class clsERP
                 tekst = vrednost.ToString()
             End If
             koren.AppendChild(dok.CreateElement(kolona.ColumnName)).InnerText = tekst
+        Next
+        Dim primaoci As XmlElement = koren.AppendChild(dok.CreateElement("Primaoci"))
+        For Each primalac As DSERPPrimalac.vERPPrimalacRow In New clsERPUser().UcitajPrimaoceZaDokument(CStr(red("BrojDokumenta"))).vERPPrimalac
+            primaoci.AppendChild(dok.CreateElement("OrgJedID")).InnerText = primalac.OrgJedID
         Next
         Return dok.OuterXml
     End Function

@@ -1633,6 +1633,10 @@ Public Class frmEPD
         IzaberiSertifikat()
     End Sub
 
+    Private Sub cmdLicenca_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdLicenca.Click
+        frmPodesavanje.UnesiLicencu()
+    End Sub
+
 #End Region
 
 

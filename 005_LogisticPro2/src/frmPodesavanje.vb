@@ -155,7 +155,7 @@ Public Class frmPodesavanje
     Private Sub cmdLicencniBroj_Click(sender As Object, e As EventArgs) Handles cmdLicencniBroj.Click
         UnesiLicencu()
     End Sub
-    Private Sub UnesiLicencu()
+    Friend Shared Sub UnesiLicencu()
         Dim frmLic As New frmEPDLicenca
         If frmLic.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try

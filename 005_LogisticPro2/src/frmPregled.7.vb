@@ -128,6 +128,8 @@ Partial Public Class frmPregled
 
     Private Sub mnuOProgramu_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOProgramu.Click
         PrikaziOProgramu()
+        Dim proveraVerzije As New clsUpdateServiceClient
+        proveraVerzije.CheckUpdateVersion()
     End Sub
 
     Private Sub mnuAdresar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAdresar.Click
@@ -272,11 +274,119 @@ Partial Public Class frmPregled
         StampajGrupno(True)
     End Sub
 
-    Private Sub NijeDostupno_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuStampajDokument.Click, cmuStampajRacun.Click, cmnuStampajNAPJCI.Click, cmnuSnimiNAPJCIGrupno.Click, _
-            cmnuSnimiNAPRacunGrupno.Click, cmnuPosaljiNAPMail.Click, cmnuPotvrdiNalogSS.Click, cmnuStornirajNalogSS.Click, cmnuOznaciPregledanNalogSS.Click, _
-            mnuOtrovi.Click, mnuPregledPrometa.Click
+    ''' <summary>Program nema račune ni slanje pošte, a "štampaj dokument" ništa u kodu ne određuje.</summary>
+    Private Sub NijeDostupno_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuStampajDokument.Click, cmuStampajRacun.Click, _
+            cmnuSnimiNAPRacunGrupno.Click, cmnuPosaljiNAPMail.Click
         MessageBox.Show("Opcija """ & CType(sender, ToolStripItem).Text & """ nije dostupna u ovoj verziji programa!", "Obaveštenje", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
+
+    Private Sub cmnuPotvrdiNalogSS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuPotvrdiNalogSS.Click
+        PromeniStatusNalogaSS(NalogSS.EnumStatusNaloga.Potvrdjen)
+    End Sub
+
+    Private Sub cmnuStornirajNalogSS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuStornirajNalogSS.Click
+        PromeniStatusNalogaSS(NalogSS.EnumStatusNaloga.Storniran)
+    End Sub
+
+    Private Sub cmnuOznaciPregledanNalogSS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuOznaciPregledanNalogSS.Click
+        PromeniStatusNalogaSS(NalogSS.EnumStatusNaloga.Pregledan)
+    End Sub
+
+    ''' <summary>Status izabranih naloga SS se snima i odmah prikazuje u listi.</summary>
+    Private Sub PromeniStatusNalogaSS(ByVal Status As NalogSS.EnumStatusNaloga)
+        If _Pogled <> 4 OrElse dtgvDokumentacija.SelectedRows.Count = 0 Then Exit Sub
+        Dim user As New clsNalogSSUser
+        For Each R As DataGridViewRow In dtgvDokumentacija.SelectedRows
+            Dim red As DataRowView = TryCast(R.DataBoundItem, DataRowView)
+            If red Is Nothing Then Continue For
+            Try
+                user.SnimiStatusNaloga(CStr(red("BrojNaloga")), Status)
+                red("StatusNaloga") = CInt(Status)
+            Catch ex As Exception
+                MessageBox.Show("Greška kod naloga broj: " & red("BrojNaloga").ToString & vbNewLine & ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        Next
+        dtgvDokumentacija.Refresh()
+    End Sub
+
+    ''' <summary>U listi naloga SS kontekstni meni nudi otvaranje, kopiranje i statuse naloga; u listi dokumenata sve ostalo.</summary>
+    Private Sub cmnuGlavna_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles cmnuGlavna.Opening
+        Dim naloziSS() As ToolStripItem = {cmnuSeparator8, cmnuPotvrdiNalogSS, cmnuStornirajNalogSS, cmnuOznaciPregledanNalogSS}
+        For Each stavka As ToolStripItem In cmnuGlavna.Items
+            stavka.Visible = ((_Pogled = 4) = (Array.IndexOf(naloziSS, stavka) >= 0)) OrElse stavka Is cmnuOtvoriDokument OrElse stavka Is cmnuKopirajDokument
+        Next
+        If _Pogled = 0 Then PodesiERP()
+    End Sub
+
+    Private Sub mnuOtrovi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuOtrovi.Click
+        Try
+            Dim frm As New frmOtrovi
+            frm.ShowDialog()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub mnuPregledPrometa_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuPregledPrometa.Click
+        Dim frm As New frmPregledPrometa
+        frm.ShowDialog()
+    End Sub
+
+    Private Sub cmnuSnimiNAPJCIGrupno_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuSnimiNAPJCIGrupno.Click
+        Dim brojevi As List(Of String) = IzabraneJCI()
+        If brojevi.Count = 0 Then Exit Sub
+        Dim dlg As New FolderBrowserDialog With {.Description = "Folder za NAP poruke izabranih JCI"}
+        If dlg.ShowDialog() <> DialogResult.OK Then Exit Sub
+        SnimiNAPPorukeJCI(brojevi, dlg.SelectedPath)
+    End Sub
+
+    ''' <summary>NAP poruka svake JCI u fajl broj.xml; greška jedne JCI ne prekida ostale.</summary>
+    Private Sub SnimiNAPPorukeJCI(ByVal brojevi As List(Of String), ByVal folder As String)
+        For Each broj As String In brojevi
+            Try
+                IO.File.WriteAllText(IO.Path.Combine(folder, broj.Replace("/", "_") & ".xml"), NAPPorukaJCI(broj))
+            Catch ex As Exception
+                MessageBox.Show("Greška kod dokumenta broj: " & broj & vbNewLine & ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>NAP poruke izabranih JCI, redom, u pregledu štampe.</summary>
+    Private Sub cmnuStampajNAPJCI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuStampajNAPJCI.Click
+        Dim linije As New List(Of String)
+        For Each broj As String In IzabraneJCI()
+            Try
+                Dim xml As String = XDocument.Parse(NAPPorukaJCI(broj)).ToString()
+                linije.Add("JCI " & broj)
+                linije.AddRange(xml.Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None))
+                linije.Add("")
+            Catch ex As Exception
+                MessageBox.Show("Greška kod dokumenta broj: " & broj & vbNewLine & ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        Next
+        If linije.Count > 0 Then frmPregledPrometa.StampajLinije(linije)
+    End Sub
+
+    ''' <summary>Brojevi izabranih JCI (VrstaDokumentaID 1) iz liste dokumenata; bez njih upozorenje.</summary>
+    Private Function IzabraneJCI() As List(Of String)
+        Dim brojevi As New List(Of String)
+        If _Pogled = 0 Then
+            For Each R As DataGridViewRow In dtgvDokumentacija.SelectedRows
+                Dim red As DataRowView = TryCast(R.DataBoundItem, DataRowView)
+                If red IsNot Nothing AndAlso CInt(red("VrstaDokumentaID")) = 1 Then brojevi.Insert(0, CStr(red("BrojDokumenta")))
+            Next
+        End If
+        If brojevi.Count = 0 Then MessageBox.Show("Niste izabrali nijedan JCI dokument!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Return brojevi
+    End Function
+
+    ''' <summary>NAP poruka (CusDec) deklaracije, kakvu razmena sa carinom (CarinaNAPKlijent) potpisuje i šalje.</summary>
+    Private Function NAPPorukaJCI(ByVal BrojDokumenta As String) As String
+        Dim ds As DSDeklaracijaEPD = New clsEPDUser().UcitajDeklaracijuZaEPD(BrojDokumenta)
+        If ds.DeklaracijaObracun.Count > 0 Then ds.Deklaracija(0).NacinPlacanja = ds.DeklaracijaObracun(0).NacinPlacanja
+        Return New Logistic.Biznis.clsNAPUtil().TransformisiDeklaraciju(ds, _Shared.UlogovaniKorisnik.BrojAgenta, _Shared.OsnovnaPodesavanja.NazivPreduzeca & _
+            _Shared.OsnovnaPodesavanja.AdresaPreduzeca, _Shared.OsnovnaPodesavanja.PIBPreduzeca, _Shared.OsnovnaPodesavanja.NAPApplicationID)
+    End Function
 
     Private Sub mnuAkcizaTB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAkcizaTB.Click
         Dim frm As New frmAkcize
@@ -315,6 +425,7 @@ Partial Public Class frmPregled
     Private Sub trwGlavna_AfterSelect(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles trwGlavna.AfterSelect
         If Not _Inicijalizovano Then Exit Sub
         lblNaslovGrupe.Text = "  " & e.Node.Text
+        txtFilter.Text = ""
         UcitajDokumenta()
     End Sub
 
@@ -727,7 +838,7 @@ Partial Public Class frmPregled
                 dtgvDokumentacija.Columns.AddRange(New DataGridViewColumn() {colNalogSSERPStatus, colNalogSSStatus, colNalogSSAzuriran, colNalogSSTip, colNalogSSVrsta, colNalogSSBroj, colNalogSSOJ, _
                     colNalogSSOpis, colNalogSSPozicija, colNalogSSImaPrimedbuCar, colNalogSSImaPrimedbuIzvr, colNalogSSImaSpec, colNalogSSDatum1, colNalogSSKomReferent})
         End Select
-        dtgvDokumentacija.ContextMenuStrip = IIf(_Pogled = 0, cmnuGlavna, Nothing)
+        dtgvDokumentacija.ContextMenuStrip = IIf(_Pogled = 0 OrElse _Pogled = 4, cmnuGlavna, Nothing)
         dtgvNAPPoruke.DataSource = Nothing
     End Sub
 
@@ -781,8 +892,14 @@ Partial Public Class frmPregled
                     End Select
                     Return My.Resources.forward_16
                 End If
-            Case "colSpecStatus", "colNalogSSStatus"
-                If VrednostBroj(red, IIf(kolona = "colSpecStatus", "Status", "StatusNaloga")) <> 0 Then Return My.Resources.check216
+            Case "colSpecStatus"
+                If VrednostBroj(red, "Status") <> 0 Then Return My.Resources.check216
+            Case "colNalogSSStatus"
+                Select Case CInt(VrednostBroj(red, "StatusNaloga"))
+                    Case NalogSS.EnumStatusNaloga.Potvrdjen : Return My.Resources.check216
+                    Case NalogSS.EnumStatusNaloga.Storniran : Return My.Resources.error_16
+                    Case NalogSS.EnumStatusNaloga.Pregledan : Return My.Resources.document_check16
+                End Select
             Case "colNalogSSERPStatus"
                 If VrednostBroj(red, "ERPStatus") <> 0 Then Return My.Resources.forward_16
             Case "colNalogSSAzuriran"
@@ -902,6 +1019,8 @@ Partial Public Class frmPregled
 
     Private Shared Sub SnimiObrazacDokumenta(ByVal vrsta As Integer, ByVal dok As Object)
         Select Case vrsta
+            Case 3 : Call New clsDCVUser().SnimiDCV(dok)
+            Case 4 : Call New clsSpisakPosiljkeUser().SnimiSpisakPosiljke(dok)
             Case 5 : Call New clsCMRUser().SnimiCMR(dok)
             Case 6 : Call New clsEURUser().SnimiEUR(dok)
             Case 7 : Call New clsCIMUser().SnimiCIM(dok)
@@ -917,6 +1036,7 @@ Partial Public Class frmPregled
         frm.Height = Screen.PrimaryScreen.Bounds.Height - 30
         frm.StartPosition = FormStartPosition.CenterScreen
         _Shared.ListaOtvorenihDokumenata.Add(frm)
+        AddHandler frm.FormClosed, Sub() If Not (Me.IsDisposed OrElse Me.Disposing) Then UcitajPodatke()
         frm.Top = 1
         frm.Show()
     End Sub
@@ -1027,22 +1147,26 @@ Partial Public Class frmPregled
     End Sub
 
     ''' <summary>
-    ''' Kopija izabranog JCI ili sažete deklaracije: novi opis, pozicija i postupak iz
-    ''' frmNoviDokument ("KOPIRANJE DOKUMENTA"); kopija dobija novi broj i otvara se.
+    ''' Kopija izabranog dokumenta ili naloga SS; JCI i sažeta deklaracija dobijaju novi opis, pozicija i
+    ''' postupak iz frmNoviDokument ("KOPIRANJE DOKUMENTA"). Kopija dobija novi broj i otvara se.
     ''' </summary>
     Private Sub KopirajDokument()
         Dim red As DataRowView = IzabraniRed()
-        If _Pogled <> 0 OrElse red Is Nothing Then
+        If (_Pogled <> 0 AndAlso _Pogled <> 4) OrElse red Is Nothing Then
             MessageBox.Show("Niste izabrali dokument koji kopirate!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
-        Dim broj As String = CStr(red("BrojDokumenta"))
-        Dim vrsta As Integer = CInt(red("VrstaDokumentaID"))
-        If vrsta <> 1 AndAlso vrsta <> 2 Then
-            MessageBox.Show("Ova vrsta dokumenta se kopira iz samog dokumenta!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Dim broj As String = CStr(red(IIf(_Pogled = 4, "BrojNaloga", "BrojDokumenta")))
+        If MessageBox.Show("Da li ste sigurni da želite da kopirate dokument " & broj & "?", "Potvrdi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        If _Pogled = 4 Then
+            KopirajNalogSS(broj)
             Exit Sub
         End If
-        If MessageBox.Show("Da li ste sigurni da želite da kopirate dokument " & broj & "?", "Potvrdi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        Dim vrsta As Integer = CInt(red("VrstaDokumentaID"))
+        If vrsta <> 1 AndAlso vrsta <> 2 Then
+            KopirajObrazac(broj, vrsta)
+            Exit Sub
+        End If
 
         Try
             Dim frm As New frmNoviDokument
@@ -1093,6 +1217,59 @@ Partial Public Class frmPregled
                 PrikaziObrazac(f)
             End If
             UcitajDokumenta()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>Kopija obrasca (DCV, spisak pošiljke, CMR, EUR.1, CIM, AWB, FBL, CT-2, EUR CN): novi broj, prijavljeni korisnik, današnji datum.</summary>
+    Private Sub KopirajObrazac(ByVal broj As String, ByVal vrsta As Integer)
+        Try
+            Dim dok As Object = UcitajObrazacDokumenta(vrsta, broj)
+            Dim zaglavlje As Object = If(vrsta = 4, dok(0), dok)
+            zaglavlje.BrojDokumenta = ""
+            zaglavlje.KorisnikID = _Shared.UlogovaniKorisnik.KorisnikID
+            zaglavlje.OrgJedID = _Shared.UlogovanaOrgJed.OrgJedID
+            zaglavlje.TipDokumenta = TipDokumenta.Lokalni
+            zaglavlje.Datum = Date.Now
+            SnimiObrazacDokumenta(vrsta, dok)
+            OtvoriDokument(CStr(zaglavlje.BrojDokumenta), vrsta)
+            UcitajDokumenta()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Shared Function UcitajObrazacDokumenta(ByVal vrsta As Integer, ByVal broj As String) As Object
+        Select Case vrsta
+            Case 3 : Return New clsDCVUser().UcitajDCV(broj)
+            Case 4 : Return New clsSpisakPosiljkeUser().UcitajSpisakPosiljke(broj)
+            Case 5 : Return New clsCMRUser().UcitajCMR(broj)
+            Case 6 : Return New clsEURUser().UcitajEUR(broj)
+            Case 7 : Return New clsCIMUser().UcitajCIM(broj)
+            Case 8 : Return New clsAWBUser().UcitajAWB(broj)
+            Case 9 : Return New clsFBLUser().UcitajFBL(broj)
+            Case 10 : Return New clsCT2User().UcitajCT2(broj)
+        End Select
+        Return New clsEURCNUser().UcitajEURCN(broj)
+    End Function
+
+    ''' <summary>Kopija naloga SS: novi broj, status kreiran, bez ERP statusa; otvara se u svom obrascu.</summary>
+    Private Sub KopirajNalogSS(ByVal BrojNaloga As String)
+        Try
+            Dim nalog As DSNalogSS = New clsNalogSSUser().UcitajNalogSS(BrojNaloga)
+            With nalog.NalogSS(0)
+                .BrojNaloga = ""
+                .StatusNaloga = NalogSS.EnumStatusNaloga.Kreiran
+                .ERPStatus = 0
+                .AzuriranERP = 0
+                .DatumKreiranja = Date.Now
+            End With
+            Call New clsNalogSSUser().SnimiNalogSS(nalog, _Shared.UlogovanaOrgJed.OrgJedID)
+            Dim f As New frmNalogSS
+            f.Nalog = nalog
+            PrikaziObrazac(f)
+            UcitajPodatke()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -1311,7 +1488,7 @@ Partial Public Class frmPregled
         frm.ShowDialog()
     End Sub
 
-    Private Shared Function NazivVrste(ByVal VrstaDokumentaID As Integer) As String
+    Friend Shared Function NazivVrste(ByVal VrstaDokumentaID As Integer) As String
         Select Case VrstaDokumentaID
             Case 1 : Return "JCI"
             Case 2 : Return "SAŽETA DEKLARACIJA"

@@ -3,7 +3,8 @@
 ' token. Servis nema svojih matičnih podataka (OJ, korisnici, kursna i crna lista vraćaju praznu listu
 ' tražene verzije); dokumente i naloge koje program pošalje (PreuzmiPodatke, PreuzmiNaloge,
 ' PreuzmiNalogKomercijala, AzurirajNalog*) pamti i vraća ih u listama i Daj* operacijama dok se
-' prijem ne potvrdi. Greška je tekst koji počinje sa "GRESKA:".
+' prijem ne potvrdi; dokument nudi samo poslovnicama navedenim u njegovim Primaoci/OrgJedID.
+' Greška je tekst koji počinje sa "GRESKA:".
 Imports System.Xml
 
 Public Class ERPServis
@@ -17,6 +18,7 @@ Public Class ERPServis
         Public Xml As String
         Public Status As String = ""
         Public Primljeno As New List(Of String)
+        Public Primaoci As New List(Of String)
     End Class
 
     Private _kljucevi As New Dictionary(Of String, String)
@@ -74,11 +76,11 @@ Public Class ERPServis
                 Case "PreuzmiPodatke"
                     Return Zapamti("Dokument", p.Tekst("Dokument"), p.Broj("VrstaDokumentaID"), "")
                 Case "DajListuDokumenataZaPrijem"
-                    Return Lista("Dokument", "", "Prijem", -1)
+                    Return Lista("Dokument", "", poslovnica, -1)
                 Case "DajDokument"
                     Return VratiXml("Dokument", p.Tekst("BrojDokumenta"))
                 Case "PotvrdiPrijemDokumenta"
-                    Return PotvrdiPrijem("Dokument", p.Tekst("BrojDeklaracije"), "Prijem")
+                    Return PotvrdiPrijem("Dokument", p.Tekst("BrojDeklaracije"), poslovnica)
 
                 Case "PreuzmiNaloge"
                     Return Zapamti("Nalog", p.Tekst("Nalog"), 0, "")
@@ -168,6 +170,7 @@ Public Class ERPServis
         stavka.VrstaDokumentaID = vrstaDokumentaID
         ' Izmena naloga od jedne strane ga ponovo nudi ostalima.
         stavka.Primljeno.Clear()
+        stavka.Primaoci = (From c As XmlNode In dok.SelectNodes("//Primaoci/OrgJedID") Select c.InnerText.Trim).ToList()
         Select Case izvor
             Case "PreuzmiNalogKomercijala" : stavka.Primljeno.Add("Kom")
             Case "AzurirajNalogCarinski" : stavka.Primljeno.Add("Car")
@@ -187,6 +190,7 @@ Public Class ERPServis
         For Each s As Stavka In _stavke
             If s.Vrsta <> vrsta OrElse (status IsNot Nothing AndAlso s.Status <> status) Then Continue For
             If strana <> "" AndAlso s.Primljeno.Contains(strana) Then Continue For
+            If vrsta = "Dokument" AndAlso Not s.Primaoci.Contains(strana) Then Continue For
             Dim n As Integer
             If veceOd >= 0 AndAlso Not (Integer.TryParse(s.Broj, n) AndAlso n > veceOd) Then Continue For
             Dim el As XmlElement = CType(dok.DocumentElement.AppendChild(dok.CreateElement("Stavka")), XmlElement)

@@ -44,7 +44,7 @@ Public Class UpdateServis
     End Function
 
     Private Function TekucaVerzija() As Version
-        Dim program As String = Path.Combine(Path.GetDirectoryName(Assembly.GetExecutingAssembly().Location), "LogisticPro2.exe")
+        Dim program As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LogisticPro2.exe")
         If File.Exists(program) Then Return AssemblyName.GetAssemblyName(program).Version
         Return New Version(1, 0, 0, 0)
     End Function

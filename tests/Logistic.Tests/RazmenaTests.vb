@@ -283,6 +283,48 @@ Public Class RazmenaTests
         End Try
     End Function
 
+    ''' <summary>Unos EPD licence iz prozora frmEPD (cmdLicenca): bez licence proizvođača unos se odbija.</summary>
+    <Fact>
+    Public Sub EPD_UnosLicence()
+        Using forma As New LogisticPro2.frmEPD
+            forma.Show()
+            Dim dugme As Control = forma.Controls.Find("cmdLicenca", True)(0)
+            Dim poruke As List(Of String) = SaDijalozima(Sub() GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dugme, {EventArgs.Empty}),
+                                                         Sub(f)
+                                                             f.Controls.OfType(Of TextBox)().Single().Text = "LIC-12345"
+                                                             f.DialogResult = DialogResult.OK
+                                                         End Sub)
+            Assert.Single(poruke)
+            Assert.StartsWith("Neuspešna registracija!", poruke(0))
+            forma.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Izvršava akciju i odgovara redom na njene modalne dijaloge (ostale otkazuje); vraća tekstove poruka.</summary>
+    Private Shared Function SaDijalozima(ByVal akcija As Action, ByVal ParamArray odgovori() As Action(Of Form)) As List(Of String)
+        Dim poruke As New List(Of String)
+        Dim red As New Queue(Of Action(Of Form))(odgovori)
+        Dim vidjeni As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim tajmer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler tajmer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If Not f.Modal OrElse Not vidjeni.Add(f) Then Continue For
+                                        Dim tekst As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                        If tekst IsNot Nothing Then poruke.Add(CStr(tekst.GetValue(f)))
+                                        If red.Count > 0 Then red.Dequeue()(f) Else f.DialogResult = DialogResult.Cancel
+                                    Next
+                                End Sub
+        Try
+            Application.DoEvents()
+            tajmer.Start()
+            akcija()
+        Finally
+            tajmer.Stop()
+            tajmer.Dispose()
+        End Try
+        Return poruke
+    End Function
+
     ''' <summary>Slanje elektronski potpisane isprave (kartica sertifikata): potpis sertifikatom korisnika, odgovor na redu.</summary>
     <Fact>
     Public Sub EPD_SlanjePotpisaneDeklaracije()
@@ -418,6 +460,28 @@ Public Class RazmenaTests
             napUser.ResetujStatusNAP("RZ-NAP-1", 1)
             Assert.Equal(0, CInt(Polje("RZ-NAP-1", "NAP")))
             Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
+        End Using
+    End Sub
+
+    ''' <summary>Zaustavljena zamena NAP servisa: razmena javlja grešku programa i završava prenos.</summary>
+    <Fact>
+    Public Sub NAP_ZaustavljenServisDajeGresku()
+        OdvojenoSkladiste()
+        Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
+            s.UbaciUSkladiste(False)
+            Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
+            Podesavanja.NAPServiceURL = MrtvaAdresa().TrimEnd("/"c)
+            SynchronizationContext.SetSynchronizationContext(Nothing)
+            Dim klijent As New LogisticPro2.CarinaNAPKlijent
+            Dim greske As New List(Of LogisticPro2.PrenosGreskaEventArgs)
+            Dim kraj As New ManualResetEvent(False)
+            AddHandler klijent.GreskaUPrenosu, Sub(p, e) greske.Add(e)
+            AddHandler klijent.PrenosZaustavljen, Sub(p, e) kraj.Set()
+            klijent.PodesiNAPKlijenta("A-77", PIB)
+            klijent.RazmeniPodatkeSaCarinom()
+            Assert.True(kraj.WaitOne(30000))
+            Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
+            Assert.Contains(greske, Function(g) g.Info = "GREŠKA U RAZMENI SA CARINOM" AndAlso g.Opis <> "")
         End Using
     End Sub
 
@@ -577,6 +641,33 @@ Public Class RazmenaTests
         Assert.Contains(dnevnik, Function(l) l.StartsWith("Prijava na ERP servis nije uspela!"))
     End Sub
 
+    ''' <summary>
+    ''' Dokument sa primaocem RZ2: ERP ga ne vraća pošiljaocu RZ1, a prenos jedinice RZ2 (njena baza još nema
+    ''' dokument) ga upisuje u registar kao eksterni i javlja u dnevniku.
+    ''' </summary>
+    <Fact>
+    Public Sub ERP_PrijemDokumenta()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.ERPServis(a))
+        Podesavanja.ERPAdresa = servis.Adresa & "LogisticERP.asmx"
+        Podesavanja.ERPLozinka = New LogisticPro2.CryptoClass().Encrypt("erp-lozinka", CStr(SharedPolje("Kljuc").GetValue(Nothing)))
+        NapraviJCI("RZ-ERP-4")
+        Dim user As New clsERPUser
+        user.SnimiPrimaocaZaDokument("RZ-ERP-4", "RZ2", 1)
+        user.ObeleziDokumentZaERP("RZ-ERP-4", 1, CInt(DBPristup.VratiVrednost("SELECT Izmena FROM Deklaracija WHERE BrojDokumenta = 'RZ-ERP-4'")))
+        Dim dnevnik As New List(Of String)
+        Assert.True(PokreniERP(dnevnik))
+        Assert.Contains(dnevnik, Function(l) l.Contains("Dokumenata za prijem: 0"))
+
+        DBPristup.IzvrsiKomandu("DELETE FROM Dokumentacija WHERE BrojDokumenta = 'RZ-ERP-4'")
+        Postavi("UlogovanaOrgJed", New clsOrgJed With {.OrgJedID = "RZ2", .Naziv = "Prijem"})
+        dnevnik.Clear()
+        Assert.True(PokreniERP(dnevnik))
+        Assert.Contains(dnevnik, Function(l) l.Contains("Dokument RZ-ERP-4 primljen."))
+        Assert.Equal(2, CInt(Polje("RZ-ERP-4", "TipDokumenta")))
+        Assert.Equal("RZ2", CStr(Polje("RZ-ERP-4", "OrgJedID")))
+        Assert.Equal("Test razmene", CStr(Polje("RZ-ERP-4", "Opis")))
+    End Sub
+
     <Fact>
     Public Sub ERP_PrimaociDokumenta()
         NapraviJCI("RZ-ERP-2")
@@ -604,6 +695,22 @@ Public Class RazmenaTests
         Assert.Equal("", klijent.LMUpdateWS.GetUpdateFileName(1, "999.0.0.0"))
         Podesavanja.UpdateServiceURL = MrtvaAdresa() & "LM2007UpdateWS.asmx"
         Assert.Throws(Of WebException)(Function() klijent.LMUpdateWS.GetClientType(PIB, "RZ1", "K1"))
+    End Sub
+
+    ''' <summary>Provera verzije iz programa (CheckUpdateVersion): neregistrovan klijent, pa registrovan sa tekućom verzijom.</summary>
+    <Fact>
+    Public Sub Azuriranje_ProveraIzPrograma()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.UpdateServis(a))
+        Podesavanja.UpdateServiceURL = servis.Adresa & "LM2007UpdateWS.asmx"
+        Dim klijent As New LogisticPro2.clsUpdateServiceClient
+        Postavi("BrojKlijenta", "")
+        Assert.Equal({"Klijent nije registrovan na servisu za ažuriranje!"}, SaDijalozima(AddressOf klijent.CheckUpdateVersion))
+        Try
+            Postavi("BrojKlijenta", "K1")
+            Assert.Equal({"Imate najnoviju verziju programa."}, SaDijalozima(AddressOf klijent.CheckUpdateVersion))
+        Finally
+            Postavi("BrojKlijenta", "")
+        End Try
     End Sub
 
 #End Region

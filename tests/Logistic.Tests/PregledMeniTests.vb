@@ -1,0 +1,313 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports Logistic.Data
+Imports Logistic.General
+Imports Logistic.User
+Imports LogisticPro2
+
+''' <summary>
+''' Stavke menija i kontekstnog menija glavnog prozora (frmPregled): statusi naloga SS, otrovi,
+''' NAP poruke izabranih JCI, kopiranje obrazaca, osvežavanje liste, brzi filter i pregled prometa.
+''' Prijavljeni korisnik i OJ (T83) se postavljaju u _Shared; test briše svoje redove.
+''' </summary>
+Public Class PregledMeniTests
+    Implements IDisposable
+
+    Private Const SifraOJ As String = "T83"
+    Private ReadOnly _stariKorisnik As Object
+    Private ReadOnly _staraOJ As Object
+
+    Public Sub New()
+        TestBaza.Povezi()
+        Pokretanje.UcitajPodesavanja()
+        _stariKorisnik = Deljeno("UlogovaniKorisnik").GetValue(Nothing)
+        _staraOJ = Deljeno("UlogovanaOrgJed").GetValue(Nothing)
+        Ocisti()
+        Deljeno("UlogovaniKorisnik").SetValue(Nothing, New clsKorisnik With {.KorisnikID = "0303990710083", .OrgJedID = SifraOJ, .BrojAgenta = "A-77"})
+        Deljeno("UlogovanaOrgJed").SetValue(Nothing, New clsOrgJed With {.OrgJedID = SifraOJ, .Naziv = "Test"})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ocisti()
+        Deljeno("UlogovaniKorisnik").SetValue(Nothing, _stariKorisnik)
+        Deljeno("UlogovanaOrgJed").SetValue(Nothing, _staraOJ)
+        CType(Deljeno("ListaOtvorenihDokumenata").GetValue(Nothing), ArrayList).Clear()
+    End Sub
+
+#Region "Pomoćno"
+
+    Private Shared Sub Ocisti()
+        For Each tabela As String In New String() {"Dokumentacija", "Deklaracija", "DeklaracijaNaimenovanje", "DeklaracijaObracun", "EUR", "EURBIS"}
+            DBPristup.IzvrsiKomandu("DELETE FROM " & tabela & " WHERE BrojDokumenta LIKE 'T83-%'")
+        Next
+        DBPristup.IzvrsiKomandu("DELETE FROM NalogSS WHERE BrojNaloga LIKE 'T83-%'")
+    End Sub
+
+    Private Shared Function Deljeno(ByVal ime As String) As FieldInfo
+        Return GetType(frmPregled).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField(ime, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static)
+    End Function
+
+    Private Shared Function Pozovi(ByVal frm As Object, ByVal ime As String, ByVal ParamArray argumenti() As Object) As Object
+        Try
+            Return frm.GetType().GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance, Nothing, argumenti.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(frm, argumenti)
+        Catch ex As TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+            Return Nothing
+        End Try
+    End Function
+
+    Private Shared Function Kontrola(ByVal frm As Form, ByVal ime As String) As Object
+        Return frm.GetType().GetProperty(ime, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm, Nothing)
+    End Function
+
+    Private Shared Function Polje(ByVal frm As frmPregled, ByVal ime As String) As Object
+        Return GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
+    End Function
+
+    Private Shared Sub PostaviPolje(ByVal frm As frmPregled, ByVal ime As String, ByVal vrednost As Object)
+        GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, vrednost)
+    End Sub
+
+    Private Shared Sub DodajDokument(ByVal broj As String, ByVal vrsta As Integer, ByVal opis As String, ByVal datum As Date)
+        DBPristup.IzvrsiKomandu("INSERT INTO Dokumentacija (BrojDokumenta, VrstaDokumentaID, TipDokumenta, Opis, Datum, OrgJedID, KorisnikID) VALUES (@Broj, @Vrsta, 1, @Opis, @Datum, @OJ, '0303990710083')",
+                                "@Broj", broj, "@Vrsta", vrsta, "@Opis", opis, "@Datum", datum, "@OJ", SifraOJ)
+    End Sub
+
+    ''' <summary>Glavni prozor (neprikazan) sa listom izabrane grupe levog panela (0 dokumenta, 4 nalozi SS).</summary>
+    Private Shared Function Pregled(ByVal pogled As Integer) As frmPregled
+        Dim frm As New frmPregled
+        Dim grid As DataGridView = Kontrola(frm, "dtgvDokumentacija")
+        grid.BindingContext = New BindingContext
+        PostaviPolje(frm, "_Pogled", pogled)
+        Pozovi(frm, "PodesiGrid")
+        Pozovi(frm, "UcitajPodatke")
+        Return frm
+    End Function
+
+    Private Shared Sub Izaberi(ByVal frm As frmPregled, ByVal kolona As String, ByVal vrednost As String)
+        Dim grid As DataGridView = Kontrola(frm, "dtgvDokumentacija")
+        grid.ClearSelection()
+        For Each red As DataGridViewRow In grid.Rows
+            If CStr(CType(red.DataBoundItem, DataRowView)(kolona)) = vrednost Then
+                red.Selected = True
+                grid.CurrentCell = red.Cells(0)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Odgovara na modalne dijaloge redom i beleži njihov tekst; dijalog bez odgovora se otkazuje.</summary>
+    Private Class Dijalozi
+        Implements IDisposable
+
+        Private WithEvents _tajmer As New Windows.Forms.Timer With {.Interval = 100}
+        Private ReadOnly _odgovori As New Queue(Of DialogResult)
+        Private ReadOnly _obradjeni As New HashSet(Of Form)
+        Public ReadOnly Poruke As New List(Of String)
+        Public ReadOnly Forme As New List(Of Form)
+
+        Public Sub New(ByVal ParamArray odgovori() As DialogResult)
+            For Each odgovor As DialogResult In odgovori
+                _odgovori.Enqueue(odgovor)
+            Next
+            _obradjeni.UnionWith(Application.OpenForms.Cast(Of Form)())
+            _tajmer.Start()
+        End Sub
+
+        Private Sub _tajmer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _tajmer.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If Not f.Modal OrElse _obradjeni.Contains(f) Then Continue For
+                _obradjeni.Add(f)
+                Forme.Add(f)
+                Dim tekst As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Poruke.Add(f.Text & ": " & If(tekst Is Nothing, "", CStr(tekst.GetValue(f))))
+                f.DialogResult = If(_odgovori.Count = 0, DialogResult.Cancel, _odgovori.Dequeue())
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _tajmer.Stop()
+            _tajmer.Dispose()
+        End Sub
+    End Class
+
+#End Region
+
+    ''' <summary>Potvrda, storno i "pregledan" snimaju status izabranog naloga SS i prikazuju ga u listi; meni liste naloga nudi samo stavke naloga.</summary>
+    <Fact>
+    Public Sub StatusNalogaSS_SnimaSeIPrikazujeUListi()
+        DBPristup.IzvrsiKomandu("INSERT INTO NalogSS (BrojNaloga, Opis) VALUES ('T83-NSS-1', 'Nalog'), ('T83-NSS-2', 'Drugi')")
+        Using frm As frmPregled = Pregled(4)
+            Izaberi(frm, "BrojNaloga", "T83-NSS-1")
+            Dim tabela As DataTable = CType(Polje(frm, "_NaloziSS"), DataTable)
+            Dim red As DataRow = tabela.Select("BrojNaloga = 'T83-NSS-1'")(0)
+            For Each par As KeyValuePair(Of String, Integer) In New Dictionary(Of String, Integer) From {{"cmnuPotvrdiNalogSS", 1}, {"cmnuStornirajNalogSS", 2}, {"cmnuOznaciPregledanNalogSS", 3}}
+                CType(Kontrola(frm, par.Key), ToolStripItem).PerformClick()
+                Assert.Equal(par.Value, CInt(DBPristup.VratiVrednost("SELECT StatusNaloga FROM NalogSS WHERE BrojNaloga = 'T83-NSS-1'")))
+                Assert.Equal(par.Value, CInt(red("StatusNaloga")))
+                Assert.NotNull(Pozovi(frm, "VratiSliku", "colNalogSSStatus", red))
+            Next
+            Assert.Equal(0, CInt(DBPristup.VratiVrednost("SELECT StatusNaloga FROM NalogSS WHERE BrojNaloga = 'T83-NSS-2'")))
+
+            Pozovi(frm, "cmnuGlavna_Opening", frm, New System.ComponentModel.CancelEventArgs)
+            Assert.True(CType(Kontrola(frm, "cmnuPotvrdiNalogSS"), ToolStripItem).Available)
+            Assert.False(CType(Kontrola(frm, "cmnuBrisiDokument"), ToolStripItem).Available)
+        End Using
+    End Sub
+
+    ''' <summary>Šifarnik otrova se učitava sa ostalim šifarnicima; prozor traži po tarifnom broju i nazivu.</summary>
+    <Fact>
+    Public Sub Otrovi_SifarnikIzBazeIPretraga()
+        Assert.True(Pokretanje.PokreniPosleAktivacije())
+        Using frm As New frmOtrovi
+            Dim tabela As DataTable = CType(Kontrola(frm, "dtgOtrovi"), DataGridView).DataSource
+            Assert.Equal(CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM Otrov")), tabela.DefaultView.Count)
+            CType(Kontrola(frm, "txtTrazi"), TextBox).Text = "2806 10"
+            Assert.Equal("280610000000", CStr(tabela.DefaultView(0)("TarifniBroj")))
+            Assert.Equal(1, tabela.DefaultView.Count)
+            CType(Kontrola(frm, "txtTrazi"), TextBox).Text = "živa"
+            Assert.Equal("280540100000", CStr(tabela.DefaultView(0)("TarifniBroj")))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' JCI sa devet redova obračuna; clsNAPUtil čita XSL iz ../Pomocni pored programa, a izlaz testova je
+    ''' drugi folder, pa se XSL kopira tamo. Vraća folder Pomocni kad ga je napravio, inače "".
+    ''' </summary>
+    Private Shared Function NapraviJCIZaNAP() As String
+        DodajDokument("T83-JCI-1", 1, "NAP", Date.Today)
+        DBPristup.IzvrsiKomandu("INSERT INTO Deklaracija (BrojDokumenta, Postupak) VALUES ('T83-JCI-1', 40)")
+        DBPristup.IzvrsiKomandu("INSERT INTO DeklaracijaNaimenovanje (BrojDokumenta, RedniBroj, RUB31P2) VALUES ('T83-JCI-1', 1, 'Roba')")
+        For i As Integer = 1 To 9
+            DBPristup.IzvrsiKomandu("INSERT INTO DeklaracijaObracun (BrojDokumenta, NaimRBr, RedniBroj, Vrsta, Osnovica, Iznos, NacinPlacanja) VALUES ('T83-JCI-1', 1, @RB, '', '', '', 'G')", "@RB", i)
+        Next
+        Dim pomocni As String = Path.GetFullPath(Path.Combine(GeneralFunctions.AppPutanja, "..", "Pomocni"))
+        Dim xsl As String = Path.Combine(pomocni, "DeclarationToNAPCusDec.xsl")
+        If File.Exists(xsl) Then Return ""
+        Directory.CreateDirectory(pomocni)
+        File.Copy(Path.Combine(pomocni, "..", "..", "..", "Pomocni", "DeclarationToNAPCusDec.xsl"), xsl)
+        Return pomocni
+    End Function
+
+    ''' <summary>NAP poruka (CusDec) svake izabrane JCI se snima u svoj fajl; JCI koje nema javlja grešku, a ostale se snimaju.</summary>
+    <Fact>
+    Public Sub SnimiNAPPorukeJCI_FajlZaSvakuJCI()
+        Dim pomocni As String = NapraviJCIZaNAP()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "T83-NAP")
+        Directory.CreateDirectory(folder)
+        Try
+            Using frm As New frmPregled, d As New Dijalozi(DialogResult.OK)
+                Pozovi(frm, "SnimiNAPPorukeJCI", New List(Of String) From {"T83-NEMA", "T83-JCI-1"}, folder)
+                Assert.Single(d.Poruke)
+                Assert.StartsWith("Greška: Greška kod dokumenta broj: T83-NEMA", d.Poruke(0))
+            End Using
+            Dim xml As New Xml.XmlDocument
+            xml.Load(Path.Combine(folder, "T83-JCI-1.xml"))
+            Assert.Equal("A-77", xml.SelectSingleNode("//CusDecMessage/Header/SenderDetails/IDAuthentication/SenderID").InnerText)
+            Assert.Contains("T83-JCI-1", xml.SelectSingleNode("//CusDecMessage/Body").OuterXml)
+            Assert.False(File.Exists(Path.Combine(folder, "T83-NEMA.xml")))
+        Finally
+            Directory.Delete(folder, True)
+            If pomocni <> "" Then Directory.Delete(pomocni, True)
+        End Try
+    End Sub
+
+    ''' <summary>Štampa NAP poruka izabranih JCI otvara pregled štampe sa tekstom poruke; bez izabrane JCI samo upozorava.</summary>
+    <Fact>
+    Public Sub StampajNAPJCI_PregledStampePoruke()
+        Dim pomocni As String = NapraviJCIZaNAP()
+        Try
+            Using frm As frmPregled = Pregled(0)
+                CType(Kontrola(frm, "dtgvDokumentacija"), DataGridView).ClearSelection()
+                Using d As New Dijalozi(DialogResult.OK)
+                    CType(Kontrola(frm, "cmnuStampajNAPJCI"), ToolStripItem).PerformClick()
+                    Assert.Equal(New String() {"Upozorenje: Niste izabrali nijedan JCI dokument!"}, d.Poruke.ToArray())
+                End Using
+                Izaberi(frm, "BrojDokumenta", "T83-JCI-1")
+                Using d As New Dijalozi(DialogResult.Cancel)
+                    CType(Kontrola(frm, "cmnuStampajNAPJCI"), ToolStripItem).PerformClick()
+                    Assert.Single(d.Forme)
+                    Dim pregled As frmStampaTabele = CType(d.Forme(0), frmStampaTabele)
+                    Dim strane As New List(Of String)
+                    AddHandler pregled.Document.PrintPage, Sub(s, e) strane.Add("")
+                    pregled.Document.PrintController = New Drawing.Printing.PreviewPrintController
+                    pregled.Document.Print()
+                    Assert.NotEmpty(strane)
+                End Using
+            End Using
+        Finally
+            If pomocni <> "" Then Directory.Delete(pomocni, True)
+        End Try
+    End Sub
+
+    ''' <summary>Kopiranje EUR.1 iz liste: isti sadržaj pod novim brojem, kopija se otvara i lista je prikazuje.</summary>
+    <Fact>
+    Public Sub KopirajDokument_EUR_NoviBrojOtvaraSeIUListi()
+        Assert.True(Pokretanje.PokreniPosleAktivacije())
+        Dim eur As New Logistic.Documents.clsEUR With {.Opis = "Original", .RUB2P1 = "Primalac EU", .OrgJedID = SifraOJ, .KorisnikID = "0303990710083", .Datum = Date.Now}
+        Call New clsEURUser().SnimiEUR(eur)
+        Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.Yes, DialogResult.No)
+            Izaberi(frm, "BrojDokumenta", eur.BrojDokumenta)
+            CType(Kontrola(frm, "cmnuKopirajDokument"), ToolStripItem).PerformClick()
+            Assert.Equal("Potvrdi: Da li ste sigurni da želite da kopirate dokument " & eur.BrojDokumenta & "?", d.Poruke(0))
+
+            Dim otvoreni As ArrayList = CType(Deljeno("ListaOtvorenihDokumenata").GetValue(Nothing), ArrayList)
+            Dim kopija As Object = otvoreni(otvoreni.Count - 1)
+            Assert.Equal("frmEUR", kopija.GetType().Name)
+            Dim broj As String = kopija.EUR.BrojDokumenta
+            Assert.NotEqual(eur.BrojDokumenta, broj)
+            Assert.Equal("Primalac EU", New clsEURUser().UcitajEUR(broj).RUB2P1)
+            Assert.Equal(1, CType(Polje(frm, "_Dokumentacija"), DataTable).Select("BrojDokumenta = '" & broj & "'").Length)
+            CType(kopija, Form).Close()
+            Assert.True(CType(kopija, Form).IsDisposed)
+        End Using
+    End Sub
+
+    ''' <summary>Kad se obrazac otvoren iz liste zatvori (i snimi), lista se učitava ponovo.</summary>
+    <Fact>
+    Public Sub PrikaziObrazac_ZatvaranjeOsvezavaListu()
+        DodajDokument("T83-DOK-1", 1, "Prvi", Date.Today)
+        Using frm As frmPregled = Pregled(0), obrazac As New Form
+            Dim tabela As DataTable = CType(Polje(frm, "_Dokumentacija"), DataTable)
+            DodajDokument("T83-DOK-2", 1, "Snimljen u obrascu", Date.Today)
+            Pozovi(frm, "PrikaziObrazac", obrazac)
+            obrazac.Close()
+            Assert.NotSame(tabela, Polje(frm, "_Dokumentacija"))
+            Assert.Equal(1, CType(Polje(frm, "_Dokumentacija"), DataTable).Select("BrojDokumenta = 'T83-DOK-2'").Length)
+        End Using
+    End Sub
+
+    ''' <summary>Brzi filter važi za izabranu vrstu u stablu; izbor drugog čvora ga briše.</summary>
+    <Fact>
+    Public Sub BrziFilter_IzborUStabluGaBrise()
+        DodajDokument("T83-DOK-1", 1, "Kafa", Date.Today)
+        DodajDokument("T83-DOK-2", 1, "Čaj", Date.Today)
+        Using frm As frmPregled = Pregled(0)
+            PostaviPolje(frm, "_Inicijalizovano", True)
+            Dim txtFilter As TextBox = Kontrola(frm, "txtFilter")
+            txtFilter.Text = "kafa"
+            Assert.Equal(1, CType(Polje(frm, "_Dokumentacija"), DataTable).DefaultView.Count)
+            Dim stablo As TreeView = Kontrola(frm, "trwGlavna")
+            stablo.SelectedNode = stablo.Nodes(0).Nodes(0)
+            Assert.Equal("", txtFilter.Text)
+            Assert.Equal(2, CType(Polje(frm, "_Dokumentacija"), DataTable).DefaultView.Count)
+        End Using
+    End Sub
+
+    ''' <summary>Pregled prometa: dokumenta OJ u periodu, svaki u svom redu, i broj po vrsti.</summary>
+    <Fact>
+    Public Sub PregledPrometa_DokumentaUPerioduIZbirPoVrsti()
+        DodajDokument("T83-DOK-1", 1, "Traktor", Date.Today)
+        DodajDokument("T83-DOK-2", 6, "Sertifikat", Date.Today)
+        DodajDokument("T83-DOK-3", 1, "Stari", Date.Today.AddYears(-1))
+        Using frm As New frmPregledPrometa
+            Dim redovi As List(Of String) = frm.RedoviIzvestaja()
+            Assert.Contains(redovi, Function(r) r.Contains("T83-DOK-1") AndAlso r.Contains("Traktor"))
+            Assert.Contains(redovi, Function(r) r.Contains("T83-DOK-2"))
+            Assert.DoesNotContain(redovi, Function(r) r.Contains("T83-DOK-3"))
+            Assert.Contains("EUR.1: 1", redovi)
+            Assert.Equal("Ukupno dokumenata: 2", redovi(redovi.Count - 1))
+        End Using
+    End Sub
+
+End Class
