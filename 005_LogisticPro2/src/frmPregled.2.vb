@@ -120,6 +120,8 @@ Partial Public Class frmPregled
                                 ImportujFBL(NazivFajla)
                             Case 10
                                 ImportujCT2(NazivFajla)
+                            Case 11
+                                ImportujEURCN(NazivFajla)
                         End Select
 
                     End If

@@ -1346,7 +1346,7 @@ Partial Public Class frmPregled
         End If
         Dim broj As String = CStr(red("BrojDokumenta"))
         Dim vrsta As Integer = CInt(red("VrstaDokumentaID"))
-        If Array.IndexOf(New Integer() {1, 2, 5, 6, 7, 8, 9, 10}, vrsta) < 0 Then
+        If Array.IndexOf(New Integer() {1, 2, 5, 6, 7, 8, 9, 10, 11}, vrsta) < 0 Then
             MessageBox.Show("Izvoz ove vrste dokumenta nije podržan!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -1383,6 +1383,7 @@ Partial Public Class frmPregled
                         Case 6 : dok = New clsEURUser().UcitajEUR(broj)
                         Case 7 : dok = New clsCIMUser().UcitajCIM(broj)
                         Case 8 : dok = New clsAWBUser().UcitajAWB(broj)
+                        Case 11 : dok = New clsEURCNUser().UcitajEURCN(broj)
                         Case Else : dok = New clsFBLUser().UcitajFBL(broj)
                     End Select
                     tip = dok.GetType()
@@ -1566,6 +1567,36 @@ Partial Public Class frmPregled
 #End Region
 
 #Region "Uvoz CMR"
+
+    ''' <summary>Uvoz EUR-CN-a, kao ImportujCT2: novi broj, vlasnik je prijavljeni korisnik, prelomi redova CR LF.</summary>
+    Private Sub ImportujEURCN(ByVal NazivFajla As String)
+        Dim EURCN As clsEURCN
+        Using citac As New IO.StreamReader(NazivFajla)
+            EURCN = CType(New Xml.Serialization.XmlSerializer(GetType(clsEURCN)).Deserialize(citac), clsEURCN)
+        End Using
+        EURCN.BrojDokumenta = ""
+        EURCN.KorisnikID = _Shared.UlogovaniKorisnik.KorisnikID
+        EURCN.OrgJedID = _Shared.UlogovaniKorisnik.OrgJedID
+        Dim listovi As New List(Of Object) From {EURCN}
+        listovi.AddRange(EURCN.EURCNBIS)
+        For Each BIS As clsEURCNBIS In EURCN.EURCNBIS
+            BIS.BrojDokumenta = ""
+        Next
+        ' Višeredne rubrike 6-11 vraćaju prelom CR LF koji XML svodi na LF.
+        For Each lst As Object In listovi
+            For Each rub As String In New String() {"RUB6P1", "RUB7P1", "RUB8P1", "RUB9P1", "RUB10P1", "RUB11P1"}
+                CallByName(lst, rub, CallType.Let, CStr(CallByName(lst, rub, CallType.Get)).Replace(vbLf, vbCrLf))
+            Next
+        Next
+        Call New clsEURCNUser().SnimiEURCN(EURCN)
+        Dim pOpen As New frmEURCN
+        pOpen.EURCN = EURCN
+        _Shared.ListaOtvorenihDokumenata.Add(pOpen)
+        pOpen.Height = Screen.PrimaryScreen.Bounds.Height - 30
+        pOpen.StartPosition = FormStartPosition.CenterScreen
+        pOpen.Top = 1
+        pOpen.Show()
+    End Sub
 
     ''' <summary>
     ''' Uvoz CMR-a iz XmlModul_CMR: svaki element čije ime je polje clsCMR upisuje se u to polje;

@@ -45,6 +45,30 @@ Public Class DokumentaUITests
         Assert.Equal("list 1", New clsEURCNUser().UcitajEURCN(eurcn.BrojDokumenta).EURCNBIS(0).RUB6P1)
     End Sub
 
+    ''' <summary>EUR-CN iz liste: izvoz u XML (kao frmPregled.EksportujDokument) i uvoz kroz frmPregled.ImportujEURCN.</summary>
+    <Fact>
+    Public Sub EURCN_UvozIzXML_NoviBrojIListovi()
+        Dim eurcn As New clsEURCN With {.Opis = "EURCN uvoz", .OrgJedID = "001", .Postupak = 204, .Datum = Date.Now, .RUB8P1 = "red 1" & vbCrLf & "red 2"}
+        eurcn.EURCNBIS.Add(New clsEURCNBIS With {.RedniBroj = 1, .RUB6P1 = "list"})
+        Call New clsEURCNUser().SnimiEURCN(eurcn)
+        Dim fajl As String = IO.Path.GetTempFileName()
+        Using pisac As New IO.StreamWriter(fajl)
+            Call New Xml.Serialization.XmlSerializer(GetType(clsEURCN)).Serialize(pisac, New clsEURCNUser().UcitajEURCN(eurcn.BrojDokumenta))
+        End Using
+        Dim otvoreni As ArrayList = CType(Deljeno().GetField("ListaOtvorenihDokumenata").GetValue(Nothing), ArrayList)
+        Using pregled As New LogisticPro2.frmPregled
+            pregled.GetType().GetMethod("ImportujEURCN", Sve).Invoke(pregled, New Object() {fajl})
+        End Using
+        Dim frm As LogisticPro2.frmEURCN = CType(otvoreni(otvoreni.Count - 1), LogisticPro2.frmEURCN)
+        Dim uvezen As clsEURCN = New clsEURCNUser().UcitajEURCN(frm.EURCN.BrojDokumenta)
+        frm.Close()
+        otvoreni.Remove(frm)
+        Assert.NotEqual(eurcn.BrojDokumenta, uvezen.BrojDokumenta)
+        Assert.Equal(11, uvezen.VrstaDokumentaID)
+        Assert.Equal("red 1" & vbCrLf & "red 2", uvezen.RUB8P1)
+        Assert.Equal("list", uvezen.EURCNBIS(0).RUB6P1)
+    End Sub
+
     ''' <summary>Novi dokument iz pregleda: vrste posla CMR i FBL, svaka sa postupkom i vrstom dokumenta.</summary>
     <Fact>
     Public Sub NoviDokument_NudiCMRIFBL()
