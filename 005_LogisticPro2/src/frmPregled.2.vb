@@ -306,9 +306,10 @@ Partial Public Class frmPregled
 
             SD = CType(SerDez.Deserialize(objStreamReader), clsSazetaDeklaracija)
 
-            ' The exported number is not kept. Ownership moves to the signed-in user before
-            ' saving.
+            ' The exported number and the vehicle list (not in the XML) are not kept. Ownership moves to
+            ' the signed-in user before saving.
             SD.BrojDokumenta = "" ' set brojdokumenta "" 
+            SD.SpecifikacijaVozila = False
             SD.KorisnikID = _Shared.UlogovaniKorisnik.KorisnikID
             SD.OrgJedID = _Shared.UlogovaniKorisnik.OrgJedID
 

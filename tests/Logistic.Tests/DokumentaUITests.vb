@@ -69,6 +69,25 @@ Public Class DokumentaUITests
         Assert.Equal("list", uvezen.EURCNBIS(0).RUB6P1)
     End Sub
 
+    ''' <summary>Uvoz sažete deklaracije kroz frmPregled.ImportujSazetu: spisak vozila nije u XML-u, pa ni oznaka.</summary>
+    <Fact>
+    Public Sub Sazeta_UvozIzXML_BezSpiskaVozila()
+        Dim sd As New clsSazetaDeklaracija(True) With {.Opis = "SD uvoz", .OrgJedID = "001", .SpecifikacijaVozila = True}
+        Dim fajl As String = IO.Path.GetTempFileName()
+        Using pisac As New IO.StreamWriter(fajl)
+            Call New Xml.Serialization.XmlSerializer(GetType(clsSazetaDeklaracija), New Type() {GetType(clsSazetaNaimenovanje)}).Serialize(pisac, sd)
+        End Using
+        Dim otvoreni As ArrayList = CType(Deljeno().GetField("ListaOtvorenihDokumenata").GetValue(Nothing), ArrayList)
+        Using pregled As New LogisticPro2.frmPregled
+            pregled.GetType().GetMethod("ImportujSazetu", Sve).Invoke(pregled, New Object() {fajl})
+        End Using
+        Dim frm As LogisticPro2.frmSazetaDeklaracija = CType(otvoreni(otvoreni.Count - 1), LogisticPro2.frmSazetaDeklaracija)
+        Dim broj As String = frm.SazetaDeklaracija.BrojDokumenta
+        frm.Close()
+        otvoreni.Remove(frm)
+        Assert.False(New clsSazetaUser().UcitajSazetuDeklaraciju(broj).SpecifikacijaVozila)
+    End Sub
+
     ''' <summary>Novi dokument iz pregleda: vrste posla CMR i FBL, svaka sa postupkom i vrstom dokumenta.</summary>
     <Fact>
     Public Sub NoviDokument_NudiCMRIFBL()
