@@ -75,9 +75,12 @@ Public Class NaloziTests
         DBPristup.IzvrsiKomandu("DELETE FROM NalogCarinjenjeStavka WHERE NalogID = @ID", "@ID", NalogID)
     End Sub
 
-    ''' <summary>Zatvara nemodalne forme koje je test otvorio (JCI, specifikacija).</summary>
+    ''' <summary>Zatvara nemodalne forme koje je test otvorio (JCI, specifikacija), bez snimanja izmena.</summary>
     Private Shared Sub ZatvoriOtvorene(Of T As Form)()
         For Each f As T In Application.OpenForms.OfType(Of T)().ToList()
+            Using d As New Dijalozi(Dijalozi.Ne)
+                f.Close()
+            End Using
             f.Dispose()
         Next
     End Sub
@@ -280,7 +283,6 @@ Public Class NaloziTests
                 End Using
                 brojJCI = frm.Nalog.NalogSS(0).BrojJCI
             End Using
-            ZatvoriOtvorene(Of frmJCI)()
 
             Assert.Equal(brojJCI, New clsNalogSSUser().UcitajNalogSS(broj).NalogSS(0).BrojJCI)
             Dim jci As clsDeklaracija = New clsJCIUser().OtvoriDeklraciju(brojJCI)
@@ -288,6 +290,7 @@ Public Class NaloziTests
             Assert.Equal("Mueller Handels GmbH", jci.RUB2P2)
             Assert.Equal(300D, jci.Naimenovanja(0).RUB35P1)
         Finally
+            ZatvoriOtvorene(Of frmJCI)()
             Obrisi(broj)
             If brojJCI <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojJCI, 1)
         End Try
@@ -306,13 +309,13 @@ Public Class NaloziTests
                 Pozovi(frm, "cmdSpecifikacija_Click", frm, EventArgs.Empty)
                 spec = frm.Nalog.NalogSS(0).BrojSpecifikacije
             End Using
-            ZatvoriOtvorene(Of frmNalogCarinjenje)()
 
             Assert.Equal(spec, New clsNalogSSUser().UcitajNalogSS(broj).NalogSS(0).BrojSpecifikacije)
             Dim ds As DSNalogCarinjenje = New clsNalogUser().UcitajNalog(spec, False)
             Assert.Equal("Beo Import d.o.o.", ds.NalogCarinjenje(0).NazivFirme)
             Assert.Equal(broj, New clsNalogUser().DajBrojNalogaSS(spec))
         Finally
+            ZatvoriOtvorene(Of frmNalogCarinjenje)()
             Obrisi(broj)
             If spec <> "" Then ObrisiSpecifikaciju(spec)
         End Try
@@ -432,7 +435,6 @@ Public Class NaloziTests
                 End Using
                 brojJCI = ds.NalogCarinjenje(0).BrojJCI
             End Using
-            ZatvoriOtvorene(Of frmJCI)()
 
             Assert.NotEqual("", brojJCI)
             Assert.Equal(brojJCI, New clsNalogUser().UcitajNalog(id, False).NalogCarinjenje(0).BrojJCI)
@@ -444,6 +446,7 @@ Public Class NaloziTests
             ' Petlja po fakturama naimenovanja ne sme da prepiše ključ šifrovanja programa (_Shared.Kljuc).
             Assert.Equal(kljuc, CStr(GetType(frmNalogSS).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField("Kljuc").GetValue(Nothing)))
         Finally
+            ZatvoriOtvorene(Of frmJCI)()
             ObrisiSpecifikaciju(id)
             If brojJCI <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojJCI, 1)
         End Try
@@ -575,7 +578,7 @@ Public Class NaloziTests
 
 #Region "Dijalozi"
     ''' <summary>
-    ''' Odgovara na modalne dijaloge redom kojim se pojavljuju i beleži poruke ("naslov: tekst");
+    ''' Odgovara na modalne dijaloge svoje niti redom kojim se pojavljuju i beleži poruke ("naslov: tekst");
     ''' dijalog za koji nema odgovora se otkazuje i beleži kao neočekivan.
     ''' </summary>
     Private Class Dijalozi
@@ -588,6 +591,7 @@ Public Class NaloziTests
 
         Public Shared ReadOnly Potvrdi As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.OK
         Public Shared ReadOnly Da As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.Yes
+        Public Shared ReadOnly Ne As Action(Of Form) = Sub(f) f.DialogResult = DialogResult.No
 
         ''' <summary>frmNoviDokument: korisnik bira vrstu posla i postupak pa potvrđuje.</summary>
         Public Shared Function NoviDokument(ByVal Posao As Integer, ByVal Postupak As Integer) As Action(Of Form)
@@ -604,12 +608,15 @@ Public Class NaloziTests
                 _odgovori.Enqueue(odgovor)
             Next
             _obradjeni.UnionWith(Application.OpenForms.Cast(Of Form)())
+            ' Zaostali WM_QUIT u redu niti (pod Mono-om ga ostavljaju Application.Exit i kraj ranijeg modalnog
+            ' dijaloga) bi sledeći ShowDialog odmah završio sa Cancel; DoEvents ga skida.
+            Application.DoEvents()
             _tajmer.Start()
         End Sub
 
         Private Sub _tajmer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _tajmer.Tick
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If Not f.Modal OrElse _obradjeni.Contains(f) Then Continue For
+                If Not f.Modal OrElse f.InvokeRequired OrElse _obradjeni.Contains(f) Then Continue For
                 _obradjeni.Add(f)
                 Dim tekst As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 If tekst IsNot Nothing Then Poruke.Add(f.Text & ": " & CStr(tekst.GetValue(f)))

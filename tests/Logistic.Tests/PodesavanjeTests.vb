@@ -9,7 +9,7 @@ Imports Logistic.General
 Imports Logistic.User
 
 ''' <summary>
-''' Ovi testovi menjaju tekući folder procesa i bazu logistic_test (restore, attach), pa ne smeju
+''' Ovi testovi menjaju tekući folder procesa i test bazu (restore, attach), pa ne smeju
 ''' da rade uporedo sa drugim testovima.
 ''' </summary>
 <CollectionDefinition("Podesavanje", DisableParallelization:=True)>
@@ -40,7 +40,7 @@ Public Class PodesavanjeTests
     Public Sub New()
         Directory.CreateDirectory(_bin)
         Directory.CreateDirectory(Path.GetDirectoryName(_dbSetup))
-        UpisiDBSetup("127.0.0.1", "logistic_test")
+        UpisiDBSetup("127.0.0.1", TestBaza.Naziv)
         Directory.SetCurrentDirectory(_bin)
         TestBaza.Povezi()
     End Sub
@@ -64,25 +64,28 @@ Public Class PodesavanjeTests
                       forma.Show()
                       Assert.True(Kontrola(Of Label)(forma, "lblUpozorenjeBaza").Visible)
 
-                      Kontrola(Of TextBox)(forma, "txtBaza").Text = "logistic_test"
+                      Kontrola(Of TextBox)(forma, "txtBaza").Text = TestBaza.Naziv
                       UnesiLozinku(forma, "logistic", "logistic")
 
                       Dim d As New Dijalozi(Dijalozi.Da)
-                      Pritisni(forma, "cmdSnimiParametre")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdSnimiParametre")
+                      Finally
+                          d.Dispose()
+                      End Try
 
                       Assert.Equal({"Info: Promene uspešno snimljene!"}, d.Poruke.ToArray())
                       Assert.False(Kontrola(Of Label)(forma, "lblUpozorenjeBaza").Visible)
-                      Assert.EndsWith("logistic_test", Kontrola(Of TextBox)(forma, "txtDataFajl").Text)
+                      Assert.EndsWith(TestBaza.Naziv, Kontrola(Of TextBox)(forma, "txtDataFajl").Text)
                       Assert.False(Kontrola(Of Control)(forma, "cmdReset").Enabled)
                   End Using
               End Sub)
 
         Dim xml As New Xml.XmlDocument()
         xml.Load(_dbSetup)
-        Assert.Equal("logistic_test", xml.SelectSingleNode("BazaPodataka/Baza").InnerText)
+        Assert.Equal(TestBaza.Naziv, xml.SelectSingleNode("BazaPodataka/Baza").InnerText)
         Assert.Equal("logistic", xml.SelectSingleNode("BazaPodataka/Password").InnerText)
-        Assert.Equal("logistic_test", GeneralFunctions.NazivBaze)
+        Assert.Equal(TestBaza.Naziv, GeneralFunctions.NazivBaze)
     End Sub
 
     <Fact>
@@ -95,8 +98,11 @@ Public Class PodesavanjeTests
                       UnesiLozinku(forma, "logistic", "logistik")
 
                       Dim d As New Dijalozi(Dijalozi.Da)
-                      Pritisni(forma, "cmdSnimiParametre")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdSnimiParametre")
+                      Finally
+                          d.Dispose()
+                      End Try
 
                       Assert.Equal({"Upozorenje: Lozinka i potvrda lozinke moraju biti identične!"}, d.Poruke.ToArray())
                   End Using
@@ -129,7 +135,7 @@ Public Class PodesavanjeTests
         NaSTA(Sub()
                   Using forma As Form = NovaForma()
                       forma.Show()
-                      Assert.Equal(dataFolder & "logistic_test", Kontrola(Of TextBox)(forma, "txtDataFajl").Text)
+                      Assert.Equal(dataFolder & TestBaza.Naziv, Kontrola(Of TextBox)(forma, "txtDataFajl").Text)
                       Assert.EndsWith("ib_logfile0", Kontrola(Of TextBox)(forma, "txtLogFajl").Text)
                       Assert.False(Kontrola(Of Label)(forma, "lblUpozorenjeBaza").Visible)
                   End Using
@@ -138,15 +144,18 @@ Public Class PodesavanjeTests
 
     <Fact>
     Public Sub LokacijaFajlova_ServerKojiNeOdgovaraPrikazujeCrvenoUpozorenje()
-        UpisiDBSetup("nepostojeci.server.invalid", "logistic_test")
+        UpisiDBSetup("nepostojeci.server.invalid", TestBaza.Naziv)
         NaSTA(Sub()
                   Dim d As New Dijalozi()
-                  Using forma As Form = NovaForma()
-                      forma.Show()
-                      Assert.True(Kontrola(Of Label)(forma, "lblUpozorenjeBaza").Visible)
-                      Assert.Equal("", Kontrola(Of TextBox)(forma, "txtDataFajl").Text)
-                  End Using
-                  d.Dispose()
+                  Try
+                      Using forma As Form = NovaForma()
+                          forma.Show()
+                          Assert.True(Kontrola(Of Label)(forma, "lblUpozorenjeBaza").Visible)
+                          Assert.Equal("", Kontrola(Of TextBox)(forma, "txtDataFajl").Text)
+                      End Using
+                  Finally
+                      d.Dispose()
+                  End Try
                   Assert.Empty(d.Poruke)
               End Sub)
     End Sub
@@ -158,8 +167,11 @@ Public Class PodesavanjeTests
                   Using forma As Form = NovaForma()
                       forma.Show()
                       Dim d As New Dijalozi(Dijalozi.Fajl(bak), Dijalozi.Da)
-                      Pritisni(forma, "cmdBackup")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdBackup")
+                      Finally
+                          d.Dispose()
+                      End Try
                       Assert.Equal({"Backup: BACKUP baze podataka je uspešno obavljen!"}, d.Poruke.ToArray())
                   End Using
               End Sub)
@@ -172,7 +184,7 @@ Public Class PodesavanjeTests
     Public Sub Restore_VracaBazuIzRezervneKopije()
         Dim bak As String = Path.Combine(_koren, "rezerva.bak")
         Dim admin As New clsDBAdminUser()
-        admin.BackUpBazePodataka("logistic_test", bak)
+        admin.BackUpBazePodataka(TestBaza.Naziv, bak)
         Dim adresa As String = CStr(DBPristup.VratiVrednost("SELECT EPDAdresa FROM OsnovnaPodesavanja"))
         Try
             DBPristup.IzvrsiKomandu("UPDATE OsnovnaPodesavanja SET EPDAdresa = @Adresa", "@Adresa", "izmenjeno")
@@ -183,14 +195,17 @@ Public Class PodesavanjeTests
                           forma.Show()
                           UnesiLozinku(forma, "logistic", "logistic")
                           Dim d As New Dijalozi(Dijalozi.Da, Dijalozi.Fajl(bak), Dijalozi.Dugme("cmdOk"), Dijalozi.Da)
-                          Pritisni(forma, "cmdRestore")
-                          d.Dispose()
+                          Try
+                              Pritisni(forma, "cmdRestore")
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal("Restore: RESTORE baze podataka je uspešno obavljen!", d.Poruke.Last())
                       End Using
                   End Sub)
 
             Assert.Equal(adresa, CStr(DBPristup.VratiVrednost("SELECT EPDAdresa FROM OsnovnaPodesavanja")))
-            Assert.Equal(0, CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM information_schema.TABLES WHERE TABLE_SCHEMA = 'logistic_test' AND TABLE_NAME = 'ViskaTabela'")))
+            Assert.Equal(0, CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM information_schema.TABLES WHERE TABLE_SCHEMA = @Baza AND TABLE_NAME = 'ViskaTabela'", "@Baza", TestBaza.Naziv)))
         Finally
             DBPristup.IzvrsiKomandu("DROP TABLE IF EXISTS ViskaTabela")
             DBPristup.IzvrsiKomandu("UPDATE OsnovnaPodesavanja SET EPDAdresa = @Adresa", "@Adresa", adresa)
@@ -203,8 +218,11 @@ Public Class PodesavanjeTests
                   Using forma As Form = NovaForma()
                       forma.Show()
                       Dim d As New Dijalozi(Dijalozi.Da)
-                      Pritisni(forma, "cmdRestore")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdRestore")
+                      Finally
+                          d.Dispose()
+                      End Try
                       Assert.Single(d.Poruke)
                       Assert.StartsWith("Obaveštenje: Morate uneti lozinku za logovanje na SQL server", d.Poruke(0))
                   End Using
@@ -215,9 +233,9 @@ Public Class PodesavanjeTests
     Public Sub Attach_DodajeBazuNaServerIzFajla()
         Dim bak As String = Path.Combine(_koren, "baza.mdf")
         Dim admin As New clsDBAdminUser()
-        admin.BackUpBazePodataka("logistic_test", bak)
+        admin.BackUpBazePodataka(TestBaza.Naziv, bak)
         Try
-            DBPristup.IzvrsiKomandu("DROP DATABASE logistic_test")
+            DBPristup.IzvrsiKomandu("DROP DATABASE `" & TestBaza.Naziv & "`")
             MySqlConnector.MySqlConnection.ClearAllPools()
 
             NaSTA(Sub()
@@ -225,15 +243,18 @@ Public Class PodesavanjeTests
                           forma.Show()
                           UnesiLozinku(forma, "logistic", "logistic")
                           Dim d As New Dijalozi(Dijalozi.Fajl(bak), Dijalozi.Otkazi, Dijalozi.Da)
-                          Pritisni(forma, "cmdAttachDB")
-                          d.Dispose()
+                          Try
+                              Pritisni(forma, "cmdAttachDB")
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal({"Backup: Fajlovi baze podataka uspešno dodati na server!"}, d.Poruke.ToArray())
                       End Using
                   End Sub)
 
             Assert.Equal(1, CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM OsnovnaPodesavanja")))
         Finally
-            If Not BazaPostoji("logistic_test") Then admin.RestoreBazePodataka("logistic_test", bak, "", "")
+            If Not BazaPostoji(TestBaza.Naziv) Then admin.RestoreBazePodataka(TestBaza.Naziv, bak, "", "")
         End Try
     End Sub
 
@@ -246,9 +267,12 @@ Public Class PodesavanjeTests
                       forma.Show()
                       UnesiLozinku(forma, "logistic", "logistic")
                       Dim d As New Dijalozi(Dijalozi.Fajl(bak), Dijalozi.Otkazi, Dijalozi.Da)
-                      Pritisni(forma, "cmdAttachDB")
-                      d.Dispose()
-                      Assert.Equal({"Greška: Baza podataka logistic_test već postoji na serveru!"}, d.Poruke.ToArray())
+                      Try
+                          Pritisni(forma, "cmdAttachDB")
+                      Finally
+                          d.Dispose()
+                      End Try
+                      Assert.Equal({"Greška: Baza podataka " & TestBaza.Naziv & " već postoji na serveru!"}, d.Poruke.ToArray())
                   End Using
               End Sub)
         Assert.Equal(1, CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM OsnovnaPodesavanja")))
@@ -261,9 +285,12 @@ Public Class PodesavanjeTests
                   Using forma As Form = NovaForma()
                       forma.Show()
                       Dim d As New Dijalozi(Dijalozi.Da, Dijalozi.Da, Dijalozi.Da, Dijalozi.Da)
-                      Pritisni(forma, "cmdBrisiRegistraciju")
-                      Pritisni(forma, "cmdBrisiRegistraciju")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdBrisiRegistraciju")
+                          Pritisni(forma, "cmdBrisiRegistraciju")
+                      Finally
+                          d.Dispose()
+                      End Try
                       Assert.Equal({"Potvrdi: Resetujete aktivaciju programa?", "Poruka: Deaktivacija završena!", _
                                     "Potvrdi: Resetujete aktivaciju programa?", "Poruka: Program nije aktiviran!"}, d.Poruke.ToArray())
                   End Using
@@ -281,8 +308,11 @@ Public Class PodesavanjeTests
                                                 tekst = Kontrola(Of RichTextBox)(f, "rchVerzijaPrograma").Text
                                                 Pritisni(f, "cmdOk")
                                             End Sub)
-                      Pritisni(forma, "cmdVerzija")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdVerzija")
+                      Finally
+                          d.Dispose()
+                      End Try
                   End Using
               End Sub)
         Assert.Contains("Logistic.General.dll", tekst)
@@ -472,12 +502,17 @@ Public Class PodesavanjeTests
                               End Sub)
         nit.SetApartmentState(ApartmentState.STA)
         nit.Start()
-        Assert.True(nit.Join(TimeSpan.FromMinutes(2)), "Forma nije završila posao za 2 minuta.")
+        ' Nit koja čeka obrađuje svoje poruke: njeni prozori (npr. vlasnik clipboard-a pod X11) moraju da odgovaraju.
+        Dim kraj As Date = Date.Now.AddMinutes(2)
+        While Not nit.Join(20) AndAlso Date.Now < kraj
+            Application.DoEvents()
+        End While
+        Assert.True(nit.Join(0), "Forma nije završila posao za 2 minuta.")
         If greska IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(greska).Throw()
     End Sub
 
     ''' <summary>
-    ''' Odgovara na modalne dijaloge redom kojim se pojavljuju i beleži poruke ("naslov: tekst").
+    ''' Odgovara na modalne dijaloge svoje niti redom kojim se pojavljuju i beleži poruke ("naslov: tekst").
     ''' Dijalog za koji nema odgovora se otkazuje i beleži kao neočekivan.
     ''' </summary>
     Private Class Dijalozi
@@ -507,12 +542,13 @@ Public Class PodesavanjeTests
             For Each odgovor As Action(Of Form) In odgovori
                 _odgovori.Enqueue(odgovor)
             Next
+            Application.DoEvents()
             _tajmer.Start()
         End Sub
 
         Private Sub _tajmer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _tajmer.Tick
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If Not f.Modal OrElse _obradjeni.Contains(f) Then Continue For
+                If Not f.Modal OrElse f.InvokeRequired OrElse _obradjeni.Contains(f) Then Continue For
                 _obradjeni.Add(f)
 
                 Dim tekst As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)

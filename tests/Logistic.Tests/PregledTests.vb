@@ -181,6 +181,54 @@ Public Class PregledTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Otvaranje glavnog prozora: Load traži prijavu (frmPrijava, ovde je popunjava tajmer), pa
+    ''' lista pokazuje dokumenta organizacione jedinice korisnika. Drugi dijalog se beleži i zatvara.
+    ''' Bez adrese CD servisa: razmena (zajednički menadžer) se ne pokreće.
+    ''' </summary>
+    <Fact>
+    Public Sub Load_PrijavaKrozFormu_PrikazujeDokumenta()
+        Dim drugi As New List(Of String)
+        Dim tajmer As New Timer With {.Interval = 100}
+        AddHandler tajmer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If TypeOf f Is frmPrijava Then
+                                            ' Modalna je i pre nego što se prikaže; dugme radi tek na vidljivoj formi.
+                                            If Not f.Visible Then Continue For
+                                            Kontrola(f, "txtKorisnickoIme").Text = "test.admin"
+                                            Kontrola(f, "txtLozinka").Text = "Tajna1"
+                                            Kontrola(f, "cmdOk").PerformClick()
+                                        ElseIf f.Modal AndAlso f.DialogResult = DialogResult.None Then
+                                            drugi.Add(f.Text)
+                                            f.DialogResult = DialogResult.Cancel
+                                        End If
+                                    Next
+                                End Sub
+        Dim cdAdresa As String = Podesavanja().CDExchangeURL
+        Podesavanja().CDExchangeURL = ""
+        Try
+            tajmer.Start()
+            Using frm As New frmPregled
+                Try
+                    ' Zaostali WM_QUIT bi ShowDialog prijave odmah završio (vidi NaloziTests.Dijalozi).
+                    Application.DoEvents()
+                    frm.Show()
+                    Application.DoEvents()
+                    Assert.Empty(drugi)
+                    Assert.Equal(JMBG, CType(Deljeno("UlogovaniKorisnik"), clsKorisnik).KorisnikID)
+                    Assert.Equal(New String() {"T81-JCI-1", "T81-JCI-2", "T81-SD-1"}, Brojevi(frm))
+                    Assert.Equal("Stavki: 3  ", Kontrola(frm, "lblRBStavka").Text)
+                Finally
+                    frm.Close()
+                End Try
+            End Using
+        Finally
+            tajmer.Stop()
+            tajmer.Dispose()
+            Podesavanja().CDExchangeURL = cdAdresa
+        End Try
+    End Sub
+
 #End Region
 
 #Region "Lista dokumenata"

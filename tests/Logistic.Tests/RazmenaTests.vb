@@ -19,6 +19,8 @@ Public Class RazmenaTests
 
     Private Const PIB As String = "100200300"
     Private _servisi As New List(Of LogisticServisi.HttpServis)
+    Private Shared ReadOnly Deljena As String() = {"OsnovnaPodesavanja", "UlogovaniKorisnik", "UlogovanaOrgJed"}
+    Private ReadOnly _ranije As Object() = Deljena.Select(Function(n) SharedPolje(n).GetValue(Nothing)).ToArray()
 
     Public Sub New()
         TestBaza.Povezi()
@@ -42,6 +44,9 @@ Public Class RazmenaTests
             DBPristup.IzvrsiKomandu("DELETE FROM " & tabela & " WHERE BrojDokumenta LIKE 'RZ-%'")
         Next
         DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'RZ1'")
+        For i As Integer = 0 To Deljena.Length - 1
+            Postavi(Deljena(i), _ranije(i))
+        Next
     End Sub
 
 #Region "Pomoćne"
@@ -52,11 +57,6 @@ Public Class RazmenaTests
         End Get
     End Property
 
-    ''' <summary>Skladište sertifikata testova (jedno za ceo proces, pravi ga SigningTests pri prvoj upotrebi).</summary>
-    Private Shared Sub OdvojenoSkladiste()
-        Runtime.CompilerServices.RuntimeHelpers.RunClassConstructor(GetType(SigningTests).TypeHandle)
-    End Sub
-
     Private Shared Function SharedModul() As Type
         Return GetType(LogisticPro2.clsERP).Assembly.GetType("LogisticPro2.SharedModule._Shared")
     End Function
@@ -65,6 +65,19 @@ Public Class RazmenaTests
     Private Shared Function SharedPolje(ByVal naziv As String) As FieldInfo
         Return GetType(LogisticPro2.clsERP).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField(naziv, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static)
     End Function
+
+    Private NotInheritable Class KontekstProzora
+        Inherits SynchronizationContext
+        Private ReadOnly _prozor As Control
+
+        Public Sub New(ByVal prozor As Control)
+            _prozor = prozor
+        End Sub
+
+        Public Overrides Sub Post(ByVal d As SendOrPostCallback, ByVal state As Object)
+            _prozor.BeginInvoke(d, New Object() {state})
+        End Sub
+    End Class
 
     Private Shared Sub Postavi(ByVal naziv As String, ByVal vrednost As Object)
         SharedPolje(naziv).SetValue(Nothing, vrednost)
@@ -233,15 +246,19 @@ Public Class RazmenaTests
                                                 If f IsNot forma Then f.Close()
                                             Next
                                         End Sub
-                straza.Start()
-                Metod(forma, "PosaljiPodatkeStandard")
                 Dim posalji As Control = forma.Controls.Find("cmdPosalji", True)(0)
-                Dim kraj As Date = Date.Now.AddSeconds(40)
-                While Not posalji.Enabled AndAlso Date.Now < kraj
-                    Application.DoEvents()
-                    Thread.Sleep(20)
-                End While
-                straza.Stop()
+                Try
+                    straza.Start()
+                    Metod(forma, "PosaljiPodatkeStandard")
+                    Dim kraj As Date = Date.Now.AddSeconds(40)
+                    While Not posalji.Enabled AndAlso Date.Now < kraj
+                        Application.DoEvents()
+                        Thread.Sleep(20)
+                    End While
+                Finally
+                    straza.Stop()
+                    straza.Dispose()
+                End Try
 
                 Assert.True(posalji.Enabled)
                 Assert.Contains("<Code>12003</Code>", lista(0).XMLOdgovor)
@@ -328,7 +345,6 @@ Public Class RazmenaTests
     ''' <summary>Slanje elektronski potpisane isprave (kartica sertifikata): potpis sertifikatom korisnika, odgovor na redu.</summary>
     <Fact>
     Public Sub EPD_SlanjePotpisaneDeklaracije()
-        OdvojenoSkladiste()
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
             Logistic.Biznis.XAdESSigner.Current.Certificate = s.IzSkladista()
@@ -413,7 +429,6 @@ Public Class RazmenaTests
 
     <Fact>
     Public Sub NAP_RazmenaSaCarinom()
-        OdvojenoSkladiste()
         Dim pomocni As String = PostaviPomocni()
         Try
             RazmenaSaCarinom()
@@ -423,6 +438,7 @@ Public Class RazmenaTests
     End Sub
 
     Private Sub RazmenaSaCarinom()
+        Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
             Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
@@ -446,8 +462,12 @@ Public Class RazmenaTests
             AddHandler klijent.PromenjenStatusDeklaracije, Sub(p, e) promene.Add(CStr(p))
             AddHandler klijent.PrenosZaustavljen, Sub(p, e) kraj.Set()
             klijent.PodesiNAPKlijenta("A-77", PIB)
-            klijent.RazmeniPodatkeSaCarinom()
-            Assert.True(kraj.WaitOne(60000))
+            Try
+                klijent.RazmeniPodatkeSaCarinom()
+                Assert.True(kraj.WaitOne(60000))
+            Finally
+                SynchronizationContext.SetSynchronizationContext(stariKontekst)
+            End Try
 
             Assert.Empty(greske)
             Assert.Contains("Dokument RZ-NAP-1: poslat (PROS).", poruke)
@@ -466,21 +486,25 @@ Public Class RazmenaTests
     ''' <summary>Zaustavljena zamena NAP servisa: razmena javlja grešku programa i završava prenos.</summary>
     <Fact>
     Public Sub NAP_ZaustavljenServisDajeGresku()
-        OdvojenoSkladiste()
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
             Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
             Podesavanja.NAPServiceURL = MrtvaAdresa().TrimEnd("/"c)
+            Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
             SynchronizationContext.SetSynchronizationContext(Nothing)
             Dim klijent As New LogisticPro2.CarinaNAPKlijent
             Dim greske As New List(Of LogisticPro2.PrenosGreskaEventArgs)
             Dim kraj As New ManualResetEvent(False)
             AddHandler klijent.GreskaUPrenosu, Sub(p, e) greske.Add(e)
             AddHandler klijent.PrenosZaustavljen, Sub(p, e) kraj.Set()
-            klijent.PodesiNAPKlijenta("A-77", PIB)
-            klijent.RazmeniPodatkeSaCarinom()
-            Assert.True(kraj.WaitOne(30000))
-            Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
+            Try
+                klijent.PodesiNAPKlijenta("A-77", PIB)
+                klijent.RazmeniPodatkeSaCarinom()
+                Assert.True(kraj.WaitOne(30000))
+            Finally
+                SynchronizationContext.SetSynchronizationContext(stariKontekst)
+                Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
+            End Try
             Assert.Contains(greske, Function(g) g.Info = "GREŠKA U RAZMENI SA CARINOM" AndAlso g.Opis <> "")
         End Using
     End Sub
@@ -488,7 +512,6 @@ Public Class RazmenaTests
     ''' <summary>Prihvatanje NAP EULA: tekst potpisan sertifikatom korisnika ide servisu kao poruka 401.</summary>
     <Fact>
     Public Sub NAP_SlanjeEULA()
-        OdvojenoSkladiste()
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
             Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
@@ -563,6 +586,7 @@ Public Class RazmenaTests
 #Region "ERP"
 
     Private Shared Function PokreniERP(ByVal dnevnik As List(Of String)) As Boolean
+        Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
         SynchronizationContext.SetSynchronizationContext(Nothing)
         Dim erp As New LogisticPro2.clsERP
         Dim kraj As New ManualResetEvent(False)
@@ -576,8 +600,12 @@ Public Class RazmenaTests
                                             greska = True
                                         End Sub
         AddHandler erp.ZavrsetakPrenosa, Sub(s, e) kraj.Set()
-        erp.StartujPrenos()
-        Assert.True(kraj.WaitOne(30000))
+        Try
+            erp.StartujPrenos()
+            Assert.True(kraj.WaitOne(30000))
+        Finally
+            SynchronizationContext.SetSynchronizationContext(stariKontekst)
+        End Try
         Return Not greska
     End Function
 
@@ -607,10 +635,16 @@ Public Class RazmenaTests
         NapraviJCI("RZ-ERP-3")
         Call New clsERPUser().ObeleziDokumentZaERP("RZ-ERP-3", 1, CInt(DBPristup.VratiVrednost("SELECT Izmena FROM Deklaracija WHERE BrojDokumenta = 'RZ-ERP-3'")))
 
-        ' Kao u programu: prozor nastaje na niti sa kontekstom Windows Forms-a, pa događaji prenosa stižu na nju.
-        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
         Using forma As New LogisticPro2.frmERP
-            forma.Show()
+            ' Kao u programu: događaji prenosa stižu na nit prozora. Mono-ov WindowsFormsSynchronizationContext ih šalje
+            ' na nit prve kontrole u procesu, koja u testovima nije uvek ova; ovaj kontekst ih šalje kroz prozor.
+            SynchronizationContext.SetSynchronizationContext(New KontekstProzora(forma))
+            Try
+                forma.Show()
+            Finally
+                SynchronizationContext.SetSynchronizationContext(stariKontekst)
+            End Try
             Dim naslov As Control = forma.Controls.Find("lblNaslov", True)(0)
             Dim kraj As Date = Date.Now.AddSeconds(30)
             While naslov.Text <> "PRENOS PODATAKA ZAVRŠEN." AndAlso Date.Now < kraj

@@ -61,8 +61,11 @@ Public Class SifarnikFormeTests
                       Kontrola(Of TextBox)(frm, "txtNaimenovanje").Text = "pržena ili"
 
                       Dim d As New Dijalozi(Dijalozi.Potvrdi)
-                      Pozovi(frm, "IzaberiTarifu")
-                      d.Dispose()
+                      Try
+                          Pozovi(frm, "IzaberiTarifu")
+                      Finally
+                          d.Dispose()
+                      End Try
 
                       Assert.Equal({"Upozorenje: Možete izabrati samo tarifnu oznaku!"}, d.Poruke.ToArray())
                       Assert.NotEqual(DialogResult.OK, forma.DialogResult)
@@ -102,10 +105,13 @@ Public Class SifarnikFormeTests
                           red("Naziv") = "Test Firma d.o.o."
                           tabela.Rows.Add(red)
                           Dim d As New Dijalozi(Dijalozi.Potvrdi, Dijalozi.Potvrdi)
-                          Pritisni(frm, "cmdSnimi")
-                          red("PIB") = "109999997"
-                          Pritisni(frm, "cmdSnimi")
-                          d.Dispose()
+                          Try
+                              Pritisni(frm, "cmdSnimi")
+                              red("PIB") = "109999997"
+                              Pritisni(frm, "cmdSnimi")
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal({"Upozorenje: Morate uneti PIB firme!", "Obaveštenje: Crna lista je snimljena."}, d.Poruke.ToArray())
                       End Using
                   End Sub)
@@ -159,10 +165,13 @@ Public Class SifarnikFormeTests
                       frm.ZaPrebacivanje = False
                       frm.Show()
                       Dim d As New Dijalozi(Dijalozi.Potvrdi)
-                      For Each znak As Char In "8/0="
-                          Pozovi(frm, "frmKalkulator_KeyPress", frm, New KeyPressEventArgs(znak))
-                      Next
-                      d.Dispose()
+                      Try
+                          For Each znak As Char In "8/0="
+                              Pozovi(frm, "frmKalkulator_KeyPress", frm, New KeyPressEventArgs(znak))
+                          Next
+                      Finally
+                          d.Dispose()
+                      End Try
 
                       Assert.Equal({"Upozorenje: Deljenje nulom nije moguće!"}, d.Poruke.ToArray())
                       Assert.Equal("8", Kontrola(Of TextBox)(frm, "txtDisplej").Text)
@@ -200,17 +209,23 @@ Public Class SifarnikFormeTests
                           Dim poruke As New List(Of String)
                           Dim d As New Dijalozi(Sub(novi)
                                                     Dim unutra As New Dijalozi(Dijalozi.Potvrdi)
-                                                    Kontrola(Of TextBox)(novi, "txtTarifnaOznaka").Text = "090121000000"
-                                                    Pritisni(novi, "cmdOK")
-                                                    Kontrola(Of TextBox)(novi, "txtNaimenovanje").Text = "Pržena kafa"
-                                                    Kontrola(Of TextBox)(novi, "txtTrgNaziv").Text = "Kafa TEST"
-                                                    Kontrola(Of TextBox)(novi, "txtGrupa").Text = "KAFA"
-                                                    Pritisni(novi, "cmdOK")
-                                                    unutra.Dispose()
+                                                    Try
+                                                        Kontrola(Of TextBox)(novi, "txtTarifnaOznaka").Text = "090121000000"
+                                                        Pritisni(novi, "cmdOK")
+                                                        Kontrola(Of TextBox)(novi, "txtNaimenovanje").Text = "Pržena kafa"
+                                                        Kontrola(Of TextBox)(novi, "txtTrgNaziv").Text = "Kafa TEST"
+                                                        Kontrola(Of TextBox)(novi, "txtGrupa").Text = "KAFA"
+                                                        Pritisni(novi, "cmdOK")
+                                                    Finally
+                                                        unutra.Dispose()
+                                                    End Try
                                                     poruke.AddRange(unutra.Poruke)
                                                 End Sub)
-                          Pozovi(frm, "UnesiNovi")
-                          d.Dispose()
+                          Try
+                              Pozovi(frm, "UnesiNovi")
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal({"Upozorenje: Morate uneti naimenovanje!"}, poruke.ToArray())
                           Assert.Equal(DialogResult.OK, d.Forme(0).DialogResult)
                       End Using
@@ -256,10 +271,13 @@ Public Class SifarnikFormeTests
                           Kontrola(Of TextBox)(forma, "txtZemlja").Text = "RS"
 
                           Dim d As New Dijalozi(Dijalozi.Potvrdi, Dijalozi.Potvrdi)
-                          Pozovi(forma, "SnimiKomintenta")
-                          Kontrola(Of TextBox)(forma, "txtNaziv").Text = "Test Adresar d.o.o."
-                          Pozovi(forma, "SnimiKomintenta")
-                          d.Dispose()
+                          Try
+                              Pozovi(forma, "SnimiKomintenta")
+                              Kontrola(Of TextBox)(forma, "txtNaziv").Text = "Test Adresar d.o.o."
+                              Pozovi(forma, "SnimiKomintenta")
+                          Finally
+                              d.Dispose()
+                          End Try
 
                           Assert.Equal({"Greška: Morate uneti naziv komintenta!", "Poruka: Snimanje uspešno!"}, d.Poruke.ToArray())
                           ' Posle snimanja se lista ponovo učitava u zajednički adresar.
@@ -269,8 +287,11 @@ Public Class SifarnikFormeTests
                           ' Brisanje izabranog komintenta, posle potvrde.
                           Kontrola(Of TextBox)(forma, "txtPIBFilter").Text = "109999990"
                           d = New Dijalozi(Dijalozi.Da, Dijalozi.Potvrdi)
-                          Pritisni(forma, "cmdBrisi")
-                          d.Dispose()
+                          Try
+                              Pritisni(forma, "cmdBrisi")
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal("Info: Komintent uspešno obrisan!", d.Poruke.Last())
                       End Using
                   End Sub)
@@ -331,8 +352,11 @@ Public Class SifarnikFormeTests
                                                 stranice = kontroler.GetPreviewPageInfo().Length
                                                 pregled.DialogResult = DialogResult.Cancel
                                             End Sub)
-                      Pritisni(forma, "cmdStampaj")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdStampaj")
+                      Finally
+                          d.Dispose()
+                      End Try
                       Assert.Empty(d.Poruke)
                       Assert.Equal(1, stranice)
                   End Using
@@ -355,8 +379,11 @@ Public Class SifarnikFormeTests
                       Using forma As Form = NovaForma("frmKursnaLista")
                           forma.Show()
                           Dim d As New Dijalozi(Dijalozi.Fajl(fajl), Dijalozi.Potvrdi)
-                          Pozovi(forma, "ImportKursneListe")
-                          d.Dispose()
+                          Try
+                              Pozovi(forma, "ImportKursneListe")
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal("Poruka: Kursna lista uspešno snimljena!", d.Poruke.Last())
                       End Using
                   End Sub)
@@ -392,8 +419,11 @@ Public Class SifarnikFormeTests
                           novi("JM") = "KG"
                           novi("ZemljaPorekla") = "HR"
                           Dim d As New Dijalozi(Dijalozi.Potvrdi)
-                          Pozovi(forma, "frmSifarnikRobe_KeyDown", forma, New KeyEventArgs(Keys.F9))
-                          d.Dispose()
+                          Try
+                              Pozovi(forma, "frmSifarnikRobe_KeyDown", forma, New KeyEventArgs(Keys.F9))
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal({"Poruka: Snimanje uspešno!"}, d.Poruke.ToArray())
                           Assert.Equal("Paradajz test", DBPristup.VratiVrednost("SELECT NazivRobe FROM SifarnikRobe WHERE RobaID = @ID", "@ID", novi("RobaID")))
 
@@ -401,8 +431,11 @@ Public Class SifarnikFormeTests
                           grid.ClearSelection()
                           grid.Rows(grid.RowCount - 1).Selected = True
                           d = New Dijalozi(Dijalozi.Da)
-                          Pozovi(forma, "frmSifarnikRobe_KeyDown", forma, New KeyEventArgs(Keys.F8))
-                          d.Dispose()
+                          Try
+                              Pozovi(forma, "frmSifarnikRobe_KeyDown", forma, New KeyEventArgs(Keys.F8))
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal(2, grid.RowCount)
                       End Using
                   End Sub)
@@ -424,8 +457,11 @@ Public Class SifarnikFormeTests
                       CType(grid.DataSource, DataTable).Rows(1)("JM") = "XX"
 
                       Dim d As New Dijalozi(Dijalozi.Potvrdi, Dijalozi.Potvrdi)
-                      Pritisni(forma, "cmdKontrola")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdKontrola")
+                      Finally
+                          d.Dispose()
+                      End Try
 
                       Assert.StartsWith("Upozorenje: Postoje greške u šifarniku roba!", d.Poruke(0))
                       Assert.Equal(Color.Tomato, grid.Rows(1).DefaultCellStyle.BackColor)
@@ -449,8 +485,11 @@ Public Class SifarnikFormeTests
                           ' Poreklo kafe promenjeno u formi (bez snimanja) na TW: stopa puta 1,7.
                           CType(Kontrola(Of DataGridView)(forma, "dtgvSifarnik").DataSource, DataTable).Rows(0)("ZemljaPorekla") = "TW"
                           Dim d As New Dijalozi(Dijalozi.Potvrdi)
-                          Pozovi(forma, "Export", fajl, ",", ";", 65001)
-                          d.Dispose()
+                          Try
+                              Pozovi(forma, "Export", fajl, ",", ";", 65001)
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal({"Info: Završeno eksportovanje podataka!"}, d.Poruke.ToArray())
                       End Using
                   End Sub)
@@ -505,8 +544,11 @@ Public Class SifarnikFormeTests
                                                 tb.CurrentCell = tb.Rows(tb.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("TB")) = "0901210000").Index).Cells(1)
                                                 Pozovi(izbor, "IzaberiTB")
                                             End Sub)
-                      Pritisni(forma, "cmdIzbor")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdIzbor")
+                      Finally
+                          d.Dispose()
+                      End Try
 
                       Assert.Equal(DialogResult.OK, forma.DialogResult)
                       Assert.Equal("090121000000", CStr(frm.TarifniBroj))
@@ -531,8 +573,11 @@ Public Class SifarnikFormeTests
                           ' Red kopiran iz tabele (Tab), redosled: vrsta, broj, godina, CI, RB, postupak, TB, nazivi, šifra.
                           Clipboard.SetText("OTI" & vbTab & "148-09-2026" & vbTab & "2026" & vbTab & "10101" & vbTab & "3" & vbTab & "40" & vbTab & "8471300000" & vbTab & "Test nalepi" & vbTab & "Pasted" & vbTab & "TST-9")
                           Dim d As New Dijalozi(Sub(n) Pritisni(n, "cmdOK"))
-                          Pozovi(forma, "cmnuNalepi_Click", forma, EventArgs.Empty)
-                          d.Dispose()
+                          Try
+                              Pozovi(forma, "cmnuNalepi_Click", forma, EventArgs.Empty)
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Empty(d.Poruke)
                           Assert.Equal(3, grid.RowCount)
                           Dim rid As Object = DBPristup.VratiVrednost("SELECT RID FROM SifarnikKC WHERE BrojResenja = '148-09-2026' AND TrgNaziv = 'Test nalepi' AND SifraRobe = 'TST-9'")
@@ -542,8 +587,11 @@ Public Class SifarnikFormeTests
                           grid.ClearSelection()
                           grid.Rows(2).Selected = True
                           d = New Dijalozi(Dijalozi.Da)
-                          Pozovi(forma, "frmSifarnikKC_KeyDown", forma, New KeyEventArgs(Keys.F8))
-                          d.Dispose()
+                          Try
+                              Pozovi(forma, "frmSifarnikKC_KeyDown", forma, New KeyEventArgs(Keys.F8))
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal(2, grid.RowCount)
                       End Using
                   End Sub)
@@ -569,8 +617,11 @@ Public Class SifarnikFormeTests
                           lista.Select("Valuta = 'USD'")(0)("Kurs") = 108.5D
 
                           Dim d As New Dijalozi(Dijalozi.Potvrdi)
-                          Pritisni(forma, "cmdSnimi")
-                          d.Dispose()
+                          Try
+                              Pritisni(forma, "cmdSnimi")
+                          Finally
+                              d.Dispose()
+                          End Try
                           Assert.Equal({"Poruka: Kursna lista uspešno snimljena!"}, d.Poruke.ToArray())
                       End Using
                   End Sub)
@@ -666,8 +717,11 @@ Public Class SifarnikFormeTests
                       forma.Show()
                       Kontrola(Of TextBox)(forma, "txtNaziv").Text = "Uredba 1/2"
                       Dim d As New Dijalozi(Dijalozi.Potvrdi)
-                      Pritisni(forma, "cmdOK")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdOK")
+                      Finally
+                          d.Dispose()
+                      End Try
                       Assert.StartsWith("Upozorenje: Naziv nije unet ili je neispravno unet!", d.Poruke.Single())
                       Assert.NotEqual(DialogResult.OK, forma.DialogResult)
 
@@ -684,8 +738,11 @@ Public Class SifarnikFormeTests
                   Using forma As Form = NovaForma("frmPrenosUSifarnik")
                       forma.Show()
                       Dim d As New Dijalozi(Dijalozi.Potvrdi)
-                      Pritisni(forma, "cmdOK")
-                      d.Dispose()
+                      Try
+                          Pritisni(forma, "cmdOK")
+                      Finally
+                          d.Dispose()
+                      End Try
                       Assert.Equal({"Upozorenje: Niste odabrali način prenosa stavki u šifarnik!"}, d.Poruke.ToArray())
 
                       Kontrola(Of RadioButton)(forma, "radioNeAzuriraj").Checked = True
@@ -748,12 +805,17 @@ Public Class SifarnikFormeTests
                               End Sub)
         nit.SetApartmentState(ApartmentState.STA)
         nit.Start()
-        Assert.True(nit.Join(TimeSpan.FromMinutes(2)), "Forma nije završila posao za 2 minuta.")
+        ' Nit koja čeka obrađuje svoje poruke: njeni prozori (npr. vlasnik clipboard-a pod X11) moraju da odgovaraju.
+        Dim kraj As Date = Date.Now.AddMinutes(2)
+        While Not nit.Join(20) AndAlso Date.Now < kraj
+            Application.DoEvents()
+        End While
+        Assert.True(nit.Join(0), "Forma nije završila posao za 2 minuta.")
         If greska IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(greska).Throw()
     End Sub
 
     ''' <summary>
-    ''' Odgovara na modalne dijaloge redom kojim se pojavljuju i beleži poruke ("naslov: tekst").
+    ''' Odgovara na modalne dijaloge svoje niti redom kojim se pojavljuju i beleži poruke ("naslov: tekst").
     ''' Dijalog za koji nema odgovora se otkazuje i beleži kao neočekivan; dijalozi koji su već otvoreni
     ''' kad se ovaj napravi (npr. forma čiji odgovor upravo radi) se ne diraju.
     ''' </summary>
@@ -782,12 +844,13 @@ Public Class SifarnikFormeTests
                 _odgovori.Enqueue(odgovor)
             Next
             _obradjeni.UnionWith(Application.OpenForms.Cast(Of Form)())
+            Application.DoEvents()
             _tajmer.Start()
         End Sub
 
         Private Sub _tajmer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _tajmer.Tick
             For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                If Not f.Modal OrElse _obradjeni.Contains(f) Then Continue For
+                If Not f.Modal OrElse f.InvokeRequired OrElse _obradjeni.Contains(f) Then Continue For
                 _obradjeni.Add(f)
                 Forme.Add(f)
 

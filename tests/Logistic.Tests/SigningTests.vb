@@ -20,10 +20,6 @@ Public Class SigningTests
 
     Private ReadOnly _sertifikati As New List(Of TestSertifikat)
 
-    Shared Sub New()
-        TestSertifikat.OdvojiSkladiste()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each s As TestSertifikat In _sertifikati
             s.Dispose()
@@ -179,11 +175,17 @@ Friend NotInheritable Class TestSertifikat
 
     ''' <summary>
     ''' Testovi dobijaju sopstvenu bazu (Mono čita korisničku bazu ispod XDG_CONFIG_HOME), da
-    ''' sertifikati korisnika mašine ne bi učestvovali.
+    ''' sertifikati korisnika mašine i drugih procesa testova ne bi učestvovali. Mono pamti putanju baze
+    ''' pri prvoj upotrebi, zato je postavlja TestOkvir pre svih testova (jednom za proces: pozivaju ga i
+    ''' pronalaženje i izvršavanje testova); baze završenih procesa se brišu.
     ''' </summary>
     Public Shared Sub OdvojiSkladiste()
-        Dim koren As String = Path.Combine(Path.GetTempPath(), "signing-tests")
-        If Directory.Exists(koren) Then Directory.Delete(koren, True)
+        Dim prefiks As String = Path.Combine(Path.GetTempPath(), "signing-tests-")
+        If (Environment.GetEnvironmentVariable("XDG_CONFIG_HOME") & "").StartsWith(prefiks) Then Return
+        For Each stara As String In Directory.GetDirectories(Path.GetTempPath(), "signing-tests-*")
+            If Not Directory.Exists("/proc/" & stara.Substring(prefiks.Length)) Then Directory.Delete(stara, True)
+        Next
+        Dim koren As String = prefiks & Process.GetCurrentProcess().Id
         Directory.CreateDirectory(koren)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", koren)
     End Sub

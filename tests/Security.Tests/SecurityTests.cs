@@ -10,8 +10,19 @@ using Fusion.RalsaTo.EPD.ClientSecurity;
 using Fusion.RalsaTo.EPD.EpdCommonSecurity;
 using Xunit;
 
+[assembly: TestFramework("Security.Tests.TestOkvir", "Security.Tests")]
+
 namespace Security.Tests
 {
+    // Before any test of the process: a certificate store of its own (TestSertifikat.OdvojiSkladiste).
+    public class TestOkvir : Xunit.Sdk.XunitTestFramework
+    {
+        public TestOkvir(Xunit.Abstractions.IMessageSink poruke) : base(poruke)
+        {
+            TestSertifikat.OdvojiSkladiste();
+        }
+    }
+
     // 001 signs with the certificate it finds in the current user's store (the CAPICOM stand-in
     // reads it as the smart card), so every test here works on that store: one class, so that
     // xunit runs them one after another, and each test removes what it put there.
@@ -20,11 +31,6 @@ namespace Security.Tests
         private const string Dokument = "<CusDecMessage><Body><RUB14P1>101234567</RUB14P1><Iznos>1500.00</Iznos></Body></CusDecMessage>";
 
         private readonly List<TestSertifikat> _sertifikati = new List<TestSertifikat>();
-
-        static SecurityTests()
-        {
-            TestSertifikat.OdvojiSkladiste();
-        }
 
         public void Dispose()
         {
@@ -169,13 +175,19 @@ namespace Security.Tests
 
         /// <summary>
         /// The tests get a store of their own (Mono reads the user's store under XDG_CONFIG_HOME),
-        /// so that certificates of the machine's user do not take part.
+        /// so that certificates of the machine's user and of other test processes do not take part.
+        /// Mono keeps the store's path from its first use, so TestOkvir sets it before any test (once a
+        /// process: discovery and execution both call it); stores of finished processes are removed.
         /// </summary>
         public static void OdvojiSkladiste()
         {
-            string koren = Path.Combine(Path.GetTempPath(), "security-tests");
-            if (Directory.Exists(koren))
-                Directory.Delete(koren, true);
+            string prefiks = Path.Combine(Path.GetTempPath(), "security-tests-");
+            if ((Environment.GetEnvironmentVariable("XDG_CONFIG_HOME") ?? "").StartsWith(prefiks))
+                return;
+            foreach (string stara in Directory.GetDirectories(Path.GetTempPath(), "security-tests-*"))
+                if (!Directory.Exists("/proc/" + stara.Substring(prefiks.Length)))
+                    Directory.Delete(stara, true);
+            string koren = prefiks + System.Diagnostics.Process.GetCurrentProcess().Id;
             Directory.CreateDirectory(koren);
             Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", koren);
         }
