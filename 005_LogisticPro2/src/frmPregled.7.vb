@@ -1378,14 +1378,7 @@ Partial Public Class frmPregled
                     tip = GetType(clsSazetaDeklaracija)
                     dodatni = New Type() {GetType(clsSazetaNaimenovanje)}
                 Case Else
-                    Select Case vrsta
-                        Case 5 : dok = New clsCMRUser().UcitajCMR(broj)
-                        Case 6 : dok = New clsEURUser().UcitajEUR(broj)
-                        Case 7 : dok = New clsCIMUser().UcitajCIM(broj)
-                        Case 8 : dok = New clsAWBUser().UcitajAWB(broj)
-                        Case 11 : dok = New clsEURCNUser().UcitajEURCN(broj)
-                        Case Else : dok = New clsFBLUser().UcitajFBL(broj)
-                    End Select
+                    dok = UcitajObrazacDokumenta(vrsta, broj)
                     tip = dok.GetType()
                     dodatni = New Type() {}
             End Select
@@ -1591,11 +1584,7 @@ Partial Public Class frmPregled
         Call New clsEURCNUser().SnimiEURCN(EURCN)
         Dim pOpen As New frmEURCN
         pOpen.EURCN = EURCN
-        _Shared.ListaOtvorenihDokumenata.Add(pOpen)
-        pOpen.Height = Screen.PrimaryScreen.Bounds.Height - 30
-        pOpen.StartPosition = FormStartPosition.CenterScreen
-        pOpen.Top = 1
-        pOpen.Show()
+        PrikaziObrazac(pOpen)
     End Sub
 
     ''' <summary>
