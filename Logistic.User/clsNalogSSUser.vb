@@ -14,7 +14,7 @@ Partial Public Class clsNalogSSUser
     ''' <summary>
     ''' Snima nalog. Nalog bez broja dobija novi broj (OJ-godina-redni broj) i upisuje se ceo.
     ''' Postojeći nalog: komercijala (OJKom) snima sve, carinski referent (OJCar) samo svoju
-    ''' primedbu, izvršilac (OJIzvrs) samo svoju.
+    ''' primedbu, izvršilac (OJIzvrs) samo svoju. Snimljen nalog čeka slanje u ERP (AzuriranERP = 0).
     ''' </summary>
     Public Sub SnimiNalogSS(ByVal Nalog As DSNalogSS, ByVal OrgJedID As String)
         Dim red As DSNalogSS.NalogSSRow = Nalog.NalogSS(0)
@@ -23,16 +23,17 @@ Partial Public Class clsNalogSSUser
                 If String.IsNullOrEmpty(red.BrojNaloga) Then
                     red.BrojNaloga = NoviBrojNaloga(kon, tr, OrgJedID)
                 ElseIf OrgJedID <> red.OJKom AndAlso OrgJedID = red.OJCar Then
-                    DBPristup.IzvrsiKomandu(kon, tr, "UPDATE NalogSS SET PrimedbaCR = @Primedba WHERE BrojNaloga = @Broj", "@Primedba", red.PrimedbaCR, "@Broj", red.BrojNaloga)
+                    DBPristup.IzvrsiKomandu(kon, tr, "UPDATE NalogSS SET PrimedbaCR = @Primedba, AzuriranERP = 0 WHERE BrojNaloga = @Broj", "@Primedba", red.PrimedbaCR, "@Broj", red.BrojNaloga)
                     tr.Commit()
                     Exit Sub
                 ElseIf OrgJedID <> red.OJKom AndAlso OrgJedID = red.OJIzvrs Then
-                    DBPristup.IzvrsiKomandu(kon, tr, "UPDATE NalogSS SET PrimedbaIzvrsilac = @Primedba WHERE BrojNaloga = @Broj", "@Primedba", red.PrimedbaIzvrsilac, "@Broj", red.BrojNaloga)
+                    DBPristup.IzvrsiKomandu(kon, tr, "UPDATE NalogSS SET PrimedbaIzvrsilac = @Primedba, AzuriranERP = 0 WHERE BrojNaloga = @Broj", "@Primedba", red.PrimedbaIzvrsilac, "@Broj", red.BrojNaloga)
                     tr.Commit()
                     Exit Sub
                 End If
 
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM NalogSS WHERE BrojNaloga = @Broj", "@Broj", red.BrojNaloga)
+                red.AzuriranERP = 0
                 UpisiRed(kon, tr, "NalogSS", red)
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM NalogSSIsprave WHERE BrojNaloga = @Broj", "@Broj", red.BrojNaloga)
                 Dim rb As Integer = 1
@@ -81,6 +82,35 @@ Partial Public Class clsNalogSSUser
         If poslednji IsNot Nothing AndAlso poslednji IsNot DBNull.Value Then rb = CInt(poslednji) + 1
         Return prefiks & rb.ToString("00000")
     End Function
+
+#End Region
+
+#Region "ERP"
+
+    ''' <summary>
+    ''' Nalozi jedinice koje prenos šalje u ERP, sa ulogom jedinice (Kom, Car, Izvrs): izmenjeni ovde (AzuriranERP = 0) i
+    ''' potvrđeni ili stornirani u komercijali čiji status ERP još nema (ERPStatus = StatusNaloga + 1 kad ga ima).
+    ''' </summary>
+    Public Function UcitajNalogeSSZaERP(ByVal OrgJedID As String) As DataTable
+        Return DBPristup.VratiTabelu("SELECT BrojNaloga, StatusNaloga, ERPStatus, AzuriranERP," & _
+            " CASE WHEN OJKom = @OJ THEN 'Kom' WHEN OJCar = @OJ THEN 'Car' ELSE 'Izvrs' END AS Uloga FROM NalogSS" & _
+            " WHERE (OJKom = @OJ OR OJCar = @OJ OR OJIzvrs = @OJ)" & _
+            " AND (AzuriranERP = 0 OR (OJKom = @OJ AND StatusNaloga IN (1, 2) AND ERPStatus <> StatusNaloga + 1)) ORDER BY BrojNaloga", "@OJ", OrgJedID)
+    End Function
+
+    Public Sub ObeleziPoslatERP(ByVal BrojNaloga As String, ByVal ERPStatus As Integer)
+        DBPristup.IzvrsiKomandu("UPDATE NalogSS SET ERPStatus = @Status, AzuriranERP = 1 WHERE BrojNaloga = @Broj", "@Status", ERPStatus, "@Broj", BrojNaloga)
+    End Sub
+
+    ''' <summary>Nalog primljen iz ERP-a zamenjuje lokalni, sa statusom koji ERP javlja.</summary>
+    Public Sub SnimiPrimljeniNalogSS(ByVal Nalog As DSNalogSS, ByVal Status As NalogSS.EnumStatusNaloga)
+        With Nalog.NalogSS(0)
+            .StatusNaloga = Status
+            .ERPStatus = CInt(Status) + 1
+            SnimiNalogSS(Nalog, .OJKom)
+            ObeleziPoslatERP(.BrojNaloga, .ERPStatus)
+        End With
+    End Sub
 
 #End Region
 

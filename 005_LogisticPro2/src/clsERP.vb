@@ -9,7 +9,8 @@ Imports Logistic.User
 ''' Prenos podataka sa ERP servisom (LogisticERP, adresa OsnovnaPodesavanja.ERPAdresa) za organizacionu
 ''' jedinicu prijavljenog korisnika: prijava (ključ, pa lozinka iz podešavanja šifrovana ključem), slanje
 ''' dokumenata označenih za ERP (sa njihovim primaocima) i prijem dokumenata koje ERP upućuje ovoj
-''' jedinici. Radi na pozadinskoj niti; događaji stižu na nit koja je napravila objekat (prozor frmERP),
+''' jedinici, pa razmena naloga spoljnoj službi (PosaljiNalogeSS, PrimiNalogeSS). Radi na pozadinskoj niti;
+''' događaji stižu na nit koja je napravila objekat (prozor frmERP),
 ''' redom kojim su nastali.
 ''' </summary>
 Public Class clsERP
@@ -85,6 +86,8 @@ Public Class clsERP
             Dim logID As Integer = CInt(Proveri(ws.PocetakPrenosa(poslovnica, token)))
             brojGresaka += PosaljiDokumente(ws, poslovnica, token)
             If Not _bgrWorker.CancellationPending Then ProveriPrijem(ws, poslovnica, token)
+            If Not _bgrWorker.CancellationPending Then brojGresaka += PosaljiNalogeSS(ws, poslovnica, token)
+            If Not _bgrWorker.CancellationPending Then brojGresaka += PrimiNalogeSS(ws, poslovnica, token)
             ws.KrajPrenosa(logID, Izvestaj, brojGresaka, poslovnica, token)
         Catch ex As Exception
             Javi(Dogadjaj.PosaoGreska, "GREŠKA: " & ex.Message & vbNewLine)
@@ -153,6 +156,83 @@ Public Class clsERP
             End Try
         Next
     End Sub
+
+    ''' <summary>
+    ''' Nalozi spoljnoj službi izmenjeni ovde idu u ERP po ulozi jedinice (komercijala ceo nalog, carina i izvršilac
+    ''' svoje izmene), a komercijala zatim javlja potvrdu ili storno naloga.
+    ''' </summary>
+    Private Function PosaljiNalogeSS(ByVal ws As LogisticERP.LogisticERP, ByVal poslovnica As String, ByVal token As String) As Integer
+        Dim user As New clsNalogSSUser
+        Dim nalozi As DataTable = user.UcitajNalogeSSZaERP(poslovnica)
+        Dim greske As Integer = 0
+        Javi(Dogadjaj.PosaoZapocet, "Slanje naloga spoljnoj službi (" & nalozi.Rows.Count & ")..." & vbNewLine)
+        Javi(Dogadjaj.ResetujBrojac, nalozi.Rows.Count.ToString())
+        For Each red As DataRow In nalozi.Rows
+            If _bgrWorker.CancellationPending Then Exit For
+            Dim broj As String = CStr(red("BrojNaloga"))
+            Dim statusERP As Integer = CInt(red("ERPStatus"))
+            Dim status As Integer = CInt(red("StatusNaloga"))
+            Dim tekst As String = "   Nalog " & broj
+            Try
+                If CInt(red("AzuriranERP")) = 0 Then
+                    Dim xml As String = user.UcitajNalogSS(broj).GetXml()
+                    Select Case CStr(red("Uloga"))
+                        Case "Kom" : Proveri(ws.PreuzmiNalogKomercijala(xml, poslovnica, token))
+                        Case "Car" : Proveri(ws.AzurirajNalogCarinski(xml, poslovnica, token))
+                        Case Else : Proveri(ws.AzurirajNalogIzvrsilac(xml, poslovnica, token))
+                    End Select
+                    statusERP = Math.Max(statusERP, 1)
+                    user.ObeleziPoslatERP(broj, statusERP)
+                    tekst &= " poslat."
+                End If
+                If CStr(red("Uloga")) = "Kom" AndAlso (status = 1 OrElse status = 2) AndAlso statusERP <> status + 1 Then
+                    If status = 1 Then Proveri(ws.PotvrdiNalogSS(broj, poslovnica, token)) Else Proveri(ws.StornirajNalogSS(broj, poslovnica, token))
+                    user.ObeleziPoslatERP(broj, status + 1)
+                    tekst &= IIf(status = 1, " Potvrda poslata.", " Storno poslat.")
+                End If
+                Javi(Dogadjaj.PosaoUspesnoObavljen, tekst & vbNewLine)
+            Catch ex As Exception
+                greske += 1
+                Javi(Dogadjaj.PosaoGreska, tekst & ": " & ex.Message & vbNewLine)
+                Javi(Dogadjaj.UvecajBrojac, "")
+            End Try
+        Next
+        Return greske
+    End Function
+
+    ''' <summary>
+    ''' Nalozi koje ERP nudi jedinici kao komercijali (novi i izmenjeni), carini i izvršiocu (još i potvrđeni i
+    ''' stornirani; redom liste daje status naloga): upis preko clsNalogSSUser, pa potvrda prijema.
+    ''' </summary>
+    Private Function PrimiNalogeSS(ByVal ws As LogisticERP.LogisticERP, ByVal poslovnica As String, ByVal token As String) As Integer
+        Dim liste As String() = {"DajListuNalogaSSZaOJ", "DajPotvrdjenNalogSSZaOJ", "DajStornoNalogSSZaOJ"}
+        Dim user As New clsNalogSSUser
+        Dim greske As Integer = 0
+        Javi(Dogadjaj.PosaoZapocet, "Provera naloga spoljnoj službi za prijem..." & vbNewLine)
+        For Each uloga As String In New String() {"Kom", "Car", "Izvrs"}
+            For status As Integer = 0 To If(uloga = "Kom", 0, 2)
+                If _bgrWorker.CancellationPending Then Return greske
+                Dim lista As New XmlDocument
+                lista.LoadXml(Proveri(CStr(CallByName(ws, liste(status) & uloga, CallType.Method, poslovnica, token))))
+                Javi(Dogadjaj.ResetujBrojac, lista.DocumentElement.ChildNodes.Count.ToString())
+                For Each stavka As XmlElement In lista.DocumentElement.ChildNodes
+                    Dim broj As String = stavka.GetAttribute("Broj")
+                    Try
+                        Dim nalog As New DSNalogSS
+                        nalog.ReadXml(New IO.StringReader(Proveri(CStr(CallByName(ws, "DajNalogSS" & uloga, CallType.Method, broj, poslovnica, token)))))
+                        user.SnimiPrimljeniNalogSS(nalog, CType(status, NalogSS.EnumStatusNaloga))
+                        Proveri(CStr(CallByName(ws, "PotvrdiPrijemNalogSS" & uloga, CallType.Method, broj, poslovnica, token)))
+                        Javi(Dogadjaj.PosaoUspesnoObavljen, "   Nalog " & broj & " primljen (" & uloga & ", status " & CType(status, NalogSS.EnumStatusNaloga).ToString() & ")." & vbNewLine)
+                    Catch ex As Exception
+                        greske += 1
+                        Javi(Dogadjaj.PosaoGreska, "   Nalog " & broj & ": " & ex.Message & vbNewLine)
+                        Javi(Dogadjaj.UvecajBrojac, "")
+                    End Try
+                Next
+            Next
+        Next
+        Return greske
+    End Function
 
     Private Function DokumentXML(ByVal red As DataRow) As String
         Dim dok As New XmlDocument

@@ -3,7 +3,8 @@
 ' token. Servis nema svojih matičnih podataka (OJ, korisnici, kursna i crna lista vraćaju praznu listu
 ' tražene verzije); dokumente i naloge koje program pošalje (PreuzmiPodatke, PreuzmiNaloge,
 ' PreuzmiNalogKomercijala, AzurirajNalog*) pamti i vraća ih u listama i Daj* operacijama dok se
-' prijem ne potvrdi; dokument nudi samo poslovnicama navedenim u njegovim Primaoci/OrgJedID.
+' prijem ne potvrdi; dokument nudi samo poslovnicama navedenim u njegovim Primaoci/OrgJedID, nalog SS
+' jedinici u ulozi iz njegovih kolona OJKom/OJCar/OJIzvrs.
 ' Greška je tekst koji počinje sa "GRESKA:".
 Imports System.Xml
 
@@ -101,21 +102,21 @@ Public Class ERPServis
                 Case "PreuzmiNalogKomercijala", "AzurirajNalogCarinski", "AzurirajNalogIzvrsilac"
                     Return Zapamti("NalogSS", p.Tekst("Nalog"), 0, operacija)
                 Case "DajListuNalogaSSZaOJKom"
-                    Return Lista("NalogSS", "", "Kom", -1)
+                    Return Lista("NalogSS", "", "Kom", -1, poslovnica)
                 Case "DajListuNalogaSSZaOJCar"
-                    Return Lista("NalogSS", "", "Car", -1)
+                    Return Lista("NalogSS", "", "Car", -1, poslovnica)
                 Case "DajListuNalogaSSZaOJIzvrs"
-                    Return Lista("NalogSS", "", "Izvrs", -1)
+                    Return Lista("NalogSS", "", "Izvrs", -1, poslovnica)
                 Case "DajListuNalogaSSBackup"
                     Return Lista("NalogSS", Nothing, "", p.Broj("MaxBroj"))
                 Case "DajPotvrdjenNalogSSZaOJCar"
-                    Return Lista("NalogSS", "Potvrdjen", "Car", -1)
+                    Return Lista("NalogSS", "Potvrdjen", "Car", -1, poslovnica)
                 Case "DajPotvrdjenNalogSSZaOJIzvrs"
-                    Return Lista("NalogSS", "Potvrdjen", "Izvrs", -1)
+                    Return Lista("NalogSS", "Potvrdjen", "Izvrs", -1, poslovnica)
                 Case "DajStornoNalogSSZaOJCar"
-                    Return Lista("NalogSS", "Storno", "Car", -1)
+                    Return Lista("NalogSS", "Storno", "Car", -1, poslovnica)
                 Case "DajStornoNalogSSZaOJIzvrs"
-                    Return Lista("NalogSS", "Storno", "Izvrs", -1)
+                    Return Lista("NalogSS", "Storno", "Izvrs", -1, poslovnica)
                 Case "DajNalogSSKom", "DajNalogSSCar", "DajNalogSSIzvrs", "DajNalogSSBackup"
                     Return VratiXml("NalogSS", p.Tekst("BrojNaloga"))
                 Case "PotvrdiPrijemNalogSSKom"
@@ -171,6 +172,11 @@ Public Class ERPServis
         ' Izmena naloga od jedne strane ga ponovo nudi ostalima.
         stavka.Primljeno.Clear()
         stavka.Primaoci = (From c As XmlNode In dok.SelectNodes("//Primaoci/OrgJedID") Select c.InnerText.Trim).ToList()
+        ' Nalog SS se nudi jedinici u ulozi čija je kolona OJKom/OJCar/OJIzvrs (npr. "Car001").
+        For Each uloga As String In New String() {"Kom", "Car", "Izvrs"}
+            Dim oj As XmlNode = dok.SelectSingleNode("//OJ" & uloga)
+            If oj IsNot Nothing Then stavka.Primaoci.Add(uloga & oj.InnerText.Trim)
+        Next
         Select Case izvor
             Case "PreuzmiNalogKomercijala" : stavka.Primljeno.Add("Kom")
             Case "AzurirajNalogCarinski" : stavka.Primljeno.Add("Car")
@@ -183,14 +189,15 @@ Public Class ERPServis
         Return _stavke.FirstOrDefault(Function(s) s.Vrsta = vrsta AndAlso s.Broj = broj)
     End Function
 
-    ''' <summary>Stavke date vrste i statusa koje strana još nije primila (status Nothing: svi); veceOd >= 0 bira brojeve veće od njega.</summary>
-    Private Function Lista(ByVal vrsta As String, ByVal status As String, ByVal strana As String, ByVal veceOd As Integer) As String
+    ''' <summary>Stavke date vrste i statusa koje strana još nije primila (status Nothing: svi); veceOd >= 0 bira brojeve veće od njega; oj: samo nalozi te jedinice u ulozi strana.</summary>
+    Private Function Lista(ByVal vrsta As String, ByVal status As String, ByVal strana As String, ByVal veceOd As Integer, Optional ByVal oj As String = Nothing) As String
         Dim dok As New XmlDocument
         dok.AppendChild(dok.CreateElement("Lista"))
         For Each s As Stavka In _stavke
             If s.Vrsta <> vrsta OrElse (status IsNot Nothing AndAlso s.Status <> status) Then Continue For
             If strana <> "" AndAlso s.Primljeno.Contains(strana) Then Continue For
             If vrsta = "Dokument" AndAlso Not s.Primaoci.Contains(strana) Then Continue For
+            If oj IsNot Nothing AndAlso Not s.Primaoci.Contains(strana & oj) Then Continue For
             Dim n As Integer
             If veceOd >= 0 AndAlso Not (Integer.TryParse(s.Broj, n) AndAlso n > veceOd) Then Continue For
             Dim el As XmlElement = CType(dok.DocumentElement.AppendChild(dok.CreateElement("Stavka")), XmlElement)
