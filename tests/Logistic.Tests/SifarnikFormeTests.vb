@@ -594,7 +594,7 @@ Public Class SifarnikFormeTests
                           End Try
                           Assert.Equal(2, grid.RowCount)
                       End Using
-                  End Sub)
+                  End Sub, True)
             Assert.Equal(0L, CLng(DBPristup.VratiVrednost("SELECT COUNT(*) FROM SifarnikKC WHERE BrojResenja = '148-09-2026'")))
         Finally
             DBPristup.IzvrsiKomandu("DELETE FROM SifarnikKC WHERE BrojResenja = '148-09-2026'")
@@ -794,7 +794,7 @@ Public Class SifarnikFormeTests
     End Sub
 
     ''' <summary>WinForms na svojoj STA niti; izuzetak iz nje se baca dalje.</summary>
-    Private Shared Sub NaSTA(ByVal akcija As Action)
+    Private Shared Sub NaSTA(ByVal akcija As Action, Optional ByVal ObradiPoruke As Boolean = False)
         Dim greska As Exception = Nothing
         Dim nit As New Thread(Sub()
                                   Try
@@ -805,10 +805,11 @@ Public Class SifarnikFormeTests
                               End Sub)
         nit.SetApartmentState(ApartmentState.STA)
         nit.Start()
-        ' Nit koja čeka obrađuje svoje poruke: njeni prozori (npr. vlasnik clipboard-a pod X11) moraju da odgovaraju.
+        ' Nit koja čeka obrađuje svoje poruke samo kad je vlasnik clipboard-a pod X11 (ObradiPoruke): inače bi
+        ' preuzimala X događaje forme na drugoj niti (Mono tada zastaje u XIfEvent kod pomeranja DataGrid-a).
         Dim kraj As Date = Date.Now.AddMinutes(2)
         While Not nit.Join(20) AndAlso Date.Now < kraj
-            Application.DoEvents()
+            If ObradiPoruke Then Application.DoEvents()
         End While
         Assert.True(nit.Join(0), "Forma nije završila posao za 2 minuta.")
         If greska IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(greska).Throw()
