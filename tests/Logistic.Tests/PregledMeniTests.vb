@@ -5,6 +5,8 @@ Imports Logistic.Data
 Imports Logistic.General
 Imports Logistic.User
 Imports LogisticPro2
+' Pozovi, Kontrola, Polje i PostaviPolje: pomoćne metode testova glavnog prozora (PregledTests).
+Imports Logistic.Tests.PregledTests
 
 ''' <summary>
 ''' Stavke menija i kontekstnog menija glavnog prozora (frmPregled): statusi naloga SS, otrovi,
@@ -47,27 +49,6 @@ Public Class PregledMeniTests
     Private Shared Function Deljeno(ByVal ime As String) As FieldInfo
         Return GetType(frmPregled).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField(ime, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Static)
     End Function
-
-    Private Shared Function Pozovi(ByVal frm As Object, ByVal ime As String, ByVal ParamArray argumenti() As Object) As Object
-        Try
-            Return frm.GetType().GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance, Nothing, argumenti.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(frm, argumenti)
-        Catch ex As TargetInvocationException
-            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
-            Return Nothing
-        End Try
-    End Function
-
-    Private Shared Function Kontrola(ByVal frm As Form, ByVal ime As String) As Object
-        Return frm.GetType().GetProperty(ime, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm, Nothing)
-    End Function
-
-    Private Shared Function Polje(ByVal frm As frmPregled, ByVal ime As String) As Object
-        Return GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
-    End Function
-
-    Private Shared Sub PostaviPolje(ByVal frm As frmPregled, ByVal ime As String, ByVal vrednost As Object)
-        GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, vrednost)
-    End Sub
 
     Private Shared Sub DodajDokument(ByVal broj As String, ByVal vrsta As Integer, ByVal opis As String, ByVal datum As Date)
         DBPristup.IzvrsiKomandu("INSERT INTO Dokumentacija (BrojDokumenta, VrstaDokumentaID, TipDokumenta, Opis, Datum, OrgJedID, KorisnikID) VALUES (@Broj, @Vrsta, 1, @Opis, @Datum, @OJ, '0303990710083')",

@@ -92,7 +92,7 @@ Public Class PregledTests
         Return CType(Deljeno("OsnovnaPodesavanja"), clsOsnovnaPodesavanja)
     End Function
 
-    Private Shared Function Pozovi(ByVal frm As frmPregled, ByVal ime As String, ByVal ParamArray argumenti() As Object) As Object
+    Friend Shared Function Pozovi(ByVal frm As frmPregled, ByVal ime As String, ByVal ParamArray argumenti() As Object) As Object
         Try
             Return GetType(frmPregled).GetMethod(ime, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, argumenti.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(frm, argumenti)
         Catch ex As TargetInvocationException
@@ -102,15 +102,15 @@ Public Class PregledTests
     End Function
 
     ''' <summary>Kontrola prozora (Friend WithEvents) kroz refleksiju.</summary>
-    Private Shared Function Kontrola(ByVal frm As Form, ByVal ime As String) As Object
+    Friend Shared Function Kontrola(ByVal frm As Form, ByVal ime As String) As Object
         Return frm.GetType().GetProperty(ime, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm, Nothing)
     End Function
 
-    Private Shared Function Polje(ByVal frm As frmPregled, ByVal ime As String) As Object
+    Friend Shared Function Polje(ByVal frm As frmPregled, ByVal ime As String) As Object
         Return GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm)
     End Function
 
-    Private Shared Sub PostaviPolje(ByVal frm As frmPregled, ByVal ime As String, ByVal vrednost As Object)
+    Friend Shared Sub PostaviPolje(ByVal frm As frmPregled, ByVal ime As String, ByVal vrednost As Object)
         GetType(frmPregled).GetField(ime, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frm, vrednost)
     End Sub
 
