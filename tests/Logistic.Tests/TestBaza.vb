@@ -24,5 +24,8 @@ Public Class TestOkvir
     Public Sub New(ByVal poruke As Xunit.Abstractions.IMessageSink)
         MyBase.New(poruke)
         TestSertifikat.OdvojiSkladiste()
+        ' Mono-ov dijalog za fajlove se vraća na folder Desktop kada njegovog poslednjeg foldera (obrisan folder
+        ' testa) više nema, a ako ni Desktop ne postoji, pokazuje još jednu poruku o grešci.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
     End Sub
 End Class
