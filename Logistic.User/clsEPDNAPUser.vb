@@ -71,9 +71,9 @@ Partial Public Class clsEPDNAPUser
 
     ''' <summary>
     ''' Odgovor carine preuzet sa servisa za ranije poslatu poruku (IDPoruke); vraća broj dokumenta,
-    ''' ili "" kada poruka nije poslata iz ove baze.
+    ''' ili "" kada poruka nije poslata iz ove baze. BrojKontrolnik je ID paketa, DatumKontrole datum odgovora.
     ''' </summary>
-    Public Function SnimiOdgovorNAP(ByVal IDPoruke As String, ByVal Rezultat As String, ByVal Opis As String, ByVal BrojKontrolnik As String) As String
+    Public Function SnimiOdgovorNAP(ByVal IDPoruke As String, ByVal Rezultat As String, ByVal Opis As String, ByVal BrojKontrolnik As String, ByVal DatumKontrole As Date?) As String
         Dim broj As Object = DBPristup.VratiVrednost("SELECT BrojDokumenta FROM NAPPoruka WHERE IDPoruke = @ID", "@ID", IDPoruke)
         If broj Is Nothing OrElse IsDBNull(broj) Then Return ""
         Dim NAPStatus As String = IIf(Rezultat = "OK", "PRIMLJEN", "ODBIJEN")
@@ -81,8 +81,8 @@ Partial Public Class clsEPDNAPUser
             Using tr = kon.BeginTransaction()
                 DBPristup.IzvrsiKomandu(kon, tr, "UPDATE NAPPoruka SET Rezultat = @Rezultat, Opis = @Opis, DatumPreuzimanja = NOW() WHERE IDPoruke = @ID", _
                                         "@Rezultat", Rezultat, "@Opis", Opis, "@ID", IDPoruke)
-                DBPristup.IzvrsiKomandu(kon, tr, "UPDATE Dokumentacija SET NAPStatus = @NAPStatus, NAPPoruka = @Opis, NAPBrojKontrolnik = @BK, DatumPollingPoruke = NOW() WHERE BrojDokumenta = @Broj", _
-                                        "@NAPStatus", NAPStatus, "@Opis", Opis, "@BK", BrojKontrolnik, "@Broj", CStr(broj))
+                DBPristup.IzvrsiKomandu(kon, tr, "UPDATE Dokumentacija SET NAPStatus = @NAPStatus, NAPPoruka = @Opis, NAPBrojKontrolnik = @BK, NAPDatumKontrole = @DK, DatumPollingPoruke = NOW() WHERE BrojDokumenta = @Broj", _
+                                        "@NAPStatus", NAPStatus, "@Opis", Opis, "@BK", BrojKontrolnik, "@DK", DatumKontrole, "@Broj", CStr(broj))
                 tr.Commit()
             End Using
         End Using

@@ -55,6 +55,12 @@ Partial Public Class clsEPDUser
                                 "@Poslat", Poslat, "@Broj", BrojDokumenta, "@Vrsta", VrstaDokumentaID)
     End Sub
 
+    ''' <summary>Poslata isprava i odgovor carine, za izveštaj o slanju (frmEPDIzvestaj).</summary>
+    Public Sub SnimiEPDIzvestaj(ByVal BrojDokumenta As String, ByVal XMLDokument As String, ByVal XMLOdgovor As String)
+        DBPristup.IzvrsiKomandu("UPDATE Dokumentacija SET XMLDokument = @Dokument, XMLOdgovor = @Odgovor WHERE BrojDokumenta = @Broj", _
+                                "@Dokument", XMLDokument, "@Odgovor", XMLOdgovor, "@Broj", BrojDokumenta)
+    End Sub
+
     ''' <summary>JCI koju je servis za razmenu carinskih dokumenata autorizovao pre slanja.</summary>
     Public Sub ObeleziJCIAutorizovan(ByVal BrojDokumenta As String)
         DBPristup.IzvrsiKomandu("INSERT INTO CDRazmena (BrojDokumenta, Autorizovan, DatumIzmene) VALUES (@Broj, 1, NOW())" & _

@@ -130,7 +130,7 @@ Public Class CarinaNAPKlijent
         For Each cvor As XmlNode In poruke.DocumentElement.ChildNodes
             Dim odgovor As EPDStatusnaPoruka = ProcitajPoruku(cvor.OuterXml)
             Dim komunikacija As XmlNode = cvor.SelectSingleNode("CommunicationID")
-            Dim broj As String = napUser.SnimiOdgovorNAP(odgovor.IDPoruke, odgovor.Rezultat, odgovor.OpisGreske, odgovor.IDPaketa)
+            Dim broj As String = napUser.SnimiOdgovorNAP(odgovor.IDPoruke, odgovor.Rezultat, odgovor.OpisGreske, odgovor.IDPaketa, odgovor.DatumPoruke)
             If broj <> "" Then
                 Dim status As String = IIf(odgovor.Rezultat = "OK", "PRIMLJEN", "ODBIJEN")
                 Javi(5, broj & "|" & status & "|" & odgovor.IDPaketa & "|" & odgovor.OpisGreske, Nothing)

@@ -204,6 +204,7 @@ Public Class clsEPD
 
                 docRow.XMLDokument = xmlDokument.ToString
                 docRow.XMLOdgovor = odgovor.ToString
+                clsUser.SnimiEPDIzvestaj(docRow.BrojDokumenta, xmlDokument, odgovor)
                 docRow.Poslat = 1
                 RaiseEvent DokumentPoslat(Me, New SlanjePodatakaEventArgs(odgovor, xmlDokument))
 

@@ -1,4 +1,4 @@
-Imports Logistic.Controls
+﻿Imports Logistic.Controls
 Imports Logistic.General
 Imports System.Xml
 Imports System.IO
@@ -927,8 +927,9 @@ Public Class frmEPD
     Private Sub IzaberiSertifikat()
         Try
             ' The choice is stored on clsLogisticX509, where ProveriSertifikat reads it back for
-            ' the label.
+            ' the label, and handed to XAdESSigner, which signs the certificate send with it.
             clsLogisticX509.SelectedCert = clsLogisticX509.SelectCertificate()
+            XAdESSigner.Current.Certificate = clsLogisticX509.SelectedCert
             ProveriSertifikat()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)

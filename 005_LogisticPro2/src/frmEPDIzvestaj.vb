@@ -160,7 +160,6 @@ Public Class frmEPDIzvestaj
         ' DS is created once and never cleared, so assigning XMLOdgovor again appends rows to
         ' those already shown.
         If DS Is Nothing Then DS = New DSListaGresaka()
-        dtgListaGresaka.DataSource = DS.ListaGresaka
         Dim GreskaElement As Xml.XmlElement
         ' The loop variable is typed XmlElement, so every child of Body must be an element.
         ' Because And does not short-circuit, DocumentNumber is read on every child, not only on
@@ -181,6 +180,8 @@ Public Class frmEPDIzvestaj
                 DS.ListaGresaka.Rows.Add(NovaGreska)
             End If
         Next
+        ' Bound once the rows are in: the grid shows the rows it finds when it is bound.
+        dtgListaGresaka.DataSource = DS.ListaGresaka
 
     End Sub
 
@@ -207,18 +208,14 @@ Public Class frmEPDIzvestaj
         PrnPrev.WindowState = FormWindowState.Maximized
         ' The preview already runs StampajListuGresaka over all pages. Its static counters must be
         ' back at zero afterwards, so that Print starts again at page 1, row 0.
-        Dim PrevRes As DialogResult = PrnPrev.ShowDialog
-        If PrevRes = Windows.Forms.DialogResult.Cancel Then
-            'Otkazi
-            PrnDok = Nothing
-            Exit Sub
-        ElseIf PrevRes = Windows.Forms.DialogResult.OK Then
-            'Pokreni dijalog za štampu...
-            PrnDlg.Document = PrnDok
-            Dim PrnRes As DialogResult = PrnDlg.ShowDialog
-            If PrnRes = Windows.Forms.DialogResult.OK Then
-                PrnDok.Print()
-            End If
+        ' The preview closes with Cancel also when it is simply closed, so the print dialog comes
+        ' after it whatever it returned.
+        PrnPrev.ShowDialog()
+        'Pokreni dijalog za štampu...
+        PrnDlg.Document = PrnDok
+        Dim PrnRes As DialogResult = PrnDlg.ShowDialog
+        If PrnRes = Windows.Forms.DialogResult.OK Then
+            PrnDok.Print()
         End If
         PrnDok = Nothing
 

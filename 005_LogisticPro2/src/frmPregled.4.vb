@@ -423,11 +423,19 @@ Partial Public Class frmPregled
         End Try
     End Sub
 
+    ''' <summary>
+    ''' DRADENOR keeps its stamps (the accepted declarations' control numbers) and licence data in
+    ''' folders under the root given to SetRootPath: the program's folder, beside DRADENOR.dll. The
+    ''' root is given once, because SetRootPath builds each path on the one it already holds.
+    ''' </summary>
     Private Sub ProveriDRADENOR32()
-
+        If DRADENOR.CryptoHelper.RootPath Is Nothing Then
+            DRADENOR.JALVOLIABox.SetRootPath(Application.StartupPath & IO.Path.DirectorySeparatorChar)
+        End If
     End Sub
     Private Sub ProveriDRADENOR64()
-
+        ' DRADENOR runs in this process whatever the system's bitness, so it uses the same folder.
+        ProveriDRADENOR32()
     End Sub
 
     ''' <summary>

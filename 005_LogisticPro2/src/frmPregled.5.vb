@@ -397,6 +397,42 @@ Partial Public Class frmPregled
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Shows the NAP EULA; once the user accepts it, NAPEULASigner signs the accepted text with the
+    ''' user's NAP certificate (picked as the NAP exchange picks it) and sends it to customs.
+    ''' </summary>
+    Private Sub PrihvatiNAPEULA()
+        Try
+            Dim frmEULA As New frmNAPEULA
+            If frmEULA.ShowDialog(Me) <> Windows.Forms.DialogResult.OK Then Exit Sub
+            If Logistic.Biznis.clsX509NAP.Current.Certificate Is Nothing Then
+                Dim greska As String = ""
+                Logistic.Biznis.clsX509NAP.Current.Certificate = Logistic.Biznis.clsX509NAP.Current.SelectCertificate(greska, _Shared.UlogovaniKorisnik.SNSertifikat)
+                If Logistic.Biznis.clsX509NAP.Current.Certificate Is Nothing Then Throw New Exception("Sertifikat nije izabran! " & greska)
+            End If
+            Dim signer As New NAPEULASigner
+            signer.EPDStatusMessage = AddressOf NAPEULAOdgovor
+            AddHandler signer.PrenosZaustavljen, AddressOf NAPEULAPrenosZaustavljen
+            signer.PosaljiEULA(frmEULA.chkEULA.Text, "EULA")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub NAPEULAOdgovor(ByVal poruka As Logistic.General.EPDStatusnaPoruka)
+        If Me.InvokeRequired Then Me.Invoke(New Action(Of Logistic.General.EPDStatusnaPoruka)(AddressOf NAPEULAOdgovor), poruka) : Exit Sub
+        If poruka.Rezultat = "OK" Then
+            MessageBox.Show("EULA je potpisana i poslata carini.", "Obaveštenje", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            MessageBox.Show("Carina nije primila EULA!" & vbNewLine & poruka.OpisGreske, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+    End Sub
+
+    Private Sub NAPEULAPrenosZaustavljen(ByVal sender As Object, ByVal e As EventArgs)
+        If Me.InvokeRequired Then Me.Invoke(New NAPEULASigner.mojPrenosZaustavljen(AddressOf NAPEULAPrenosZaustavljen), sender, e) : Exit Sub
+        MessageBox.Show(CStr(sender), "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+    End Sub
+
     Private Sub PrikaziNAPRazmenaLog()
         ' A new window shows the stored report. Before any exchange the field is Nothing, so the
         ' window opens empty.

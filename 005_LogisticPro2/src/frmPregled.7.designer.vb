@@ -106,6 +106,7 @@ Partial Class frmPregled
         Me.cmnuOznaciKontolaNAPCert = New System.Windows.Forms.ToolStripMenuItem
         Me.cmnuOznaciProsledjivanjeNAPCert = New System.Windows.Forms.ToolStripMenuItem
         Me.cmnuResetujNAP = New System.Windows.Forms.ToolStripMenuItem
+        Me.cmnuNAPEULA = New System.Windows.Forms.ToolStripMenuItem
         Me.cmnuSeparator6 = New System.Windows.Forms.ToolStripSeparator
         Me.cmnuOznaciNevazeci = New System.Windows.Forms.ToolStripMenuItem
         Me.cmnuOznaciVazeci = New System.Windows.Forms.ToolStripMenuItem
@@ -399,7 +400,7 @@ Partial Class frmPregled
         '
         'cmnuGlavna
         '
-        Me.cmnuGlavna.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmnuNoviDokument, Me.cmnuOtvoriDokument, Me.cmnuKopirajDokument, Me.cmnuBrisiDokument, Me.cmnuSeparator1, Me.cmnuOpisDokumenta, Me.cmnuCarinskaOznaka, Me.cmnuSeparator2, Me.cmnuPretraga, Me.cmnuSeparator3, Me.cmnuIzveziDokument, Me.cmnuUveziDokument, Me.cmnuSeparator5, Me.cmnuOznaciKontolaCert, Me.cmnuOznaciProsledjivanjeCert, Me.cmnuResetujEPD, Me.ToolStripSeparator2, Me.cmnuOznaciKontolaNAPCert, Me.cmnuOznaciProsledjivanjeNAPCert, Me.cmnuResetujNAP, Me.cmnuSeparator6, Me.cmnuOznaciNevazeci, Me.cmnuOznaciVazeci, Me.cmnuSeparator7, Me.cmnuPrimaoc, Me.cmnuOznaciERP, Me.cmnuSeparator8, Me.cmnuPotvrdiNalogSS, Me.cmnuStornirajNalogSS, Me.cmnuOznaciPregledanNalogSS, Me.ToolStripMenuItem15, Me.cmnuPrintGroup, Me.cmnuPrintGroupDCV, Me.cmnuPringBarcodeGroup, Me.Separator9, Me.cmnuKCDostavljen, Me.cmnuKCNijeDostavljen, Me.cmnuKCIzmeniDatum, Me.ToolStripMenuItem17, Me.cmnuStampaSpecIzvoz, Me.ToolStripMenuItem18, Me.cmnuStampajDokument, Me.cmuStampajRacun, Me.cmnuStampajNAPJCI, Me.ToolStripMenuItem19, Me.cmnuSnimiNAPJCIGrupno, Me.cmnuSnimiNAPRacunGrupno, Me.ToolStripSeparator3, Me.cmnuPosaljiNAPMail})
+        Me.cmnuGlavna.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmnuNoviDokument, Me.cmnuOtvoriDokument, Me.cmnuKopirajDokument, Me.cmnuBrisiDokument, Me.cmnuSeparator1, Me.cmnuOpisDokumenta, Me.cmnuCarinskaOznaka, Me.cmnuSeparator2, Me.cmnuPretraga, Me.cmnuSeparator3, Me.cmnuIzveziDokument, Me.cmnuUveziDokument, Me.cmnuSeparator5, Me.cmnuOznaciKontolaCert, Me.cmnuOznaciProsledjivanjeCert, Me.cmnuResetujEPD, Me.ToolStripSeparator2, Me.cmnuOznaciKontolaNAPCert, Me.cmnuOznaciProsledjivanjeNAPCert, Me.cmnuResetujNAP, Me.cmnuNAPEULA, Me.cmnuSeparator6, Me.cmnuOznaciNevazeci, Me.cmnuOznaciVazeci, Me.cmnuSeparator7, Me.cmnuPrimaoc, Me.cmnuOznaciERP, Me.cmnuSeparator8, Me.cmnuPotvrdiNalogSS, Me.cmnuStornirajNalogSS, Me.cmnuOznaciPregledanNalogSS, Me.ToolStripMenuItem15, Me.cmnuPrintGroup, Me.cmnuPrintGroupDCV, Me.cmnuPringBarcodeGroup, Me.Separator9, Me.cmnuKCDostavljen, Me.cmnuKCNijeDostavljen, Me.cmnuKCIzmeniDatum, Me.ToolStripMenuItem17, Me.cmnuStampaSpecIzvoz, Me.ToolStripMenuItem18, Me.cmnuStampajDokument, Me.cmuStampajRacun, Me.cmnuStampajNAPJCI, Me.ToolStripMenuItem19, Me.cmnuSnimiNAPJCIGrupno, Me.cmnuSnimiNAPRacunGrupno, Me.ToolStripSeparator3, Me.cmnuPosaljiNAPMail})
         Me.cmnuNoviDokument.Name = "cmnuNoviDokument"
         Me.cmnuNoviDokument.Text = "Novi dokument"
         Me.cmnuOtvoriDokument.Name = "cmnuOtvoriDokument"
@@ -435,6 +436,8 @@ Partial Class frmPregled
         Me.cmnuOznaciProsledjivanjeNAPCert.Text = "NAP: označi za prosleđivanje"
         Me.cmnuResetujNAP.Name = "cmnuResetujNAP"
         Me.cmnuResetujNAP.Text = "NAP: resetuj status"
+        Me.cmnuNAPEULA.Name = "cmnuNAPEULA"
+        Me.cmnuNAPEULA.Text = "NAP: prihvati EULA"
         Me.cmnuOznaciNevazeci.Name = "cmnuOznaciNevazeci"
         Me.cmnuOznaciNevazeci.Text = "Označi kao nevažeće"
         Me.cmnuOznaciVazeci.Name = "cmnuOznaciVazeci"

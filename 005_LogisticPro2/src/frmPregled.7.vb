@@ -94,6 +94,10 @@ Partial Public Class frmPregled
         ResetujNAP()
     End Sub
 
+    Private Sub cmnuNAPEULA_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuNAPEULA.Click
+        PrihvatiNAPEULA()
+    End Sub
+
     Private Sub cmnuOznaciNevazeci_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmnuOznaciNevazeci.Click
         OznaciNevazeceDeklaracije()
     End Sub

@@ -187,6 +187,7 @@ Partial Class frmPregled
     Friend WithEvents cmuStampajRacun As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmnuStampajNAPJCI As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents cmnuResetujNAP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuNAPEULA As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents txtFilter As Logistic.Controls.TextBoxEx
     Friend WithEvents Line3 As Logistic.Controls.Line
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -3,10 +3,12 @@
 '   POST /api/cas/message/send     CustomsDeclarationMessage -> <Message><MessageType/><MessageData>
 '                                  <ID/><PackageID/><DateTime/><Result/><errCode/><ErrType/><ErrDescription/>
 '   POST /api/cas/message/poll     {ExternalUserCredential}  -> <Messages> sa odgovorima na poslate poruke
-'                                  (svaki sa CommunicationID) koji još nisu potvrđeni
+'                                  (svaki sa CommunicationID) koji još nisu potvrđeni: deklaracija (CUSDEC)
+'                                  koja prođe proveru dobija svoj ID paketa (kontrolni broj), a ona koja ne
+'                                  prođe ERROR sa opisom grešaka
 '   POST /api/cas/message/confirm  Confirm {ExternalUserCredential, CommunicationID, MessageID}
 ' Poruka se prihvata kad ima sertifikat, pristupni kod, ID aplikacije, novi MessageID i Note sa XML
-' potpisom koji odgovara sertifikatu.
+' potpisom koji odgovara sertifikatu. Prihvaćenu EULA (poruka 401) zamena beleži u svom ispisu.
 Imports System.IO
 Imports System.Net
 Imports System.Runtime.Serialization
@@ -42,7 +44,9 @@ Public Class NAPServis
 
 #Region "Polja"
     Private _primljeneID As New List(Of String)
+    ''' <summary>{primalac, MessageID, MessageType, Result, PackageID, errCode, ErrType, ErrDescription}</summary>
     Private _zaPreuzimanje As New List(Of String())
+    Private _brojPaketa As Integer
     Private _zakljucaj As New Object
 #End Region
 
@@ -93,8 +97,16 @@ Public Class NAPServis
         Dim odgovor As String
         If greska Is Nothing Then
             _primljeneID.Add(p.MessageID)
-            odgovor = NapraviPoruku(tip, p.MessageID, Guid.NewGuid().ToString(), "OK", "", "", "", "")
-            _zaPreuzimanje.Add(New String() {OznakaPrimaoca(p.ExternalUserCredential), p.MessageID, tip})
+            _brojPaketa += 1
+            Dim paket As String = DateTime.Now.ToString("yyyy") & "-" & _brojPaketa.ToString("D6")
+            Dim odbijena As String = If(tip = "CUSDEC", ProveriDeklaraciju(p.Note), Nothing)
+            odgovor = NapraviPoruku(tip, p.MessageID, paket, "OK", "", "", "", "")
+            If odbijena Is Nothing Then
+                _zaPreuzimanje.Add(New String() {OznakaPrimaoca(p.ExternalUserCredential), p.MessageID, tip, "OK", paket, "", "", ""})
+            Else
+                _zaPreuzimanje.Add(New String() {OznakaPrimaoca(p.ExternalUserCredential), p.MessageID, tip, "ERROR", "", "5", "Declaration", odbijena})
+            End If
+            If tip = "401" Then Console.WriteLine(Naziv & ": EULA prihvaćena (" & OznakaPrimaoca(p.ExternalUserCredential) & ", poruka " & p.MessageID & ").")
         Else
             odgovor = NapraviPoruku(tip, If(p.MessageID, ""), "", "ERROR", greska(0), greska(1), greska(2), "")
         End If
@@ -108,7 +120,7 @@ Public Class NAPServis
         Dim sb As New StringBuilder("<Messages>")
         For Each stavka As String() In _zaPreuzimanje
             If stavka(0) <> primalac Then Continue For
-            sb.Append(NapraviPoruku(stavka(2), stavka(1), "", "OK", "", "", "", stavka(1)))
+            sb.Append(NapraviPoruku(stavka(2), stavka(1), stavka(4), stavka(3), stavka(5), stavka(6), stavka(7), stavka(1)))
         Next
         sb.Append("</Messages>")
         Return sb.ToString()
@@ -151,6 +163,23 @@ Public Class NAPServis
             Return New String() {"3", "Signature", "Potpis nije ispravan: " & ex.Message}
         End Try
         Return Nothing
+    End Function
+
+    ''' <summary>Deklaracija iz Note proverena kao kod EPD servisa, i PIB odgovornog lica; Nothing ako je ispravna, inače opis grešaka.</summary>
+    Private Function ProveriDeklaraciju(ByVal note As String) As String
+        Dim odgovor As New XmlDocument
+        odgovor.LoadXml(EPDProvera.ObradiIspravu(note, Nothing, Nothing))
+        Dim greske As New List(Of String)
+        For Each tekst As XmlNode In odgovor.SelectNodes("//ErrorResponse/text")
+            greske.Add(tekst.InnerText)
+        Next
+        Dim dok As New XmlDocument
+        dok.LoadXml(note)
+        Dim odgovorni As XmlNode = dok.SelectSingleNode("//ResponsiblePartyCode")
+        If odgovorni Is Nothing OrElse Not EPDProvera.IspravanPIB(odgovorni.InnerText.Trim) Then greske.Add("PIB odgovornog lica nije ispravan.")
+        Dim sifra As String = odgovor.SelectSingleNode("//Response/Code").InnerText
+        If greske.Count = 0 AndAlso Not {"12001", "12003", "12005"}.Contains(sifra) Then greske.Add(odgovor.SelectSingleNode("//Response/Description").InnerText)
+        Return If(greske.Count = 0, Nothing, String.Join(" ", greske))
     End Function
 
     Private Function ProveriKredencijale(ByVal k As Kredencijali) As String()
