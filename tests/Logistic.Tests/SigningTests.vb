@@ -162,7 +162,7 @@ Friend NotInheritable Class TestSertifikat
 
     Private ReadOnly _ime As String()
     Private ReadOnly _tbs As Byte()
-    Private ReadOnly _kljuc As New RSACryptoServiceProvider(1024)
+    Private ReadOnly _kljuc As RSACryptoServiceProvider = NoviKljuc()
     Private _pouzdan As String
 
     Private _Sertifikat As X509Certificate2
@@ -204,6 +204,21 @@ Friend NotInheritable Class TestSertifikat
                    Der(&H30, Vreme(Date.Now.AddDays(-1)), Vreme(Date.Now.AddDays(30))), imeDer, kljuc)
         _Sertifikat = New X509Certificate2(Der(&H30, _tbs, algoritam, Der(&H3, New Byte() {0}, _kljuc.SignData(_tbs, "SHA256"))))
     End Sub
+
+    ''' <summary>
+    ''' Ključ čiji privatni delovi (D, P, Q, DP, DQ, InverseQ) ne počinju nulom. Mono ih izvozi dopunjene
+    ''' nulama do pune dužine, a sertifikat iz baze predaje ključ btls-u kao ASN.1 brojeve sa tom suvišnom
+    ''' nulom, što btls odbija: takav sertifikat (otprilike jedan od stotinu) iz baze dolazi bez ključa i
+    ''' ne potpisuje.
+    ''' </summary>
+    Private Shared Function NoviKljuc() As RSACryptoServiceProvider
+        Do
+            Dim kljuc As New RSACryptoServiceProvider(1024)
+            Dim p As RSAParameters = kljuc.ExportParameters(True)
+            If {p.D, p.P, p.Q, p.DP, p.DQ, p.InverseQ}.All(Function(b) b(0) <> 0) Then Return kljuc
+            kljuc.Dispose()
+        Loop
+    End Function
 
     Public Sub UbaciUSkladiste(ByVal pouzdan As Boolean)
         Using csp As New RSACryptoServiceProvider(Kontejner())
