@@ -1,4 +1,4 @@
-Imports System.Xml
+﻿Imports System.Xml
 Imports System.Drawing.Printing
 Imports Logistic.Controls
 Imports Logistic.General
@@ -209,8 +209,11 @@ Public Class frmEPDIzvestaj
         ' The preview already runs StampajListuGresaka over all pages. Its static counters must be
         ' back at zero afterwards, so that Print starts again at page 1, row 0.
         ' The preview closes with Cancel also when it is simply closed, so the print dialog comes
-        ' after it whatever it returned.
+        ' after it whatever it returned. The preview leaves its own controller on the document
+        ' (Mono), so the document's own is put back for the print.
+        Dim PrnKontroler As PrintController = PrnDok.PrintController
         PrnPrev.ShowDialog()
+        PrnDok.PrintController = PrnKontroler
         'Pokreni dijalog za štampu...
         PrnDlg.Document = PrnDok
         Dim PrnRes As DialogResult = PrnDlg.ShowDialog

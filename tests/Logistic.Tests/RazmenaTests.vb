@@ -1,4 +1,4 @@
-Imports System.Net
+﻿Imports System.Net
 Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
@@ -163,10 +163,14 @@ Public Class RazmenaTests
 
     ''' <summary>
     ''' Prijava na EPD servis (posle provere licence, koja ovde ne učestvuje), pa slanje JCI označene za
-    ''' prosleđivanje kroz clsEPD: odgovor servisa je na redu liste, dokument je u bazi poslat.
+    ''' prosleđivanje kroz clsEPD: odgovor servisa je na redu liste, dokument je u bazi poslat, a overa
+    ''' (DRADENOR, folder koji glavni prozor zadaje pre otvaranja EPD-a) vezuje kontrolni broj za poslat tekst.
     ''' </summary>
     <Fact>
     Public Sub EPD_SlanjeDeklaracije()
+        Using glavni As New LogisticPro2.frmPregled
+            PregledTests.Pozovi(glavni, "ProveriDRADENOR64")
+        End Using
         Dim servis = Pokreni(Function(a) New LogisticServisi.EPDServis(a))
         Podesavanja.EPDAdresa = servis.Adresa & "ElSubWS.asmx"
         NapraviJCI("RZ-EPD-1")
@@ -202,6 +206,8 @@ Public Class RazmenaTests
         xml.LoadXml(New Logistic.Biznis.clsEPDUtil().TransformisiDeklaraciju(ds, "", "Firma", PIB))
         Dim tekst As String = CStr(SharedModul().GetMethod("NadjiDeklaraciju").Invoke(Nothing, New Object() {xml, "RZ-EPD-1"}))
         Assert.NotEqual("", DRADENOR.JALVOLIABox.GetJALVOLIASignetUponString(tekst, "RZ-EPD-1"))
+        Assert.Equal("", DRADENOR.JALVOLIABox.GetJALVOLIASignetUponString(tekst.Replace("Roba", "Druga roba"), "RZ-EPD-1"))
+        Assert.Equal("GJSUS_STM_0", DRADENOR.JALVOLIABox.LAST_ERROR())
         Assert.Equal(1, red.Poslat)
         Assert.Equal(1, CInt(Polje("RZ-EPD-1", "Poslat")))
 
@@ -342,14 +348,21 @@ Public Class RazmenaTests
         Return poruke
     End Function
 
-    ''' <summary>Slanje elektronski potpisane isprave (kartica sertifikata): potpis sertifikatom korisnika, odgovor na redu.</summary>
+    ''' <summary>
+    ''' Slanje elektronski potpisane isprave (kartica sertifikata): sertifikat izabran dugmetom Sertifikat
+    ''' prozora frmEPD potpisuje ispravu, odgovor je na redu.
+    ''' </summary>
     <Fact>
     Public Sub EPD_SlanjePotpisaneDeklaracije()
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
-            s.UbaciUSkladiste(False)
-            Logistic.Biznis.XAdESSigner.Current.Certificate = s.IzSkladista()
+            s.UbaciUSkladiste(True)
+            Using forma As New LogisticPro2.frmEPD
+                Metod(forma, "IzaberiSertifikat")
+                Assert.Equal("Petar Petrovic", forma.Controls.Find("lblAgent", True)(0).Text)
+            End Using
             Dim servis = Pokreni(Function(a) New LogisticServisi.EPDCertServis(a))
             Podesavanja.EPDCertAdresa = servis.Adresa & "ElSubWS.asmx"
+            LogisticPro2.clsEPD.cws = Nothing
             NapraviJCI("RZ-EPD-4")
             Call New clsEPDUser().ObeleziZaEPD("RZ-EPD-4", 1, 12)
             Dim lista As DSDokumentacija.vDokumentacijaDataTable = ListaZaEPD("RZ-EPD-4", True)
@@ -364,10 +377,62 @@ Public Class RazmenaTests
             epd.SaljiPodatkeCert()
             Assert.True(kraj.WaitOne(30000))
             Logistic.Biznis.XAdESSigner.Current.Certificate = Nothing
+            Logistic.General.clsLogisticX509.SelectedCert = Nothing
             Assert.Null(greska)
             Assert.Contains("<Code>12003</Code>", lista(0).XMLOdgovor)
             Assert.Equal(13, CInt(Polje("RZ-EPD-4", "EPDStatus")))
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Izveštaj o slanju posle ponovnog otvaranja prozora frmEPD (isprava i odgovor iz baze): lista grešaka
+    ''' na ekranu, Štampaj posle pregleda vodi na dijalog štampe i štampa na PDF štampač.
+    ''' </summary>
+    <Fact>
+    Public Sub EPD_IzvestajPosleSlanja()
+        Dim servis = Pokreni(Function(a) New LogisticServisi.EPDServis(a))
+        Podesavanja.EPDAdresa = servis.Adresa & "ElSubWS.asmx"
+        NapraviJCI("RZ-EPD-6")
+        Call New clsEPDUser().ObeleziZaEPD("RZ-EPD-6", 1, 2)
+        Dim tok As String = Token(New LogisticPro2.ElSub.ElSubWS(Podesavanja.EPDAdresa).Login("LIC-6", "lozinka", PIB))
+        ' PIB prijave nije PIB odgovornog lica iz isprave: servis je prosleđuje sa jednom greškom (12004).
+        Dim epd As New LogisticPro2.clsEPD(ListaZaEPD("RZ-EPD-6"), "agent", "A-77", tok, "100200301")
+        Dim kraj As New ManualResetEvent(False)
+        AddHandler epd.PrenosObavljen, Sub(p, e) kraj.Set()
+        AddHandler epd.GreskaUPrenosu, Sub(p, e) kraj.Set()
+        epd.SaljiPodatkeStandard()
+        Assert.True(kraj.WaitOne(30000))
+
+        Dim pdf As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "PDF")
+        Dim pocetak As Date = Date.Now.AddSeconds(-1)
+        Dim sifra As String = "", redova As Integer = -1
+        Using forma As New LogisticPro2.frmEPD
+            forma.Show()
+            Dim grid As DataGridView = CType(forma.Controls.Find("dtgvEPDStandard", True)(0), DataGridView)
+            grid.ClearSelection()
+            grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("BrojDokumenta")) = "RZ-EPD-6").Selected = True
+            Dim poruke As List(Of String) = SaDijalozima(Sub() Metod(forma, "PrikaziIzvestaj"),
+                                                         Sub(izvestaj)
+                                                             sifra = izvestaj.Controls.Find("lblSifra", True)(0).Text
+                                                             redova = CType(izvestaj.Controls.Find("dtgListaGresaka", True)(0), DataGrid).VisibleRowCount
+                                                             Dim stampaj As Control = izvestaj.Controls.Find("cmdStampaj", True)(0)
+                                                             izvestaj.BeginInvoke(New Action(Sub()
+                                                                                                 stampaj.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(stampaj, {EventArgs.Empty})
+                                                                                                 izvestaj.Close()
+                                                                                             End Sub))
+                                                         End Sub,
+                                                         Sub(pregled) pregled.Close(),
+                                                         Sub(dijalog) dijalog.AcceptButton.PerformClick())
+            Assert.Empty(poruke)
+            forma.Close()
+        End Using
+        Assert.StartsWith("12004", sifra)
+        Assert.Equal(1, redova)
+        Dim stampano As Date = Date.Now.AddSeconds(30)
+        While Not IO.Directory.GetFiles(pdf, "*.pdf").Any(Function(f) IO.File.GetLastWriteTime(f) > pocetak) AndAlso Date.Now < stampano
+            Thread.Sleep(200)
+        End While
+        Assert.Contains(IO.Directory.GetFiles(pdf, "*.pdf"), Function(f) IO.File.GetLastWriteTime(f) > pocetak)
     End Sub
 
     <Fact>
@@ -473,8 +538,10 @@ Public Class RazmenaTests
             Assert.Contains("Dokument RZ-NAP-1: poslat (PROS).", poruke)
             Assert.Contains("KRAJ PRENOSA", poruke)
             Assert.Single(promene)
-            Assert.StartsWith("RZ-NAP-1|PRIMLJEN|", promene(0))
+            Assert.Matches("^RZ-NAP-1\|PRIMLJEN\|\d{4}-\d{6}\|$", promene(0))
             Assert.Equal("PRIMLJEN", CStr(Polje("RZ-NAP-1", "NAPStatus")))
+            Assert.Equal(promene(0).Split("|"c)(2), CStr(Polje("RZ-NAP-1", "NAPBrojKontrolnik")))
+            Assert.False(IsDBNull(Polje("RZ-NAP-1", "NAPDatumKontrole")))
             Assert.Equal(1, CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM NAPPoruka WHERE BrojDokumenta = 'RZ-NAP-1' AND Rezultat = 'OK' AND DatumPreuzimanja IS NOT NULL")))
 
             napUser.ResetujStatusNAP("RZ-NAP-1", 1)
@@ -509,30 +576,42 @@ Public Class RazmenaTests
         End Using
     End Sub
 
-    ''' <summary>Prihvatanje NAP EULA: tekst potpisan sertifikatom korisnika ide servisu kao poruka 401.</summary>
+    ''' <summary>
+    ''' NAP EULA iz kontekstnog menija glavnog prozora: prihvaćena, potpisana sertifikatom korisnika (serijski
+    ''' broj iz podešavanja korisnika) i primljena na servisu kao poruka 401.
+    ''' </summary>
     <Fact>
-    Public Sub NAP_SlanjeEULA()
+    Public Sub NAP_EULAIzGlavnogProzora()
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
-            Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
             Dim servis = Pokreni(Function(a) New LogisticServisi.NAPServis(a))
             Podesavanja.NAPServiceURL = servis.Adresa.TrimEnd("/"c)
             Podesavanja.NAPApplicationID = "APP-1"
-
-            Dim signer As New LogisticPro2.NAPEULASigner
-            Dim odgovor As EPDStatusnaPoruka = Nothing
-            Dim kraj As New ManualResetEvent(False)
-            signer.EPDStatusMessage = Sub(p)
-                                          odgovor = p
-                                          kraj.Set()
-                                      End Sub
-            AddHandler signer.PrenosZaustavljen, Sub(p, e) kraj.Set()
-            signer.PosaljiEULA("Prihvatam uslove korišćenja.", "EULA")
-            Assert.True(kraj.WaitOne(30000))
+            CType(SharedPolje("UlogovaniKorisnik").GetValue(Nothing), clsKorisnik).SNSertifikat = s.Sertifikat.SerialNumber
+            Dim odgovoreno As Boolean = False
+            Dim poruke As List(Of String)
+            Using glavni As New LogisticPro2.frmPregled
+                Dim prozor As IntPtr = glavni.Handle
+                Dim stavka As ToolStripMenuItem = CType(PregledTests.Kontrola(glavni, "cmnuNAPEULA"), ToolStripMenuItem)
+                poruke = SaDijalozima(Sub()
+                                          stavka.PerformClick()
+                                          Dim kraj As Date = Date.Now.AddSeconds(30)
+                                          While Not odgovoreno AndAlso Date.Now < kraj
+                                              Application.DoEvents()
+                                              Thread.Sleep(20)
+                                          End While
+                                      End Sub,
+                                      Sub(eula)
+                                          CType(eula.Controls.Find("chkEULA", True)(0), CheckBox).Checked = True
+                                          CType(eula.Controls.Find("cmdOk", True)(0), IButtonControl).PerformClick()
+                                      End Sub,
+                                      Sub(poruka)
+                                          odgovoreno = True
+                                          poruka.DialogResult = DialogResult.OK
+                                      End Sub)
+            End Using
             Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
-            Assert.NotNull(odgovor)
-            Assert.Equal("401", odgovor.TipPoruke)
-            Assert.Equal("OK", odgovor.Rezultat)
+            Assert.Equal({"EULA je potpisana i poslata carini."}, poruke)
         End Using
     End Sub
 
