@@ -1,4 +1,4 @@
-﻿Imports Logistic.Controls
+Imports Logistic.Controls
 Imports Logistic.General
 Imports System.Xml
 Imports System.IO
