@@ -2,7 +2,7 @@ Imports Logistic.Documents
 
 ''' <summary>
 ''' Priložene isprave (rubrika 44) jednog naimenovanja: unos u tabeli, OK ih prenosi u
-''' naimenovanje. Valuta i PIB se nude kao podrazumevane vrednosti novih redova.
+''' naimenovanje. (F7) Novi dodaje red; valuta i PIB se nude kao podrazumevane vrednosti novih redova.
 ''' </summary>
 Public Class frmPrilozeneIsprave
     Inherits System.Windows.Forms.Form
@@ -19,6 +19,7 @@ Public Class frmPrilozeneIsprave
     Private _Tabela As DataTable
     Private Shared ReadOnly _Kolone() As String = {"Sifra", "Zbirni", "OriginalDok", "BrojDok", "Datum", "Godina", "CI", "PIB", "Proizvod", "Valuta", "Iznos", "VrstaIsprave"}
     Friend WithEvents dtgvIsprave As DataGridView
+    Friend WithEvents cmdNovi As Button
     Friend WithEvents cmdOk As Button
     Friend WithEvents cmdIzlaz As Button
 #End Region
@@ -92,11 +93,12 @@ Public Class frmPrilozeneIsprave
 #End Region
 
     Public Sub New()
-        dtgvIsprave = New DataGridView With {.Dock = DockStyle.Fill}
+        dtgvIsprave = New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False}
         Dim pnlDugmad As New Panel With {.Dock = DockStyle.Bottom, .Height = 36}
         cmdOk = New Button With {.Text = "OK", .Width = 90, .Left = 8, .Top = 6}
         cmdIzlaz = New Button With {.Text = "Izlaz", .Width = 90, .Left = 104, .Top = 6, .DialogResult = DialogResult.Cancel}
-        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz})
+        cmdNovi = New Button With {.Text = "Novi", .Width = 90, .Left = 200, .Top = 6}
+        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz, cmdNovi})
         Me.Controls.Add(dtgvIsprave)
         Me.Controls.Add(pnlDugmad)
         Me.Text = "PRILOŽENE ISPRAVE (RUBRIKA 44)"
@@ -117,6 +119,16 @@ Public Class frmPrilozeneIsprave
             _Tabela.Rows.Add(pi.Sifra, pi.Zbirni, pi.OriginalDok, pi.BrojDok, pi.Datum, pi.Godina, pi.CI, pi.PIB, pi.Proizvod, pi.Valuta, pi.Iznos, pi.VrstaIsprave)
         Next
         dtgvIsprave.DataSource = _Tabela
+    End Sub
+
+    Private Sub DodajRed()
+        Try
+            _Tabela.Rows.Add(_Tabela.NewRow())
+            dtgvIsprave.CurrentCell = dtgvIsprave.Rows(dtgvIsprave.Rows.Count - 1).Cells(0)
+            dtgvIsprave.Focus()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Prenesi()
@@ -152,7 +164,12 @@ Public Class frmPrilozeneIsprave
         Prenesi()
     End Sub
 
+    Private Sub cmdNovi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdNovi.Click
+        DodajRed()
+    End Sub
+
     Private Sub frmPrilozeneIsprave_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F7 Then DodajRed()
         If e.KeyCode = Keys.F9 Then Prenesi()
     End Sub
 End Class

@@ -2,8 +2,8 @@ Imports Logistic.General
 Imports Logistic.User
 
 ''' <summary>
-''' Specifikacija prethodnih isprava za jedno naimenovanje deklaracije; (F9) Snimi upisuje
-''' specifikaciju u bazu, (Esc) izlaz.
+''' Specifikacija prethodnih isprava za jedno naimenovanje deklaracije; (F7) Novi dodaje red,
+''' (F9) Snimi upisuje specifikaciju u bazu, (Esc) izlaz.
 ''' </summary>
 Public Class frmSpecfikacijaPrethodnihIsprava
     Inherits System.Windows.Forms.Form
@@ -12,6 +12,7 @@ Public Class frmSpecfikacijaPrethodnihIsprava
     Private _RBNaimenovanje As Integer = 1
     Public objDSSpecifikacija As New DSSpecifikacijaIsprava
     Friend WithEvents dtgvIsprave As DataGridView
+    Friend WithEvents cmdNovi As Button
     Friend WithEvents cmdSnimi As Button
     Friend WithEvents cmdIzlaz As Button
 
@@ -34,7 +35,7 @@ Public Class frmSpecfikacijaPrethodnihIsprava
     End Property
 
     Public Sub New()
-        dtgvIsprave = New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False}
+        dtgvIsprave = New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False}
         dtgvIsprave.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "RedniBroj", .HeaderText = "RB", .Width = 40, .ReadOnly = True})
         dtgvIsprave.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "CarinskaIspostava", .HeaderText = "CI", .Width = 60})
         dtgvIsprave.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "VrstaIsprave", .HeaderText = "Vrsta", .Width = 60})
@@ -46,7 +47,8 @@ Public Class frmSpecfikacijaPrethodnihIsprava
         Dim pnlDugmad As New Panel With {.Dock = DockStyle.Bottom, .Height = 36}
         cmdSnimi = New Button With {.Text = "Snimi", .Width = 90, .Left = 8, .Top = 6}
         cmdIzlaz = New Button With {.Text = "Izlaz", .Width = 90, .Left = 104, .Top = 6, .DialogResult = DialogResult.Cancel}
-        pnlDugmad.Controls.AddRange(New Control() {cmdSnimi, cmdIzlaz})
+        cmdNovi = New Button With {.Text = "Novi", .Width = 90, .Left = 200, .Top = 6}
+        pnlDugmad.Controls.AddRange(New Control() {cmdSnimi, cmdIzlaz, cmdNovi})
         Me.Controls.Add(dtgvIsprave)
         Me.Controls.Add(pnlDugmad)
         Me.Text = "SPECIFIKACIJA PRETHODNIH ISPRAVA"
@@ -72,6 +74,16 @@ Public Class frmSpecfikacijaPrethodnihIsprava
         End Try
     End Sub
 
+    Private Sub DodajRed()
+        Try
+            objDSSpecifikacija.SpecifikacijaIsprava.AddSpecifikacijaIspravaRow(objDSSpecifikacija.SpecifikacijaIsprava.NewSpecifikacijaIspravaRow())
+            dtgvIsprave.CurrentCell = dtgvIsprave.Rows(dtgvIsprave.Rows.Count - 1).Cells(1)
+            dtgvIsprave.Focus()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub Snimi()
         Try
             dtgvIsprave.EndEdit()
@@ -89,7 +101,12 @@ Public Class frmSpecfikacijaPrethodnihIsprava
         Snimi()
     End Sub
 
+    Private Sub cmdNovi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdNovi.Click
+        DodajRed()
+    End Sub
+
     Private Sub frmSpecfikacijaPrethodnihIsprava_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F7 Then DodajRed()
         If e.KeyCode = Keys.F9 Then Snimi()
     End Sub
 End Class

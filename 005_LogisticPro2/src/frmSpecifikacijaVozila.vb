@@ -2,8 +2,8 @@ Imports Logistic.General
 Imports Logistic.User
 
 ''' <summary>
-''' Specifikacija vozila za deklaraciju (registarski broj, prikolica, zemlja); (F9) Snimi upisuje
-''' specifikaciju u bazu, (Esc) izlaz.
+''' Specifikacija vozila za deklaraciju (registarski broj, prikolica, zemlja); (F7) Novi dodaje red,
+''' (F9) Snimi upisuje specifikaciju u bazu, (Esc) izlaz.
 ''' </summary>
 Public Class frmSpecifikacijaVozila
     Inherits System.Windows.Forms.Form
@@ -12,6 +12,7 @@ Public Class frmSpecifikacijaVozila
     Private _TipSifarnika As Integer = 0
     Public objDSSepcifikacija As New DSSpecifikacijaVozila
     Friend WithEvents dtgvVozila As DataGridView
+    Friend WithEvents cmdNovi As Button
     Friend WithEvents cmdSnimi As Button
     Friend WithEvents cmdIzlaz As Button
 
@@ -37,7 +38,7 @@ Public Class frmSpecifikacijaVozila
     End Property
 
     Public Sub New()
-        dtgvVozila = New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False}
+        dtgvVozila = New DataGridView With {.Dock = DockStyle.Fill, .AutoGenerateColumns = False, .AllowUserToAddRows = False}
         dtgvVozila.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "RedniBroj", .HeaderText = "RB", .Width = 40, .ReadOnly = True})
         dtgvVozila.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "RegBroj", .HeaderText = "Registarski broj", .Width = 160})
         dtgvVozila.Columns.Add(New DataGridViewTextBoxColumn With {.DataPropertyName = "RegBrojPrikolice", .HeaderText = "Reg. broj prikolice", .Width = 160})
@@ -45,7 +46,8 @@ Public Class frmSpecifikacijaVozila
         Dim pnlDugmad As New Panel With {.Dock = DockStyle.Bottom, .Height = 36}
         cmdSnimi = New Button With {.Text = "Snimi", .Width = 90, .Left = 8, .Top = 6}
         cmdIzlaz = New Button With {.Text = "Izlaz", .Width = 90, .Left = 104, .Top = 6, .DialogResult = DialogResult.Cancel}
-        pnlDugmad.Controls.AddRange(New Control() {cmdSnimi, cmdIzlaz})
+        cmdNovi = New Button With {.Text = "Novi", .Width = 90, .Left = 200, .Top = 6}
+        pnlDugmad.Controls.AddRange(New Control() {cmdSnimi, cmdIzlaz, cmdNovi})
         Me.Controls.Add(dtgvVozila)
         Me.Controls.Add(pnlDugmad)
         Me.Text = "SPECIFIKACIJA VOZILA"
@@ -62,6 +64,16 @@ Public Class frmSpecifikacijaVozila
             objDSSepcifikacija.SpecifikacijaVozila.RedniBrojColumn.AutoIncrementSeed = objDSSepcifikacija.SpecifikacijaVozila.Rows.Count + 1
             objDSSepcifikacija.SpecifikacijaVozila.BrojDeklaracijeColumn.DefaultValue = _BrojDeklaracije
             dtgvVozila.DataSource = objDSSepcifikacija.SpecifikacijaVozila
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub DodajRed()
+        Try
+            objDSSepcifikacija.SpecifikacijaVozila.AddSpecifikacijaVozilaRow(objDSSepcifikacija.SpecifikacijaVozila.NewSpecifikacijaVozilaRow())
+            dtgvVozila.CurrentCell = dtgvVozila.Rows(dtgvVozila.Rows.Count - 1).Cells(1)
+            dtgvVozila.Focus()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -92,7 +104,12 @@ Public Class frmSpecifikacijaVozila
         Snimi()
     End Sub
 
+    Private Sub cmdNovi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdNovi.Click
+        DodajRed()
+    End Sub
+
     Private Sub frmSpecifikacijaVozila_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F7 Then DodajRed()
         If e.KeyCode = Keys.F9 Then Snimi()
     End Sub
 End Class
