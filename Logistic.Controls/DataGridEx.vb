@@ -54,7 +54,10 @@ Public Class DataGridEx
         RaiseEvent ItemActivated(Me, New ItemActivatedEventArgs(info.Row, stavka))
     End Sub
 
-    ''' <summary>Prazna lista nema tekući red: -1, kao u .NET-u (Mono vraća 0).</summary>
+    ''' <summary>
+    ''' Prazna lista nema tekući red: -1, kao u .NET-u (Mono vraća 0), i ne dobija ga (Mono bi
+    ''' posle izuzetka pri takvom izboru zanemarivao svaki sledeći izbor reda).
+    ''' </summary>
     Public Shadows Property CurrentRowIndex() As Integer
         Get
             Dim cm As CurrencyManager = TrenutniManager()
@@ -62,6 +65,8 @@ Public Class DataGridEx
             Return MyBase.CurrentRowIndex
         End Get
         Set(ByVal value As Integer)
+            Dim cm As CurrencyManager = TrenutniManager()
+            If cm IsNot Nothing AndAlso cm.Count = 0 Then Exit Property
             MyBase.CurrentRowIndex = value
         End Set
     End Property

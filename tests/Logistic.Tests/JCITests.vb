@@ -243,6 +243,35 @@ Public Class JCITests
     End Sub
 
 #Region "Obrasci (LogisticPro2)"
+
+    <Fact>
+    Public Sub FrmIzborGarancije_PosleFilteraBezRedovaBiraDruguGaranciju()
+        PripremiProgram()
+        Dim user As New clsGarancijaUser
+        Dim ds As DSGarancije = user.UcitajGaraciju()
+        For Each broj As String In {"T3-G1", "T3-G2"}
+            ds.Garancija.AddGarancijaRow(ds.Garancija.NewGarancijaRow())
+            With ds.Garancija(ds.Garancija.Count - 1)
+                .TipGarancije = 1 : .PIB = "100000001" : .SifraCO = "10100" : .BrojGarancije = broj : .Godina = "2026" : .Opis = "" : .Svrha = "Tranzit"
+            End With
+        Next
+        user.SnimiGaranciju(ds)
+        Try
+            Using frm As New LogisticPro2.frmIzborGarancije
+                frm.Show()
+                Dim filter = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtBrojFilter")
+                filter.Text = "T3-GX"
+                Pozovi(frm, "txtTipFilter_KeyDown", filter, New KeyEventArgs(Keys.Up))
+                filter.Text = "T3-G"
+                Kontrola(Of Logistic.Controls.DataGridEx)(frm, "dtgGarancije").CurrentRowIndex = 1
+                Pozovi(frm, "PrebaciPodatke")
+                Assert.Equal("T3-G2", frm.BrojGarancije)
+            End Using
+        Finally
+            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM Garancija WHERE BrojGarancije LIKE 'T3-G%'")
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Ono što program učita posle prijave: baza, šifarnici, podešavanja, korisnik i org. jedinica
     ''' (polja modula _Shared, koji je Friend u LogisticPro2).
