@@ -67,6 +67,7 @@ Partial Public Class frmObracunDazbina
         lblNetoMasa.Text = N.RUB38P1.ToString("n")
         lblDopunskaJedinica.Text = N.RUB41P1.ToString("n")
         lblCenaRobe.Text = N.RUB42P1.ToString("n")
+        txtStatistickaVrednost.Text = N.RUB46P1.ToString("n")
         lblSIfraPorez.Text = N.RUB33P5I
         lblR36.Text = N.RUB36P1
         txtStopaCarine.Text = N.StopaCarine.ToString
@@ -134,7 +135,7 @@ Partial Public Class frmObracunDazbina
 
     Private Sub IzaberiAkcizu()
         Dim frm As New frmIzborAkcize
-        If frm.ShowDialog() = DialogResult.OK Then txtSifraAkciza.Text = frm.Sifra
+        If frm.ShowDialog() = DialogResult.OK AndAlso frm.Sifra <> "" Then txtSifraAkciza.Text = frm.Sifra
     End Sub
 
     Private Sub cmdAkciza_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdAkciza.Click
@@ -186,7 +187,6 @@ Partial Public Class frmObracunDazbina
             rchTroskovi.Text = Izvestaj
             _TekstZaStampu = Izvestaj
             _listaDazbina = Proracun.ListaDazbina
-            txtStatistickaVrednost.Text = _JCI.Naimenovanja.Sum(Function(n) n.RUB46P1).ToString("n")
             cboNaimenovanja_SelectedIndexChanged(cboNaimenovanja, EventArgs.Empty)
         Catch ex As DataValidationException
             MessageBox.Show(ex.Message, "Provera podataka", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
