@@ -174,9 +174,9 @@ Partial Public Class frmNalogCarinjenje
     End Sub
 
     Private Sub DodajViseStavki()
-        Dim broj As String = InputBox("Koliko stavki želite da dodate?", "Dodavanje stavki", "1")
-        If Not IsNumeric(broj) Then Exit Sub
-        For i As Integer = 1 To CInt(broj)
+        Dim frm As New frmDodajStavkeBroj
+        If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
+        For i As Integer = 1 To CInt(frm.txtBrojStavki.Text)
             DodajStavku()
         Next
     End Sub

@@ -445,8 +445,49 @@ Public Class JCITests
             Assert.Contains("Naimenovanje broj 2", Kontrola(Of RichTextBox)(frm, "rchTroskovi").Text)
             Assert.Equal("01", Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R47P1").Text)
             Assert.Equal("", jci.Naimenovanja(1).Obracuni(0).Vrsta)
+            Kontrola(Of ComboBox)(frm, "cboNaimenovanja").SelectedIndex = 1
+            Assert.Equal(n2.RUB46P1.ToString("n"), Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtStatistickaVrednost").Text)
             frm.DialogResult = DialogResult.OK
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub FrmObracunDazbina_IzborAkcizeBezIzboraOstavljaSifru()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmObracunDazbina
+            frm.JCI = NovaDeklaracija(1)
+            frm.JCI.Naimenovanja(0).SifraAkciza = "A1"
+            frm.Show()
+            Using d As New NaloziTests.Dijalozi(Sub(f)
+                                                    f.Controls.Find("txtSifra", True)(0).Text = "ZZZZ"
+                                                    f.GetType().GetMethod("PrebaciPodatke", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, Nothing)
+                                                End Sub)
+                Pozovi(frm, "IzaberiAkcizu")
+            End Using
+            Assert.Equal("A1", Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtSifraAkciza").Text)
+            Assert.Equal("A1", frm.JCI.Naimenovanja(0).SifraAkciza)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FrmNalogCarinjenje_DodajStavkeDodajeUnetBrojStavki()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NaloziTests.NovaSpecifikacija()
+        Try
+            Using frm As New LogisticPro2.frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Using d As New NaloziTests.Dijalozi(Sub(f)
+                                                        f.Controls.Find("txtBrojStavki", True)(0).Text = "3"
+                                                        CType(f.Controls.Find("cmdOK", True)(0), IButtonControl).PerformClick()
+                                                    End Sub)
+                    Pozovi(frm, "DodajViseStavki")
+                End Using
+                Assert.Equal(3, ds.NalogCarinjenjeStavka.Count)
+            End Using
+        Finally
+            NaloziTests.ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
     End Sub
 #End Region
 

@@ -70,7 +70,7 @@ Public Class NaloziTests
         Next
     End Sub
 
-    Private Shared Sub ObrisiSpecifikaciju(ByVal NalogID As String)
+    Friend Shared Sub ObrisiSpecifikaciju(ByVal NalogID As String)
         DBPristup.IzvrsiKomandu("DELETE FROM NalogCarinjenje WHERE NalogID = @ID", "@ID", NalogID)
         DBPristup.IzvrsiKomandu("DELETE FROM NalogCarinjenjeStavka WHERE NalogID = @ID", "@ID", NalogID)
     End Sub
@@ -94,7 +94,7 @@ Public Class NaloziTests
     End Function
 
     ''' <summary>Specifikacija sa jednom stavkom koja prolazi kontrolu (tarifa, JM i zemlja iz šifarnika).</summary>
-    Private Shared Function NovaSpecifikacija() As DSNalogCarinjenje
+    Friend Shared Function NovaSpecifikacija() As DSNalogCarinjenje
         Dim ds As New DSNalogCarinjenje
         Dim red As DSNalogCarinjenje.NalogCarinjenjeRow = ds.NalogCarinjenje.NewNalogCarinjenjeRow
         red.NalogID = "" : red.NazivFirme = "Beo Import d.o.o." : red.PIB = "101987654" : red.AdresaFirme = "Beograd"
@@ -581,7 +581,7 @@ Public Class NaloziTests
     ''' Odgovara na modalne dijaloge svoje niti redom kojim se pojavljuju i beleži poruke ("naslov: tekst");
     ''' dijalog za koji nema odgovora se otkazuje i beleži kao neočekivan.
     ''' </summary>
-    Private Class Dijalozi
+    Friend Class Dijalozi
         Implements IDisposable
 
         Private WithEvents _tajmer As New Windows.Forms.Timer With {.Interval = 100}
