@@ -3,6 +3,7 @@ Imports Logistic.Documents
 ''' <summary>
 ''' Priložene isprave (rubrika 44) jednog naimenovanja: unos u tabeli, OK ih prenosi u
 ''' naimenovanje. (F7) Novi dodaje red; valuta i PIB se nude kao podrazumevane vrednosti novih redova.
+''' Kopiraj stavlja isprave u listu kopiranih isprava, Nalepi dodaje izabrane iz te liste.
 ''' </summary>
 Public Class frmPrilozeneIsprave
     Inherits System.Windows.Forms.Form
@@ -20,6 +21,8 @@ Public Class frmPrilozeneIsprave
     Private Shared ReadOnly _Kolone() As String = {"Sifra", "Zbirni", "OriginalDok", "BrojDok", "Datum", "Godina", "CI", "PIB", "Proizvod", "Valuta", "Iznos", "VrstaIsprave"}
     Friend WithEvents dtgvIsprave As DataGridView
     Friend WithEvents cmdNovi As Button
+    Friend WithEvents cmdKopiraj As Button
+    Friend WithEvents cmdNalepi As Button
     Friend WithEvents cmdOk As Button
     Friend WithEvents cmdIzlaz As Button
 #End Region
@@ -98,7 +101,9 @@ Public Class frmPrilozeneIsprave
         cmdOk = New Button With {.Text = "OK", .Width = 90, .Left = 8, .Top = 6}
         cmdIzlaz = New Button With {.Text = "Izlaz", .Width = 90, .Left = 104, .Top = 6, .DialogResult = DialogResult.Cancel}
         cmdNovi = New Button With {.Text = "Novi", .Width = 90, .Left = 200, .Top = 6}
-        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz, cmdNovi})
+        cmdKopiraj = New Button With {.Text = "Kopiraj", .Width = 90, .Left = 296, .Top = 6}
+        cmdNalepi = New Button With {.Text = "Nalepi", .Width = 90, .Left = 392, .Top = 6}
+        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz, cmdNovi, cmdKopiraj, cmdNalepi})
         Me.Controls.Add(dtgvIsprave)
         Me.Controls.Add(pnlDugmad)
         Me.Text = "PRILOŽENE ISPRAVE (RUBRIKA 44)"
@@ -134,6 +139,17 @@ Public Class frmPrilozeneIsprave
     Private Sub Prenesi()
         dtgvIsprave.EndEdit()
         _Naimenovanje.PrilozeneIsprave.Clear()
+        For Each pi As clsPrilozeneIsprave In IspraveIzTabele()
+            _Naimenovanje.PrilozeneIsprave.Add(pi)
+        Next
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
+    ''' <summary>
+    ''' Redovi tabele sa šifrom, kao isprave ovog naimenovanja numerisane od 1.
+    ''' </summary>
+    Private Function IspraveIzTabele() As PrilozeneIspraveCollection
+        Dim isprave As New PrilozeneIspraveCollection
         Dim rb As Integer = 1
         For Each red As DataRow In _Tabela.Rows
             If red.RowState = DataRowState.Deleted Then Continue For
@@ -154,10 +170,40 @@ Public Class frmPrilozeneIsprave
             pi.Valuta = red("Valuta").ToString
             pi.Iznos = red("Iznos").ToString
             pi.VrstaIsprave = red("VrstaIsprave").ToString
-            _Naimenovanje.PrilozeneIsprave.Add(pi)
+            isprave.Add(pi)
             rb += 1
         Next
-        Me.DialogResult = DialogResult.OK
+        Return isprave
+    End Function
+
+    ''' <summary>
+    ''' Isprave iz tabele idu u zajedničku listu kopiranih isprava, kao kopirana naimenovanja
+    ''' (frmJCI.KopirajNaimenovanje).
+    ''' </summary>
+    Private Sub KopirajIsprave()
+        dtgvIsprave.EndEdit()
+        If _Shared.ListaKopiranihIsprava Is Nothing Then
+            _Shared.ListaKopiranihIsprava = New PrilozeneIspraveCollection
+        End If
+        For Each pi As clsPrilozeneIsprave In IspraveIzTabele()
+            _Shared.ListaKopiranihIsprava.Add(pi)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Isprave izabrane u listi kopiranih isprava (frmKopiranjeIsprava) dodaju se na kraj tabele.
+    ''' </summary>
+    Private Sub NalepiIsprave()
+        If _JCI IsNot Nothing AndAlso _JCI.TipDokumenta = TipDokumenta.ele Then
+            MessageBox.Show("Isprave možete kopirati samo za lokalne dokumente!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+        Dim frmKopiranje As New frmKopiranjeIsprava
+        If frmKopiranje.ShowDialog = DialogResult.OK Then
+            For Each pi As clsPrilozeneIsprave In frmKopiranje.IzabraneIsprave
+                _Tabela.Rows.Add(pi.Sifra, pi.Zbirni, pi.OriginalDok, pi.BrojDok, pi.Datum, pi.Godina, pi.CI, pi.PIB, pi.Proizvod, pi.Valuta, pi.Iznos, pi.VrstaIsprave)
+            Next
+        End If
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdOk.Click
@@ -166,6 +212,14 @@ Public Class frmPrilozeneIsprave
 
     Private Sub cmdNovi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdNovi.Click
         DodajRed()
+    End Sub
+
+    Private Sub cmdKopiraj_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdKopiraj.Click
+        KopirajIsprave()
+    End Sub
+
+    Private Sub cmdNalepi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdNalepi.Click
+        NalepiIsprave()
     End Sub
 
     Private Sub frmPrilozeneIsprave_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown

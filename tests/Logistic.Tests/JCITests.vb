@@ -243,35 +243,6 @@ Public Class JCITests
     End Sub
 
 #Region "Obrasci (LogisticPro2)"
-
-    <Fact>
-    Public Sub FrmIzborGarancije_PosleFilteraBezRedovaBiraDruguGaranciju()
-        PripremiProgram()
-        Dim user As New clsGarancijaUser
-        Dim ds As DSGarancije = user.UcitajGaraciju()
-        For Each broj As String In {"T3-G1", "T3-G2"}
-            ds.Garancija.AddGarancijaRow(ds.Garancija.NewGarancijaRow())
-            With ds.Garancija(ds.Garancija.Count - 1)
-                .TipGarancije = 1 : .PIB = "100000001" : .SifraCO = "10100" : .BrojGarancije = broj : .Godina = "2026" : .Opis = "" : .Svrha = "Tranzit"
-            End With
-        Next
-        user.SnimiGaranciju(ds)
-        Try
-            Using frm As New LogisticPro2.frmIzborGarancije
-                frm.Show()
-                Dim filter = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtBrojFilter")
-                filter.Text = "T3-GX"
-                Pozovi(frm, "txtTipFilter_KeyDown", filter, New KeyEventArgs(Keys.Up))
-                filter.Text = "T3-G"
-                Kontrola(Of Logistic.Controls.DataGridEx)(frm, "dtgGarancije").CurrentRowIndex = 1
-                Pozovi(frm, "PrebaciPodatke")
-                Assert.Equal("T3-G2", frm.BrojGarancije)
-            End Using
-        Finally
-            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM Garancija WHERE BrojGarancije LIKE 'T3-G%'")
-        End Try
-    End Sub
-
     ''' <summary>
     ''' Ono što program učita posle prijave: baza, šifarnici, podešavanja, korisnik i org. jedinica
     ''' (polja modula _Shared, koji je Friend u LogisticPro2).
@@ -488,6 +459,100 @@ Public Class JCITests
         Finally
             NaloziTests.ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmIzborGarancije_PosleFilteraBezRedovaBiraDruguGaranciju()
+        PripremiProgram()
+        Dim user As New clsGarancijaUser
+        Dim ds As DSGarancije = user.UcitajGaraciju()
+        For Each broj As String In {"T3-G1", "T3-G2"}
+            ds.Garancija.AddGarancijaRow(ds.Garancija.NewGarancijaRow())
+            With ds.Garancija(ds.Garancija.Count - 1)
+                .TipGarancije = 1 : .PIB = "100000001" : .SifraCO = "10100" : .BrojGarancije = broj : .Godina = "2026" : .Opis = "" : .Svrha = "Tranzit"
+            End With
+        Next
+        user.SnimiGaranciju(ds)
+        Try
+            Using frm As New LogisticPro2.frmIzborGarancije
+                frm.Show()
+                Dim filter = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtBrojFilter")
+                filter.Text = "T3-GX"
+                Pozovi(frm, "txtTipFilter_KeyDown", filter, New KeyEventArgs(Keys.Up))
+                filter.Text = "T3-G"
+                Kontrola(Of Logistic.Controls.DataGridEx)(frm, "dtgGarancije").CurrentRowIndex = 1
+                Pozovi(frm, "PrebaciPodatke")
+                Assert.Equal("T3-G2", frm.BrojGarancije)
+            End Using
+        Finally
+            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM Garancija WHERE BrojGarancije LIKE 'T3-G%'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmSpecifikacije_RedoviDodatiSaNoviSeSnimajuRedom()
+        PripremiProgram()
+        Const Broj As String = "T3-SPEC-1"
+        Try
+            Using frm As New LogisticPro2.frmSpecifikacijaVozila
+                frm.BrojDeklaracije = Broj
+                frm.Show()
+                For Each reg As String In {"BG123AA", "NS456BB"}
+                    Kontrola(Of Button)(frm, "cmdNovi").PerformClick()
+                    Kontrola(Of DataGridView)(frm, "dtgvVozila").CurrentCell.Value = reg
+                Next
+                Kontrola(Of Button)(frm, "cmdSnimi").PerformClick()
+            End Using
+            Using frm As New LogisticPro2.frmSpecfikacijaPrethodnihIsprava
+                frm.BrojDeklaracije = Broj
+                frm.Show()
+                For Each ci As String In {"10100", "10200"}
+                    Kontrola(Of Button)(frm, "cmdNovi").PerformClick()
+                    Kontrola(Of DataGridView)(frm, "dtgvIsprave").CurrentCell.Value = ci
+                Next
+                Kontrola(Of Button)(frm, "cmdSnimi").PerformClick()
+            End Using
+            Dim user As New clsJCIUser
+            Assert.Equal(New String() {"BG123AA", "NS456BB"}, user.UcitajSpecifikacijuVozila(Broj).SpecifikacijaVozila.Select(Function(r) r.RegBroj).ToArray())
+            Assert.Equal(New String() {"10100", "10200"}, user.UcitajSpecifikacijuIsprava(Broj, 1).SpecifikacijaIsprava.Select(Function(r) r.CarinskaIspostava).ToArray())
+        Finally
+            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM SpecifikacijaVozila WHERE BrojDeklaracije = @Broj", "@Broj", Broj)
+            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM SpecifikacijaIsprava WHERE BrojDeklaracije = @Broj", "@Broj", Broj)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmPrilozeneIsprave_KopiraneIspraveSeNalepljujuUDruguDeklaraciju()
+        PripremiProgram()
+        GetType(LogisticPro2.frmJCI).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField("ListaKopiranihIsprava").SetValue(Nothing, Nothing)
+        Dim izvor As clsDeklaracija = NovaDeklaracija(1)
+        Using frm As New LogisticPro2.frmPrilozeneIsprave
+            frm.Naimenovanje = izvor.Naimenovanja(0)
+            frm.JCI = izvor
+            frm.Show()
+            For Each sifra As String In {"380", "271"}
+                Kontrola(Of Button)(frm, "cmdNovi").PerformClick()
+                Kontrola(Of DataGridView)(frm, "dtgvIsprave").CurrentCell.Value = sifra
+            Next
+            Kontrola(Of Button)(frm, "cmdKopiraj").PerformClick()
+            Kontrola(Of Button)(frm, "cmdOk").PerformClick()
+        End Using
+        Assert.Equal(New String() {"380", "271"}, izvor.Naimenovanja(0).PrilozeneIsprave.Select(Function(p) p.Sifra).ToArray())
+
+        Dim cilj As clsDeklaracija = NovaDeklaracija(1)
+        Using frm As New LogisticPro2.frmPrilozeneIsprave
+            frm.Naimenovanje = cilj.Naimenovanja(0)
+            frm.JCI = cilj
+            frm.Show()
+            Using d As New NaloziTests.Dijalozi(Sub(f)
+                                                    Pozovi(f, "ObeleziStavku", 1)
+                                                    Pozovi(f, "IzaberiIspravu")
+                                                End Sub)
+                Kontrola(Of Button)(frm, "cmdNalepi").PerformClick()
+            End Using
+            Kontrola(Of Button)(frm, "cmdOk").PerformClick()
+        End Using
+        Assert.Equal(New String() {"271"}, cilj.Naimenovanja(0).PrilozeneIsprave.Select(Function(p) p.Sifra).ToArray())
     End Sub
 #End Region
 
