@@ -416,8 +416,143 @@ Public Class JCITests
             Assert.Contains("Naimenovanje broj 2", Kontrola(Of RichTextBox)(frm, "rchTroskovi").Text)
             Assert.Equal("01", Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R47P1").Text)
             Assert.Equal("", jci.Naimenovanja(1).Obracuni(0).Vrsta)
+            Kontrola(Of ComboBox)(frm, "cboNaimenovanja").SelectedIndex = 1
+            Assert.Equal(n2.RUB46P1.ToString("n"), Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtStatistickaVrednost").Text)
             frm.DialogResult = DialogResult.OK
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub FrmObracunDazbina_IzborAkcizeBezIzboraOstavljaSifru()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmObracunDazbina
+            frm.JCI = NovaDeklaracija(1)
+            frm.JCI.Naimenovanja(0).SifraAkciza = "A1"
+            frm.Show()
+            Using d As New NaloziTests.Dijalozi(Sub(f)
+                                                    f.Controls.Find("txtSifra", True)(0).Text = "ZZZZ"
+                                                    f.GetType().GetMethod("PrebaciPodatke", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, Nothing)
+                                                End Sub)
+                Pozovi(frm, "IzaberiAkcizu")
+            End Using
+            Assert.Equal("A1", Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtSifraAkciza").Text)
+            Assert.Equal("A1", frm.JCI.Naimenovanja(0).SifraAkciza)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FrmNalogCarinjenje_DodajStavkeDodajeUnetBrojStavki()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NaloziTests.NovaSpecifikacija()
+        Try
+            Using frm As New LogisticPro2.frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Using d As New NaloziTests.Dijalozi(Sub(f)
+                                                        f.Controls.Find("txtBrojStavki", True)(0).Text = "3"
+                                                        CType(f.Controls.Find("cmdOK", True)(0), IButtonControl).PerformClick()
+                                                    End Sub)
+                    Pozovi(frm, "DodajViseStavki")
+                End Using
+                Assert.Equal(3, ds.NalogCarinjenjeStavka.Count)
+            End Using
+        Finally
+            NaloziTests.ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmIzborGarancije_PosleFilteraBezRedovaBiraDruguGaranciju()
+        PripremiProgram()
+        Dim user As New clsGarancijaUser
+        Dim ds As DSGarancije = user.UcitajGaraciju()
+        For Each broj As String In {"T3-G1", "T3-G2"}
+            ds.Garancija.AddGarancijaRow(ds.Garancija.NewGarancijaRow())
+            With ds.Garancija(ds.Garancija.Count - 1)
+                .TipGarancije = 1 : .PIB = "100000001" : .SifraCO = "10100" : .BrojGarancije = broj : .Godina = "2026" : .Opis = "" : .Svrha = "Tranzit"
+            End With
+        Next
+        user.SnimiGaranciju(ds)
+        Try
+            Using frm As New LogisticPro2.frmIzborGarancije
+                frm.Show()
+                Dim filter = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtBrojFilter")
+                filter.Text = "T3-GX"
+                Pozovi(frm, "txtTipFilter_KeyDown", filter, New KeyEventArgs(Keys.Up))
+                filter.Text = "T3-G"
+                Kontrola(Of Logistic.Controls.DataGridEx)(frm, "dtgGarancije").CurrentRowIndex = 1
+                Pozovi(frm, "PrebaciPodatke")
+                Assert.Equal("T3-G2", frm.BrojGarancije)
+            End Using
+        Finally
+            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM Garancija WHERE BrojGarancije LIKE 'T3-G%'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmSpecifikacije_RedoviDodatiSaNoviSeSnimajuRedom()
+        PripremiProgram()
+        Const Broj As String = "T3-SPEC-1"
+        Try
+            Using frm As New LogisticPro2.frmSpecifikacijaVozila
+                frm.BrojDeklaracije = Broj
+                frm.Show()
+                For Each reg As String In {"BG123AA", "NS456BB"}
+                    Kontrola(Of Button)(frm, "cmdNovi").PerformClick()
+                    Kontrola(Of DataGridView)(frm, "dtgvVozila").CurrentCell.Value = reg
+                Next
+                Kontrola(Of Button)(frm, "cmdSnimi").PerformClick()
+            End Using
+            Using frm As New LogisticPro2.frmSpecfikacijaPrethodnihIsprava
+                frm.BrojDeklaracije = Broj
+                frm.Show()
+                For Each ci As String In {"10100", "10200"}
+                    Kontrola(Of Button)(frm, "cmdNovi").PerformClick()
+                    Kontrola(Of DataGridView)(frm, "dtgvIsprave").CurrentCell.Value = ci
+                Next
+                Kontrola(Of Button)(frm, "cmdSnimi").PerformClick()
+            End Using
+            Dim user As New clsJCIUser
+            Assert.Equal(New String() {"BG123AA", "NS456BB"}, user.UcitajSpecifikacijuVozila(Broj).SpecifikacijaVozila.Select(Function(r) r.RegBroj).ToArray())
+            Assert.Equal(New String() {"10100", "10200"}, user.UcitajSpecifikacijuIsprava(Broj, 1).SpecifikacijaIsprava.Select(Function(r) r.CarinskaIspostava).ToArray())
+        Finally
+            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM SpecifikacijaVozila WHERE BrojDeklaracije = @Broj", "@Broj", Broj)
+            Logistic.Data.DBPristup.IzvrsiKomandu("DELETE FROM SpecifikacijaIsprava WHERE BrojDeklaracije = @Broj", "@Broj", Broj)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmPrilozeneIsprave_KopiraneIspraveSeNalepljujuUDruguDeklaraciju()
+        PripremiProgram()
+        GetType(LogisticPro2.frmJCI).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField("ListaKopiranihIsprava").SetValue(Nothing, Nothing)
+        Dim izvor As clsDeklaracija = NovaDeklaracija(1)
+        Using frm As New LogisticPro2.frmPrilozeneIsprave
+            frm.Naimenovanje = izvor.Naimenovanja(0)
+            frm.JCI = izvor
+            frm.Show()
+            For Each sifra As String In {"380", "271"}
+                Kontrola(Of Button)(frm, "cmdNovi").PerformClick()
+                Kontrola(Of DataGridView)(frm, "dtgvIsprave").CurrentCell.Value = sifra
+            Next
+            Kontrola(Of Button)(frm, "cmdKopiraj").PerformClick()
+            Kontrola(Of Button)(frm, "cmdOk").PerformClick()
+        End Using
+        Assert.Equal(New String() {"380", "271"}, izvor.Naimenovanja(0).PrilozeneIsprave.Select(Function(p) p.Sifra).ToArray())
+
+        Dim cilj As clsDeklaracija = NovaDeklaracija(1)
+        Using frm As New LogisticPro2.frmPrilozeneIsprave
+            frm.Naimenovanje = cilj.Naimenovanja(0)
+            frm.JCI = cilj
+            frm.Show()
+            Using d As New NaloziTests.Dijalozi(Sub(f)
+                                                    Pozovi(f, "ObeleziStavku", 1)
+                                                    Pozovi(f, "IzaberiIspravu")
+                                                End Sub)
+                Kontrola(Of Button)(frm, "cmdNalepi").PerformClick()
+            End Using
+            Kontrola(Of Button)(frm, "cmdOk").PerformClick()
+        End Using
+        Assert.Equal(New String() {"271"}, cilj.Naimenovanja(0).PrilozeneIsprave.Select(Function(p) p.Sifra).ToArray())
     End Sub
 #End Region
 
