@@ -48,6 +48,11 @@ Partial Public Class clsPregledDokumenataUser
         Return DBPristup.VratiVrednost("SELECT PropisDATA FROM Propisi WHERE PropisID = @PropisID", "@PropisID", PropisID)
     End Function
 
+    ''' <summary>Novi propis (frmNoviPropis): naziv i sadržaj (PDF); vraća PropisID.</summary>
+    Public Function SnimiPropis(ByVal NazivPropisa As String, ByVal PropisDATA() As Byte) As Integer
+        Return DBPristup.IzvrsiInsert("INSERT INTO Propisi (NazivPropisa, PropisDATA) VALUES (@NazivPropisa, @PropisDATA)", "@NazivPropisa", NazivPropisa, "@PropisDATA", PropisDATA)
+    End Function
+
     Public Function UcitajSpecifikacije(ByVal DatumOD As Date, ByVal DatumDO As Date) As DSNalozi
         Dim ds As New DSNalozi
         DBPristup.PopuniTabelu(ds.vNalogCarinjenje, "SELECT * FROM vNalogCarinjenje WHERE Datum >= @DatumOD AND Datum < @DatumDO ORDER BY Datum DESC", _

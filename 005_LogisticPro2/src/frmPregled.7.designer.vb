@@ -53,6 +53,7 @@ Partial Class frmPregled
         Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripSeparator
         Me.mnuSezonskeStope = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuPPDazbine = New System.Windows.Forms.ToolStripMenuItem
+        Me.mnuKoletarnaTaksa = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuAkcize = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuAkcizaTB = New System.Windows.Forms.ToolStripMenuItem
         Me.mnuAkcizeSifra = New System.Windows.Forms.ToolStripMenuItem
@@ -293,7 +294,7 @@ Partial Class frmPregled
         Me.mnuIzmeniCarinskuOznakuGl.Text = "Carinska oznaka"
         Me.mnuInfo.Name = "mnuInfo"
         Me.mnuInfo.Text = "&Informacije"
-        Me.mnuInfo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCarinskaTarifa, Me.mnuImenikRoba, Me.ToolStripMenuItem1, Me.mnuPrelazniSporazum, Me.mnuZemljeEU, Me.ToolStripMenuItem2, Me.mnuKodeksSifara, Me.ToolStripMenuItem7, Me.mnuKursnaLista, Me.ToolStripMenuItem8, Me.mnuAdresar, Me.mnuUgovori, Me.mnuCrnaLista, Me.ToolStripMenuItem9, Me.mnuSezonskeStope, Me.mnuPPDazbine, Me.mnuAkcize})
+        Me.mnuInfo.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuCarinskaTarifa, Me.mnuImenikRoba, Me.ToolStripMenuItem1, Me.mnuPrelazniSporazum, Me.mnuZemljeEU, Me.ToolStripMenuItem2, Me.mnuKodeksSifara, Me.ToolStripMenuItem7, Me.mnuKursnaLista, Me.ToolStripMenuItem8, Me.mnuAdresar, Me.mnuUgovori, Me.mnuCrnaLista, Me.ToolStripMenuItem9, Me.mnuSezonskeStope, Me.mnuPPDazbine, Me.mnuKoletarnaTaksa, Me.mnuAkcize})
         Me.mnuCarinskaTarifa.Name = "mnuCarinskaTarifa"
         Me.mnuCarinskaTarifa.Text = "Carinska tarifa"
         Me.mnuImenikRoba.Name = "mnuImenikRoba"
@@ -339,6 +340,8 @@ Partial Class frmPregled
         Me.mnuSezonskeStope.Text = "Sezonske stope"
         Me.mnuPPDazbine.Name = "mnuPPDazbine"
         Me.mnuPPDazbine.Text = "Posebne poljoprivredne dažbine"
+        Me.mnuKoletarnaTaksa.Name = "mnuKoletarnaTaksa"
+        Me.mnuKoletarnaTaksa.Text = "Koletarna taksa"
         Me.mnuAkcize.Name = "mnuAkcize"
         Me.mnuAkcize.Text = "Akcize"
         Me.mnuAkcize.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuAkcizaTB, Me.mnuAkcizeSifra, Me.mnuOtrovi})

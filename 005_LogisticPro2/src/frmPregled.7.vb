@@ -9,6 +9,10 @@ Partial Public Class frmPregled
 #Region "Meni, traka i kontekstni meni"
 
     Private Sub Novi_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdNovi.Click, mnuNovi.Click, cmnuNoviDokument.Click
+        If _Pogled = 3 Then
+            NoviPropis()
+            Exit Sub
+        End If
         NoviDokument()
     End Sub
 
@@ -391,6 +395,10 @@ Partial Public Class frmPregled
     Private Sub mnuAkcizaTB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAkcizaTB.Click
         Dim frm As New frmAkcize
         frm.ShowDialog()
+    End Sub
+
+    Private Sub mnuKoletarnaTaksa_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuKoletarnaTaksa.Click
+        PrikaziKoletarnuTaksu()
     End Sub
 
     Private Sub mnuAkcizeSifra_Click(ByVal sender As Object, ByVal e As EventArgs) Handles mnuAkcizeSifra.Click
@@ -951,6 +959,12 @@ Partial Public Class frmPregled
                         .Datum = Date.Now
                         .RUB54P5 = _Shared.OsnovnaPodesavanja.NazivPreduzeca & "," & _Shared.OsnovnaPodesavanja.AdresaPreduzeca
                         .RUB54P6 = _Shared.OsnovnaPodesavanja.KontaktOsoba & "," & _Shared.OsnovnaPodesavanja.KontaktBroj
+                        If postupak < 100 Then
+                            .RUB1P1 = _Shared.Sifarnici.SifraZaPostupak(postupak).Substring(0, 2)
+                            .RUB1P2 = _Shared.Sifarnici.SifraZaPostupak(postupak).Substring(2, 1)
+                        Else
+                            .RUB1P3 = _Shared.Sifarnici.SifraZaPostupak(postupak)
+                        End If
                         If Not String.IsNullOrEmpty(frm.txtKC.Text) Then
                             .RUB1P3 = frm.txtKC.Text
                             .KCDatum = frm.dtDatumKC.Value.Date
@@ -1002,6 +1016,18 @@ Partial Public Class frmPregled
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    ''' <summary>Novi propis u pregledu propisa: naziv i PDF iz frmNoviPropis postaju novi red tabele Propisi.</summary>
+    Private Sub NoviPropis()
+        Dim frm As New frmNoviPropis
+        If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Try
+            Call New clsPregledDokumenataUser().SnimiPropis(frm.txtNaziv.Text, frm.PropisDATA)
+            UcitajPodatke()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -1198,6 +1224,7 @@ Partial Public Class frmPregled
                 PrikaziObrazac(f)
             Else
                 Dim sd As clsSazetaDeklaracija = New clsSazetaUser().UcitajSazetuDeklaraciju(broj)
+                frm.cmbPosaoVrsta.SelectedValue = CInt(_Shared.Sifarnici.PosaoZaPostupak(sd.Postupak))
                 frm.cmbPostupak.SelectedValue = sd.Postupak
                 frm.cmbPosaoVrsta.Enabled = False
                 If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
@@ -1504,20 +1531,22 @@ Partial Public Class frmPregled
 #Region "Grupna štampa"
 
     ''' <summary>
-    ''' Grupna štampa izabranih JCI (VrstaDokumentaID 1) ili DCV (3) na obrascima: šablon, štampač
-    ''' i raspon strana iz dijaloga izbora podešavanja, pa pregled i štampa u frmGrupnaStampa.
+    ''' Grupna štampa izabranih JCI (VrstaDokumentaID 1), sažetih deklaracija (2, kada je tekući red
+    ''' sažeta deklaracija) ili DCV (3) na obrascima: šablon, štampač i raspon strana iz dijaloga
+    ''' izbora podešavanja, pa pregled i štampa u frmGrupnaStampa.
     ''' </summary>
     Private Sub StampajGrupno(ByVal dcv As Boolean)
         Dim vrsta As Integer = IIf(dcv, 3, 1)
         Dim brojevi As New List(Of String)
         If _Pogled = 0 Then
+            If Not dcv AndAlso IzabraniRed() IsNot Nothing AndAlso CInt(IzabraniRed()("VrstaDokumentaID")) = 2 Then vrsta = 2
             For Each R As DataGridViewRow In dtgvDokumentacija.SelectedRows
                 Dim red As DataRowView = TryCast(R.DataBoundItem, DataRowView)
                 If red IsNot Nothing AndAlso CInt(red("VrstaDokumentaID")) = vrsta Then brojevi.Insert(0, CStr(red("BrojDokumenta")))
             Next
         End If
         If brojevi.Count = 0 Then
-            MessageBox.Show("Niste izabrali nijedan " & IIf(dcv, "DCV", "JCI") & " dokument!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            MessageBox.Show("Niste izabrali nijedan " & NazivVrste(vrsta) & " dokument!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
@@ -1525,23 +1554,46 @@ Partial Public Class frmPregled
             Dim dokumenti As New List(Of clsDokumentZaStampu)
             Dim stampac As String
             Dim strane As String
+            ' Strana je svaki list za štampu: glavni list i listovi BIS svakog dokumenta.
             If dcv Then
                 Dim frm As New frmIzborPodesavanjeStampaDCV(4)
+                Dim user As New clsDCVUser
+                Dim dcvs As New List(Of clsDCV)
+                For Each broj As String In brojevi
+                    dcvs.Add(user.UcitajDCV(broj))
+                    frm.MaxPages += 1 + dcvs.Last.DCVBIS.Count
+                Next
                 If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
                 Dim mapper As New DCVPrintMapper(frm.PodesavanjeIDDCV, frm.PodesavanjeIDDCVBIS)
-                Dim user As New clsDCVUser
-                For Each broj As String In brojevi
-                    dokumenti.AddRange(mapper.MapirajDCV(user.UcitajDCV(broj)))
+                For Each d As clsDCV In dcvs
+                    dokumenti.AddRange(mapper.MapirajDCV(d))
                 Next
                 stampac = frm.Stampac
                 strane = frm.PageNumbers
+            ElseIf vrsta = 2 Then
+                Dim frm As New frmIzborPodesavanjeStampa(3)
+                If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
+                Dim user As New clsSazetaUser
+                Dim sazete As New List(Of clsSazetaDeklaracija)
+                For Each broj As String In brojevi
+                    sazete.Add(user.UcitajSazetuDeklaraciju(broj))
+                Next
+                dokumenti.AddRange(New SDPrintMapper(frm.PodesavanjeID).MapirajPolja(sazete))
+                stampac = frm.Stampac
+                strane = ""
             Else
                 Dim frm As New frmIzborPodesavanjeStampaJCI(1)
+                Dim user As New clsJCIUser
+                Dim jcis As New List(Of clsDeklaracija)
+                For Each broj As String In brojevi
+                    jcis.Add(user.OtvoriDeklraciju(broj))
+                    ' Listovi BIS kao u frmJCI (UkupanBrojBIS): po jedan na svake tri stavke posle prve.
+                    frm.MaxPages += 1 + (jcis.Last.Naimenovanja.Count + 1) \ 3
+                Next
                 If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
                 Dim mapper As New DeclarationPrintMapper(frm.PodesavanjeIDJCI, frm.PodesavanjeIDBIS)
-                Dim user As New clsJCIUser
-                For Each broj As String In brojevi
-                    dokumenti.AddRange(mapper.MapirajJCI(user.OtvoriDeklraciju(broj)))
+                For Each jci As clsDeklaracija In jcis
+                    dokumenti.AddRange(mapper.MapirajJCI(jci))
                 Next
                 stampac = frm.Stampac
                 strane = frm.PageNumbers

@@ -80,6 +80,7 @@ Partial Class frmPregled
     Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents mnuSezonskeStope As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuPPDazbine As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuKoletarnaTaksa As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAkcize As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAkcizaTB As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuAkcizeSifra As System.Windows.Forms.ToolStripMenuItem
