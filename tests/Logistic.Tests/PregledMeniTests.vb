@@ -40,10 +40,11 @@ Public Class PregledMeniTests
 #Region "Pomoćno"
 
     Private Shared Sub Ocisti()
-        For Each tabela As String In New String() {"Dokumentacija", "Deklaracija", "DeklaracijaNaimenovanje", "DeklaracijaObracun", "EUR", "EURBIS"}
+        For Each tabela As String In New String() {"Dokumentacija", "Deklaracija", "DeklaracijaNaimenovanje", "DeklaracijaObracun", "EUR", "EURBIS", "SazetaDeklaracija", "SazetaNaimenovanje"}
             DBPristup.IzvrsiKomandu("DELETE FROM " & tabela & " WHERE BrojDokumenta LIKE 'T83-%'")
         Next
         DBPristup.IzvrsiKomandu("DELETE FROM NalogSS WHERE BrojNaloga LIKE 'T83-%'")
+        DBPristup.IzvrsiKomandu("DELETE FROM Propisi WHERE NazivPropisa LIKE 'T83 %'")
     End Sub
 
     Private Shared Function Deljeno(ByVal ime As String) As FieldInfo
@@ -86,6 +87,9 @@ Public Class PregledMeniTests
         Private ReadOnly _obradjeni As New HashSet(Of Form)
         Public ReadOnly Poruke As New List(Of String)
         Public ReadOnly Forme As New List(Of Form)
+        ''' <summary>Unos korisnika u dijalog pre odgovora (npr. tekst u polju dijaloga).</summary>
+        Public Popuni As Action(Of Form) = Sub(f)
+                                            End Sub
 
         Public Sub New(ByVal ParamArray odgovori() As DialogResult)
             For Each odgovor As DialogResult In odgovori
@@ -102,6 +106,7 @@ Public Class PregledMeniTests
                 Forme.Add(f)
                 Dim tekst As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Poruke.Add(f.Text & ": " & If(tekst Is Nothing, "", CStr(tekst.GetValue(f))))
+                Popuni(f)
                 f.DialogResult = If(_odgovori.Count = 0, DialogResult.Cancel, _odgovori.Dequeue())
             Next
         End Sub
@@ -288,6 +293,111 @@ Public Class PregledMeniTests
             Assert.DoesNotContain(redovi, Function(r) r.Contains("T83-DOK-3"))
             Assert.Contains("EUR.1: 1", redovi)
             Assert.Equal("Ukupno dokumenata: 2", redovi(redovi.Count - 1))
+        End Using
+    End Sub
+
+    ''' <summary>Informacije → Koletarna taksa otvara tabelu koletarne takse iz šifarnika.</summary>
+    <Fact>
+    Public Sub KoletarnaTaksa_MeniInformacijeOtvaraTabelu()
+        Assert.True(Pokretanje.PokreniPosleAktivacije())
+        Using frm As New frmPregled, d As New Dijalozi()
+            CType(Kontrola(frm, "mnuKoletarnaTaksa"), ToolStripItem).PerformClick()
+            Assert.IsType(Of frmKoletarnaTaksa)(d.Forme.Single())
+            Dim tabela As DataTable = CType(Kontrola(d.Forme(0), "dtgKoletarnaTaksa"), DataGrid).DataSource
+            Assert.Equal(CInt(DBPristup.VratiVrednost("SELECT COUNT(*) FROM KoletarnaTaksa")), tabela.Rows.Count)
+        End Using
+    End Sub
+
+    ''' <summary>"Novi" u pregledu propisa: naziv i PDF iz frmNoviPropis postaju red tabele Propisi i lista ga prikazuje.</summary>
+    <Fact>
+    Public Sub NoviPropis_SnimaSeIPrikazujeUListi()
+        Using frm As frmPregled = Pregled(3), d As New Dijalozi(DialogResult.OK)
+            d.Popuni = Sub(f) CType(Kontrola(f, "txtNaziv"), TextBox).Text = "T83 Uredba o tranzitu"
+            CType(Kontrola(frm, "mnuNovi"), ToolStripItem).PerformClick()
+            Assert.IsType(Of frmNoviPropis)(d.Forme.Single())
+            Dim id As Object = DBPristup.VratiVrednost("SELECT PropisID FROM Propisi WHERE NazivPropisa = 'T83 Uredba o tranzitu'")
+            Assert.Equal(CType(d.Forme(0), frmNoviPropis).PropisDATA, New clsPregledDokumenataUser().UcitajPropisDATA(CInt(id)))
+            Assert.Equal(1, CType(Polje(frm, "_Propisi"), DataTable).Select("NazivPropisa = 'T83 Uredba o tranzitu'").Length)
+        End Using
+    End Sub
+
+    ''' <summary>Kopija sažete deklaracije iz liste zadržava njenu vrstu posla i postupak.</summary>
+    <Fact>
+    Public Sub KopirajSazetu_ZadrzavaPostupak()
+        Assert.True(Pokretanje.PokreniPosleAktivacije())
+        Dim sd As New Logistic.Documents.clsSazetaDeklaracija(True) With {.Opis = "Sažeta", .Postupak = 200, .OrgJedID = SifraOJ, .KorisnikID = "0303990710083", .Datum = Date.Now}
+        Call New clsSazetaUser().SnimiSazetuDeklaraciju(sd)
+        Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.Yes, DialogResult.OK)
+            Izaberi(frm, "BrojDokumenta", sd.BrojDokumenta)
+            CType(Kontrola(frm, "cmnuKopirajDokument"), ToolStripItem).PerformClick()
+            Dim otvoreni As ArrayList = CType(Deljeno("ListaOtvorenihDokumenata").GetValue(Nothing), ArrayList)
+            Dim kopija As frmSazetaDeklaracija = otvoreni(otvoreni.Count - 1)
+            Assert.Equal(sd.BrojDokumenta, kopija.SazetaDeklaracija.BrojOriginalDokumenta)
+            Assert.Equal(200, New clsSazetaUser().UcitajSazetuDeklaraciju(kopija.SazetaDeklaracija.BrojDokumenta).Postupak)
+            kopija.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Grupna štampa JCI prima raspon strana do broja listova izabranih JCI (glavni list i listovi BIS).</summary>
+    <Fact>
+    Public Sub GrupnaStampaJCI_RasponStranaDoBrojaListova()
+        Assert.True(Pokretanje.PokreniPosleAktivacije())
+        Dim jci As New Logistic.Documents.clsDeklaracija(40, True) With {.VrstaDokumentaID = 1, .OrgJedID = SifraOJ, .KorisnikID = "0303990710083", .Datum = Date.Now}
+        For rb As Integer = 2 To 4
+            jci.Naimenovanja.Add(New Logistic.Documents.clsNaimenovanje(True) With {.RedniBroj = rb})
+        Next
+        Call New clsJCIUser().SnimiDeklaraciju(jci)
+        ' Ok dijaloga se pritiska van tajmera, da upozorenje o rasponu dobije odgovor; odbijen raspon zatvara dijalog.
+        Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.None, DialogResult.Cancel, DialogResult.Cancel)
+            d.Popuni = Sub(f)
+                           If Not TypeOf f Is frmIzborPodesavanjeStampaJCI Then Exit Sub
+                           CType(Kontrola(f, "txtPageNumbers"), TextBox).Text = "2-2"
+                           f.BeginInvoke(New Action(Sub()
+                                                        CType(Kontrola(f, "cmdOK"), IButtonControl).PerformClick()
+                                                        If f.DialogResult <> DialogResult.OK Then f.DialogResult = DialogResult.Cancel
+                                                    End Sub))
+                       End Sub
+            Izaberi(frm, "BrojDokumenta", jci.BrojDokumenta)
+            CType(Kontrola(frm, "cmnuPrintGroup"), ToolStripItem).PerformClick()
+            Assert.DoesNotContain(d.Poruke, Function(p) p.StartsWith("Upozorenje"))
+            Assert.Equal(2, CType(d.Forme(0), frmIzborPodesavanjeStampaJCI).MaxPages)
+            Dim stampa As frmGrupnaStampa = d.Forme(1)
+            Assert.Equal("2-2", stampa.PageNumbers)
+            Assert.Equal(2, stampa.DokumentiZaStampu.Count)
+        End Using
+    End Sub
+
+    ''' <summary>Grupna štampa sažetih deklaracija izabranih u listi: po jedan dokument za štampu iz SDPrintMapper-a.</summary>
+    <Fact>
+    Public Sub GrupnaStampa_SazeteKrozSDPrintMapper()
+        Assert.True(Pokretanje.PokreniPosleAktivacije())
+        Dim sd As New Logistic.Documents.clsSazetaDeklaracija(True) With {.Postupak = 200, .RUB1P1 = "Prevoznik T83", .OrgJedID = SifraOJ, .KorisnikID = "0303990710083", .Datum = Date.Now}
+        Call New clsSazetaUser().SnimiSazetuDeklaraciju(sd)
+        Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.OK, DialogResult.Cancel)
+            Izaberi(frm, "BrojDokumenta", sd.BrojDokumenta)
+            CType(Kontrola(frm, "cmnuPrintGroup"), ToolStripItem).PerformClick()
+            Assert.IsType(Of frmIzborPodesavanjeStampa)(d.Forme(0))
+            Dim dokument As clsDokumentZaStampu = CType(d.Forme(1), frmGrupnaStampa).DokumentiZaStampu.Single()
+            Assert.Contains(dokument.PoljaZaStampu.Cast(Of Logistic.Documents.clsPoljeZaStampu)(), Function(p) p.Data = "Prevoznik T83")
+        End Using
+    End Sub
+
+    ''' <summary>Nova JCI iz glavnog prozora snima rubriku 1 (npr. "IM" "A") iz postupka.</summary>
+    <Fact>
+    Public Sub NovaJCI_SnimaRubriku1IzPostupka()
+        Assert.True(Pokretanje.PokreniPosleAktivacije())
+        Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.OK)
+            d.Popuni = Sub(f)
+                           CType(Kontrola(f, "cmbPosaoVrsta"), ComboBox).SelectedValue = 2
+                           CType(Kontrola(f, "cmbPostupak"), ComboBox).SelectedValue = 40
+                       End Sub
+            CType(Kontrola(frm, "mnuNovi"), ToolStripItem).PerformClick()
+            Dim otvoreni As ArrayList = CType(Deljeno("ListaOtvorenihDokumenata").GetValue(Nothing), ArrayList)
+            Dim obrazac As frmJCI = otvoreni(otvoreni.Count - 1)
+            Dim jci As Logistic.Documents.clsDeklaracija = New clsJCIUser().OtvoriDeklraciju(obrazac.JCI.BrojDokumenta)
+            Assert.Equal("IM", jci.RUB1P1)
+            Assert.Equal("A", jci.RUB1P2)
+            obrazac.Close()
         End Using
     End Sub
 
