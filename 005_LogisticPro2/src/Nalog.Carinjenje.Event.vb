@@ -82,6 +82,7 @@ Partial Public Class frmNalogCarinjenje
                 ' added stay in the table.
                 _Nalog.NalogCarinjenjeStavka.AddNalogCarinjenjeStavkaRow(nOva)
             Loop
+            IspisiUkupno()
         Catch ex As Exception
             ' j counts from 1, so the message gives the file line number as the user sees it.
             Throw New Exception(ex.Message & vbNewLine & "Greška se pojavila prilikom čitanja reda broj " & j.ToString & " u koloni: " & Kolona & "!")
@@ -249,6 +250,7 @@ Partial Public Class frmNalogCarinjenje
             tekst &= linija & vbNewLine & vbNewLine
 
             For Each red As DSNalogCarinjenje.NalogCarinjenjeStavkaRow In _Nalog.NalogCarinjenjeStavka
+                If red.RowState = DataRowState.Deleted Then Continue For
                 Try
 
                     'izračunavamo iznos carine

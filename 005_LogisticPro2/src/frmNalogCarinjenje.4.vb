@@ -405,7 +405,7 @@ Partial Public Class frmNalogCarinjenje
             .Alignment = StringAlignment.Far,
             .LineAlignment = StringAlignment.Center
          }
-        e.Graphics.DrawString((e.RowIndex + 1).ToString, e.InheritedRowStyle.Font, sb, headerBounds, centerFormat)
+        e.Graphics.DrawString((e.RowIndex + 1).ToString, If(e.InheritedRowStyle.Font, dtgvStavke.Font), sb, headerBounds, centerFormat)
     End Sub
     Private Sub cmnuSnimiUSifarnik_Click(sender As Object, e As EventArgs) Handles cmnuSnimiUSifarnik.Click
         SnimiUSifarnik()

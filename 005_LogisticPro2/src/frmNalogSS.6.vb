@@ -73,8 +73,8 @@ Partial Public Class frmNalogSS
     End Sub
     ''' <summary>
     ''' The order units can be changed only for a locally created order whose ERP status is still 0,
-    ''' meaning it has not been released to exchange. Accepted values go into the order row and the
-    ''' display is refreshed, but nothing is saved here.
+    ''' meaning it has not been released to exchange. Accepted values go into the order row, the
+    ''' display is refreshed and the order is marked unsaved (saved by the timer or on closing).
     ''' </summary>
     Private Sub IzmeniOJ()
         If _Nalog.NalogSS(0).TipNaloga <> clsNalog.Tip.Lokalno_kreiran Then
@@ -114,6 +114,7 @@ Partial Public Class frmNalogSS
                     _Nalog.NalogSS(0).KorisnikZemlja = objNoviNalog.IzabraniKomintent.Zemlja
                 End If
                 PrikaziNalog()
+                NijeSnimljen = True
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -250,9 +251,9 @@ Partial Public Class frmNalogSS
                     .NazivFirme = _Nalog.NalogSS(0).ProdavacNaziv
                     .PIB = _Nalog.NalogSS(0).ProdavacPIB
                 ElseIf TipPosla = clsPosao.TipPosla.kupoprodaja Then
-                    .AdresaFirme = _Nalog.NalogSS(0).UvoznikAdresa
-                    .NazivFirme = _Nalog.NalogSS(0).UvoznikNaziv
-                    .PIB = _Nalog.NalogSS(0).UvoznikPIB
+                    .AdresaFirme = _Nalog.NalogSS(0).KorisnikAdresa
+                    .NazivFirme = _Nalog.NalogSS(0).KorisnikNaziv
+                    .PIB = _Nalog.NalogSS(0).KorisnikPIB
                 Else
                     MessageBox.Show("Ne možete dodavati specifikacije za izabrani postupak!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
@@ -348,8 +349,8 @@ Partial Public Class frmNalogSS
     ''' </summary>
     Private Sub KreirajNoviJCI()
         Dim objNoviDokumet As New frmNoviDokument
-        objNoviDokumet.cmbPosaoVrsta.SelectedValue = _Shared.Sifarnici.PosaoZaPostupak(_Nalog.NalogSS(0).Postupak)
-        objNoviDokumet.cmbPosaoPodvrsta.SelectedValue = _Shared.Sifarnici.PosaoPodvrstaZaPostupak(_Nalog.NalogSS(0).Postupak)
+        objNoviDokumet.cmbPosaoVrsta.SelectedValue = CInt(_Shared.Sifarnici.PosaoZaPostupak(_Nalog.NalogSS(0).Postupak))
+        objNoviDokumet.cmbPosaoPodvrsta.SelectedValue = CInt(_Shared.Sifarnici.PosaoPodvrstaZaPostupak(_Nalog.NalogSS(0).Postupak))
         objNoviDokumet.cmbPostupak.SelectedValue = _Nalog.NalogSS(0).Postupak
         objNoviDokumet.cmbPosaoVrsta.Enabled = False
         objNoviDokumet.Text = "KREIRANJE DOKUMENTA"

@@ -325,8 +325,8 @@ Partial Public Class frmNalogSS
         ' This dialog is never shown. Its controls carry defaults derived from the order's
         ' procedure, and Opis, Pozicija, Postupak and the document kind are read back from them.
         Dim frmNoviDokument As New frmNoviDokument
-        frmNoviDokument.cmbPosaoVrsta.SelectedValue = _Shared.Sifarnici.PosaoZaPostupak(_Nalog.NalogSS(0).Postupak)
-        frmNoviDokument.cmbPosaoPodvrsta.SelectedValue = _Shared.Sifarnici.PosaoPodvrstaZaPostupak(_Nalog.NalogSS(0).Postupak)
+        frmNoviDokument.cmbPosaoVrsta.SelectedValue = CInt(_Shared.Sifarnici.PosaoZaPostupak(_Nalog.NalogSS(0).Postupak))
+        frmNoviDokument.cmbPosaoPodvrsta.SelectedValue = CInt(_Shared.Sifarnici.PosaoPodvrstaZaPostupak(_Nalog.NalogSS(0).Postupak))
         frmNoviDokument.cmbPostupak.SelectedValue = _Nalog.NalogSS(0).Postupak
         frmNoviDokument.cmbPosaoVrsta.Enabled = False
         frmNoviDokument.Text = "KREIRANJE DOKUMENTA"

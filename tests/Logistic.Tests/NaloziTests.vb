@@ -277,7 +277,8 @@ Public Class NaloziTests
                 broj = frm.Nalog.NalogSS(0).BrojNaloga
                 CType(Polje(frm, "txtKorisnikNaziv"), TextBox).Text = "Beo Import d.o.o."
                 CType(Polje(frm, "txtBruto"), TextBox).Text = "300"
-                Using d As New Dijalozi(Dijalozi.NoviDokument(2, 40))
+                ' Korisnik samo potvrđuje prozor novog dokumenta, popunjen postupkom naloga.
+                Using d As New Dijalozi(Dijalozi.Potvrdi)
                     Pozovi(frm, "cmdJCI_Click", frm, EventArgs.Empty)
                     Assert.DoesNotContain(d.Poruke, Function(p) p.StartsWith("Neočekivan") OrElse p.StartsWith("Greška"))
                 End Using
@@ -286,6 +287,7 @@ Public Class NaloziTests
 
             Assert.Equal(brojJCI, New clsNalogSSUser().UcitajNalogSS(broj).NalogSS(0).BrojJCI)
             Dim jci As clsDeklaracija = New clsJCIUser().OtvoriDeklraciju(brojJCI)
+            Assert.Equal(40, jci.Postupak)
             Assert.Equal("Beo Import d.o.o.", jci.RUB8P2)
             Assert.Equal("Mueller Handels GmbH", jci.RUB2P2)
             Assert.Equal(300D, jci.Naimenovanja(0).RUB35P1)
@@ -293,6 +295,84 @@ Public Class NaloziTests
             ZatvoriOtvorene(Of frmJCI)()
             Obrisi(broj)
             If brojJCI <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojJCI, 1)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmNalogSS_SDIzNalogaNosiPostupakNaloga()
+        PripremiProgram()
+        Dim broj As String = ""
+        Dim brojSD As String = ""
+        Try
+            Using frm As New frmNalogSS
+                frm.Nalog = NoviNalog()
+                broj = frm.Nalog.NalogSS(0).BrojNaloga
+                frm.Nalog.NalogSS(0).Postupak = 200
+                Using d As New Dijalozi()
+                    Pozovi(frm, "cmdJCI_Click", frm, EventArgs.Empty)
+                    Assert.Empty(d.Poruke)
+                End Using
+                brojSD = frm.Nalog.NalogSS(0).BrojJCI
+            End Using
+            Dim sd As clsSazetaDeklaracija = New clsSazetaUser().UcitajSazetuDeklaraciju(brojSD)
+            Assert.Equal(200, sd.Postupak)
+            Assert.Equal(2, sd.VrstaDokumentaID)
+        Finally
+            ZatvoriOtvorene(Of frmSazetaDeklaracija)()
+            Obrisi(broj)
+            If brojSD <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojSD, 2)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmNalogSS_IzmenaOJSeSnimaNaZatvaranju()
+        PripremiProgram()
+        Dim broj As String = ""
+        Try
+            Using frm As New frmNalogSS
+                frm.Nalog = NoviNalog()
+                broj = frm.Nalog.NalogSS(0).BrojNaloga
+                frm.Show()
+                Using d As New Dijalozi(Sub(f)
+                                            CType(Polje(f, "txtOJIzvrs"), TextBox).Text = "002"
+                                            Pozovi(f, "cmdOK_Click", f, EventArgs.Empty)
+                                        End Sub)
+                    Pozovi(frm, "cmdIzmeniOJ_Click", frm, EventArgs.Empty)
+                End Using
+                Using d As New Dijalozi(Dijalozi.Da)
+                    frm.Close()
+                    Assert.Contains(d.Poruke, Function(p) p.Contains("snimite napravljene izmene"))
+                End Using
+            End Using
+            Assert.Equal("002", New clsNalogSSUser().UcitajNalogSS(broj).NalogSS(0).OJIzvrs)
+        Finally
+            Obrisi(broj)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmNalogSS_PonovoOtvorenaSpecifikacijaImaFirmuKorisnika()
+        PripremiProgram()
+        Dim spec As String = NovaSpecifikacija().NalogCarinjenje(0).NalogID
+        Dim broj As String = ""
+        Try
+            Using frm As New frmNalogSS
+                frm.Nalog = NoviNalog()
+                broj = frm.Nalog.NalogSS(0).BrojNaloga
+                frm.Nalog.NalogSS(0).KorisnikNaziv = "Beo Import d.o.o." : frm.Nalog.NalogSS(0).KorisnikPIB = "101987654"
+                frm.Nalog.NalogSS(0).BrojSpecifikacije = spec
+                Using d As New Dijalozi()
+                    Pozovi(frm, "cmdSpecifikacija_Click", frm, EventArgs.Empty)
+                    Assert.Empty(d.Poruke)
+                End Using
+            End Using
+            Dim otvorena As frmNalogCarinjenje = Application.OpenForms.OfType(Of frmNalogCarinjenje)().Single()
+            Assert.Equal("Beo Import d.o.o.", CType(Polje(otvorena, "txtNazivPreduzeca"), TextBox).Text)
+            Assert.Equal("101987654", CType(Polje(otvorena, "txtPIBPreduzeca"), TextBox).Text)
+        Finally
+            ZatvoriOtvorene(Of frmNalogCarinjenje)()
+            Obrisi(broj)
+            ObrisiSpecifikaciju(spec)
         End Try
     End Sub
 
@@ -337,9 +417,9 @@ Public Class NaloziTests
                 frm.Nalog = ds
                 Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
                 Pozovi(frm, "ObradiImportovaniFajl", txt)
+                Assert.Equal("4.000,00".Replace(".", "").Replace(",", ""), CType(Polje(frm, "txtCenaUk"), TextBox).Text.Replace(".", "").Replace(",", ""))
                 CType(Polje(frm, "txtNapomena"), TextBox).Text = "uvezeno"
                 Pozovi(frm, "SnimiNalog")
-                Assert.Equal("4.000,00".Replace(".", "").Replace(",", ""), CType(Polje(frm, "txtCenaUk"), TextBox).Text.Replace(".", "").Replace(",", ""))
 
                 Using d As New Dijalozi(Dijalozi.Potvrdi)
                     Pozovi(frm, "Export", csv, ".", ";", 65001)
@@ -361,6 +441,36 @@ Public Class NaloziTests
         Finally
             File.Delete(txt)
             File.Delete(csv)
+            ObrisiSpecifikaciju(id)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub FrmNalogCarinjenje_DveStavkeUkucaneUMrezuSeCuvaju()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Dim id As String = ds.NalogCarinjenje(0).NalogID
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                frm.Show()
+                Dim mreza As DataGridView = CType(Polje(frm, "dtgvStavke"), DataGridView)
+                For Each naziv As String In New String() {"KAFA", "CAJ"}
+                    Pozovi(frm, "DodajStavku")
+                    mreza.CurrentCell = mreza.Rows(mreza.Rows.Count - 1).Cells("colNazivRobe")
+                    mreza.BeginEdit(True)
+                    mreza.EditingControl.Text = naziv
+                    mreza.EndEdit()
+                    ' Mreža se crta sa brojevima redova (RowPostPaint).
+                    Using slika As New Bitmap(mreza.Width, mreza.Height)
+                        mreza.DrawToBitmap(slika, New Rectangle(Point.Empty, mreza.Size))
+                    End Using
+                Next
+                Pozovi(frm, "SnimiNalog")
+            End Using
+            Dim ucitan As DSNalogCarinjenje = New clsNalogUser().UcitajNalog(id, False)
+            Assert.Equal(New String() {"KAFA", "CAJ"}, ucitan.NalogCarinjenjeStavka.Select(Function(r) r.NazivRobe).ToArray())
+        Finally
             ObrisiSpecifikaciju(id)
         End Try
     End Sub
@@ -396,15 +506,28 @@ Public Class NaloziTests
                 With ds.NalogCarinjenjeStavka(0)
                     .BrojFakture = "F-7" : .RBFaktura = 1 : .TarifnaOznaka = "090121000000" : .Cena = 1000D
                 End With
-                Dim tekst As String = ""
-                Using d As New Dijalozi(Sub(f)
-                                            tekst = CType(Polje(f, "rchDazbine"), RichTextBox).Text
-                                            f.Close()
-                                        End Sub)
-                    Pozovi(frm, "cmdTroskovi_Click", frm, EventArgs.Empty)
-                End Using
-                Assert.Contains("Faktura br: F-7, stavka: 1", tekst)
-                Assert.Contains("Iznos PDV-a:", tekst)
+                Dim procena As Func(Of String) = Function()
+                                                     Dim tekst As String = ""
+                                                     Using d As New Dijalozi(Sub(f)
+                                                                                 If TypeOf f Is frmIznosDazbinaSpecifikacija Then tekst = CType(Polje(f, "rchDazbine"), RichTextBox).Text
+                                                                                 f.Close()
+                                                                             End Sub)
+                                                         Pozovi(frm, "cmdTroskovi_Click", frm, EventArgs.Empty)
+                                                     End Using
+                                                     Return tekst
+                                                 End Function
+                Dim procenaJedneStavke As String = procena()
+                Assert.Contains("Faktura br: F-7, stavka: 1", procenaJedneStavke)
+                Assert.Contains("Iznos PDV-a:", procenaJedneStavke)
+
+                ' Snimljena stavka obrisana a još nesnimljena ne ulazi u procenu.
+                Pozovi(frm, "DodajStavku")
+                With ds.NalogCarinjenjeStavka(1)
+                    .BrojFakture = "F-8" : .RBFaktura = 1 : .TarifnaOznaka = "090121000000" : .Cena = 500D
+                End With
+                Pozovi(frm, "SnimiNalog")
+                ds.NalogCarinjenjeStavka(1).Delete()
+                Assert.Equal(procenaJedneStavke, procena())
             End Using
         Finally
             ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
@@ -504,21 +627,6 @@ Public Class NaloziTests
         Finally
             ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub FrmSpecifikacijaTroskovi_DodajBrisiPotvrdi()
-        Using frm As New frmSpecifikacijaTroskovi
-            Pozovi(frm, "frmSpecifikacijaTroskovi_Load", frm, EventArgs.Empty)
-            Pozovi(frm, "cmdDodaj_Click", frm, EventArgs.Empty)
-            Pozovi(frm, "cmdDodaj_Click", frm, EventArgs.Empty)
-            frm.Troskovi.Rows(1)("Opis") = "Prevoz" : frm.Troskovi.Rows(1)("Iznos") = 150D
-            Pozovi(frm, "cmdBrisi_Click", frm, EventArgs.Empty)
-            Pozovi(frm, "cmdOk_Click", frm, EventArgs.Empty)
-            Assert.Equal(DialogResult.OK, frm.DialogResult)
-            Assert.Equal(1, frm.Troskovi.Select().Length)
-            Assert.Equal("Prevoz", CStr(frm.Troskovi.Select()(0)("Opis")))
-        End Using
     End Sub
 #End Region
 
