@@ -54,8 +54,9 @@ End Enum
 Namespace Global.Logistic
     ''' <summary>
     ''' Vrsta posla (PosaoVrsta) za dokumente koji nisu deklaracije; frmEUR je trazi preko Imports Logistic.
+    ''' Celobrojna konstanta, jer je PosaoVrstaID u kombou vrste posla Integer.
     ''' </summary>
-    Public Enum TipVrsteDokumenta
-        EUR = 6
-    End Enum
+    Public NotInheritable Class TipVrsteDokumenta
+        Public Const EUR As Integer = 6
+    End Class
 End Namespace

@@ -14,7 +14,13 @@ Partial Public Class clsSazetaUser
     Public Sub SnimiSazetuDeklaraciju(ByVal Sazeta As clsSazetaDeklaracija)
         Using kon As MySqlConnection = DBPristup.OtvoriKonekciju()
             Using tr As MySqlTransaction = kon.BeginTransaction()
-                If String.IsNullOrEmpty(Sazeta.BrojDokumenta) Then Sazeta.BrojDokumenta = clsObrazacBaza.NoviBrojDokumenta(kon, tr, Sazeta.OrgJedID)
+                ' Nova deklaracija (kopija, uvoz) počinje od EPD statusa 0; postojeća zadržava status koji je upisala razmena sa EPD.
+                If String.IsNullOrEmpty(Sazeta.BrojDokumenta) Then
+                    Sazeta.BrojDokumenta = clsObrazacBaza.NoviBrojDokumenta(kon, tr, Sazeta.OrgJedID)
+                    Sazeta.EPDStatus = 0
+                Else
+                    Sazeta.EPDStatus = CInt(If(DBPristup.VratiVrednost(kon, tr, "SELECT EPDStatus FROM Dokumentacija WHERE BrojDokumenta = @Broj", "@Broj", Sazeta.BrojDokumenta), 0))
+                End If
                 Dim Broj As String = Sazeta.BrojDokumenta
                 If Sazeta.VrstaDokumentaID = 0 Then Sazeta.VrstaDokumentaID = 2
 

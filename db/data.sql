@@ -1082,7 +1082,25 @@ INSERT INTO RubrikeStampa (PodesavanjeID, Oznaka, Polja, ZnakSpajanje, PozicijaX
     (7, 'R2P2', 'R2P2', '', 2, 162, 370, 18, 'Arial', 11, 0, 0),
     (7, 'R2P3', 'R2P3', '', 2, 184, 370, 18, 'Arial', 11, 0, 0),
     (7, 'R2P4', 'R2P4', '', 2, 206, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R2P5', 'R2P5', '', 2, 228, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R3P1', 'R3P1', '', 376, 70, 384, 18, 'Arial', 11, 0, 0),
+    (7, 'R3P2', 'R3P2', '', 376, 114, 384, 18, 'Arial', 11, 0, 0),
+    (7, 'R4P1', 'R4P1', '', 376, 228, 190, 18, 'Arial', 11, 0, 0),
+    (7, 'R5P1', 'R5P1', '', 568, 228, 194, 18, 'Arial', 11, 0, 0),
     (7, 'R6P1', 'R6P1', '', 2, 272, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R6P2', 'R6P2', '', 2, 294, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R6P3', 'R6P3', '', 2, 316, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R6P4', 'R6P4', '', 2, 338, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R6P5', 'R6P5', '', 2, 360, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R6P6', 'R6P6', '', 2, 382, 370, 18, 'Arial', 11, 0, 0),
+    (7, 'R7P2', 'R7P2', '', 376, 274, 382, 18, 'Arial', 11, 0, 0),
+    (7, 'R7P3', 'R7P3', '', 376, 302, 382, 18, 'Arial', 11, 0, 0),
+    (7, 'R8P1', 'R8P1', '', 2, 426, 560, 476, 'Arial', 11, 0, 0),
+    (7, 'R9P1', 'R9P1', '', 566, 426, 100, 476, 'Arial', 11, 0, 2),
+    (7, 'R10P1', 'R10P1', '', 670, 426, 90, 476, 'Arial', 11, 0, 2),
+    (7, 'R11P1', 'R11P1', '', 78, 988, 128, 18, 'Arial', 11, 0, 0),
+    (7, 'R11P2', 'R11P2', '', 234, 988, 92, 18, 'Arial', 11, 0, 0),
+    (7, 'R11P3', 'R11P3', '', 78, 1010, 248, 18, 'Arial', 11, 0, 0),
     (7, 'R11P4', 'R11P4', '', 4, 1054, 322, 18, 'Arial', 11, 0, 0),
     (7, 'R11P5', 'R11P5', '', 4, 1076, 322, 18, 'Arial', 11, 0, 0),
     (7, 'R11P6', 'R11P6', '', 78, 1098, 248, 18, 'Arial', 11, 0, 0),
@@ -1340,7 +1358,7 @@ INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tek
     (40, 'R15P2', 0, 2, '', 2, 'R15P2', 'R15P1', 0, ''),
     (40, 'R16P1', 0, 2, '', 2, 'R16P1', 'R16P2', 0, ''),
     (40, 'R22P2', 0, 20, '', 0, '', '', 1, '');
--- Isto za ostale postupke JCI (10, 51, 71): frmPodesavanjeRubrika menja samo postojeće redove.
+-- Isto za ostale postupke JCI (10, 51, 71).
 INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tekst, SifarnikTip, Sifra, Naziv, Kalkulator, Pravilnik) VALUES
     (10, 'R15P2', 0, 2, '', 2, 'R15P2', 'R15P1', 0, ''),
     (10, 'R16P1', 0, 2, '', 2, 'R16P1', 'R16P2', 0, ''),
@@ -1351,6 +1369,40 @@ INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tek
     (71, 'R15P2', 0, 2, '', 2, 'R15P2', 'R15P1', 0, ''),
     (71, 'R16P1', 0, 2, '', 2, 'R16P1', 'R16P2', 0, ''),
     (71, 'R22P2', 0, 20, '', 0, '', '', 1, '');
+-- Sva ostala polja obrasca JCI (TextBoxEx u pnlJCI), po jedan red za svaki postupak JCI (vrsta posla 1 i 2), da bi
+-- svako polje moglo da dobije pravilnik (F1), predefinisan tekst (F6) ili kalkulator (F3). DuzinaTeksta je MaxLength
+-- polja na obrascu, pa red ništa ne menja dok ga korisnik ne podesi; postojeći redovi ostaju (INSERT IGNORE).
+CREATE TEMPORARY TABLE RubrikeJCI (Oznaka VARCHAR(20) NOT NULL, DuzinaTeksta INT NOT NULL);
+INSERT INTO RubrikeJCI (Oznaka, DuzinaTeksta) VALUES
+    ('R1P1', 2), ('R1P2', 2), ('R1P3', 2), ('R1P4', 2), ('R2P1', 15), ('R2P2', 80), ('R2P3', 80), ('R2P4', 2),
+    ('R2P5', 32767), ('R3P1', 32767), ('R3P2', 32767), ('R4P1', 10), ('R5P1', 3), ('R6P1', 10), ('R7P1', 15),
+    ('R7P2', 15), ('R8P1', 15), ('R8P2', 80), ('R8P3', 80), ('R8P4', 2), ('R8P5', 100), ('R9P1', 50), ('R9P2', 50),
+    ('R9P3', 50), ('R10P1', 2), ('R10P2', 2), ('R11P1', 2), ('R12P1', 15), ('R13P1', 5), ('R14P1', 15), ('R14P2', 80),
+    ('R14P3', 80), ('R14P4_1', 80), ('R14P4_2', 80), ('R15P1', 25), ('R15P2', 2), ('R15P3', 2), ('R16P1', 2),
+    ('R16P2', 25), ('R17P1', 2), ('R17P2', 2), ('R17P3', 25), ('R18P1', 15), ('R18P2', 15), ('R18P3', 2),
+    ('R19P1', 1), ('R20P1', 3), ('R20P2', 30), ('R20P3', 1), ('R21P1', 15), ('R21P2', 15), ('R21P3', 2), ('R22P1', 3),
+    ('R22P2', 20), ('R23P1', 12), ('R24P1', 1), ('R24P2', 1), ('R25P1', 2), ('R26P1', 2), ('R27P1', 20),
+    ('R28P1', 50), ('R28P2', 50), ('R29P1', 5), ('R30P1', 20), ('R31P1', 10), ('R31P2', 32767), ('R31P3', 32767),
+    ('R31P4', 32767), ('R32P1', 3), ('R33P1', 8), ('R33P2', 4), ('R33P3', 2), ('R33P4I', 2), ('R33P4II', 2),
+    ('R33P5I', 4), ('R33P5II', 1), ('R34P1', 2), ('R34P2', 2), ('R35P1', 15), ('R36P1', 5), ('R37P1', 2),
+    ('R37P2', 2), ('R37P3', 2), ('R38P1', 15), ('R39P1', 12), ('R39P2', 12), ('R40P1', 5), ('R40P2', 5),
+    ('R40P3', 10), ('R40P4', 4), ('R40P5', 2), ('R41P1', 15), ('R42P1', 15), ('R43P1', 2), ('R44P1', 32767),
+    ('R45P1', 15), ('R46P1', 15), ('R47P1', 2), ('R47P2', 15), ('R47P3', 15), ('R47P4', 15), ('R47P5', 1),
+    ('R47P6', 2), ('R47P7', 15), ('R47P8', 15), ('R47P9', 15), ('R47P10', 1), ('R47P11', 2), ('R47P12', 15),
+    ('R47P13', 15), ('R47P14', 15), ('R47P15', 1), ('R47P16', 2), ('R47P17', 15), ('R47P18', 15), ('R47P19', 15),
+    ('R47P20', 1), ('R47P21', 2), ('R47P22', 15), ('R47P23', 15), ('R47P24', 15), ('R47P25', 1), ('R47P26', 2),
+    ('R47P27', 15), ('R47P28', 15), ('R47P29', 15), ('R47P30', 1), ('R47P31', 2), ('R47P32', 15), ('R47P33', 15),
+    ('R47P34', 15), ('R47P35', 1), ('R47P36', 2), ('R47P37', 15), ('R47P38', 15), ('R47P39', 15), ('R47P40', 1),
+    ('R47P41', 2), ('R47P42', 15), ('R47P43', 15), ('R47P44', 15), ('R47P45', 1), ('R47P46', 15), ('R48P1', 1),
+    ('R48P2', 13), ('R48P3', 5), ('R48P4', 4), ('R48P5', 4), ('R49P1', 5), ('R49P2', 5), ('R49P3', 5), ('R49P4', 10),
+    ('R50P1', 15), ('R50P2', 80), ('R50P3', 80), ('R50P4', 80), ('R50P5', 80), ('R50P6', 80), ('R51P1', 15),
+    ('R51P2', 15), ('R51P3', 15), ('R51P4', 15), ('R51P5', 15), ('R51P6', 15), ('R52P1', 15), ('R52P2', 15),
+    ('R52P3', 15), ('R52P4', 1), ('R53P1', 5), ('R54P1', 30), ('R54P2', 15), ('R54P3', 30), ('R54P4', 30),
+    ('R54P5', 30), ('R54P6', 30), ('MRN', 2), ('R14PP', 1), ('RAP1', 20), ('RAP2', 5), ('RAP3', 30), ('RBP1', 300),
+    ('RCP1', 20), ('RCP2', 5), ('RCP3', 30), ('RDP1', 50), ('RDP2', 10), ('RDP3', 50), ('RDP4', 50);
+INSERT IGNORE INTO PodesavanjeRubrika (PostupakID, Oznaka, DuzinaTeksta)
+    SELECT p.PostupakID, r.Oznaka, r.DuzinaTeksta FROM Postupak p CROSS JOIN RubrikeJCI r WHERE p.PosaoVrstaID IN (1, 2);
+DROP TEMPORARY TABLE RubrikeJCI;
 
 -- Dužine polja obrazaca (DuzinaTeksta) za postupke bez sopstvenih podešavanja: bez reda polje
 -- zadržava MaxLength iz dizajnera (5) i tekst se seče. Jedna linija ~ širina polja / 7, višelinijska 1000.
