@@ -21,6 +21,7 @@ INSERT INTO DatumSifarnika (Naziv, Datum) VALUES
 -- of tariff lines with their rates, an exchange-rate list, partners), enough for every code-list job.
 
 INSERT INTO SifarnikTip (SifarnikTip, Naziv) VALUES
+  (0, 'Bez šifarnika'),
   (1, 'Postupci'),
   (2, 'Zemlje'),
   (3, 'Valute'),

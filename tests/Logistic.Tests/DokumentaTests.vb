@@ -212,6 +212,30 @@ Public Class DokumentaTests
         Assert.Equal(2, VrstaUListi(sd.BrojDokumenta))
     End Sub
 
+    ''' <summary>
+    ''' EPD status sažete: otvorena pa poslata (status 3 upisuje razmena) zadržava 3 kad se snimi, a
+    ''' kopija (dokument bez broja, kao KopirajDeklaraciju i uvoz) počinje od 0.
+    ''' </summary>
+    <Fact>
+    Public Sub Sazeta_SnimanjeZadrzavaEPDStatus_KopijaPocinjeOdNule()
+        Dim sd As New clsSazetaDeklaracija(True)
+        Zaglavlje(sd, "SD EPD") : sd.Postupak = 200
+        Dim user As New clsSazetaUser
+        user.SnimiSazetuDeklaraciju(sd)
+        Dim otvorena As clsSazetaDeklaracija = user.UcitajSazetuDeklaraciju(sd.BrojDokumenta)
+        Call New clsEPDUser().ObeleziZaEPD(sd.BrojDokumenta, 2, 3)
+
+        user.SnimiSazetuDeklaraciju(otvorena)
+        Dim kopija As clsSazetaDeklaracija = user.UcitajSazetuDeklaraciju(sd.BrojDokumenta)
+        Assert.Equal(3, kopija.EPDStatus)
+        kopija.BrojOriginalDokumenta = kopija.BrojDokumenta : kopija.BrojDokumenta = ""
+        user.SnimiSazetuDeklaraciju(kopija)
+
+        Assert.Equal(0, user.UcitajSazetuDeklaraciju(kopija.BrojDokumenta).EPDStatus)
+        Assert.Equal(3, CInt(DBPristup.VratiVrednost("SELECT EPDStatus FROM Dokumentacija WHERE BrojDokumenta = @Broj", "@Broj", sd.BrojDokumenta)))
+        Assert.Equal(0, CInt(DBPristup.VratiVrednost("SELECT EPDStatus FROM Dokumentacija WHERE BrojDokumenta = @Broj", "@Broj", kopija.BrojDokumenta)))
+    End Sub
+
     <Fact>
     Public Sub SpisakPosiljke_StraneDeleBroj_IBriseSeSaJCI()
         Dim lista As New SpisakPosiljkeCollection
@@ -244,7 +268,7 @@ Public Class DokumentaTests
     ''' Ono što program učita posle prijave: podešavanja, šifarnici, korisnik i org. jedinica
     ''' (polja modula _Shared, koji je Friend u LogisticPro2).
     ''' </summary>
-    Private Shared Sub PripremiProgram()
+    Friend Shared Sub PripremiProgram()
         TestBaza.Povezi()
         Dim modul As Type = GetType(LogisticPro2.frmCT2).Assembly.GetType("LogisticPro2.SharedModule._Shared")
         modul.GetField("OsnovnaPodesavanja").SetValue(Nothing, New clsPodesavanjeUser().UcitajOsnovnaPodesavanja())
@@ -265,7 +289,7 @@ Public Class DokumentaTests
         Return frm.Controls.Find(ime, True)(0)
     End Function
 
-    Private Shared Function Pozovi(ByVal frm As Object, ByVal metod As String, ByVal ParamArray argumenti() As Object) As Object
+    Friend Shared Function Pozovi(ByVal frm As Object, ByVal metod As String, ByVal ParamArray argumenti() As Object) As Object
         Dim tip As Type = frm.GetType()
         Dim m As Reflection.MethodInfo = Nothing
         While m Is Nothing
@@ -352,6 +376,56 @@ Public Class DokumentaTests
 
         Assert.Equal("roba EUR", New clsEURUser().UcitajEUR(eur.BrojDokumenta).RUB8P1)
         Assert.Equal("Shipper d.o.o.", New clsAWBUser().UcitajAWB(awb.BrojDokumenta).ShipperR1)
+    End Sub
+
+    ''' <summary>
+    ''' EUR.1 sa popunjenim svim poljima obrasca, štampan kao iz programa (Štampaj, standardni šablon):
+    ''' svako popunjeno polje ima mesto u šablonu i štampa se.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmEUR_StampaSvaPopunjenaPolja()
+        PripremiProgram()
+        Dim eur As New clsEUR
+        Zaglavlje(eur, "EUR stampa") : eur.Postupak = 201
+        Dim stampa As LogisticPro2.clsStampaDokumenta = Nothing
+        Using frm As New LogisticPro2.frmEUR
+            frm.EUR = eur
+            frm.Show()
+            For Each kutija As Logistic.Controls.TextBoxEx In Polje(frm, "pnlEUR").Controls.OfType(Of Logistic.Controls.TextBoxEx)()
+                If kutija.Visible Then kutija.Text = kutija.Name
+            Next
+            Using New NaloziTests.Dijalozi(NaloziTests.Dijalozi.Potvrdi,
+                                                Sub(f)
+                                                    stampa = CType(f, LogisticPro2.frmStampa).StampaDokumenta
+                                                    f.DialogResult = DialogResult.Cancel
+                                                End Sub)
+                Pozovi(frm, "StampajEUR")
+            End Using
+        End Using
+
+        Dim popunjena = stampa.Podaci.Where(Function(p) p.Data <> "").ToList()
+        Assert.Contains("R10P1", popunjena.Select(Function(p) p.Naziv))
+        Assert.Empty(popunjena.Where(Function(p) Not p.StampaSe).Select(Function(p) p.Naziv))
+    End Sub
+
+    ''' <summary>Kopija EUR.1 (Kopiraj, Da, Ok u dijalogu kopiranja) ostaje u postupku EUR.1 (201).</summary>
+    <Fact>
+    Public Sub FrmEUR_KopijaImaPostupakEUR1()
+        PripremiProgram()
+        Dim eur As New clsEUR
+        Zaglavlje(eur, "EUR kopija") : eur.Postupak = 201
+        Dim user As New clsEURUser
+        user.SnimiEUR(eur)
+        Dim original As String = eur.BrojDokumenta
+        Using frm As New LogisticPro2.frmEUR
+            frm.EUR = eur
+            Using New NaloziTests.Dijalozi(NaloziTests.Dijalozi.Da, NaloziTests.Dijalozi.Potvrdi)
+                Pozovi(frm, "KopirajEUR")
+            End Using
+        End Using
+
+        Assert.NotEqual(original, eur.BrojDokumenta)
+        Assert.Equal(201, user.UcitajEUR(eur.BrojDokumenta).Postupak)
     End Sub
 
     <Fact>

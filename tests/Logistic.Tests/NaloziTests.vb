@@ -581,7 +581,7 @@ Public Class NaloziTests
     ''' Odgovara na modalne dijaloge svoje niti redom kojim se pojavljuju i beleži poruke ("naslov: tekst");
     ''' dijalog za koji nema odgovora se otkazuje i beleži kao neočekivan.
     ''' </summary>
-    Private Class Dijalozi
+    Friend Class Dijalozi
         Implements IDisposable
 
         Private WithEvents _tajmer As New Windows.Forms.Timer With {.Interval = 100}

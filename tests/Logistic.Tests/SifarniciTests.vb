@@ -423,6 +423,46 @@ Public Class SifarniciTests
         Assert.Equal(0, u.VratiPosaoZaPostupak(99))
     End Sub
 
+    ''' <summary>
+    ''' Podešavanje rubrika: bilo kom polju JCI postupka (ovde rubrika 18 za postupak 40) se u
+    ''' frmPodesiRubriku, bez šifarnika, zadaju pravilnik, predefinisan tekst i kalkulator, snime se, i
+    ''' JCI tog postupka ih nudi (F6 upisuje tekst).
+    ''' </summary>
+    <Fact>
+    Public Sub PodesavanjeRubrika_PoljuJCISeZadajuPravilnikTekstIKalkulator()
+        DokumentaTests.PripremiProgram()
+        Try
+            Using frm As New LogisticPro2.frmPodesavanjeRubrika
+                frm.Show()
+                CType(PregledTests.Kontrola(frm, "cmbPosaoVrsta"), ComboBox).SelectedValue = 2
+                Dim grid As DataGrid = CType(PregledTests.Kontrola(frm, "dtgPostupak"), DataGrid)
+                Dim rubrike As DataTable = CType(grid.DataSource, DataTable)
+                grid.CurrentRowIndex = rubrike.Rows.IndexOf(rubrike.Select("Oznaka = 'R18P1'")(0))
+                Using New NaloziTests.Dijalozi(Sub(f)
+                                                        CType(PregledTests.Kontrola(f, "txtPravilnik"), TextBox).Text = "Pravilo rubrike 18"
+                                                        CType(PregledTests.Kontrola(f, "txtPredefinisanTekst"), TextBox).Text = "BG 123-AB"
+                                                        CType(PregledTests.Kontrola(f, "cboKalkulator"), ComboBox).SelectedIndex = 1
+                                                        f.DialogResult = DialogResult.OK
+                                                    End Sub, NaloziTests.Dijalozi.Potvrdi)
+                    DokumentaTests.Pozovi(frm, "PrikaziPodatkeZaRubriku")
+                    DokumentaTests.Pozovi(frm, "SnimiPodesavanjeRubrika")
+                End Using
+            End Using
+
+            Using frm As New LogisticPro2.frmJCI
+                frm.JCI = New Logistic.Documents.clsDeklaracija(40, True) With {.Posao = 2, .OrgJedID = "001"}
+                frm.Show()
+                Dim r18 As Logistic.Controls.TextBoxEx = CType(PregledTests.Kontrola(frm, "R18P1"), Logistic.Controls.TextBoxEx)
+                DokumentaTests.Pozovi(frm, "JCI_KeyDown", r18, New KeyEventArgs(Keys.F6))
+                Assert.Equal("BG 123-AB", r18.Text)
+                Assert.Equal("Pravilo rubrike 18", CType(r18.Tag, Logistic.Biznis.clsPoljeOpis).Pravilnik)
+                Assert.Equal(1, CType(r18.Tag, Logistic.Biznis.clsPoljeOpis).Kalkulator)
+            End Using
+        Finally
+            DBPristup.IzvrsiKomandu("UPDATE PodesavanjeRubrika SET Tekst = '', Pravilnik = '', Kalkulator = 0 WHERE PostupakID = 40 AND Oznaka = 'R18P1'")
+        End Try
+    End Sub
+
 #End Region
 
 End Class
