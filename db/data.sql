@@ -1372,7 +1372,7 @@ INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tek
     (71, 'R22P2', 0, 20, '', 0, '', '', 1, '');
 -- Sva ostala polja obrasca JCI (TextBoxEx u pnlJCI), po jedan red za svaki postupak JCI (vrsta posla 1 i 2), da bi
 -- svako polje moglo da dobije pravilnik (F1), predefinisan tekst (F6) ili kalkulator (F3). DuzinaTeksta je MaxLength
--- polja na obrascu, pa red ništa ne menja dok ga korisnik ne podesi; postojeći redovi ostaju (INSERT IGNORE).
+-- polja na prvoj strani (BIS polja ga dele preko istog reda); postojeći redovi ostaju (INSERT IGNORE).
 CREATE TEMPORARY TABLE RubrikeJCI (Oznaka VARCHAR(20) NOT NULL, DuzinaTeksta INT NOT NULL);
 INSERT INTO RubrikeJCI (Oznaka, DuzinaTeksta) VALUES
     ('R1P1', 2), ('R1P2', 2), ('R1P3', 2), ('R1P4', 2), ('R2P1', 15), ('R2P2', 80), ('R2P3', 80), ('R2P4', 2),
