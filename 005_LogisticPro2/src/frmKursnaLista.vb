@@ -287,9 +287,9 @@ Public Class frmKursnaLista
                         ' an unknown code is appended as a new row in the block below.
                         For Each r As DataRow In _KursnaLista.Rows
                             If r("Valuta") = n("Currency").InnerText Then
-                                ' The point in the rate becomes a comma, so 117.1234 is assigned
-                                ' as 117,1234.
-                                r("Kurs") = n("Middle_Rate").InnerText.Replace(".", ",")
+                                ' The rate in the file has a decimal point (117.1234), read the same
+                                ' under any culture.
+                                r("Kurs") = Decimal.Parse(n("Middle_Rate").InnerText, Globalization.CultureInfo.InvariantCulture)
                                 r("VaziZa") = n("Unit").InnerText
                                 r("KursnaListaID") = 0
                                 r("RB") = rbr
@@ -302,7 +302,7 @@ Public Class frmKursnaLista
                             Dim r As DataRow
                             r = _KursnaLista.NewRow
                             r("Valuta") = n("Currency").InnerText
-                            r("Kurs") = n("Middle_Rate").InnerText.Replace(".", ",")
+                            r("Kurs") = Decimal.Parse(n("Middle_Rate").InnerText, Globalization.CultureInfo.InvariantCulture)
                             r("VaziZa") = n("Unit").InnerText
                             r("RB") = rbr
                             r("KursnaListaID") = 0

@@ -166,9 +166,11 @@ Partial Public Class frmSazetaDeklaracija
             ' TextChanged again, so the declaration receives the cleaned value.
             Case R2P1.Name : R2P1.Text = R2P1.Text.Replace(" ", "").Replace("-", "")
             Case R2P2.Name : R2P2.Text = R2P2.Text.Replace(" ", "").Replace("-", "")
-            ' The deadline in RCP1 is recomputed only when R5P1 holds a parsable date. Otherwise
-            ' RCP1 keeps its previous value.
-            Case R5P1.Name : If IsDate(R5P1.Text) Then UpisiRok(RCP1, Date.Parse(R5P1.Text))
+            ' The deadline in RCP1 is recomputed only when R5P1 holds a day-first date (dd.MM.yyyy,
+            ' as F4 writes it), read the same under any culture. Otherwise RCP1 keeps its previous value.
+            Case R5P1.Name
+                Dim Datum As Date
+                If Date.TryParseExact(R5P1.Text, {"d.M.yyyy", "d.M.yyyy."}, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.AllowWhiteSpaces, Datum) Then UpisiRok(RCP1, Datum)
         End Select
     End Sub
     Private Sub PrikaziSifarnik(ByVal txtPolje As TextBoxEx, ByVal objPoljeOpis As clsPoljeOpis)
