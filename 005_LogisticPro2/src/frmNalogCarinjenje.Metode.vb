@@ -360,23 +360,37 @@ Partial Public Class frmNalogCarinjenje
         End If
     End Sub
 
-    ''' <summary>Upisuje tekuću stavku u šifarnik robe komintenta (PIB preduzeća sa specifikacije).</summary>
+    ''' <summary>
+    ''' Upisuje tekuću stavku u šifarnik robe komintenta (PIB preduzeća sa specifikacije). Roba sa istom
+    ''' šifrom koja je već u šifarniku se ažurira ili ostaje kakva je, kako se izabere u frmPrenosUSifarnik.
+    ''' </summary>
     Private Sub SnimiUSifarnik()
         If dtgvStavke.CurrentRow Is Nothing Then Exit Sub
         Dim red As DataRowView = TryCast(dtgvStavke.CurrentRow.DataBoundItem, DataRowView)
         If red Is Nothing Then Exit Sub
-        If MessageBox.Show("Da li ste sigurni da želite da snimite robu u šifarnik roba?", "Potvrdi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then Exit Sub
+        Dim frmPrenos As New frmPrenosUSifarnik
+        If frmPrenos.ShowDialog <> Windows.Forms.DialogResult.OK Then Exit Sub
         Try
-            Dim roba As DSSifarnikRobeKomintent.SifarnikRobeRow = _SifarnikRobe.SifarnikRobe.NewSifarnikRobeRow
-            roba.RobaID = 0
-            roba.PIB = _Nalog.NalogCarinjenje(0).PIB
+            Dim roba As DSSifarnikRobeKomintent.SifarnikRobeRow = _SifarnikRobe.SifarnikRobe.FirstOrDefault(Function(r) r.SifraRobe <> "" AndAlso r.SifraRobe = CStr(red("SifraRobe")))
+            Dim nova As Boolean = roba Is Nothing
+            If Not nova AndAlso frmPrenos.radioNeAzuriraj.Checked Then Exit Sub
+            If nova Then
+                roba = _SifarnikRobe.SifarnikRobe.NewSifarnikRobeRow
+                roba.RobaID = 0
+                roba.PIB = _Nalog.NalogCarinjenje(0).PIB
+            End If
             roba.SifraRobe = CStr(red("SifraRobe"))
             roba.NazivRobe = CStr(red("NazivRobe"))
             roba.TarifnaOznaka = CStr(red("TarifnaOznaka"))
             roba.JM = CStr(red("JM"))
             roba.ZemljaPorekla = CStr(red("ZemljaPorekla"))
-            Call New clsSifarnikRobeUser().InsertRobaKomintent(roba)
-            _SifarnikRobe.SifarnikRobe.AddSifarnikRobeRow(roba)
+            If nova Then
+                Call New clsSifarnikRobeUser().InsertRobaKomintent(roba)
+                _SifarnikRobe.SifarnikRobe.AddSifarnikRobeRow(roba)
+            Else
+                Call New clsSifarnikRobeUser().UpdateRobaKomintent(_SifarnikRobe.GetChanges)
+            End If
+            _SifarnikRobe.AcceptChanges()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

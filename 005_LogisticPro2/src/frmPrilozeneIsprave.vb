@@ -21,6 +21,7 @@ Public Class frmPrilozeneIsprave
     Friend WithEvents dtgvIsprave As DataGridView
     Friend WithEvents cmdOk As Button
     Friend WithEvents cmdIzlaz As Button
+    Friend WithEvents cmdResenjeKC As Button
 #End Region
 
 #Region "Properties"
@@ -70,7 +71,7 @@ Public Class frmPrilozeneIsprave
     End Property
 
     ''' <summary>
-    ''' Ostaje False: ova forma ne preuzima rešenje o svrstavanju robe (TarifniBroj, TarifniTekst).
+    ''' True kada je izabrano rešenje KC (F4); JCI tada upisuje njegov TarifniBroj i TarifniTekst u rubrike 31 i 33.
     ''' </summary>
     Public ReadOnly Property ImaResenjeKC() As Boolean
         Get
@@ -96,7 +97,8 @@ Public Class frmPrilozeneIsprave
         Dim pnlDugmad As New Panel With {.Dock = DockStyle.Bottom, .Height = 36}
         cmdOk = New Button With {.Text = "OK", .Width = 90, .Left = 8, .Top = 6}
         cmdIzlaz = New Button With {.Text = "Izlaz", .Width = 90, .Left = 104, .Top = 6, .DialogResult = DialogResult.Cancel}
-        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz})
+        cmdResenjeKC = New Button With {.Text = "Rešenje KC (F4)", .Width = 130, .Left = 200, .Top = 6}
+        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz, cmdResenjeKC})
         Me.Controls.Add(dtgvIsprave)
         Me.Controls.Add(pnlDugmad)
         Me.Text = "PRILOŽENE ISPRAVE (RUBRIKA 44)"
@@ -148,11 +150,39 @@ Public Class frmPrilozeneIsprave
         Me.DialogResult = DialogResult.OK
     End Sub
 
+    ''' <summary>
+    ''' Rešenje KC komintenta (PIB, postupak) iz šifarnika rešenja: upisuje se u tekući red isprave
+    ''' (CI/vrsta/broj/godina), a tarifni broj (12 cifara) i njegov tekst iz tarife vraćaju se JCI-ju.
+    ''' </summary>
+    Private Sub PrikaziSifarnikKC()
+        Dim frm As New frmSifarnikKC
+        frm.PIB = _PIB
+        frm.Postupak = _Postupak
+        frm.UcitajPodatke()
+        If frm.ShowDialog = DialogResult.OK Then
+            dtgvIsprave.EndEdit()
+            Dim red As DataRowView = Nothing
+            If dtgvIsprave.CurrentRow IsNot Nothing Then red = TryCast(dtgvIsprave.CurrentRow.DataBoundItem, DataRowView)
+            If red Is Nothing Then red = _Tabela.DefaultView.AddNew()
+            red("CI") = frm.CIResenja : red("VrstaIsprave") = frm.VrstaResenja
+            red("BrojDok") = frm.BrojResenja : red("Godina") = frm.Godina
+            red.EndEdit()
+            _TarifniBroj = frm.TarifniBroj.PadRight(12, "0"c)
+            _TarifniTekst = _Shared.GenerisiTarifniTekst(_Shared.Sifarnici.CarinskaTarifa, _TarifniBroj.Substring(0, 10), _TarifniBroj.Substring(10, 2))
+            _ImaResenjeKC = True
+        End If
+    End Sub
+
+    Private Sub cmdResenjeKC_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdResenjeKC.Click
+        PrikaziSifarnikKC()
+    End Sub
+
     Private Sub cmdOk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdOk.Click
         Prenesi()
     End Sub
 
     Private Sub frmPrilozeneIsprave_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F9 Then Prenesi()
+        If e.KeyCode = Keys.F4 Then PrikaziSifarnikKC()
     End Sub
 End Class

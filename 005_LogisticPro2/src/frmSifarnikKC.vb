@@ -479,6 +479,7 @@ Public Class frmSifarnikKC
         Me._TarifniBroj = TBroj
         Me._VrstaResenja = Me._SifarnikKC.SifarnikKC.DefaultView.Item(ndx)("VrstaResenja")
         Me._Godina = Me._SifarnikKC.SifarnikKC.DefaultView.Item(ndx)("Godina")
+        Me._CIResenja = Me._SifarnikKC.SifarnikKC.DefaultView.Item(ndx)("CIResenja")
 
         ' Setting DialogResult closes a form shown with ShowDialog. The Closing handler then runs
         ' and may ask to save.
@@ -841,13 +842,17 @@ Public Class frmSifarnikKC
     Private Sub dtgvSifarnik_EditingControlShow5ing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgvSifarnik.EditingControlShowing
         Dim tb As TextBox = CType(e.Control, TextBox)
 
+        ' One editing control serves every column, so F4 (tariff) is hooked only while it edits TarifniBroj.
         If Not tb Is Nothing Then
+            RemoveHandler tb.KeyDown, AddressOf TarifaKeyDown
+            If dtgvSifarnik.CurrentCell.OwningColumn Is colTarifniBroj Then AddHandler tb.KeyDown, AddressOf TarifaKeyDown
         End If
     End Sub
 
     Private Sub dtgvSifarnik_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgvSifarnik.KeyDown
         Select Case e.KeyCode
             Case Keys.F4
+                If dtgvSifarnik.CurrentCell IsNot Nothing AndAlso dtgvSifarnik.CurrentCell.OwningColumn Is colTarifniBroj Then PrikaziTarifu(dtgvSifarnik.CurrentCell)
         End Select
     End Sub
 

@@ -370,7 +370,7 @@ Partial Class frmSifarnikRobe
         Me.lblStatus.Name = "lblStatus"
         Me.lblStatus.Size = New System.Drawing.Size(794, 23)
         Me.lblStatus.TabIndex = 34
-        Me.lblStatus.Text = "(F7) Novi    (F8) - Briši    (F4) - Šifarnik,Tarifa    (Enter) - Izbor    (E" & _
+        Me.lblStatus.Text = "(F7) Novi    (F8) - Briši    (F4) - Šifarnik,Tarifa    (F6) - Stavka    (Enter) - Izbor    (E" & _
             "sc) Izlaz"
         Me.lblStatus.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '

@@ -366,6 +366,29 @@ Public Class frmSifarnikRobe
         DialogResult = DialogResult.OK
     End Sub
 
+    ''' <summary>
+    ''' F6: the current row in frmStavkaSifarnikRobe, with the client's name and address from the
+    ''' address book. Ok writes the goods fields back into the row, which is saved like any grid
+    ''' edit (F9, or the question on closing).
+    ''' </summary>
+    Private Sub PrikaziStavku()
+        If dtgvSifarnik.CurrentRow Is Nothing Then Exit Sub
+        Dim red As DataRowView = _SifarnikRobe.SifarnikRobe.DefaultView(dtgvSifarnik.CurrentRow.Index)
+        Dim frm As New frmStavkaSifarnikRobe
+
+        frm.txtPIB.Text = _PIB
+        For Each k As DSAdresar.KomintentRow In _Shared.Sifarnici.Adresar.Komintent
+            If k.PIB = _PIB Then frm.txtNaziv.Text = k.Naziv : frm.txtAdresa.Text = k.Mesto & ", " & k.Adresa : Exit For
+        Next
+        frm.txtSifraRobe.Text = red("SifraRobe") : frm.txtNazivRobe.Text = red("NazivRobe")
+        frm.txtTarifnaOznaka.Text = red("TarifnaOznaka") : frm.txtJM.Text = red("JM") : frm.txtZemlja.Text = red("ZemljaPorekla")
+        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+            red("SifraRobe") = frm.txtSifraRobe.Text : red("NazivRobe") = frm.txtNazivRobe.Text
+            red("TarifnaOznaka") = frm.txtTarifnaOznaka.Text : red("JM") = frm.txtJM.Text : red("ZemljaPorekla") = frm.txtZemlja.Text
+            red.EndEdit()
+        End If
+    End Sub
+
 #End Region
 
 #Region "Pozivanje raznih sifarnika i forma"
@@ -803,6 +826,7 @@ Public Class frmSifarnikRobe
             Case Keys.F5
 
             Case Keys.F6
+                PrikaziStavku()
 
         End Select
     End Sub

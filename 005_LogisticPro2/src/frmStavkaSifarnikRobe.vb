@@ -13,10 +13,30 @@ Public Class frmStavkaSifarnikRobe
 #End Region
 
     Private Sub PrikaziTarifu()
+        Dim frm As New frmCarinskaTarifa
+
+        frm.Posao = 1
+        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+            txtTarifnaOznaka.Text = frm.R33P1 + frm.R33P2
+        End If
     End Sub
     Private Sub PrikaziJM()
+        PrikaziSifarnik(txtJM, 10)
     End Sub
     Private Sub PrikaziZemlje()
+        PrikaziSifarnik(txtZemlja, 2)
+    End Sub
+    Private Sub PrikaziSifarnik(ByVal txtPolje As Logistic.Controls.TextBoxEx, ByVal TipSifarnika As Integer)
+        Dim frm As New frmSifarnik
+
+        frm.Sifarnik = _Shared.Sifarnici.Sifarnik.Sifarnik
+        frm.SifarnikTip = TipSifarnika
+        frm.Text = _Shared.Sifarnici.VratiNazivZaTipSifarnika(TipSifarnika).ToUpper
+
+        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+            txtPolje.Text = frm.Sifra
+            txtPolje.SelectAll()
+        End If
     End Sub
 
     ''' <summary>
