@@ -161,12 +161,11 @@ Public Class frmPrilozeneIsprave
         frm.UcitajPodatke()
         If frm.ShowDialog = DialogResult.OK Then
             dtgvIsprave.EndEdit()
-            Dim red As DataRowView = Nothing
-            If dtgvIsprave.CurrentRow IsNot Nothing Then red = TryCast(dtgvIsprave.CurrentRow.DataBoundItem, DataRowView)
-            If red Is Nothing Then red = _Tabela.DefaultView.AddNew()
+            Dim red As DataRow = Nothing
+            If dtgvIsprave.CurrentRow IsNot Nothing AndAlso TypeOf dtgvIsprave.CurrentRow.DataBoundItem Is DataRowView Then red = CType(dtgvIsprave.CurrentRow.DataBoundItem, DataRowView).Row
+            If red Is Nothing Then red = _Tabela.Rows.Add()
             red("CI") = frm.CIResenja : red("VrstaIsprave") = frm.VrstaResenja
             red("BrojDok") = frm.BrojResenja : red("Godina") = frm.Godina
-            red.EndEdit()
             _TarifniBroj = frm.TarifniBroj.PadRight(12, "0"c)
             _TarifniTekst = _Shared.GenerisiTarifniTekst(_Shared.Sifarnici.CarinskaTarifa, _TarifniBroj.Substring(0, 10), _TarifniBroj.Substring(10, 2))
             _ImaResenjeKC = True

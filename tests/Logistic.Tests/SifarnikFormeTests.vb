@@ -367,15 +367,12 @@ Public Class SifarnikFormeTests
     Public Sub KursnaLista_UvozXMLSnimaNovuListu()
         Dim pocetak As Date = Date.Now.AddSeconds(-1)
         Dim fajl As String = Path.Combine(Path.GetTempPath(), "kursna_" & Guid.NewGuid().ToString("N") & ".xml")
-        File.WriteAllText(fajl, "<ExchangeRates><item><Currency>EUR</Currency><Middle_Rate>117.2500</Middle_Rate><Unit>1</Unit></item>" &
+        File.WriteAllText(fajl, "<ExchangeRates><item><Currency>EUR</Currency><Middle_Rate>117.3456</Middle_Rate><Unit>1</Unit></item>" &
                                 "<item><Currency>GBP</Currency><Middle_Rate>139.1000</Middle_Rate><Unit>1</Unit></item></ExchangeRates>")
         Try
             NaSTA(Sub()
-                      ' Program radi sa srpskim zapisom brojeva: kurs iz fajla ("117.2500") upisuje sa zarezom.
-                      Dim kultura As Globalization.CultureInfo = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
-                      kultura.NumberFormat.NumberDecimalSeparator = ","
-                      kultura.NumberFormat.NumberGroupSeparator = "."
-                      Thread.CurrentThread.CurrentCulture = kultura
+                      ' Kao kad se program pokrene bez srpskog locale-a (README: LANG=C.UTF-8).
+                      Thread.CurrentThread.CurrentCulture = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
                       Using forma As Form = NovaForma("frmKursnaLista")
                           forma.Show()
                           Dim d As New Dijalozi(Dijalozi.Fajl(fajl), Dijalozi.Potvrdi)
@@ -388,8 +385,9 @@ Public Class SifarnikFormeTests
                       End Using
                   End Sub)
             Dim kurs As Decimal = CDec(DBPristup.VratiVrednost("SELECT k.Kurs FROM KursnaListaStavka k JOIN KursnaLista l ON l.KursnaListaID = k.KursnaListaID WHERE l.Datum >= @Od AND k.Valuta = 'EUR'", "@Od", pocetak))
-            Assert.Equal(117.25D, kurs)
-            Assert.Equal(139.1D, New clsKursnaListaUser().UcitajKursZaValutu("GBP"))
+            Assert.Equal(117.3456D, kurs)
+            ' Kurs koji JCI upisuje u rubriku 23 kad se unese valuta (frmJCI.17, R22P1).
+            Assert.Equal(117.3456D, New clsKursnaListaUser().UcitajKursZaValutu("EUR"))
         Finally
             DBPristup.IzvrsiKomandu("DELETE k FROM KursnaListaStavka k JOIN KursnaLista l ON l.KursnaListaID = k.KursnaListaID WHERE l.Datum >= @Od", "@Od", pocetak)
             DBPristup.IzvrsiKomandu("DELETE FROM KursnaLista WHERE Datum >= @Od", "@Od", pocetak)
@@ -750,6 +748,133 @@ Public Class SifarnikFormeTests
                       Assert.Equal(DialogResult.OK, forma.DialogResult)
                   End Using
               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SazetaDeklaracija_RokIzDatumaUR5()
+        NaSTA(Sub()
+                  ' Kao kad se program pokrene bez srpskog locale-a (README: LANG=C.UTF-8).
+                  Thread.CurrentThread.CurrentCulture = CType(Globalization.CultureInfo.InvariantCulture.Clone(), Globalization.CultureInfo)
+                  Dim modul As Type = _program.GetType("LogisticPro2.SharedModule._Shared", True)
+                  modul.GetField("OsnovnaPodesavanja").SetValue(Nothing, New clsPodesavanjeUser().UcitajOsnovnaPodesavanja())
+                  modul.GetField("UlogovaniKorisnik").SetValue(Nothing, New clsKorisnik With {.KorisnikID = "test", .OrgJedID = "001"})
+                  Using forma As Form = NovaForma("frmSazetaDeklaracija")
+                      Dim frm As Object = forma
+                      frm.SazetaDeklaracija = New Logistic.Documents.clsSazetaDeklaracija(True) With {.TipDokumenta = Logistic.Documents.TipDokumenta.Eksterni}
+                      Dim r5 As TextBox = Kontrola(Of TextBox)(forma, "R5P1")
+                      r5.Text = "15.03.2026"
+                      Pozovi(forma, "Sazeta_Leave", r5, EventArgs.Empty)
+                      ' Rok sažete iz osnovnih podešavanja (data.sql: 20 dana).
+                      Assert.Equal("04.04.2026", Kontrola(Of TextBox)(forma, "RCP1").Text)
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrilozeneIsprave_ResenjeKCIzRubrike44()
+        NaSTA(Sub()
+                  Using forma As New LogisticPro2.frmPrilozeneIsprave
+                      ' Kao frmJCI.15 (F4 na rubrici 44 uvozne JCI): PIB primaoca i postupak.
+                      forma.Naimenovanje = New Logistic.Documents.clsNaimenovanje
+                      forma.PIB = "101987654"
+                      forma.Postupak = "40"
+                      forma.Show()
+                      Dim d As New Dijalozi(Sub(kc)
+                                                Dim grid As DataGridView = Kontrola(Of DataGridView)(kc, "dtgvSifarnik")
+                                                grid.CurrentCell = grid.Rows(0).Cells(0)
+                                                Pozovi(kc, "frmSifarnikKC_KeyDown", kc, New KeyEventArgs(Keys.Enter))
+                                            End Sub)
+                      Try
+                          Pozovi(forma, "frmPrilozeneIsprave_KeyDown", forma, New KeyEventArgs(Keys.F4))
+                      Finally
+                          d.Dispose()
+                      End Try
+
+                      Assert.Empty(d.Poruke)
+                      Assert.True(forma.ImaResenjeKC)
+                      Assert.Equal("847130000000", forma.TarifniBroj)
+                      Assert.NotEqual("", forma.TarifniTekst)
+                      Dim red As DataRow = CType(CType(PregledTests.Kontrola(forma, "dtgvIsprave"), DataGridView).DataSource, DataTable).Rows(0)
+                      Assert.Equal({"10101", "OTI", "148-01-2026", "2026"}, {CStr(red("CI")), CStr(red("VrstaIsprave")), CStr(red("BrojDok")), CStr(red("Godina"))})
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SifarnikRobe_StavkaRobeF6MenjaRed()
+        NaSTA(Sub()
+                  Using forma As Form = NovaForma("frmSifarnikRobe")
+                      Dim frm As Object = forma
+                      frm.PIB = "101987654"
+                      forma.Show()
+                      Kontrola(Of TextBox)(forma, "txtSifra").Text = "NB"
+                      Dim komintent As String = ""
+                      ' Forma ROBA: zemlja porekla iz šifarnika zemalja (dugme pored polja), pa Ok.
+                      Dim d As New Dijalozi(Sub(stavka)
+                                                komintent = Kontrola(Of TextBox)(stavka, "txtNaziv").Text
+                                                ' Tajmer spoljnih odgovora čeka dok ovaj radi: šifarnik zemalja dobija svoje.
+                                                Dim zemlje As New Dijalozi(Sub(z)
+                                                                               Kontrola(Of TextBox)(z, "txtSifra").Text = "DE"
+                                                                               Pozovi(z, "frmSifarnik_KeyDown", z, New KeyEventArgs(Keys.Enter))
+                                                                           End Sub)
+                                                Try
+                                                    Pritisni(stavka, "cmdZemlja")
+                                                Finally
+                                                    zemlje.Dispose()
+                                                End Try
+                                                Pritisni(stavka, "cmdOK")
+                                            End Sub)
+                      Try
+                          Pozovi(forma, "frmSifarnikRobe_KeyDown", forma, New KeyEventArgs(Keys.F6))
+                      Finally
+                          d.Dispose()
+                      End Try
+
+                      Assert.Empty(d.Poruke)
+                      Assert.Equal("Beo Import d.o.o.", komintent)
+                      Dim red As DataRowView = CType(Kontrola(Of DataGridView)(forma, "dtgvSifarnik").CurrentRow.DataBoundItem, DataRowView)
+                      Assert.Equal({"NB-14", "847130000000", "DE"}, {CStr(red("SifraRobe")), CStr(red("TarifnaOznaka")), CStr(red("ZemljaPorekla"))})
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PrenosUSifarnik_StavkaSpecifikacijeAzuriraRobu()
+        Dim roba As DSSifarnikRobeKomintent.SifarnikRobeRow = New DSSifarnikRobeKomintent().SifarnikRobe.NewSifarnikRobeRow
+        roba.RobaID = 0 : roba.PIB = "101987654" : roba.SifraRobe = "TST-PR" : roba.NazivRobe = "staro" : roba.TarifnaOznaka = "" : roba.JM = "" : roba.ZemljaPorekla = ""
+        Call New clsSifarnikRobeUser().InsertRobaKomintent(roba)
+        Try
+            NaSTA(Sub()
+                      Dim ds As New DSNalogCarinjenje
+                      Dim nalog As DSNalogCarinjenje.NalogCarinjenjeRow = ds.NalogCarinjenje.NewNalogCarinjenjeRow
+                      nalog.NalogID = "" : nalog.PIB = "101987654" : nalog.OrgJed = "001" : nalog.VrstaPoslaID = 2 : nalog.Datum = Date.Now
+                      ds.NalogCarinjenje.AddNalogCarinjenjeRow(nalog)
+                      Using forma As Form = NovaForma("frmNalogCarinjenje")
+                          Dim frm As Object = forma
+                          frm.Nalog = ds
+                          Pozovi(forma, "frmNalogCarinjenje_Load", forma, EventArgs.Empty)
+                          Pozovi(forma, "DodajStavku")
+                          With ds.NalogCarinjenjeStavka(0)
+                              .SifraRobe = "TST-PR" : .NazivRobe = "KAFA" : .TarifnaOznaka = "090121000000" : .JM = "KG" : .ZemljaPorekla = "BR"
+                          End With
+                          ' F6 "Snimi stavku u šifarnik": roba sa tom šifrom već postoji, bira se ažuriranje.
+                          Dim d As New Dijalozi(Sub(prenos)
+                                                    Kontrola(Of RadioButton)(prenos, "radioSnimiAzuriraj").Checked = True
+                                                    Pritisni(prenos, "cmdOK")
+                                                End Sub)
+                          Try
+                              Pozovi(forma, "SnimiUSifarnik")
+                          Finally
+                              d.Dispose()
+                          End Try
+                          Assert.Empty(d.Poruke)
+                      End Using
+                  End Sub)
+            Dim sacuvana As DSSifarnikRobeKomintent.SifarnikRobeRow = New clsSifarnikRobeUser().UcitajSifarnik("101987654").SifarnikRobe.Single(Function(r) r.SifraRobe = "TST-PR")
+            Assert.Equal({"KAFA", "090121000000", "BR"}, {sacuvana.NazivRobe, sacuvana.TarifnaOznaka, sacuvana.ZemljaPorekla})
+        Finally
+            DBPristup.IzvrsiKomandu("DELETE FROM SifarnikRobe WHERE SifraRobe = 'TST-PR'")
+        End Try
     End Sub
 
 #End Region
