@@ -289,6 +289,9 @@ Public Class frmIzborTBKC
     Private Sub frmIzborTBKC_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
+                ' Handled keeps the filter box's own Enter from choosing again after FormClosed has
+                ' cleared the filter (it would then take the first row of the whole tariff).
+                e.Handled = True
                 IzaberiTB()
             Case Keys.Escape
                 Me.DialogResult = System.Windows.Forms.DialogResult.Cancel

@@ -160,7 +160,9 @@ Public Class frmPrilozeneIsprave
         frm.Postupak = _Postupak
         frm.UcitajPodatke()
         If frm.ShowDialog = DialogResult.OK Then
+            ' Red koji se upravo kuca (npr. njegova šifra) prvo se upisuje u tabelu, pa prima rešenje.
             dtgvIsprave.EndEdit()
+            Me.BindingContext(_Tabela).EndCurrentEdit()
             Dim red As DataRow = Nothing
             If dtgvIsprave.CurrentRow IsNot Nothing AndAlso TypeOf dtgvIsprave.CurrentRow.DataBoundItem Is DataRowView Then red = CType(dtgvIsprave.CurrentRow.DataBoundItem, DataRowView).Row
             If red Is Nothing Then red = _Tabela.Rows.Add()
@@ -182,6 +184,14 @@ Public Class frmPrilozeneIsprave
 
     Private Sub frmPrilozeneIsprave_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F9 Then Prenesi()
-        If e.KeyCode = Keys.F4 Then PrikaziSifarnikKC()
+        If e.KeyCode = Keys.F4 Then e.Handled = True : PrikaziSifarnikKC()
+    End Sub
+
+    ''' <summary>
+    ''' F4 iz ćelije koja se menja: tabela taj taster zadržava za sebe, pa ga forma ne dobija.
+    ''' </summary>
+    Private Sub dtgvIsprave_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles dtgvIsprave.EditingControlShowing
+        RemoveHandler e.Control.KeyDown, AddressOf frmPrilozeneIsprave_KeyDown
+        AddHandler e.Control.KeyDown, AddressOf frmPrilozeneIsprave_KeyDown
     End Sub
 End Class
