@@ -25,6 +25,7 @@ Public Class frmPrilozeneIsprave
     Friend WithEvents cmdNalepi As Button
     Friend WithEvents cmdOk As Button
     Friend WithEvents cmdIzlaz As Button
+    Friend WithEvents cmdResenjeKC As Button
 #End Region
 
 #Region "Properties"
@@ -74,7 +75,7 @@ Public Class frmPrilozeneIsprave
     End Property
 
     ''' <summary>
-    ''' Ostaje False: ova forma ne preuzima rešenje o svrstavanju robe (TarifniBroj, TarifniTekst).
+    ''' True kada je izabrano rešenje KC (F4); JCI tada upisuje njegov TarifniBroj i TarifniTekst u rubrike 31 i 33.
     ''' </summary>
     Public ReadOnly Property ImaResenjeKC() As Boolean
         Get
@@ -103,7 +104,8 @@ Public Class frmPrilozeneIsprave
         cmdNovi = New Button With {.Text = "Novi", .Width = 90, .Left = 200, .Top = 6}
         cmdKopiraj = New Button With {.Text = "Kopiraj", .Width = 90, .Left = 296, .Top = 6}
         cmdNalepi = New Button With {.Text = "Nalepi", .Width = 90, .Left = 392, .Top = 6}
-        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz, cmdNovi, cmdKopiraj, cmdNalepi})
+        cmdResenjeKC = New Button With {.Text = "Rešenje KC (F4)", .Width = 130, .Left = 488, .Top = 6}
+        pnlDugmad.Controls.AddRange(New Control() {cmdOk, cmdIzlaz, cmdNovi, cmdKopiraj, cmdNalepi, cmdResenjeKC})
         Me.Controls.Add(dtgvIsprave)
         Me.Controls.Add(pnlDugmad)
         Me.Text = "PRILOŽENE ISPRAVE (RUBRIKA 44)"
@@ -206,6 +208,34 @@ Public Class frmPrilozeneIsprave
         End If
     End Sub
 
+    ''' <summary>
+    ''' Rešenje KC komintenta (PIB, postupak) iz šifarnika rešenja: upisuje se u tekući red isprave
+    ''' (CI/vrsta/broj/godina), a tarifni broj (12 cifara) i njegov tekst iz tarife vraćaju se JCI-ju.
+    ''' </summary>
+    Private Sub PrikaziSifarnikKC()
+        Dim frm As New frmSifarnikKC
+        frm.PIB = _PIB
+        frm.Postupak = _Postupak
+        frm.UcitajPodatke()
+        If frm.ShowDialog = DialogResult.OK Then
+            ' Red koji se upravo kuca (npr. njegova šifra) prvo se upisuje u tabelu, pa prima rešenje.
+            dtgvIsprave.EndEdit()
+            Me.BindingContext(_Tabela).EndCurrentEdit()
+            Dim red As DataRow = Nothing
+            If dtgvIsprave.CurrentRow IsNot Nothing AndAlso TypeOf dtgvIsprave.CurrentRow.DataBoundItem Is DataRowView Then red = CType(dtgvIsprave.CurrentRow.DataBoundItem, DataRowView).Row
+            If red Is Nothing Then red = _Tabela.Rows.Add()
+            red("CI") = frm.CIResenja : red("VrstaIsprave") = frm.VrstaResenja
+            red("BrojDok") = frm.BrojResenja : red("Godina") = frm.Godina
+            _TarifniBroj = frm.TarifniBroj.PadRight(12, "0"c)
+            _TarifniTekst = _Shared.GenerisiTarifniTekst(_Shared.Sifarnici.CarinskaTarifa, _TarifniBroj.Substring(0, 10), _TarifniBroj.Substring(10, 2))
+            _ImaResenjeKC = True
+        End If
+    End Sub
+
+    Private Sub cmdResenjeKC_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdResenjeKC.Click
+        PrikaziSifarnikKC()
+    End Sub
+
     Private Sub cmdOk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdOk.Click
         Prenesi()
     End Sub
@@ -225,5 +255,18 @@ Public Class frmPrilozeneIsprave
     Private Sub frmPrilozeneIsprave_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F7 Then DodajRed()
         If e.KeyCode = Keys.F9 Then Prenesi()
+        If e.KeyCode = Keys.F4 Then e.Handled = True : PrikaziSifarnikKC()
+    End Sub
+
+    ''' <summary>
+    ''' F4 iz ćelije koja se menja: tabela taj taster zadržava za sebe, pa ga forma ne dobija.
+    ''' </summary>
+    Private Sub dtgvIsprave_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles dtgvIsprave.EditingControlShowing
+        RemoveHandler e.Control.KeyDown, AddressOf celija_KeyDown
+        AddHandler e.Control.KeyDown, AddressOf celija_KeyDown
+    End Sub
+
+    Private Sub celija_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+        If e.KeyCode = Keys.F4 Then e.Handled = True : PrikaziSifarnikKC()
     End Sub
 End Class
