@@ -10,6 +10,7 @@ Public Class frmInicijalizacija
 
 
     Private Sub SnimiPodatke()
+        _nezatvaraj = False
         Dim tmp As New clsPodesavanjeUser
         Dim tmpOJ As New clsOrgJed
         Dim tmpKOR As New clsKorisnik
