@@ -104,7 +104,7 @@ Partial Public Class clsPodesavanjeUser
         If orgJed.Naziv.Trim() = "" Then
             Throw New DataValidationException("Morate uneti naziv organizacione jedinice!", 3)
         End If
-        If orgJed.OrgJedID.Trim() = "" Then
+        If orgJed.OrgJedID.Trim().Length <> 3 Then
             Throw New DataValidationException("Morate uneti šifru organizacione jedinice!", 4)
         End If
         If orgJed.Mesto.Trim() = "" Then
