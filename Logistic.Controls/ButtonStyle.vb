@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Izgled dugmadi ButtonEx i ToolbarButtonEx, pod imenima koja obrasci koriste. Razdvojnici
 ''' (Separator, Space, Spacing, Divider, Razdvojnik, SeparatorButtonV, SeparatorMode, LineBegin)
-''' se ne klikću, ToggleButton menja Pushed na svaki klik, ostali su obična dugmad.
+''' se ne klikću, ToggleButton, Statičko i SimpleWithText menjaju Pushed na
+''' svaki klik, ostali su obična dugmad.
 ''' </summary>
 Public Enum ButtonStyle
     [Default]

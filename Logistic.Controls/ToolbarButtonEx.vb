@@ -1,6 +1,7 @@
 ''' <summary>
-''' Dugme na ToolBarEx: slika (Image ili Icon u veličini IconSize) iznad teksta. Stil ToggleButton
-''' na klik menja Pushed pre nego što stigne Click; pritisnuto (Pushed) dugme je u boji ClickColor.
+''' Dugme na ToolBarEx: slika (Image ili Icon u veličini IconSize) iznad teksta. Stilovi ToggleButton,
+''' Statičko i SimpleWithText na klik menjaju Pushed pre nego što stigne Click; pritisnuto (Pushed)
+''' dugme je u boji ClickColor.
 ''' Razdvojnici (ButtonStyle.Separator ...) crtaju samo uspravnu liniju i ne reaguju na klik.
 ''' </summary>
 Public Class ToolbarButtonEx
@@ -156,7 +157,7 @@ Public Class ToolbarButtonEx
 #Region "Mis"
     Protected Overrides Sub OnClick(ByVal e As EventArgs)
         If JeRazdvojnik(_style) Then Exit Sub
-        If _style = ButtonStyle.ToggleButton Then _pushed = Not _pushed
+        If _style = ButtonStyle.ToggleButton OrElse _style = ButtonStyle.Statičko OrElse _style = ButtonStyle.SimpleWithText Then _pushed = Not _pushed
         Invalidate()
         MyBase.OnClick(e)
     End Sub
