@@ -3,7 +3,8 @@ Imports MySqlConnector
 
 ''' <summary>
 ''' Izmene zaglavlja dokumenta iz glavnog prozora (opis i pozicija, carinska oznaka, KC status i
-''' datum) i brisanje dokumenta, u registru dokumenata (tabela Dokumentacija).
+''' datum) i brisanje dokumenta, u registru dokumenata (tabela Dokumentacija); opis i pozicija i u
+''' zaglavlju dokumenta.
 ''' </summary>
 Partial Public Class clsPregledDokumenataUser
 
@@ -12,6 +13,11 @@ Partial Public Class clsPregledDokumenataUser
     Public Sub IzmeniOpisIPoziciju(ByVal BrojDokumenta As String, ByVal Opis As String, ByVal Pozicija As String)
         DBPristup.IzvrsiKomandu("UPDATE Dokumentacija SET Opis = @Opis, Pozicija = @Pozicija, DatumIzmene = NOW() WHERE BrojDokumenta = @BrojDokumenta", _
                                 "@Opis", Opis, "@Pozicija", Pozicija, "@BrojDokumenta", BrojDokumenta)
+        ' Isti opis i pozicija u zaglavlju dokumenta (poslednja tabela u mapi).
+        Dim tabele(,) As String = TabeleDokumenta(CInt(DBPristup.VratiVrednost("SELECT VrstaDokumentaID FROM Dokumentacija WHERE BrojDokumenta = @BrojDokumenta", "@BrojDokumenta", BrojDokumenta)))
+        Dim z As Integer = tabele.GetUpperBound(0)
+        If z >= 0 Then DBPristup.IzvrsiKomandu("UPDATE " & tabele(z, 0) & " SET Opis = @Opis, Pozicija = @Pozicija WHERE " & tabele(z, 1) & " = @BrojDokumenta", _
+                                               "@Opis", Opis, "@Pozicija", Pozicija, "@BrojDokumenta", BrojDokumenta)
     End Sub
 
     ''' <summary>Carinska oznaka je carinski broj i datum, zapisani kao "broj/dd.MM.yyyy".</summary>
@@ -32,7 +38,7 @@ Partial Public Class clsPregledDokumenataUser
     End Sub
 
     ''' <summary>
-    ''' Tabele dokumenta po vrsti (VrstaDokumentaID: 1 JCI, 2 sažeta, 3 DCV, 5 CMR, 6 EUR, 7 CIM,
+    ''' Tabele dokumenta po vrsti (VrstaDokumentaID: 1 JCI, 2 sažeta, 3 DCV, 4 spisak pošiljke, 5 CMR, 6 EUR, 7 CIM,
     ''' 8 AWB, 9 FBL, 10 CT2, 11 EUR CN) sa kolonom broja dokumenta; listovi i stavke pre zaglavlja.
     ''' </summary>
     Private Shared Function TabeleDokumenta(ByVal VrstaDokumentaID As Integer) As String(,)
@@ -40,6 +46,7 @@ Partial Public Class clsPregledDokumenataUser
             Case 1 : Return New String(,) {{"NaimPrilozeneIsprave", "BrojDeklaracije"}, {"DeklaracijaObracun", "BrojDokumenta"}, {"DeklaracijaNaimenovanje", "BrojDokumenta"}, {"Deklaracija", "BrojDokumenta"}}
             Case 2 : Return New String(,) {{"SazetaNaimenovanje", "BrojDokumenta"}, {"SazetaDeklaracija", "BrojDokumenta"}}
             Case 3 : Return New String(,) {{"DCVBIS", "BrojDokumenta"}, {"DCV", "BrojDokumenta"}}
+            Case 4 : Return New String(,) {{"SpisakPosiljke", "BrojDokumenta"}}
             Case 5 : Return New String(,) {{"CMR", "BrojDokumenta"}}
             Case 6 : Return New String(,) {{"EURBIS", "BrojDokumenta"}, {"EUR", "BrojDokumenta"}}
             Case 7 : Return New String(,) {{"CIM", "BrojDokumenta"}}
