@@ -72,7 +72,7 @@ Public Class ControlsTests
         End Sub
     End Class
 
-    Private Class Klikac
+    Friend Class Klikac
         Inherits Control
 
         Public Sub Klikni(ByVal c As Control)

@@ -78,7 +78,7 @@ Public Class PregledMeniTests
     End Sub
 
     ''' <summary>Odgovara na modalne dijaloge redom i beleži njihov tekst; dijalog bez odgovora se otkazuje.</summary>
-    Private Class Dijalozi
+    Friend Class Dijalozi
         Implements IDisposable
 
         Private WithEvents _tajmer As New Windows.Forms.Timer With {.Interval = 100}

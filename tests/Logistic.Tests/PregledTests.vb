@@ -231,6 +231,73 @@ Public Class PregledTests
 
 #End Region
 
+#Region "Prvi start i administracija"
+
+    ''' <summary>
+    ''' frmInicijalizacija: šifra OJ od dva znaka se odbija porukom; posle ispravke isti Ok snima
+    ''' podatke i zatvara formu (da ostane otvorena, treći korak bi pritisnuo Izlaz).
+    ''' </summary>
+    <Fact>
+    Public Sub Inicijalizacija_PosleOdbijenePorukeOkSnimaIZatvara()
+        Dim poruke As New List(Of String)
+        Dim korak As Integer = 0
+        Using frm As New frmInicijalizacija
+            Dim tajmer As New Timer With {.Interval = 100}
+            AddHandler tajmer.Tick, Sub()
+                                        Dim poruka As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f IsNot frm AndAlso f.Visible AndAlso f.Modal)
+                                        If poruka IsNot Nothing Then
+                                            poruke.Add(CStr(poruka.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(poruka)))
+                                            poruka.DialogResult = DialogResult.OK
+                                        ElseIf frm.Visible AndAlso poruke.Count = korak Then
+                                            korak += 1
+                                            Dim dugme As String = If(korak > 2, "cmdIzlaz", "cmdOk")
+                                            For Each polje As String() In {({"txtNazivPreduzeca", "Test špedicija d.o.o."}), ({"txtPIBPreduzeca", "101234567"}), ({"txtNazivOJ", "Prva"}), _
+                                                                          ({"txtSifraOJ", If(korak = 1, "T8", "T84")}), ({"txtMestoOJ", "Beograd"}), ({"txtImeAdmin", "Ana"}), _
+                                                                          ({"txtPassAdmin", "Tajna2"}), ({"txtPassAdminPotvrda", "Tajna2"}), ({"txtJMBG", "0404990710084"}), ({"txtUserNameAdmin", "prvi.admin"})}
+                                                Kontrola(frm, polje(0)).Text = polje(1)
+                                            Next
+                                            frm.BeginInvoke(New MethodInvoker(Sub() Kontrola(frm, dugme).PerformClick()))
+                                        End If
+                                    End Sub
+            Try
+                tajmer.Start()
+                Assert.Equal(DialogResult.OK, frm.ShowDialog())
+                Assert.Equal("Morate uneti šifru organizacione jedinice!", poruke(0))
+                Assert.Equal(2, poruke.Count)
+                Assert.Equal("T84", CStr(DBPristup.VratiVrednost("SELECT OrgJedID FROM Korisnik WHERE KorisnickoIme = 'prvi.admin'")))
+            Finally
+                tajmer.Dispose()
+                DBPristup.IzvrsiKomandu("DELETE FROM Korisnik WHERE KorisnikID = '0404990710084'")
+                DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'T84'")
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>frmOrgJedinice: klik mišem na Novi otvara unos, pa Snimi upisuje novu jedinicu.</summary>
+    <Fact>
+    Public Sub OrgJedinice_KlikNaNoviPaSnimiUpisujeJedinicu()
+        Using frm As New frmOrgJedinice
+            Dim mis As New ControlsTests.Klikac()
+            Try
+                frm.Show()
+                mis.Klikni(Kontrola(frm, "cmdNovi"))
+                Assert.True(Kontrola(frm, "cmdSnimi").Enabled)
+                Kontrola(frm, "txtSifraOJ").Text = "T84"
+                Kontrola(frm, "txtNazivOJ").Text = "Nova"
+                Kontrola(frm, "txtMestoOJ").Text = "Niš"
+                Using d As New PregledMeniTests.Dijalozi(DialogResult.OK)
+                    mis.Klikni(Kontrola(frm, "cmdSnimi"))
+                    Assert.Equal({"Poruka: Snimanje uspešno!"}, d.Poruke.ToArray())
+                End Using
+                Assert.Equal("Nova", CStr(DBPristup.VratiVrednost("SELECT Naziv FROM OrgJed WHERE OrgJedID = 'T84'")))
+            Finally
+                DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'T84'")
+            End Try
+        End Using
+    End Sub
+
+#End Region
+
 #Region "Lista dokumenata"
 
     <Fact>
@@ -366,6 +433,40 @@ Public Class PregledTests
             Next
         Finally
             Call New clsPregledDokumenataUser().ObrisiDokument(broj, 1)
+        End Try
+    End Sub
+
+    ''' <summary>Opis i pozicija izmenjeni iz liste stižu u zaglavlje JCI, iz kog ga otvara obrazac.</summary>
+    <Fact>
+    Public Sub IzmeniOpisIPoziciju_StizeUZaglavljeDokumenta()
+        Dim jci As New Logistic.Documents.clsDeklaracija(40, True)
+        jci.VrstaDokumentaID = 1
+        jci.Opis = "Traktor"
+        Call New clsJCIUser().SnimiDeklaraciju(jci)
+        Try
+            Call New clsPregledDokumenataUser().IzmeniOpisIPoziciju(jci.BrojDokumenta, "Traktor polovan", "P9")
+
+            Dim otvoren As Logistic.Documents.clsDeklaracija = New clsJCIUser().OtvoriDeklraciju(jci.BrojDokumenta)
+            Assert.Equal("Traktor polovan", otvoren.Opis)
+            Assert.Equal("P9", otvoren.Pozicija)
+        Finally
+            Call New clsPregledDokumenataUser().ObrisiDokument(jci.BrojDokumenta, 1)
+        End Try
+    End Sub
+
+    ''' <summary>Spisak pošiljke obrisan iz liste nestaje sa svim stranama; JCI više nema vezan spisak.</summary>
+    <Fact>
+    Public Sub ObrisiDokument_SpisakPosiljke_BriseStrane()
+        Dim sp As New Logistic.Documents.clsSpisakPosiljke With {.BrojOriginalDokumenta = "T81-JCI-1", .OrgJedID = SifraOJ, .VrstaDokumentaID = 4, .Datum = Date.Now}
+        Dim user As New clsSpisakPosiljkeUser
+        user.SnimiSpisakPosiljke(New Logistic.Documents.SpisakPosiljkeCollection From {sp, New Logistic.Documents.clsSpisakPosiljke With {.BrojOriginalDokumenta = "T81-JCI-1"}})
+        Try
+            Call New clsPregledDokumenataUser().ObrisiDokument(sp.BrojDokumenta, 4)
+
+            Assert.Equal(0, DBPristup.VratiTabelu("SELECT * FROM SpisakPosiljke WHERE BrojDokumenta = @B", "@B", sp.BrojDokumenta).Rows.Count)
+            Assert.Equal("", user.UcitajBrojSPZaDeklaraciju("T81-JCI-1"))
+        Finally
+            DBPristup.IzvrsiKomandu("DELETE FROM SpisakPosiljke WHERE BrojOriginalDokumenta = 'T81-JCI-1'")
         End Try
     End Sub
 
