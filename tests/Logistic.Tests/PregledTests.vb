@@ -261,12 +261,16 @@ Public Class PregledTests
                                     End Sub
             Try
                 tajmer.Start()
+                ' Zaostali WM_QUIT bi ShowDialog odmah završio (vidi NaloziTests.Dijalozi).
+                Application.DoEvents()
                 Assert.Equal(DialogResult.OK, frm.ShowDialog())
                 Assert.Equal("Morate uneti šifru organizacione jedinice!", poruke(0))
                 Assert.Equal(2, poruke.Count)
                 Assert.Equal("T84", CStr(DBPristup.VratiVrednost("SELECT OrgJedID FROM Korisnik WHERE KorisnickoIme = 'prvi.admin'")))
             Finally
                 tajmer.Dispose()
+                ' WM_QUIT koji ostavlja kraj modalnog dijaloga ne sme da završi dijalog sledećeg testa.
+                Application.DoEvents()
                 DBPristup.IzvrsiKomandu("DELETE FROM Korisnik WHERE KorisnikID = '0404990710084'")
                 DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'T84'")
             End Try
@@ -280,6 +284,7 @@ Public Class PregledTests
             Dim mis As New ControlsTests.Klikac()
             Try
                 frm.Show()
+                Application.DoEvents()
                 mis.Klikni(Kontrola(frm, "cmdNovi"))
                 Assert.True(Kontrola(frm, "cmdSnimi").Enabled)
                 Kontrola(frm, "txtSifraOJ").Text = "T84"
@@ -291,6 +296,7 @@ Public Class PregledTests
                 End Using
                 Assert.Equal("Nova", CStr(DBPristup.VratiVrednost("SELECT Naziv FROM OrgJed WHERE OrgJedID = 'T84'")))
             Finally
+                Application.DoEvents()
                 DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'T84'")
             End Try
         End Using
