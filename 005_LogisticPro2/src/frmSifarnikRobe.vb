@@ -402,7 +402,7 @@ Public Class frmSifarnikRobe
         End If
     End Sub
 
-    Private Sub PrikaziSifarnik(ByVal txtPolje As Logistic.Controls.TextBoxEx, ByVal TipSifarnika As Integer)
+    Friend Shared Sub PrikaziSifarnik(ByVal txtPolje As Logistic.Controls.TextBoxEx, ByVal TipSifarnika As Integer)
         Dim frm As New frmSifarnik
 
         frm.Sifarnik = _Shared.Sifarnici.Sifarnik.Sifarnik

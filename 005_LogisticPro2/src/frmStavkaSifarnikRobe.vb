@@ -21,22 +21,10 @@ Public Class frmStavkaSifarnikRobe
         End If
     End Sub
     Private Sub PrikaziJM()
-        PrikaziSifarnik(txtJM, 10)
+        frmSifarnikRobe.PrikaziSifarnik(txtJM, 10)
     End Sub
     Private Sub PrikaziZemlje()
-        PrikaziSifarnik(txtZemlja, 2)
-    End Sub
-    Private Sub PrikaziSifarnik(ByVal txtPolje As Logistic.Controls.TextBoxEx, ByVal TipSifarnika As Integer)
-        Dim frm As New frmSifarnik
-
-        frm.Sifarnik = _Shared.Sifarnici.Sifarnik.Sifarnik
-        frm.SifarnikTip = TipSifarnika
-        frm.Text = _Shared.Sifarnici.VratiNazivZaTipSifarnika(TipSifarnika).ToUpper
-
-        If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-            txtPolje.Text = frm.Sifra
-            txtPolje.SelectAll()
-        End If
+        frmSifarnikRobe.PrikaziSifarnik(txtZemlja, 2)
     End Sub
 
     ''' <summary>
