@@ -210,10 +210,9 @@ Public Class frmEPDIzvestaj
         ' back at zero afterwards, so that Print starts again at page 1, row 0.
         ' The preview closes with Cancel also when it is simply closed, so the print dialog comes
         ' after it whatever it returned. The preview leaves its own controller on the document
-        ' (Mono), so the document's own is put back for the print.
-        Dim PrnKontroler As PrintController = PrnDok.PrintController
+        ' (Mono); the print goes through the program's printer controller, as the other printouts do.
         PrnPrev.ShowDialog()
-        PrnDok.PrintController = PrnKontroler
+        PrnDok.PrintController = New clsKontrolerStampe
         'Pokreni dijalog za štampu...
         PrnDlg.Document = PrnDok
         Dim PrnRes As DialogResult = PrnDlg.ShowDialog
