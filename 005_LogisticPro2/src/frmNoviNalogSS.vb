@@ -28,7 +28,7 @@ Partial Public Class frmNoviNalogSS
     End Sub
     Private Sub PopuniVrsteNaloga()
         _VrstaNalogaTabela = New DataTable
-        Dim c1 As New DataColumn("VrstaNalogaID")
+        Dim c1 As New DataColumn("VrstaNalogaID", GetType(Integer))
         Dim c2 As New DataColumn("Opis")
 
         _VrstaNalogaTabela.Columns.Add(c1)
@@ -134,9 +134,7 @@ Partial Public Class frmNoviNalogSS
             Throw New DataValidationException("Niste ispravno uneli organizacionu jedinicu izvršioca posla!", 2)
         If txtOJIzvrs.Text = _Shared.UlogovanaOrgJed.OrgJedID Then _
             Throw New DataValidationException("Ne možete uneti svoju organizacionu jedinicu kao OJ izvršioca posla!", 2)
-        ' SelectedValue comes from a DataColumn created without a type, so it holds the string "1"
-        ' or "2". VB's late-bound comparison converts it before comparing with the number. A
-        ' service order (2) requires the executor to equal the ordering unit.
+        ' A service order (2) requires the executor to equal the ordering unit.
         If cboVrstaNaloga.SelectedValue = 2 _
             And txtOJIzvrs.Text <> txtOJCar.Text Then _
             Throw New DataValidationException("Ako pravite nalog za servis, izvršilac posla mora biti jednak organizacionoj jedinici kojoj izdajete nalog!", 3)

@@ -351,6 +351,23 @@ Public Class NaloziTests
     End Sub
 
     <Fact>
+    Public Sub FrmNalogSS_IzmenaOJPrikazujeVrstuNaloga()
+        PripremiProgram()
+        Using frm As New frmNalogSS
+            frm.Nalog = NoviNalog()
+            frm.Show()
+            Dim vrsta As String = Nothing
+            Using d As New Dijalozi(Sub(f)
+                                        vrsta = CType(Polje(f, "cboVrstaNaloga"), ComboBox).Text
+                                        f.DialogResult = DialogResult.Cancel
+                                    End Sub)
+                Pozovi(frm, "cmdIzmeniOJ_Click", frm, EventArgs.Empty)
+            End Using
+            Assert.Equal("NALOG SPOLJNOJ SLUŽBI", vrsta)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FrmNalogSS_PonovoOtvorenaSpecifikacijaImaFirmuKorisnika()
         PripremiProgram()
         Dim spec As String = NovaSpecifikacija().NalogCarinjenje(0).NalogID
