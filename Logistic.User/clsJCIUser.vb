@@ -20,8 +20,17 @@ Partial Public Class clsJCIUser
     Public Sub SnimiDeklaraciju(ByVal JCI As clsDeklaracija)
         Using kon As MySqlConnection = DBPristup.OtvoriKonekciju()
             Using tr As MySqlTransaction = kon.BeginTransaction()
-                If String.IsNullOrEmpty(JCI.BrojDokumenta) Then JCI.BrojDokumenta = clsObrazacBaza.NoviBrojDokumenta(kon, tr, JCI.OrgJedID)
+                ' Nova deklaracija (kopija, uvoz) počinje od EPD statusa 0; kopija (BrojOriginalDokumenta) dobija i
+                ' specifikacije vozila i prethodnih isprava izvorne, za oznake koje nosi.
+                Dim Izvor As String = ""
+                If String.IsNullOrEmpty(JCI.BrojDokumenta) Then
+                    JCI.BrojDokumenta = clsObrazacBaza.NoviBrojDokumenta(kon, tr, JCI.OrgJedID)
+                    JCI.EPDStatus = 0
+                    Izvor = JCI.BrojOriginalDokumenta
+                End If
                 Dim Broj As String = JCI.BrojDokumenta
+                If Izvor <> "" AndAlso JCI.SpecifikacijaVozila Then DBPristup.IzvrsiKomandu(kon, tr, "INSERT INTO SpecifikacijaVozila (BrojDeklaracije, RedniBroj, RegBroj, RegBrojPrikolice, Zemlja) " &
+                    "SELECT @Broj, RedniBroj, RegBroj, RegBrojPrikolice, Zemlja FROM SpecifikacijaVozila WHERE BrojDeklaracije = @Izvor", "@Broj", Broj, "@Izvor", Izvor)
 
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM Deklaracija WHERE BrojDokumenta = @Broj", "@Broj", Broj)
                 clsObrazacBaza.UpisiRed(kon, tr, "Deklaracija", JCI, Nothing)
@@ -32,6 +41,10 @@ Partial Public Class clsJCIUser
                 For Each n As clsNaimenovanje In JCI.Naimenovanja
                     n.BrojDeklaracije = Broj
                     UpisiNaimenovanje(kon, tr, n)
+                    If Izvor <> "" AndAlso n.SpecifikacijaIsprava Then DBPristup.IzvrsiKomandu(kon, tr, "INSERT INTO SpecifikacijaIsprava (BrojDeklaracije, RBNaimenovanje, Naimenovanje, " &
+                        "RedniBroj, CarinskaIspostava, VrstaIsprave, BrojIsprave, Godina, BrutoMasa, BrojKoleta, MRN) SELECT @Broj, RBNaimenovanje, Naimenovanje, RedniBroj, " &
+                        "CarinskaIspostava, VrstaIsprave, BrojIsprave, Godina, BrutoMasa, BrojKoleta, MRN FROM SpecifikacijaIsprava WHERE BrojDeklaracije = @Izvor AND RBNaimenovanje = @RB",
+                        "@Broj", Broj, "@Izvor", Izvor, "@RB", n.RedniBroj)
                 Next
 
                 ' Registar dokumenata: rubrika 2 je pošiljalac (izvoznik), rubrika 8 primalac (uvoznik).

@@ -258,6 +258,29 @@ Public Class DokumentaTests
         Assert.Throws(Of DataValidationException)(Function() user.UcitajSpisakPosiljke(broj))
     End Sub
 
+    ''' <summary>
+    ''' Kopija poslate JCI (kao Kopiraj u listi i u JCI: broj izvorne u BrojOriginalDokumenta, broj prazan)
+    ''' počinje od EPD statusa 0 i dobija specifikacije vozila i prethodnih isprava izvorne.
+    ''' </summary>
+    <Fact>
+    Public Sub JCI_KopijaPoslate_PocinjeOdNule_SaSpecifikacijama()
+        Dim jci As New clsDeklaracija(40, True)
+        Zaglavlje(jci, "JCI kopija") : jci.SpecifikacijaVozila = True : jci.Naimenovanja(0).SpecifikacijaIsprava = True
+        Dim user As New clsJCIUser
+        user.SnimiDeklaraciju(jci)
+        DBPristup.IzvrsiKomandu("INSERT INTO SpecifikacijaVozila (BrojDeklaracije, RedniBroj, RegBroj) VALUES (@Broj, 1, 'BG123AA')", "@Broj", jci.BrojDokumenta)
+        DBPristup.IzvrsiKomandu("INSERT INTO SpecifikacijaIsprava (BrojDeklaracije, RedniBroj, CarinskaIspostava) VALUES (@Broj, 1, '10100')", "@Broj", jci.BrojDokumenta)
+        Call New clsEPDUser().ObeleziZaEPD(jci.BrojDokumenta, 1, 3)
+
+        Dim kopija As clsDeklaracija = user.OtvoriDeklraciju(jci.BrojDokumenta)
+        kopija.BrojOriginalDokumenta = kopija.BrojDokumenta : kopija.BrojDokumenta = ""
+        user.SnimiDeklaraciju(kopija)
+
+        Assert.Equal(0, user.OtvoriDeklraciju(kopija.BrojDokumenta).EPDStatus)
+        Assert.Equal("BG123AA", user.UcitajSpecifikacijuVozila(kopija.BrojDokumenta).SpecifikacijaVozila(0).RegBroj)
+        Assert.Equal("10100", user.UcitajSpecifikacijuIsprava(kopija.BrojDokumenta, 1).SpecifikacijaIsprava(0).CarinskaIspostava)
+    End Sub
+
     <Fact>
     Public Sub Ucitavanje_DokumentaKogaNema_JavljaGresku()
         Assert.Throws(Of DataValidationException)(Function() New clsCT2User().UcitajCT2("NEMA-TAKVOG"))
