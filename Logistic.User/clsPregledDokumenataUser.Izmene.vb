@@ -63,6 +63,11 @@ Partial Public Class clsPregledDokumenataUser
         Dim tabele(,) As String = TabeleDokumenta(VrstaDokumentaID)
         Using kon As MySqlConnection = DBPristup.OtvoriKonekciju()
             Using tr As MySqlTransaction = kon.BeginTransaction()
+                ' Spisak pošiljke: JCI na koji pokazuje više nema spisak (kao "Briši SP" u JCI).
+                If VrstaDokumentaID = 4 Then
+                    DBPristup.IzvrsiKomandu(kon, tr, "UPDATE Deklaracija SET SpisakPosiljke = 0 WHERE BrojDokumenta IN (SELECT BrojOriginalDokumenta FROM SpisakPosiljke WHERE BrojDokumenta = @Broj)", "@Broj", BrojDokumenta)
+                    DBPristup.IzvrsiKomandu(kon, tr, "UPDATE Dokumentacija SET SP = 0 WHERE BrojDokumenta IN (SELECT BrojOriginalDokumenta FROM SpisakPosiljke WHERE BrojDokumenta = @Broj)", "@Broj", BrojDokumenta)
+                End If
                 For i As Integer = 0 To tabele.GetUpperBound(0)
                     DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM " & tabele(i, 0) & " WHERE " & tabele(i, 1) & " = @Broj", "@Broj", BrojDokumenta)
                 Next

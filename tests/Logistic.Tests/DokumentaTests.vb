@@ -281,6 +281,22 @@ Public Class DokumentaTests
         Assert.Equal("10100", user.UcitajSpecifikacijuIsprava(kopija.BrojDokumenta, 1).SpecifikacijaIsprava(0).CarinskaIspostava)
     End Sub
 
+    ''' <summary>Spisak pošiljke obrisan iz liste (ObrisiDokument, vrsta 4) skida oznaku spiska sa svog JCI.</summary>
+    <Fact>
+    Public Sub SpisakPosiljke_BrisanjeIzListe_OtkljucavaJCI()
+        Dim jci As New clsDeklaracija(40, True)
+        Zaglavlje(jci, "JCI sa SP") : jci.SpisakPosiljke = True
+        Dim user As New clsJCIUser
+        user.SnimiDeklaraciju(jci)
+        Dim sp As New clsSpisakPosiljke
+        Zaglavlje(sp, "SP za JCI") : sp.BrojOriginalDokumenta = jci.BrojDokumenta
+        Call New clsSpisakPosiljkeUser().SnimiSpisakPosiljke(New SpisakPosiljkeCollection From {sp})
+
+        Call New clsPregledDokumenataUser().ObrisiDokument(sp.BrojDokumenta, 4)
+        Assert.False(user.OtvoriDeklraciju(jci.BrojDokumenta).SpisakPosiljke)
+        Assert.Equal(0, CInt(DBPristup.VratiVrednost("SELECT SP FROM Dokumentacija WHERE BrojDokumenta = @Broj", "@Broj", jci.BrojDokumenta)))
+    End Sub
+
     <Fact>
     Public Sub Ucitavanje_DokumentaKogaNema_JavljaGresku()
         Assert.Throws(Of DataValidationException)(Function() New clsCT2User().UcitajCT2("NEMA-TAKVOG"))
