@@ -107,6 +107,7 @@ Public Class NAPEULASigner
             sgk = "et9: "
             Dim sr As New StreamReader(responseObject.GetResponseStream)
             Dim jsonReply As String = sr.ReadToEnd()
+            sr.Close() : responseObject.Close()
             sgk = "et10: " & jsonReply & " " & letter
             'Deserijalizacija 
             Dim statusnaPoruka As Logistic.General.EPDStatusnaPoruka = KreirajStatusnuPoruku(jsonReply)

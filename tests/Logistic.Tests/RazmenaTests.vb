@@ -577,41 +577,61 @@ Public Class RazmenaTests
     End Sub
 
     ''' <summary>
-    ''' NAP EULA iz kontekstnog menija glavnog prozora: prihvaćena, potpisana sertifikatom korisnika (serijski
-    ''' broj iz podešavanja korisnika) i primljena na servisu kao poruka 401.
+    ''' NAP EULA iz kontekstnog menija glavnog prozora, dva puta: prihvaćena, potpisana sertifikatom korisnika
+    ''' (serijski broj iz podešavanja korisnika) i primljena na servisu kao poruka 401. Razmena sa carinom
+    ''' posle toga se završava: EULA ne zadržava veze sa servisom.
     ''' </summary>
     <Fact>
-    Public Sub NAP_EULAIzGlavnogProzora()
+    Public Sub NAP_DveEULAIzGlavnogProzoraPaRazmena()
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
             Dim servis = Pokreni(Function(a) New LogisticServisi.NAPServis(a))
             Podesavanja.NAPServiceURL = servis.Adresa.TrimEnd("/"c)
             Podesavanja.NAPApplicationID = "APP-1"
             CType(SharedPolje("UlogovaniKorisnik").GetValue(Nothing), clsKorisnik).SNSertifikat = s.Sertifikat.SerialNumber
-            Dim odgovoreno As Boolean = False
-            Dim poruke As List(Of String)
+            Dim odgovoreno As Boolean
+            Dim poruke As New List(Of String)
             Using glavni As New LogisticPro2.frmPregled
                 Dim prozor As IntPtr = glavni.Handle
                 Dim stavka As ToolStripMenuItem = CType(PregledTests.Kontrola(glavni, "cmnuNAPEULA"), ToolStripMenuItem)
-                poruke = SaDijalozima(Sub()
-                                          stavka.PerformClick()
-                                          Dim kraj As Date = Date.Now.AddSeconds(30)
-                                          While Not odgovoreno AndAlso Date.Now < kraj
-                                              Application.DoEvents()
-                                              Thread.Sleep(20)
-                                          End While
-                                      End Sub,
-                                      Sub(eula)
-                                          CType(eula.Controls.Find("chkEULA", True)(0), CheckBox).Checked = True
-                                          CType(eula.Controls.Find("cmdOk", True)(0), IButtonControl).PerformClick()
-                                      End Sub,
-                                      Sub(poruka)
-                                          odgovoreno = True
-                                          poruka.DialogResult = DialogResult.OK
-                                      End Sub)
+                For i As Integer = 1 To 2
+                    odgovoreno = False
+                    poruke.AddRange(SaDijalozima(Sub()
+                                                     stavka.PerformClick()
+                                                     Dim kraj As Date = Date.Now.AddSeconds(30)
+                                                     While Not odgovoreno AndAlso Date.Now < kraj
+                                                         Application.DoEvents()
+                                                         Thread.Sleep(20)
+                                                     End While
+                                                 End Sub,
+                                                 Sub(eula)
+                                                     CType(eula.Controls.Find("chkEULA", True)(0), CheckBox).Checked = True
+                                                     CType(eula.Controls.Find("cmdOk", True)(0), IButtonControl).PerformClick()
+                                                 End Sub,
+                                                 Sub(poruka)
+                                                     odgovoreno = True
+                                                     poruka.DialogResult = DialogResult.OK
+                                                 End Sub))
+                Next
             End Using
-            Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
-            Assert.Equal({"EULA je potpisana i poslata carini."}, poruke)
+            Assert.Equal({"EULA je potpisana i poslata carini.", "EULA je potpisana i poslata carini."}, poruke)
+
+            Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
+            SynchronizationContext.SetSynchronizationContext(Nothing)
+            Dim klijent As New LogisticPro2.CarinaNAPKlijent
+            Dim statusi As New List(Of String)
+            Dim gotovo As New ManualResetEvent(False)
+            AddHandler klijent.StatusnaPoruka, Sub(p, e) statusi.Add(CStr(p))
+            AddHandler klijent.PrenosZaustavljen, Sub(p, e) gotovo.Set()
+            Try
+                klijent.PodesiNAPKlijenta("A-77", PIB)
+                klijent.RazmeniPodatkeSaCarinom()
+                Assert.True(gotovo.WaitOne(30000))
+            Finally
+                SynchronizationContext.SetSynchronizationContext(stariKontekst)
+                Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
+            End Try
+            Assert.Contains(statusi, Function(t) t.StartsWith("Preuzetih odgovora: "))
         End Using
     End Sub
 
