@@ -554,6 +554,30 @@ Public Class JCITests
         End Using
         Assert.Equal(New String() {"271"}, cilj.Naimenovanja(0).PrilozeneIsprave.Select(Function(p) p.Sifra).ToArray())
     End Sub
+
+    ''' <summary>Rubrika 44 bez tekućeg reda: dva izbora rešenja KC (F4) daju jedan red sa rešenjem.</summary>
+    <Fact>
+    Public Sub FrmPrilozeneIsprave_DvaIzboraResenjaKCDajuJedanRed()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmPrilozeneIsprave
+            frm.Naimenovanje = New clsNaimenovanje
+            frm.PIB = "101987654"
+            frm.Postupak = "40"
+            frm.Show()
+            Dim izbor As Action(Of Form) = Sub(kc)
+                                               Dim grid As DataGridView = Kontrola(Of DataGridView)(kc, "dtgvSifarnik")
+                                               grid.CurrentCell = grid.Rows(0).Cells(0)
+                                               Pozovi(kc, "frmSifarnikKC_KeyDown", kc, New KeyEventArgs(Keys.Enter))
+                                           End Sub
+            Using d As New NaloziTests.Dijalozi(izbor, izbor)
+                Kontrola(Of Button)(frm, "cmdResenjeKC").PerformClick()
+                Kontrola(Of Button)(frm, "cmdResenjeKC").PerformClick()
+                Assert.Empty(d.Poruke)
+            End Using
+            Assert.Equal(1, Kontrola(Of DataGridView)(frm, "dtgvIsprave").Rows.Count)
+            Assert.Equal("148-01-2026", CStr(Kontrola(Of DataGridView)(frm, "dtgvIsprave").Rows(0).Cells("BrojDok").Value))
+        End Using
+    End Sub
 #End Region
 
 End Class
