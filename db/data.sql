@@ -1519,7 +1519,7 @@ INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tek
     (204, 'R8P1', 0, 1000, '', 0, '', '', 0, ''),
     (204, 'R9P1', 0, 1000, '', 0, '', '', 0, '');
 
-INSERT INTO VrstaNaloga (VrstaNalogaID, Naziv) VALUES (1, 'Carinjenje');
+INSERT INTO VrstaNaloga (VrstaNalogaID, Naziv) VALUES (1, 'NALOG SPOLJNOJ SLUŽBI'), (2, 'NALOG SERVISA');
 
 -- ==== jci ====
 -- JCI (issue 9): dažbine za trajni izvoz (postupak 10): bez carine i PDV-a, samo obrada JCI na prvom

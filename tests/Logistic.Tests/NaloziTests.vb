@@ -367,6 +367,24 @@ Public Class NaloziTests
         End Using
     End Sub
 
+    ''' <summary>Lista naloga SS u glavnom prozoru: nalog servisa (vrsta 2) ima naziv vrste iz frmNoviNalogSS.</summary>
+    <Fact>
+    Public Sub ListaNalogaSS_NalogServisaImaVrstu()
+        PripremiProgram()
+        Dim nalog As DSNalogSS = NoviNalog()
+        nalog.NalogSS(0).VrstaNalogaID = 2
+        Call New clsNalogSSUser().SnimiNalogSS(nalog, "001")
+        Try
+            Using glavni As New frmPregled
+                Pozovi(glavni, "otbGlavna_ButtonClicked", Polje(glavni, "otbNalogSS"), EventArgs.Empty)
+                Dim red As DataGridViewRow = CType(Polje(glavni, "dtgvDokumentacija"), DataGridView).Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("colNalogSSBroj").Value) = nalog.NalogSS(0).BrojNaloga)
+                Assert.Equal("NALOG SERVISA", CStr(red.Cells("colNalogSSVrsta").Value))
+            End Using
+        Finally
+            Obrisi(nalog.NalogSS(0).BrojNaloga)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FrmNalogSS_PonovoOtvorenaSpecifikacijaImaFirmuKorisnika()
         PripremiProgram()
