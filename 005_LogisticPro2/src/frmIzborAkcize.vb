@@ -124,6 +124,8 @@ Public Class frmIzborAkcize
         ' Styles are added before binding the data.
         PodesiGrid()
         _Akcize = _Shared.Sifarnici.Akcize.Akciza
+        ' The table is shared: a filter left by the last opening would hide rows behind empty boxes.
+        _Akcize.DefaultView.RowFilter = ""
         dtgAkcize.DataSource = _Akcize
     End Sub
 

@@ -395,9 +395,6 @@ Public Class frmIzborGarancije
     Private Sub txtBrojFilter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBrojFilter.TextChanged, txtCOFilter.TextChanged, txtGodinaFilter.TextChanged, txtOpisFilter.TextChanged, txtPIBFilter.TextChanged, txtSvrhaFilter.TextChanged
         ' Each box replaces RowFilter whole, so only one column filters at a time.
         If _CiscenjePolja Then Exit Sub
-        ' Under Mono a grid bound while the view goes from no rows back to rows no longer changes
-        ' its current row, so the view is filtered unbound and bound again.
-        dtgGarancije.DataSource = Nothing
         Select Case CType(sender, TextBoxEx).Name
             Case txtBrojFilter.Name
                 ' Doubling single quotes keeps the text inside the filter literal, and the
@@ -415,7 +412,6 @@ Public Class frmIzborGarancije
             Case txtSvrhaFilter.Name
                 objDSGarancije.Garancija.DefaultView.RowFilter = "Svrha LIKE '" + CType(sender, TextBoxEx).Text.Trim.Replace("'", "''") + "*'"
         End Select
-        dtgGarancije.DataSource = objDSGarancije.Garancija.DefaultView
     End Sub
 
     Private Sub PodesiPoljaFilter()

@@ -260,6 +260,34 @@ Public Class SifarnikFormeTests
     End Sub
 
     <Fact>
+    Public Sub Sifarnik_PosleFilteraBezRedovaBiraIzabraniRed()
+        NaSTA(Sub()
+                  ' F2 u rubrici 15 dvaput, kao frmJCI.13 (New + ShowDialog, bez Dispose): zatvorena lista ostaje
+                  ' vezana za deljeni šifarnik. Izbor: filter bez redova, pa prazan, dvaput Down i Enter.
+                  Dim otvori = Function() As Form
+                                   Dim frm As Object = NovaForma("frmSifarnik")
+                                   frm.Sifarnik = Sifarnici().Sifarnik.Sifarnik
+                                   frm.SifarnikTip = 2
+                                   Using d As New Dijalozi(Sub(forma)
+                                                               Dim filter As TextBox = Kontrola(Of TextBox)(forma, "txtSifra")
+                                                               filter.Text = "ZZ"
+                                                               filter.Text = ""
+                                                               Pozovi(forma, "txtFilter_KeyDown", filter, New KeyEventArgs(Keys.Down))
+                                                               Pozovi(forma, "txtFilter_KeyDown", filter, New KeyEventArgs(Keys.Down))
+                                                               Pozovi(forma, "frmSifarnik_KeyDown", forma, New KeyEventArgs(Keys.Enter))
+                                                           End Sub)
+                                       frm.ShowDialog()
+                                   End Using
+                                   Return frm
+                               End Function
+                  Using prva As Form = otvori(), druga As Form = otvori()
+                      Assert.Equal("AT", CStr(CObj(prva).Sifra))
+                      Assert.Equal("AT", CStr(CObj(druga).Sifra))
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Adresar_NoviKomintentSeSnimaIBriseAPrazanNazivNe()
         Try
             NaSTA(Sub()
@@ -695,6 +723,61 @@ Public Class SifarnikFormeTests
                       Assert.Equal("Pivo", CStr(frm.Naziv))
                   End Using
               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IzborAkcize_PosleFilteraBezRedovaBiraIzabraniRed()
+        NaSTA(Sub()
+                  ' Prvo otvaranje (New + ShowDialog, bez Dispose, kao frmObracunDazbina) se zatvara sa filterom
+                  ' bez redova na deljenoj tabeli akciza.
+                  Using prva As Form = NovaForma("frmIzborAkcize"), forma As Form = NovaForma("frmIzborAkcize")
+                      Using d As New Dijalozi(Sub(f)
+                                                  Kontrola(Of TextBox)(f, "txtSifra").Text = "ZZ"
+                                                  f.Close()
+                                              End Sub)
+                          prva.ShowDialog()
+                      End Using
+                      Dim frm As Object = forma
+                      forma.Show()
+                      Assert.Equal(0, Kontrola(Of Logistic.Controls.DataGridEx)(forma, "dtgAkcize").CurrentRowIndex)
+                      Dim filter As TextBox = Kontrola(Of TextBox)(forma, "txtNaziv")
+                      filter.Text = "ZZ"
+                      filter.Text = ""
+                      Pozovi(forma, "txtFilter_KeyDown", filter, New KeyEventArgs(Keys.Down))
+                      Pozovi(forma, "txtFilter_KeyDown", filter, New KeyEventArgs(Keys.Down))
+                      Pozovi(forma, "PrebaciPodatke")
+
+                      Assert.Equal("P1", CStr(frm.Sifra))
+                  End Using
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub IzborGarancije_DveNoveUPraznojListiBiraDrugu()
+        Try
+            NaSTA(Sub()
+                      Using forma As Form = NovaForma("frmIzborGarancije")
+                          Dim frm As Object = forma
+                          forma.Show()
+                          ' Lista se otvara bez garancija; dve se dodaju kroz Novi.
+                          For Each broj As String In {"T26-G1", "T26-G2"}
+                              Using d As New Dijalozi(Sub(unos)
+                                                          Kontrola(Of TextBox)(unos, "txtTipGarancije").Text = "1"
+                                                          Kontrola(Of TextBox)(unos, "txtBrojGarancije").Text = broj
+                                                          unos.DialogResult = DialogResult.OK
+                                                      End Sub)
+                                  Pozovi(forma, "UnesiNovuGaranciju")
+                              End Using
+                          Next
+                          Kontrola(Of Logistic.Controls.DataGridEx)(forma, "dtgGarancije").CurrentRowIndex = 1
+                          Pozovi(forma, "PrebaciPodatke")
+
+                          Assert.Equal("T26-G2", CStr(frm.BrojGarancije))
+                      End Using
+                  End Sub)
+        Finally
+            DBPristup.IzvrsiKomandu("DELETE FROM Garancija WHERE BrojGarancije LIKE 'T26-G%'")
+        End Try
     End Sub
 
     <Fact>
