@@ -12,6 +12,22 @@ Imports LogisticPro2.SharedModule
 ''' </summary>
 Public Module Pokretanje
 
+    ''' <summary>
+    ''' Dijalog posle ShowDialog niko ne oslobađa (ni Mono svoj MessageBox). Mono-ov finalizer (Form.Dispose(False))
+    ''' ga odvaja od vlasnika i od prozora koje on poseduje, pa raspoređuje kontrole vlasnika na svojoj niti, nad
+    ''' fontovima koje je možda već finalizovao, i program pada. Zato nijedan prozor koji je bio otvoren ne ide
+    ''' finalizeru: Idle stiže i iz petlje svakog modalnog dijaloga, i sa niti splash ekrana (zato SyncLock, kao Mono).
+    ''' </summary>
+    Sub New()
+        AddHandler Application.Idle, Sub()
+                                         SyncLock Application.OpenForms
+                                             For Each f As Form In Application.OpenForms
+                                                 GC.SuppressFinalize(f)
+                                             Next
+                                         End SyncLock
+                                     End Sub
+    End Sub
+
     Public Function Pokreni() As Boolean
         SplashScreen.ShowSplashScreen()
         Try

@@ -421,6 +421,45 @@ Public Class PregledTests
         Assert.Equal(2, CInt(red("KCStatus")))
     End Sub
 
+    ''' <summary>
+    ''' Opis i pozicija iz liste: Snimi u dijalogu pita "Snimate izmene?" (poruka koju dijalog poseduje), Yes snima.
+    ''' Dijalog ostaje neoslobođen; kad ga GC skupi, nijedan prozor se ne raspoređuje na niti finalizera (program je
+    ''' tu padao). Fontovi dijaloga ostaju živi, da bi bez ispravke test pao na proveri, a ne rušenjem procesa.
+    ''' </summary>
+    <Fact>
+    Public Sub IzmeniOpisIPoziciju_NeoslobodjenDijalogSeNeRasporedjujeNaNitiFinalizera()
+        Dim niti As New List(Of Integer)
+        Dim fontovi As New List(Of Font)
+        Dim zapis As LayoutEventHandler = Sub(s, e) niti.Add(Threading.Thread.CurrentThread.ManagedThreadId)
+        Using frm As frmPregled = PrijavljenPregled()
+            Dim grid As DataGridView = Kontrola(frm, "dtgvDokumentacija")
+            grid.BindingContext = New BindingContext
+            Pozovi(frm, "UcitajDokumenta")
+            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(CType(r.DataBoundItem, DataRowView)("BrojDokumenta")) = "T81-JCI-1").Cells(4)
+            AddHandler frm.Layout, zapis
+            Dim izmeni = Sub()
+                             Using d As New PregledMeniTests.Dijalozi(DialogResult.None, DialogResult.Yes)
+                                 d.Popuni = Sub(f)
+                                                AddHandler f.Layout, zapis
+                                                fontovi.AddRange(f.Controls.Cast(Of Control)().Select(Function(c) c.Font))
+                                                If TypeOf f Is frmOpisIzmena Then
+                                                    Kontrola(f, "txtOpis").Text = "Traktor polovan"
+                                                    f.BeginInvoke(New MethodInvoker(Sub() Kontrola(f, "cmdSnimi").PerformClick()))
+                                                End If
+                                            End Sub
+                                 Pozovi(frm, "IzmeniOpisIPoziciju")
+                                 Assert.Equal({"IZMENA OPISA I POZICIJE ZA DOKUMENT: ", "Potvrdi: Snimate izmene?"}, d.Poruke.ToArray())
+                             End Using
+                         End Sub
+            izmeni()
+            izmeni = Nothing
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            Assert.Equal("Traktor polovan", CStr(DBPristup.VratiVrednost("SELECT Opis FROM Dokumentacija WHERE BrojDokumenta = 'T81-JCI-1'")))
+        End Using
+        Assert.All(niti, Sub(n) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, n))
+    End Sub
+
     ''' <summary>JCI snimljen kroz clsJCIUser se briše sa zaglavljem, naimenovanjima i redom registra.</summary>
     <Fact>
     Public Sub ObrisiDokument_JCI_BriseSveDeloveDokumenta()
