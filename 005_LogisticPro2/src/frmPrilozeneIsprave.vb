@@ -223,7 +223,7 @@ Public Class frmPrilozeneIsprave
             Me.BindingContext(_Tabela).EndCurrentEdit()
             Dim red As DataRow = Nothing
             If dtgvIsprave.CurrentRow IsNot Nothing AndAlso TypeOf dtgvIsprave.CurrentRow.DataBoundItem Is DataRowView Then red = CType(dtgvIsprave.CurrentRow.DataBoundItem, DataRowView).Row
-            If red Is Nothing Then red = _Tabela.Rows.Add() : dtgvIsprave.CurrentCell = dtgvIsprave.Rows(dtgvIsprave.Rows.Count - 1).Cells(0)
+            If red Is Nothing Then DodajRed() : red = _Tabela.Rows(_Tabela.Rows.Count - 1)
             red("CI") = frm.CIResenja : red("VrstaIsprave") = frm.VrstaResenja
             red("BrojDok") = frm.BrojResenja : red("Godina") = frm.Godina
             _TarifniBroj = frm.TarifniBroj.PadRight(12, "0"c)
