@@ -103,6 +103,30 @@ Public Class RazmenaTests
         Return "http://127.0.0.1:" & port & "/"
     End Function
 
+    ''' <summary>
+    ''' Jedna razmena CarinaNAPKlijent-a sa carinom (bez SynchronizationContext-a, kao na niti programa), završena
+    ''' u roku: statusne poruke, greške u prenosu i promene statusa deklaracija.
+    ''' </summary>
+    Private Shared Function RazmeniNAP(ByVal rok As Integer) As (Poruke As List(Of String), Greske As List(Of LogisticPro2.PrenosGreskaEventArgs), Promene As List(Of String))
+        Dim r = (Poruke:=New List(Of String), Greske:=New List(Of LogisticPro2.PrenosGreskaEventArgs), Promene:=New List(Of String))
+        Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
+        SynchronizationContext.SetSynchronizationContext(Nothing)
+        Dim klijent As New LogisticPro2.CarinaNAPKlijent
+        Dim kraj As New ManualResetEvent(False)
+        AddHandler klijent.StatusnaPoruka, Sub(p, e) r.Poruke.Add(CStr(p))
+        AddHandler klijent.GreskaUPrenosu, Sub(p, e) r.Greske.Add(e)
+        AddHandler klijent.PromenjenStatusDeklaracije, Sub(p, e) r.Promene.Add(CStr(p))
+        AddHandler klijent.PrenosZaustavljen, Sub(p, e) kraj.Set()
+        Try
+            klijent.PodesiNAPKlijenta("A-77", PIB)
+            klijent.RazmeniPodatkeSaCarinom()
+            Assert.True(kraj.WaitOne(rok))
+        Finally
+            SynchronizationContext.SetSynchronizationContext(stariKontekst)
+        End Try
+        Return r
+    End Function
+
     ''' <summary>JCI u registru dokumenata, sa jednim naimenovanjem i devet redova obračuna (rubrika 47).</summary>
     Private Shared Sub NapraviJCI(ByVal broj As String)
         ObrisiDokument(broj)
@@ -503,7 +527,6 @@ Public Class RazmenaTests
     End Sub
 
     Private Sub RazmenaSaCarinom()
-        Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
         Using s As New TestSertifikat("2.5.4.3", "Petar Petrovic", "2.5.4.5", "PNORS-0101990710011")
             s.UbaciUSkladiste(False)
             Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
@@ -516,25 +539,10 @@ Public Class RazmenaTests
             napUser.ObeleziZaEPD("RZ-NAP-1", 1, 12, "A-77")
             Assert.Equal("PROS", CStr(Polje("RZ-NAP-1", "NAPStatus")))
 
-            SynchronizationContext.SetSynchronizationContext(Nothing)
-            Dim klijent As New LogisticPro2.CarinaNAPKlijent
-            Dim poruke As New List(Of String)
-            Dim greske As New List(Of String)
-            Dim promene As New List(Of String)
-            Dim kraj As New ManualResetEvent(False)
-            AddHandler klijent.StatusnaPoruka, Sub(p, e) poruke.Add(CStr(p))
-            AddHandler klijent.GreskaUPrenosu, Sub(p, e) greske.Add(e.Info & " " & e.Opis)
-            AddHandler klijent.PromenjenStatusDeklaracije, Sub(p, e) promene.Add(CStr(p))
-            AddHandler klijent.PrenosZaustavljen, Sub(p, e) kraj.Set()
-            klijent.PodesiNAPKlijenta("A-77", PIB)
-            Try
-                klijent.RazmeniPodatkeSaCarinom()
-                Assert.True(kraj.WaitOne(60000))
-            Finally
-                SynchronizationContext.SetSynchronizationContext(stariKontekst)
-            End Try
+            Dim razmena = RazmeniNAP(60000)
+            Dim poruke As List(Of String) = razmena.Poruke, promene As List(Of String) = razmena.Promene
 
-            Assert.Empty(greske)
+            Assert.Empty(razmena.Greske.Select(Function(g) g.Info & " " & g.Opis))
             Assert.Contains("Dokument RZ-NAP-1: poslat (PROS).", poruke)
             Assert.Contains("KRAJ PRENOSA", poruke)
             Assert.Single(promene)
@@ -557,19 +565,10 @@ Public Class RazmenaTests
             s.UbaciUSkladiste(False)
             Logistic.Biznis.clsX509NAP.Current.Certificate = s.IzSkladista()
             Podesavanja.NAPServiceURL = MrtvaAdresa().TrimEnd("/"c)
-            Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
-            SynchronizationContext.SetSynchronizationContext(Nothing)
-            Dim klijent As New LogisticPro2.CarinaNAPKlijent
-            Dim greske As New List(Of LogisticPro2.PrenosGreskaEventArgs)
-            Dim kraj As New ManualResetEvent(False)
-            AddHandler klijent.GreskaUPrenosu, Sub(p, e) greske.Add(e)
-            AddHandler klijent.PrenosZaustavljen, Sub(p, e) kraj.Set()
+            Dim greske As List(Of LogisticPro2.PrenosGreskaEventArgs)
             Try
-                klijent.PodesiNAPKlijenta("A-77", PIB)
-                klijent.RazmeniPodatkeSaCarinom()
-                Assert.True(kraj.WaitOne(30000))
+                greske = RazmeniNAP(30000).Greske
             Finally
-                SynchronizationContext.SetSynchronizationContext(stariKontekst)
                 Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
             End Try
             Assert.Contains(greske, Function(g) g.Info = "GREŠKA U RAZMENI SA CARINOM" AndAlso g.Opis <> "")
@@ -616,19 +615,10 @@ Public Class RazmenaTests
             End Using
             Assert.Equal({"EULA je potpisana i poslata carini.", "EULA je potpisana i poslata carini."}, poruke)
 
-            Dim stariKontekst As SynchronizationContext = SynchronizationContext.Current
-            SynchronizationContext.SetSynchronizationContext(Nothing)
-            Dim klijent As New LogisticPro2.CarinaNAPKlijent
-            Dim statusi As New List(Of String)
-            Dim gotovo As New ManualResetEvent(False)
-            AddHandler klijent.StatusnaPoruka, Sub(p, e) statusi.Add(CStr(p))
-            AddHandler klijent.PrenosZaustavljen, Sub(p, e) gotovo.Set()
+            Dim statusi As List(Of String)
             Try
-                klijent.PodesiNAPKlijenta("A-77", PIB)
-                klijent.RazmeniPodatkeSaCarinom()
-                Assert.True(gotovo.WaitOne(30000))
+                statusi = RazmeniNAP(30000).Poruke
             Finally
-                SynchronizationContext.SetSynchronizationContext(stariKontekst)
                 Logistic.Biznis.clsX509NAP.Current.Certificate = Nothing
             End Try
             Assert.Contains(statusi, Function(t) t.StartsWith("Preuzetih odgovora: "))
