@@ -96,6 +96,8 @@ Public Class PregledMeniTests
                 _odgovori.Enqueue(odgovor)
             Next
             _obradjeni.UnionWith(Application.OpenForms.Cast(Of Form)())
+            ' Zaostali WM_QUIT bi ShowDialog odmah završio (vidi NaloziTests.Dijalozi).
+            Application.DoEvents()
             _tajmer.Start()
         End Sub
 
