@@ -35,6 +35,12 @@ Partial Public Class clsNaimenovanje
 
 #Region "Properties"
     ''' <summary>
+    ''' Redni broj naimenovanja u izvornoj deklaraciji kopije (0: isti kao RedniBroj); po njemu kopija
+    ''' preuzima specifikaciju prethodnih isprava svog naimenovanja.
+    ''' </summary>
+    Public Property IzvorniRedniBroj As Integer
+
+    ''' <summary>
     ''' Uvek devet redova; prazan red ima praznu Vrstu.
     ''' </summary>
     Public Property Obracuni() As clsObracunDazbina()

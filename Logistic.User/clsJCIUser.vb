@@ -42,9 +42,9 @@ Partial Public Class clsJCIUser
                     n.BrojDeklaracije = Broj
                     UpisiNaimenovanje(kon, tr, n)
                     If Izvor <> "" AndAlso n.SpecifikacijaIsprava Then DBPristup.IzvrsiKomandu(kon, tr, "INSERT INTO SpecifikacijaIsprava (BrojDeklaracije, RBNaimenovanje, Naimenovanje, " &
-                        "RedniBroj, CarinskaIspostava, VrstaIsprave, BrojIsprave, Godina, BrutoMasa, BrojKoleta, MRN) SELECT @Broj, RBNaimenovanje, Naimenovanje, RedniBroj, " &
+                        "RedniBroj, CarinskaIspostava, VrstaIsprave, BrojIsprave, Godina, BrutoMasa, BrojKoleta, MRN) SELECT @Broj, @Novi, @Novi, RedniBroj, " &
                         "CarinskaIspostava, VrstaIsprave, BrojIsprave, Godina, BrutoMasa, BrojKoleta, MRN FROM SpecifikacijaIsprava WHERE BrojDeklaracije = @Izvor AND RBNaimenovanje = @RB",
-                        "@Broj", Broj, "@Izvor", Izvor, "@RB", n.RedniBroj)
+                        "@Broj", Broj, "@Izvor", Izvor, "@RB", IIf(n.IzvorniRedniBroj > 0, n.IzvorniRedniBroj, n.RedniBroj), "@Novi", n.RedniBroj)
                 Next
 
                 ' Registar dokumenata: rubrika 2 je pošiljalac (izvoznik), rubrika 8 primalac (uvoznik).
@@ -160,6 +160,7 @@ Partial Public Class clsJCIUser
             Using tr As MySqlTransaction = kon.BeginTransaction()
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM NaimPrilozeneIsprave WHERE BrojDeklaracije = @Broj AND NaimRBr = @RB", "@Broj", Broj, "@RB", Naimenovanje.RedniBroj)
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM DeklaracijaObracun WHERE BrojDokumenta = @Broj AND NaimRBr = @RB", "@Broj", Broj, "@RB", Naimenovanje.RedniBroj)
+                DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM SpecifikacijaIsprava WHERE BrojDeklaracije = @Broj AND RBNaimenovanje = @RB", "@Broj", Broj, "@RB", Naimenovanje.RedniBroj)
                 DBPristup.IzvrsiKomandu(kon, tr, "DELETE FROM DeklaracijaNaimenovanje WHERE BrojDokumenta = @Broj AND RedniBroj = @RB", "@Broj", Broj, "@RB", Naimenovanje.RedniBroj)
                 PomeriNaimenovanja(kon, tr, Broj, Naimenovanje.RedniBroj + 1, -1)
                 DBPristup.IzvrsiKomandu(kon, tr, "UPDATE Deklaracija SET RUB5P1 = (SELECT COUNT(*) FROM DeklaracijaNaimenovanje WHERE BrojDokumenta = @Broj), Izmena = @Izmena WHERE BrojDokumenta = @Broj",
@@ -176,6 +177,8 @@ Partial Public Class clsJCIUser
         DBPristup.IzvrsiKomandu(kon, tr, "UPDATE DeklaracijaObracun SET NaimRBr = NaimRBr + @Pomak WHERE BrojDokumenta = @Broj AND NaimRBr >= @OdRB",
             "@Pomak", Pomak, "@Broj", Broj, "@OdRB", OdRB)
         DBPristup.IzvrsiKomandu(kon, tr, "UPDATE NaimPrilozeneIsprave SET NaimRBr = NaimRBr + @Pomak WHERE BrojDeklaracije = @Broj AND NaimRBr >= @OdRB",
+            "@Pomak", Pomak, "@Broj", Broj, "@OdRB", OdRB)
+        DBPristup.IzvrsiKomandu(kon, tr, "UPDATE SpecifikacijaIsprava SET RBNaimenovanje = RBNaimenovanje + @Pomak, Naimenovanje = Naimenovanje + @Pomak WHERE BrojDeklaracije = @Broj AND RBNaimenovanje >= @OdRB",
             "@Pomak", Pomak, "@Broj", Broj, "@OdRB", OdRB)
     End Sub
 

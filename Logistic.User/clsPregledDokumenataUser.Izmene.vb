@@ -43,7 +43,7 @@ Partial Public Class clsPregledDokumenataUser
     ''' </summary>
     Private Shared Function TabeleDokumenta(ByVal VrstaDokumentaID As Integer) As String(,)
         Select Case VrstaDokumentaID
-            Case 1 : Return New String(,) {{"NaimPrilozeneIsprave", "BrojDeklaracije"}, {"DeklaracijaObracun", "BrojDokumenta"}, {"DeklaracijaNaimenovanje", "BrojDokumenta"}, {"Deklaracija", "BrojDokumenta"}}
+            Case 1 : Return New String(,) {{"SpecifikacijaIsprava", "BrojDeklaracije"}, {"SpecifikacijaVozila", "BrojDeklaracije"}, {"NaimPrilozeneIsprave", "BrojDeklaracije"}, {"DeklaracijaObracun", "BrojDokumenta"}, {"DeklaracijaNaimenovanje", "BrojDokumenta"}, {"Deklaracija", "BrojDokumenta"}}
             Case 2 : Return New String(,) {{"SazetaNaimenovanje", "BrojDokumenta"}, {"SazetaDeklaracija", "BrojDokumenta"}}
             Case 3 : Return New String(,) {{"DCVBIS", "BrojDokumenta"}, {"DCV", "BrojDokumenta"}}
             Case 4 : Return New String(,) {{"SpisakPosiljke", "BrojDokumenta"}}

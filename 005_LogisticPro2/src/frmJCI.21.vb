@@ -240,6 +240,10 @@ Partial Public Class frmJCI
                 End If
             End With
 
+            ' Each item keeps its number in the source, under which the copy takes its specification rows.
+            For Each objNaimenovanje As clsNaimenovanje In _JCI.Naimenovanja
+                objNaimenovanje.IzvorniRedniBroj = objNaimenovanje.RedniBroj
+            Next
             Dim i As Integer
             ' The index advances only when the item stays, because RemoveAt shifts later items
             ' down one place. Items with Izabran = 0 are dropped from the copy.

@@ -892,7 +892,7 @@ Partial Class frmPregled
         Me.colNalogSSVrsta.Name = "colNalogSSVrsta"
         Me.colNalogSSVrsta.DataPropertyName = "Vrsta"
         Me.colNalogSSVrsta.HeaderText = "Vrsta"
-        Me.colNalogSSVrsta.Width = 60
+        Me.colNalogSSVrsta.Width = 155
         Me.colNalogSSBroj.Name = "colNalogSSBroj"
         Me.colNalogSSBroj.DataPropertyName = "BrojNaloga"
         Me.colNalogSSBroj.HeaderText = "Broj naloga"

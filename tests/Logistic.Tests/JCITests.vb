@@ -345,14 +345,46 @@ Public Class JCITests
             Using frm As New LogisticPro2.frmJCI
                 frm.JCI = user.OtvoriDeklraciju(jci.BrojDokumenta)
                 frm.Show()
+                Logistic.Data.DBPristup.IzvrsiKomandu("INSERT INTO SpecifikacijaIsprava (BrojDeklaracije, RBNaimenovanje, RedniBroj, BrojIsprave) VALUES (@Broj, 2, 1, '22222'), (@Broj, 3, 1, '33333')", "@Broj", jci.BrojDokumenta)
                 frm.JCI.Naimenovanja.RemoveAt(1)
                 Assert.Equal("002", Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R5P1").Text)
             End Using
             Dim otvorena As clsDeklaracija = user.OtvoriDeklraciju(jci.BrojDokumenta)
             Assert.Equal(New String() {"Roba 1", "Roba 3"}, otvorena.Naimenovanja.Select(Function(n) n.RUB31P4).ToArray())
             Assert.Equal(New Integer() {1, 2}, otvorena.Naimenovanja.Select(Function(n) n.RedniBroj).ToArray())
+            Assert.Equal(New String() {"33333"}, user.UcitajSpecifikacijuIsprava(jci.BrojDokumenta, 2).SpecifikacijaIsprava.Select(Function(r) r.BrojIsprave).ToArray())
+            Assert.Equal(0, user.UcitajSpecifikacijuIsprava(jci.BrojDokumenta, 3).SpecifikacijaIsprava.Count)
         Finally
             Call New clsPregledDokumenataUser().ObrisiDokument(jci.BrojDokumenta, 1)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Kopiraj u JCI bez neizabranog naimenovanja: preostalo naimenovanje dobija specifikaciju prethodnih
+    ''' isprava svog naimenovanja u izvornoj JCI, pod svojim brojem u kopiji.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmJCI_KopijaBezNaimenovanjaNosiSpecifikacijuSvogNaimenovanja()
+        PripremiProgram()
+        Dim jci As clsDeklaracija = NovaDeklaracija(3)
+        jci.Naimenovanja(2).SpecifikacijaIsprava = True
+        Dim user As New clsJCIUser
+        user.SnimiDeklaraciju(jci)
+        Dim kopija As String = ""
+        Try
+            Logistic.Data.DBPristup.IzvrsiKomandu("INSERT INTO SpecifikacijaIsprava (BrojDeklaracije, RBNaimenovanje, RedniBroj, BrojIsprave) VALUES (@Broj, 2, 1, '22222'), (@Broj, 3, 1, '33333')", "@Broj", jci.BrojDokumenta)
+            Using frm As New LogisticPro2.frmJCI, d As New PregledMeniTests.Dijalozi(DialogResult.Yes, DialogResult.OK)
+                frm.JCI = user.OtvoriDeklraciju(jci.BrojDokumenta)
+                frm.Show()
+                frm.JCI.Naimenovanja(1).Izabran = 0
+                Pozovi(frm, "KopirajDeklaraciju")
+                kopija = frm.JCI.BrojDokumenta
+            End Using
+            Assert.NotEqual(jci.BrojDokumenta, kopija)
+            Assert.Equal(New String() {"33333"}, user.UcitajSpecifikacijuIsprava(kopija, 2).SpecifikacijaIsprava.Select(Function(r) r.BrojIsprave).ToArray())
+        Finally
+            Call New clsPregledDokumenataUser().ObrisiDokument(jci.BrojDokumenta, 1)
+            If kopija <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(kopija, 1)
         End Try
     End Sub
 

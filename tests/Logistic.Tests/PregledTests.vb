@@ -460,7 +460,7 @@ Public Class PregledTests
         Assert.All(niti, Sub(n) Assert.Equal(Threading.Thread.CurrentThread.ManagedThreadId, n))
     End Sub
 
-    ''' <summary>JCI snimljen kroz clsJCIUser se briše sa zaglavljem, naimenovanjima i redom registra.</summary>
+    ''' <summary>JCI snimljen kroz clsJCIUser se briše sa zaglavljem, naimenovanjima, specifikacijama i redom registra.</summary>
     <Fact>
     Public Sub ObrisiDokument_JCI_BriseSveDeloveDokumenta()
         Dim jci As New Logistic.Documents.clsDeklaracija(40, True)
@@ -470,11 +470,16 @@ Public Class PregledTests
         Dim broj As String = jci.BrojDokumenta
         Try
             Assert.Equal(1, DBPristup.VratiTabelu("SELECT * FROM DeklaracijaNaimenovanje WHERE BrojDokumenta = @B", "@B", broj).Rows.Count)
+            DBPristup.IzvrsiKomandu("INSERT INTO SpecifikacijaVozila (BrojDeklaracije, RedniBroj) VALUES (@B, 1)", "@B", broj)
+            DBPristup.IzvrsiKomandu("INSERT INTO SpecifikacijaIsprava (BrojDeklaracije, RedniBroj) VALUES (@B, 1)", "@B", broj)
 
             Call New clsPregledDokumenataUser().ObrisiDokument(broj, 1)
 
             For Each tabela As String In New String() {"Deklaracija", "DeklaracijaNaimenovanje", "Dokumentacija"}
                 Assert.Equal(0, DBPristup.VratiTabelu("SELECT * FROM " & tabela & " WHERE BrojDokumenta = @B", "@B", broj).Rows.Count)
+            Next
+            For Each tabela As String In New String() {"SpecifikacijaVozila", "SpecifikacijaIsprava"}
+                Assert.Equal(0, DBPristup.VratiTabelu("SELECT * FROM " & tabela & " WHERE BrojDeklaracije = @B", "@B", broj).Rows.Count)
             Next
         Finally
             Call New clsPregledDokumenataUser().ObrisiDokument(broj, 1)
