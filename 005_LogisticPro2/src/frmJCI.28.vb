@@ -300,6 +300,8 @@ Partial Public Class frmJCI
                     Dim n As clsNaimenovanje = _JCI.Naimenovanja(i)
                     If n.Izabran = 0 Then
                         JCI.Naimenovanja.RemoveAt(i)
+                        ' As the item delete does: its rows leave storage and the later items' rows move up.
+                        Call New Logistic.User.clsJCIUser().ObrisiNaimenovanje(n, JCI.Izmena)
                         i -= 1
                     End If
                     i += 1

@@ -388,6 +388,40 @@ Public Class JCITests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Nimen.: neoznačena naimenovanja (2. i 3. od četiri) se brišu sa svojom specifikacijom isprava,
+    ''' a zadržana nose svoju pod novim brojem.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmJCI_IzborNaimenovanjaBriseSpecifikacijuIzbacenih()
+        PripremiProgram()
+        Dim jci As clsDeklaracija = NovaDeklaracija(4)
+        Dim user As New clsJCIUser
+        user.SnimiDeklaraciju(jci)
+        Try
+            Logistic.Data.DBPristup.IzvrsiKomandu("INSERT INTO SpecifikacijaIsprava (BrojDeklaracije, RBNaimenovanje, RedniBroj, BrojIsprave) VALUES (@Broj, 2, 1, '22222'), (@Broj, 3, 1, '33333'), (@Broj, 4, 1, '44444')", "@Broj", jci.BrojDokumenta)
+            Using frm As New LogisticPro2.frmJCI, d As New PregledMeniTests.Dijalozi(DialogResult.OK, DialogResult.Yes)
+                d.Popuni = Sub(f)
+                               If Not TypeOf f Is LogisticPro2.frmIzborNaimenovanja Then Exit Sub
+                               For i As Integer = 0 To 3
+                                   Kontrola(Of CheckedListBox)(f, "lstNaimenovanja").SetItemChecked(i, i = 0 OrElse i = 3)
+                               Next
+                               Kontrola(Of Button)(f, "cmdOk").PerformClick()
+                           End Sub
+                frm.JCI = user.OtvoriDeklraciju(jci.BrojDokumenta)
+                frm.Show()
+                Pozovi(frm, "PrikaziIzborNaimenovanja")
+                Assert.Equal(2, frm.JCI.Naimenovanja.Count)
+                Assert.True(frm.SnimiDeklaraciju())
+            End Using
+            Assert.Equal(New String() {"Roba 1", "Roba 4"}, user.OtvoriDeklraciju(jci.BrojDokumenta).Naimenovanja.Select(Function(n) n.RUB31P4).ToArray())
+            Assert.Equal(New String() {"44444"}, user.UcitajSpecifikacijuIsprava(jci.BrojDokumenta, 2).SpecifikacijaIsprava.Select(Function(r) r.BrojIsprave).ToArray())
+            Assert.Equal(0, CInt(Logistic.Data.DBPristup.VratiVrednost("SELECT COUNT(*) FROM SpecifikacijaIsprava WHERE BrojDeklaracije = @Broj AND RBNaimenovanje <> 2", "@Broj", jci.BrojDokumenta)))
+        Finally
+            Call New clsPregledDokumenataUser().ObrisiDokument(jci.BrojDokumenta, 1)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FrmJCI_TasteriF4DatumIF8Zakljucavanje()
         PripremiProgram()
