@@ -40,6 +40,10 @@ Public Class frmIzborNaimenovanja
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdOk.Click
+        If lstNaimenovanja.CheckedItems.Count = 0 Then
+            MessageBox.Show("Ne možete obrisati sva naimenovanja!" & vbNewLine & "Deklaracija mora imati najmanje jedno naimenovanje.", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         If _Deklaracija IsNot Nothing Then
             For i As Integer = 0 To _Deklaracija.Naimenovanja.Count - 1
                 _Deklaracija.Naimenovanja(i).Izabran = IIf(lstNaimenovanja.GetItemChecked(i), 1, 0)

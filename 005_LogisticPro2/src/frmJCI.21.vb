@@ -289,6 +289,11 @@ Partial Public Class frmJCI
 
             Call ProveriPovlasticuZaEURSvaNaimenovanja(False)
 
+        Else
+            ' A cancelled copy keeps every item of the source.
+            For Each objNaimenovanje As clsNaimenovanje In _JCI.Naimenovanja
+                objNaimenovanje.Izabran = 1
+            Next
         End If
         _timerSnimanje.Start()
     End Sub

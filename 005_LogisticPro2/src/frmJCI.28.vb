@@ -291,6 +291,9 @@ Partial Public Class frmJCI
         Try
             If frmIN.ShowDialog = Windows.Forms.DialogResult.OK Then
                 If MessageBox.Show("Da li ste sigurni da želite da primenite napravljene izmene?", "Potvrdi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
+                    For Each n As clsNaimenovanje In _JCI.Naimenovanja
+                        n.Izabran = 1
+                    Next
                     Exit Sub
                 End If
                 ' After RemoveAt the next item shifts into slot i, so i is decremented before the

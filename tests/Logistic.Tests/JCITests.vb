@@ -423,6 +423,22 @@ Public Class JCITests
     End Sub
 
     <Fact>
+    Public Sub FrmJCI_OdustanakOdIzboraNaimenovanjaZadrzavaSva()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmJCI, d As New PregledMeniTests.Dijalozi(DialogResult.OK, DialogResult.No)
+            d.Popuni = Sub(f)
+                           If Not TypeOf f Is LogisticPro2.frmIzborNaimenovanja Then Exit Sub
+                           Kontrola(Of CheckedListBox)(f, "lstNaimenovanja").SetItemChecked(1, False)
+                           Kontrola(Of Button)(f, "cmdOk").PerformClick()
+                       End Sub
+            frm.JCI = NovaDeklaracija(2)
+            frm.Show()
+            Pozovi(frm, "PrikaziIzborNaimenovanja")
+            Assert.Equal(New Integer() {1, 1}, frm.JCI.Naimenovanja.Select(Function(n) n.Izabran).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FrmJCI_TasteriF4DatumIF8Zakljucavanje()
         PripremiProgram()
         Using frm As New LogisticPro2.frmJCI
