@@ -209,9 +209,8 @@ namespace Fusion.RalsaTo.EPD.EpdCommonSecurity
         {
             try
             {
-                // ASCII encoding turns any non-ASCII character into '?', and leading and trailing
-                // whitespace is trimmed before encryption.
-                byte[] rgb = Encoding.ASCII.GetBytes(textToEncrypt.Trim());
+                // UTF-8 encoding keeps every character, and the text is encrypted as given.
+                byte[] rgb = Encoding.UTF8.GetBytes(textToEncrypt);
                 List<byte> encryptedBytes = new List<byte>();
                 
                 // The cast assumes an RSACryptoServiceProvider key; other key types throw here.
@@ -247,6 +246,7 @@ namespace Fusion.RalsaTo.EPD.EpdCommonSecurity
             try
             {
                 StringBuilder plainText = new StringBuilder() ;
+                List<byte> decryptedBytes = new List<byte>();
                 byte[] originalBytes = Convert.FromBase64String(encryptedStringToDecrypt);
                 
                 // Requires a certificate carrying its private key; the cast fails for keys not
@@ -267,9 +267,10 @@ namespace Fusion.RalsaTo.EPD.EpdCommonSecurity
                     Buffer.BlockCopy(originalBytes, dataToDecript * i, splittedBytes, 0, splittedBytes.Length);
                     byte[] encryptedSplittedBytes = rsa.Decrypt(splittedBytes, false);
 
-                    plainText.Append(Encoding.ASCII.GetString(encryptedSplittedBytes));
+                    decryptedBytes.AddRange(encryptedSplittedBytes);
                 }
 
+                plainText.Append(Encoding.UTF8.GetString(decryptedBytes.ToArray()));
                 return plainText.ToString(); 
             }
             catch (Exception exception)

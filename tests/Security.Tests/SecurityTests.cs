@@ -153,7 +153,7 @@ namespace Security.Tests
             string sifrovan = X509CommonUtility.GetEncryptedText("  " + tekst + "  ", s.Sertifikat);
 
             Assert.Equal(3 * 128, Convert.FromBase64String(sifrovan).Length);
-            Assert.Equal(tekst.Trim(), X509CommonUtility.GetDecryptedText(sifrovan, s.IzSkladista()));
+            Assert.Equal("  " + tekst + "  ", X509CommonUtility.GetDecryptedText(sifrovan, s.IzSkladista()));
         }
     }
 
