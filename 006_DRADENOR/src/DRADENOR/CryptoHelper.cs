@@ -82,7 +82,7 @@ namespace DRADENOR
 
                 sbyte[] transformed = new sbyte[16];
                 cipher.EncryptBlock(block, transformed);
-                for (int index = offset; index < offset + 16 && transformed[index - offset] > 0; index++)
+                for (int index = offset; index < offset + 16 && transformed[index - offset] != 0; index++)
                 {
                     textLength = index + 1;
                     buffer[index] = transformed[index - offset];
