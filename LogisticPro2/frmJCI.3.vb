@@ -1,4 +1,0 @@
-Partial Class frmJCI
-    Inherits System.Windows.Forms.Form
-
-End Class

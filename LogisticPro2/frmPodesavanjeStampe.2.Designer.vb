@@ -1,4 +1,0 @@
-Partial Class frmPodesavanjeStampe
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmPregled
-    Inherits System.Windows.Forms.Form
-
-End Class
