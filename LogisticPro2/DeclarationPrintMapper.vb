@@ -305,7 +305,7 @@ Public Class DeclarationPrintMapper
         End If
 
         ' -1 makes the first continuation item, at index 0, open a page.
-        Dim klju = -1
+        Dim poslednjaStrana = -1
         Dim bis As clsDokumentZaStampu
         For Each naimenovanje As clsNaimenovanje In jci.Naimenovanja
             ' Item 1 is printed on the main form. The main form reads Naimenovanja(0) by position,
@@ -313,10 +313,10 @@ Public Class DeclarationPrintMapper
             ' 1, or an item is printed twice or dropped.
             If naimenovanje.RedniBroj = 1 Then Continue For
             ' Page index of this continuation item. Items 2, 3 and 4 give 0, items 5, 6 and 7 give
-            ' 1, and so on. A new page opens whenever the index rises above klju, so this only
-            ' works when items arrive in ascending RedniBroj with no gaps.
+            ' 1, and so on. A new page opens whenever the index rises above poslednjaStrana, so this
+            ' only works when items arrive in ascending RedniBroj with no gaps.
             Dim id = (naimenovanje.RedniBroj - 2) \ 3
-            If id > klju Then
+            If id > poslednjaStrana Then
                 ' A page's shared header fields and positions are written only when the next page
                 ' is opened, because until then more items may still land on it. The block at the
                 ' end of the loop does the same for the last page. Keep the two blocks identical,
@@ -364,7 +364,7 @@ Public Class DeclarationPrintMapper
                     ' use them.
                     PodesiPozicijePolja(bis, _objDSRubrikeStampaBIS)
                 End If
-                klju = id
+                poslednjaStrana = id
                 ' The page is added to the result as soon as it opens, so pages come out in the
                 ' order of their first item.
                 bis = New clsDokumentZaStampu
@@ -799,7 +799,7 @@ Public Class DeclarationPrintMapper
         Dim clsEpd As New clsEPDUser
         Dim clsEpdUtil As New clsEPDUtil
         Dim dsD As DSDeklaracijaEPD
-        Dim dsTransformisan As String = ""
+        Dim xmlTransformisan As String = ""
         Dim deklaracijaTrans As String = ""
 
         dsD = clsEpd.UcitajDeklaracijuZaEPD(jci.BrojDokumenta)
@@ -815,11 +815,11 @@ Public Class DeclarationPrintMapper
         End If
 
         ' Company name and address are concatenated with no separator between them.
-        dsTransformisan = clsEpdUtil.TransformisiDeklaraciju(dsD, "", _Shared.OsnovnaPodesavanja.NazivPreduzeca & _Shared.OsnovnaPodesavanja.AdresaPreduzeca, _Shared.OsnovnaPodesavanja.PIBPreduzeca)
+        xmlTransformisan = clsEpdUtil.TransformisiDeklaraciju(dsD, "", _Shared.OsnovnaPodesavanja.NazivPreduzeca & _Shared.OsnovnaPodesavanja.AdresaPreduzeca, _Shared.OsnovnaPodesavanja.PIBPreduzeca)
 
         Dim xml As New XmlDocument
         ' Malformed transform output makes LoadXml throw an XmlException.
-        xml.LoadXml(dsTransformisan)
+        xml.LoadXml(xmlTransformisan)
         ' What gets signed is the text NadjiDeklaraciju returns for this document number, not the
         ' whole transformed XML.
         deklaracijaTrans = _Shared.NadjiDeklaraciju(xml, jci.BrojDokumenta)

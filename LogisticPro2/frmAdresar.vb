@@ -114,7 +114,7 @@ Public Class frmAdresar
             MessageBox.Show("Morate izabrati komintenta koga želite da obrišete!", "Obaveštenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
-        Dim owKomintentUser As New Logistic.User.clsKomintentUser
+        Dim KomintentUser As New Logistic.User.clsKomintentUser
         'Ovo je pitanje
         Dim s As String = "Da li ste sigurni da želite da obrišete komintenta "
         'Dodavanje vrednosti
@@ -125,13 +125,13 @@ Public Class frmAdresar
             Try
                 'Postavlja cursor na cekanje
                 Me.Cursor = Cursors.WaitCursor
-                Dim Para As Integer
+                Dim KomintentID As Integer
                 'nalazim ID
-                Para = CInt(_TebelaKomintenti.DefaultView(dtgAdresar.CurrentRowIndex).Item("KomintentID"))
+                KomintentID = CInt(_TebelaKomintenti.DefaultView(dtgAdresar.CurrentRowIndex).Item("KomintentID"))
                 'brisem iz DataView-a
                 _TebelaKomintenti.DefaultView.Delete(dtgAdresar.CurrentRowIndex)
                 'brisem iz baze
-                owKomintentUser.ObrisiKomintenta(Para)
+                KomintentUser.ObrisiKomintenta(KomintentID)
                 'apdejtujem izmene u tabelu (DataTabele)
                 _TebelaKomintenti.AcceptChanges()
                 'Prikazuje poruku korisniku

@@ -217,12 +217,12 @@ Partial Public Class frmCIM
         End If
     End Sub
     Private Sub PrikaziNapomenu()
-        Dim txtFrmNap As New frmNapomena
-        txtFrmNap.rchPravilnik.Text = _CIM.Napomena
+        Dim frmNap As New frmNapomena
+        frmNap.rchPravilnik.Text = _CIM.Napomena
         ' On OK the note is saved to the document at once, without waiting for the next explicit
         ' save.
-        If txtFrmNap.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            _CIM.Napomena = txtFrmNap.rchPravilnik.Text
+        If frmNap.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            _CIM.Napomena = frmNap.rchPravilnik.Text
             SnimiCIM()
         End If
     End Sub

@@ -138,11 +138,11 @@ Partial Public Class frmNalogCarinjenje
     Private Sub PopuniJCIZaNalogSS(ByVal JCI As clsDeklaracija)
         Dim unos As New clsNalogSSUser
         Dim nalogSS As DSNalogSS
-        Dim ajdiList = DajBrojNalogSS()
+        Dim BrojNalogaSS = DajBrojNalogSS()
         ' An empty number means there is no linked order, and the declaration is left untouched.
-        If ajdiList = "" Then Exit Sub
+        If BrojNalogaSS = "" Then Exit Sub
 
-        nalogSS = unos.UcitajNalogSS(ajdiList)
+        nalogSS = unos.UcitajNalogSS(BrojNalogaSS)
 
         If nalogSS Is Nothing Then Exit Sub
 
@@ -209,10 +209,10 @@ Partial Public Class frmNalogCarinjenje
 
     Private Function DajBrojNalogSS() As String
         Dim unos As New clsNalogUser
-        Dim ajdiList As String
-        ajdiList = unos.DajBrojNalogaSS(_Nalog.NalogCarinjenje(0).NalogID)
+        Dim BrojNalogaSS As String
+        BrojNalogaSS = unos.DajBrojNalogaSS(_Nalog.NalogCarinjenje(0).NalogID)
 
-        Return ajdiList
+        Return BrojNalogaSS
     End Function
 
     ''' <summary>

@@ -538,11 +538,11 @@ Partial Public Class frmNalogSS
       Exit Sub
     End If
 
-    Dim frm As New clsSifarnikRobeUser
+    Dim SifarnikRobeUser As New clsSifarnikRobeUser
     Try
       ' The catalogue is loaded by the row's UvoznikPIB, but the new entry takes its PIB from the
       ' text box.
-      Dim DSSifarnikRobe As DSSifarnikRobeKomintent = frm.UcitajSifarnik(_Nalog.NalogSS(0).UvoznikPIB)
+      Dim DSSifarnikRobe As DSSifarnikRobeKomintent = SifarnikRobeUser.UcitajSifarnik(_Nalog.NalogSS(0).UvoznikPIB)
       Dim rr As DSSifarnikRobeKomintent.SifarnikRobeRow = DSSifarnikRobe.SifarnikRobe.NewSifarnikRobeRow
 
       With rr
@@ -557,7 +557,7 @@ Partial Public Class frmNalogSS
         .ZemljaPorekla = Me.txtZP.Text.Trim
       End With
 
-      frm.InsertRobaKomintent(rr)
+      SifarnikRobeUser.InsertRobaKomintent(rr)
     Catch ex As Exception
       MessageBox.Show(ex.Message, "Greška pri snimanju robe: " & Chr(13) & Chr(10) & _Nalog.NalogSS(0).VrstaRobe, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try

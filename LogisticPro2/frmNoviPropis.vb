@@ -16,9 +16,9 @@ Public Class frmNoviPropis
         End Get
     End Property
     Private Sub cmdFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFile.Click
-        Dim openSNBagFileDlg As System.Windows.Forms.OpenFileDialog = New System.Windows.Forms.OpenFileDialog
+        Dim FileDlg As System.Windows.Forms.OpenFileDialog = New System.Windows.Forms.OpenFileDialog
         Dim FileName As String
-        With openSNBagFileDlg
+        With FileDlg
             .AddExtension = True
             .CheckFileExists = True
             .CheckPathExists = True

@@ -52,9 +52,9 @@ Partial Public Class frmPostupakDazbine
         'MOGUCNOST EDITOVANJA STAVKI
         Stil.ReadOnly = False
         'KREIRAJ IKONE
-        Dim Zaq As System.Reflection.Assembly = System.Reflection.Assembly.GetAssembly(Me.GetType)
-        Dim Istina As System.IO.Stream = Zaq.GetManifestResourceStream(Zaq.GetName.Name & ".forbidden.ico")
-        Dim Laz As System.IO.Stream = Zaq.GetManifestResourceStream(Zaq.GetName.Name & ".check.ico")
+        Dim asm As System.Reflection.Assembly = System.Reflection.Assembly.GetAssembly(Me.GetType)
+        Dim ikonaZabrana As System.IO.Stream = asm.GetManifestResourceStream(asm.GetName.Name & ".forbidden.ico")
+        Dim ikonaPotvrda As System.IO.Stream = asm.GetManifestResourceStream(asm.GetName.Name & ".check.ico")
         '' podesi kolone grida
         ''''Šifra
         With KolonaSifra
@@ -216,10 +216,10 @@ Partial Public Class frmPostupakDazbine
         ' Answering No returns without saving, and the edits stay pending.
         If MessageBox.Show("Snimate izmene?", "Potvrdi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
 
-        Dim udbgl As New Logistic.User.clsPodesavanjeRubrikaUser
+        Dim PodesavanjeRubrikaUser As New Logistic.User.clsPodesavanjeRubrikaUser
 
         Try
-            udbgl.SnimiPostupakDazbine(_PostupakDazbine)
+            PodesavanjeRubrikaUser.SnimiPostupakDazbine(_PostupakDazbine)
             ' Runs only after a successful save. If the save throws, rows keep their changed state
             ' and can be saved again.
             _PostupakDazbine.AcceptChanges()

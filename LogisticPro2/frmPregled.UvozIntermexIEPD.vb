@@ -30,11 +30,11 @@ Partial Public Class frmPregled
             ' This searches the whole document, not just JCI, so the procedure comes from the
             ' first goods item found. Its r37_a gives the header procedure, e.g. "4000" gives 40.
             Dim naimenovanje = (From x In xmlRS.Descendants("naimenovanje") Select x).FirstOrDefault
-            Dim crbaDecl As String = (From x In naimenovanje.Elements("r37_a") Select x).FirstOrDefault.Value
+            Dim sifraPostupka As String = (From x In naimenovanje.Elements("r37_a") Select x).FirstOrDefault.Value
             Dim posDeklaracije As Integer = 0
             ' Substring throws if r37_a is shorter than 2 characters. Non-numeric digits leave
             ' Postupak at 0.
-            Integer.TryParse(crbaDecl.Substring(0, 2), posDeklaracije)
+            Integer.TryParse(sifraPostupka.Substring(0, 2), posDeklaracije)
 
             clsJCI = New clsDeklaracija
             clsJCI.Postupak = posDeklaracije
@@ -178,25 +178,25 @@ Partial Public Class frmPregled
 
             For Each naimn As System.Xml.Linq.XElement In stavke
 
-                Dim obrProtokol As clsNaimenovanje = New clsNaimenovanje(True)
-                obrProtokol.BrojDeklaracije = ""
+                Dim novoNaimenovanje As clsNaimenovanje = New clsNaimenovanje(True)
+                novoNaimenovanje.BrojDeklaracije = ""
                 ' CInt throws on a missing or non-numeric r32. Most numeric fields below use
                 ' TryParse and fall back to 0.
-                obrProtokol.RedniBroj = CInt((From x In naimn.Elements("r32") Select x).FirstOrDefault.Value)
+                novoNaimenovanje.RedniBroj = CInt((From x In naimn.Elements("r32") Select x).FirstOrDefault.Value)
 
                 ' r31_broj and r31_vrsta may be absent. The other r31 elements must exist, or
                 ' .Value throws.
                 If Not naimn.Element("r31_broj") Is Nothing Then
                     Dim RUB31P1 As Integer = 0
                     Integer.TryParse((From x In naimn.Elements("r31_broj") Select x).FirstOrDefault.Value, RUB31P1)
-                    obrProtokol.RUB31P1 = RUB31P1
+                    novoNaimenovanje.RUB31P1 = RUB31P1
                 End If
 
                 If Not naimn.Element("r31_vrsta") Is Nothing Then
-                    obrProtokol.RUB31P2 = (From x In naimn.Elements("r31_vrsta") Select x).FirstOrDefault.Value
+                    novoNaimenovanje.RUB31P2 = (From x In naimn.Elements("r31_vrsta") Select x).FirstOrDefault.Value
                 End If
-                obrProtokol.RUB31P3 = (From x In naimn.Elements("r31") Select x).FirstOrDefault.Value
-                obrProtokol.RUB31P4 = (From x In naimn.Elements("r31_trg") Select x).FirstOrDefault.Value
+                novoNaimenovanje.RUB31P3 = (From x In naimn.Elements("r31") Select x).FirstOrDefault.Value
+                novoNaimenovanje.RUB31P4 = (From x In naimn.Elements("r31_trg") Select x).FirstOrDefault.Value
 
 
                 'Tarifne oznake:
@@ -204,67 +204,67 @@ Partial Public Class frmPregled
                 rub33tar = (From x In naimn.Elements("r33_tar_ozn") Select x).FirstOrDefault.Value
                 ' The tariff code is split 8 + 4. For example, "123456789012" gives "12345678" and
                 ' "9012". Under 8 characters leaves both parts unset; 8 to 11 sets only P1.
-                If Not rub33tar.Length < 8 Then obrProtokol.RUB33P1 = rub33tar.Substring(0, 8)
-                If Not rub33tar.Length < 12 Then obrProtokol.RUB33P2 = rub33tar.Substring(8, 4)
+                If Not rub33tar.Length < 8 Then novoNaimenovanje.RUB33P1 = rub33tar.Substring(0, 8)
+                If Not rub33tar.Length < 12 Then novoNaimenovanje.RUB33P2 = rub33tar.Substring(8, 4)
 
-                obrProtokol.RUB33P3 = (From x In naimn.Elements("r33_jed_mere") Select x).FirstOrDefault.Value 'Jedinica mere
+                novoNaimenovanje.RUB33P3 = (From x In naimn.Elements("r33_jed_mere") Select x).FirstOrDefault.Value 'Jedinica mere
 
-                obrProtokol.RUB33P4I = (From x In naimn.Elements("r33_rezim") Select x).FirstOrDefault.Value
-                obrProtokol.RUB33P4II = (From x In naimn.Elements("r33_namena") Select x).FirstOrDefault.Value
+                novoNaimenovanje.RUB33P4I = (From x In naimn.Elements("r33_rezim") Select x).FirstOrDefault.Value
+                novoNaimenovanje.RUB33P4II = (From x In naimn.Elements("r33_namena") Select x).FirstOrDefault.Value
 
-                obrProtokol.RUB33P5I = ""
-                obrProtokol.RUB33P5II = ""
+                novoNaimenovanje.RUB33P5I = ""
+                novoNaimenovanje.RUB33P5II = ""
 
                 'Zemlja Proizvodnje:
-                obrProtokol.RUB34P1 = (From x In naimn.Elements("r34_a") Select x).FirstOrDefault.Value
+                novoNaimenovanje.RUB34P1 = (From x In naimn.Elements("r34_a") Select x).FirstOrDefault.Value
 
                 'Bruto masa:
                 Dim rub35 As Decimal = 0
                 Decimal.TryParse((From x In naimn.Elements("r35") Select x).FirstOrDefault.Value, rub35)
-                obrProtokol.RUB35P1 = rub35 'Bruto masa
+                novoNaimenovanje.RUB35P1 = rub35 'Bruto masa
 
-                obrProtokol.RUB36P1 = ""
+                novoNaimenovanje.RUB36P1 = ""
 
                 Dim rub37 As String = ""
                 rub37 = (From x In naimn.Elements("r37_a") Select x).FirstOrDefault.Value
                 ' r37_a is split 2 + 2. For example, "4000" gives "40" and "00".
-                If Not rub37.Length < 2 Then obrProtokol.RUB37P1I = rub37.Substring(0, 2)
-                If Not rub37.Length < 4 Then obrProtokol.RUB37P1II = rub37.Substring(2, 2)
-                obrProtokol.RUB37P2 = ""
+                If Not rub37.Length < 2 Then novoNaimenovanje.RUB37P1I = rub37.Substring(0, 2)
+                If Not rub37.Length < 4 Then novoNaimenovanje.RUB37P1II = rub37.Substring(2, 2)
+                novoNaimenovanje.RUB37P2 = ""
 
                 'Neto masa (kg):
                 Dim rub38 As Decimal = 0
                 Decimal.TryParse((From x In naimn.Elements("r38") Select x).FirstOrDefault.Value, rub38)
-                obrProtokol.RUB38P1 = rub38
+                novoNaimenovanje.RUB38P1 = rub38
 
-                obrProtokol.RUB39P1 = ""
+                novoNaimenovanje.RUB39P1 = ""
 
                 Dim rub40 As String = (From x In naimn.Elements("r40") Select x).FirstOrDefault.Value
                 ' The fifth part goes through CInt, so a non-numeric fifth segment throws.
                 ' Segments past five are ignored.
                 Dim rub40Prikaz As String() = rub40.Split(CChar("/"))
-                If rub40Prikaz.Count > 0 Then obrProtokol.RUB40P1 = rub40Prikaz(0)
-                If rub40Prikaz.Count > 1 Then obrProtokol.RUB40P2 = rub40Prikaz(1)
-                If rub40Prikaz.Count > 2 Then obrProtokol.RUB40P3 = rub40Prikaz(2)
-                If rub40Prikaz.Count > 3 Then obrProtokol.RUB40P4 = rub40Prikaz(3)
-                If rub40Prikaz.Count > 4 Then obrProtokol.RUB40P5 = CInt(rub40Prikaz(4))
+                If rub40Prikaz.Count > 0 Then novoNaimenovanje.RUB40P1 = rub40Prikaz(0)
+                If rub40Prikaz.Count > 1 Then novoNaimenovanje.RUB40P2 = rub40Prikaz(1)
+                If rub40Prikaz.Count > 2 Then novoNaimenovanje.RUB40P3 = rub40Prikaz(2)
+                If rub40Prikaz.Count > 3 Then novoNaimenovanje.RUB40P4 = rub40Prikaz(3)
+                If rub40Prikaz.Count > 4 Then novoNaimenovanje.RUB40P5 = CInt(rub40Prikaz(4))
 
                 Dim rub41 As Decimal = 0
                 Decimal.TryParse((From x In naimn.Elements("r41") Select x).FirstOrDefault.Value, rub41)
-                obrProtokol.RUB41P1 = rub41
+                novoNaimenovanje.RUB41P1 = rub41
 
                 Dim rub42 As Decimal = 0
                 Decimal.TryParse((From x In naimn.Elements("r42") Select x).FirstOrDefault.Value, rub42)
-                obrProtokol.RUB42P1 = rub42
+                novoNaimenovanje.RUB42P1 = rub42
 
 
                 Dim rub43 As Integer = 0
                 Integer.TryParse((From x In naimn.Elements("r43") Select x).FirstOrDefault.Value, rub43)
-                obrProtokol.RUB43P1 = rub43
+                novoNaimenovanje.RUB43P1 = rub43
 
                 Dim rub46 As Decimal = 0
                 Decimal.TryParse((From x In naimn.Elements("r46") Select x).FirstOrDefault.Value, rub46)
-                obrProtokol.RUB46P1 = rub46
+                novoNaimenovanje.RUB46P1 = rub46
 
                 ' r44spec holds XML as text, parsed as its own document with root
                 ' AdditionalDocumentInformation. Each AdditionalDocument needs a numeric IDNo
@@ -279,7 +279,7 @@ Partial Public Class frmPregled
                         Dim prilozeneIsprave As New clsPrilozeneIsprave
                         ' Links each attached document to its goods item through the item's
                         ' RedniBroj.
-                        prilozeneIsprave.NaimRBr = obrProtokol.RedniBroj
+                        prilozeneIsprave.NaimRBr = novoNaimenovanje.RedniBroj
                         prilozeneIsprave.RedniBroj = CInt(dokument.Attribute("IDNo").Value)
 
                         prilozeneIsprave.Zbirni = ""
@@ -296,7 +296,7 @@ Partial Public Class frmPregled
                         prilozeneIsprave.PIB = ""
 
 
-                        obrProtokol.PrilozeneIsprave.Add(prilozeneIsprave)
+                        novoNaimenovanje.PrilozeneIsprave.Add(prilozeneIsprave)
 
                     Next
                 End If
@@ -308,26 +308,26 @@ Partial Public Class frmPregled
 
                     ' Relies on Obracuni already holding an entry at index 0 when the item is
                     ' created. The payment method is taken from the first dazbina only.
-                    obrProtokol.Obracuni(0).NacinPlacanja = (From x In naimn.Element("r47_dazbine").Elements("dazbina") Select x).FirstOrDefault.Element("nac_plac").Value
+                    novoNaimenovanje.Obracuni(0).NacinPlacanja = (From x In naimn.Element("r47_dazbine").Elements("dazbina") Select x).FirstOrDefault.Element("nac_plac").Value
 
                     For Each dazbine As System.Xml.Linq.XElement In naimn.Element("r47_dazbine").Elements("dazbina")
                         Dim stopa As String = dazbine.Element("stopa").Value
-                        obrProtokol.Obracuni(0).Vrsta = dazbine.Element("stopa").Value
-                        obrProtokol.Obracuni(0).Osnovica = dazbine.Element("stopa").Value
+                        novoNaimenovanje.Obracuni(0).Vrsta = dazbine.Element("stopa").Value
+                        novoNaimenovanje.Obracuni(0).Osnovica = dazbine.Element("stopa").Value
                         ' IsNumeric and the "n" format both follow the current culture. For
                         ' example, "10" becomes "10.00" under en-US. Non-numeric rates are kept as
                         ' text.
                         If IsNumeric(stopa) Then
-                            obrProtokol.Obracuni(0).Stopa = Decimal.Parse(stopa).ToString("n")
+                            novoNaimenovanje.Obracuni(0).Stopa = Decimal.Parse(stopa).ToString("n")
                         Else
-                            obrProtokol.Obracuni(0).Stopa = stopa
+                            novoNaimenovanje.Obracuni(0).Stopa = stopa
                         End If
 
                         brojacDazbina = brojacDazbina + 1
                     Next
                 End If
 
-                clsJCI.Naimenovanja.Add(obrProtokol)
+                clsJCI.Naimenovanja.Add(novoNaimenovanje)
             Next
 
             clsJCI.TipDokumenta = TipDokumenta.IMX

@@ -395,10 +395,10 @@ Partial Public Class frmSazetaDeklaracija
     End Sub
     Private Sub StampajBarkodIzvrsna(ByVal sender As Object, ByVal e As PrintPageEventArgs)
         Dim drawFont As New Font("Arial", 14, FontStyle.Bold)
-        Dim JooFormat As New StringFormat()
+        Dim centerFormat As New StringFormat()
         Dim drawBrush As New SolidBrush(Color.Black)
 
-        JooFormat.Alignment = StringAlignment.Center
+        centerFormat.Alignment = StringAlignment.Center
         Dim y As Integer
         ' b is created on first use and reused for later pages.
         If b Is Nothing Then b = New Barcode

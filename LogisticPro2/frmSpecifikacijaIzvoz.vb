@@ -58,7 +58,6 @@ Public Class frmSpecifikacijaIzvoz
     End Sub
 
     Private Sub Stampaj(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-        Dim venc As Integer = e.PageBounds.Height
         Dim kol As Integer
         Dim red As Integer = 22
         Dim sirinaCT As Integer
