@@ -9,7 +9,7 @@ Public Class frmDeduktivniMetodPodaci
     End Sub
     ''' <summary>
     ''' Checks only that each field is non-empty, in tab order. The first empty field throws, and
-    ''' its number (1 to 4) tells PotvriUnos which field to focus.
+    ''' its number (1 to 4) tells PotvrdiUnos which field to focus.
     ''' </summary>
     Private Sub ProveriIznose()
         If txtMPCena.Text.Trim = "" Then Throw New Logistic.General.DataValidationException("Neispravno uneta MP cena!", 1)
@@ -18,7 +18,7 @@ Public Class frmDeduktivniMetodPodaci
         If txtBrojKomada.Text.Trim = "" Then Throw New Logistic.General.DataValidationException("Neispravno unet broj komada u pakovanju!", 4)
     End Sub
 
-    Private Sub PotvriUnos()
+    Private Sub PotvrdiUnos()
         Try
             Call ProveriIznose()
         Catch ex As Logistic.General.DataValidationException
@@ -47,7 +47,7 @@ Public Class frmDeduktivniMetodPodaci
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
-        Call PotvriUnos()
+        Call PotvrdiUnos()
     End Sub
 
     Private Sub cmdIzlaz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIzlaz.Click
@@ -58,7 +58,7 @@ Public Class frmDeduktivniMetodPodaci
         Select Case e.KeyCode
             ' Enter confirms only from this last input field.
             Case Keys.Enter
-                Call PotvriUnos()
+                Call PotvrdiUnos()
         End Select
 
     End Sub

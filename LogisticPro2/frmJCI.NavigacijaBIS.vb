@@ -244,7 +244,7 @@ Partial Public Class frmJCI
         Return ukupnoBIS
     End Function
 
-    Private Sub PrikaziSeledeciBIS()
+    Private Sub PrikaziSledeciBIS()
         If _AktivniBis >= UkupanBrojBIS() Then Exit Sub
         PrikaziBis(_AktivniBis + 1)
     End Sub
@@ -265,7 +265,7 @@ Partial Public Class frmJCI
     End Sub
 
     Private Sub cmdSledeci_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSledeci.Click
-        PrikaziSeledeciBIS()
+        PrikaziSledeciBIS()
     End Sub
 
     Private Sub cmdOduzmi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOduzmi.Click
@@ -341,7 +341,7 @@ Partial Public Class frmJCI
                     UnosBrojaBISObrasca(RBP1)
                 End If
             Case Keys.Right
-                PrikaziSeledeciBIS()
+                PrikaziSledeciBIS()
                 If _AktivniBis = 0 Then
                     UnosBrojaBISObrasca(R1P1)
                 Else

@@ -156,7 +156,7 @@ Partial Public Class frmNalogCarinjenje
             End If
         End If
     End Sub
-    Private Sub dtgvStavke_EditingControlShow5ing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgvStavke.EditingControlShowing
+    Private Sub dtgvStavke_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgvStavke.EditingControlShowing
         Dim tBox As TextBox = e.Control
         If Not tBox Is Nothing Then
             Dim coloana As String = dtgvStavke.Columns(dtgvStavke.CurrentCell.ColumnIndex).Name

@@ -496,10 +496,10 @@ Partial Public Class frmNalogCarinjenje
                 FrmJCI.SnimiDeklaraciju()
             End If
 
-            ' The in-memory number is set even if the save below fails. SimiBrojJCI only reports
+            ' The in-memory number is set even if the save below fails. SnimiBrojJCI only reports
             ' that error and does not rethrow it.
             _Nalog.NalogCarinjenje(0).BrojJCI = JCI.BrojDokumenta
-            SimiBrojJCI(JCI.BrojDokumenta)
+            SnimiBrojJCI(JCI.BrojDokumenta)
 
             With FrmJCI
                 .Height = Screen.PrimaryScreen.Bounds.Height - 30
@@ -510,7 +510,7 @@ Partial Public Class frmNalogCarinjenje
         End If
     End Sub
 
-    Private Sub SimiBrojJCI(ByVal BrojJCI As String)
+    Private Sub SnimiBrojJCI(ByVal BrojJCI As String)
         Dim usrNalog As New clsNalogUser
 
         Try

@@ -839,7 +839,7 @@ Public Class frmSifarnikKC
         End Select
     End Sub
 
-    Private Sub dtgvSifarnik_EditingControlShow5ing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgvSifarnik.EditingControlShowing
+    Private Sub dtgvSifarnik_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgvSifarnik.EditingControlShowing
         Dim tb As TextBox = CType(e.Control, TextBox)
 
         ' One editing control serves every column, so F4 (tariff) is hooked only while it edits TarifniBroj.

@@ -617,7 +617,7 @@ Public Class frmSifarnikRobe
 #End Region
 
 
-    Private Sub dtgvSifarnik_EditingControlShow5ing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgvSifarnik.EditingControlShowing
+    Private Sub dtgvSifarnik_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles dtgvSifarnik.EditingControlShowing
         Dim txt As TextBox
 
         ' For text box columns the editing control is a TextBox. Other controls leave txt as
