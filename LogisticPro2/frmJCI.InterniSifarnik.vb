@@ -47,7 +47,7 @@ Partial Public Class frmJCI
                         Me.R31P4.Select(Me.R31P4.Text.Length, 0)
                         ' In this dialog, R36P1 is overwritten only when Posao is 2. In other
                         ' cases it keeps what the user typed.
-                        If Me._JCI.Posao = 2 Then Me.R36P1.Text = PostojecaTarifa
+                        If Me._JCI.Posao = ePosao.Carinjenje Then Me.R36P1.Text = PostojecaTarifa
                     End If
                 Case Else
                     ' Beyond the first item, the three on-screen BIS panels repeat every three ndx
@@ -75,7 +75,7 @@ Partial Public Class frmJCI
                                 Me.R133P4II.Text = ""
                                 Me.R133P5II.Text = ""
                                 Me.R131P4.Select(Me.R131P4.Text.Length, 0)
-                                If Me._JCI.Posao = 2 Then Me.R136P1.Text = PostojecaTarifa
+                                If Me._JCI.Posao = ePosao.Carinjenje Then Me.R136P1.Text = PostojecaTarifa
                             End If
                         Case 2
                             Forma.TarifnaOznaka = Me.R233P1.Text + Me.R233P2.Text
@@ -97,7 +97,7 @@ Partial Public Class frmJCI
                                 Me.R233P4II.Text = ""
                                 Me.R233P5II.Text = ""
                                 Me.R231P4.Select(Me.R231P4.Text.Length, 0)
-                                If Me._JCI.Posao = 2 Then Me.R236P1.Text = PostojecaTarifa
+                                If Me._JCI.Posao = ePosao.Carinjenje Then Me.R236P1.Text = PostojecaTarifa
                             End If
 
                         Case 0
@@ -120,7 +120,7 @@ Partial Public Class frmJCI
                                 Me.R333P4II.Text = ""
                                 Me.R333P5II.Text = ""
                                 Me.R331P4.Select(Me.R331P4.Text.Length, 0)
-                                If Me._JCI.Posao = 2 Then Me.R336P1.Text = PostojecaTarifa
+                                If Me._JCI.Posao = ePosao.Carinjenje Then Me.R336P1.Text = PostojecaTarifa
                             End If
 
                     End Select

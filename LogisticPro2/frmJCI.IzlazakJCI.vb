@@ -204,7 +204,7 @@ Partial Public Class frmJCI
                 PopuniNazivAdresuKomintenta(R50P1.Text.Trim, R50P2, R50P3)
 
             Case RCP2.Name
-                If _JCI.Posao = 2 Or _JCI.Posao = 3 Then
+                If _JCI.Posao = ePosao.Carinjenje Or _JCI.Posao = ePosao.Tranzit Then
                     R53P1.Text = RCP2.Text
                 End If
 
@@ -304,7 +304,7 @@ Partial Public Class frmJCI
 
     Private Sub ProveriPovlasticuZaEUR(naim As clsNaimenovanje, Optional ByVal forsirajIzmenu As Boolean = False)
         ' Preferences are set only when Posao is 2 and the procedure is one that fills them.
-        If _JCI.Posao = 2 AndAlso SharedModule._Shared.Sifarnici.PostupakPopunjavaPovlasticu(_JCI.Postupak) Then
+        If _JCI.Posao = ePosao.Carinjenje AndAlso SharedModule._Shared.Sifarnici.PostupakPopunjavaPovlasticu(_JCI.Postupak) Then
             If Not ProveriEURRUB44(naim) Then Exit Sub
 
             Dim zemlja As String = _JCI.RUB16P1

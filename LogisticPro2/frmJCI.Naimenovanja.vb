@@ -186,7 +186,7 @@ Partial Public Class frmJCI
 
         Dim objNovi As New frmNoviDokument
         objNovi.cmbPosaoVrsta.SelectedValue = _JCI.Posao
-        If _JCI.Posao = 3 Then
+        If _JCI.Posao = ePosao.Tranzit Then
 
         Else
             ' The first digit of Postupak picks the subtype, so Postupak 40 gives "4". Posao 3

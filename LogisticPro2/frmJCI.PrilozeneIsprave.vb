@@ -60,7 +60,7 @@ Partial Public Class frmJCI
         If JCI.Posao = 1 Then
             'ovo mora postojati u slucaju prelaza na novo stanje
             frm.PIB = _JCI.RUB2P1
-        ElseIf JCI.Posao = 2 Then
+        ElseIf JCI.Posao = ePosao.Carinjenje Then
             frm.PIB = _JCI.RUB8P1
         End If
         ' Posao values other than 1 and 2 leave PIB unset on the dialog.
@@ -92,7 +92,7 @@ Partial Public Class frmJCI
                         R33P5II.Text = ""
                         R31P4.Select(R31P4.Text.Length, 0)
                         ' The code returned by the lookup is shown only when Posao is 2.
-                        If _JCI.Posao = 2 Then R36P1.Text = Sifra
+                        If _JCI.Posao = ePosao.Carinjenje Then R36P1.Text = Sifra
                     Case Else
                         ' Items after the first sit three to a continuation page, so br Mod 3
                         ' picks the row: 1 is the top row, 2 the middle, 0 the bottom. For
@@ -114,7 +114,7 @@ Partial Public Class frmJCI
                                 R133P4II.Text = ""
                                 R133P5II.Text = ""
                                 R131P4.Select(R131P4.Text.Length, 0)
-                                If _JCI.Posao = 2 Then R136P1.Text = Sifra
+                                If _JCI.Posao = ePosao.Carinjenje Then R136P1.Text = Sifra
 
                             Case 2
                                 R231P3.Text = frm.TarifniTekst
@@ -128,7 +128,7 @@ Partial Public Class frmJCI
                                 R233P4II.Text = ""
                                 R233P5II.Text = ""
                                 R231P4.Select(R231P4.Text.Length, 0)
-                                If _JCI.Posao = 2 Then R236P1.Text = Sifra
+                                If _JCI.Posao = ePosao.Carinjenje Then R236P1.Text = Sifra
                             Case 0
                                 R331P3.Text = frm.TarifniTekst
                                 If String.IsNullOrEmpty(Naimenovanje) Then Naimenovanje = _JCI.Naimenovanja(_PrvoNaimenovanjeBIS + 1).RUB34P1.ToUpper
@@ -141,7 +141,7 @@ Partial Public Class frmJCI
                                 R333P4II.Text = ""
                                 R333P5II.Text = ""
                                 R331P4.Select(R331P4.Text.Length, 0)
-                                If _JCI.Posao = 2 Then R336P1.Text = Sifra
+                                If _JCI.Posao = ePosao.Carinjenje Then R336P1.Text = Sifra
                         End Select
                 End Select
             End If

@@ -179,8 +179,7 @@ Partial Public Class frmJCI
         Dim heightBarkod As Integer = 150
 
         Dim tip As TYPE
-        tip = 0
-        tip = 20 + 7
+        tip = TYPE.CODE128
 
         Dim imgBarkod As Image
 

@@ -120,7 +120,7 @@ Partial Public Class frmNalogSS
 
     ' Saving happens only while StatusNaloga is 0; any other status returns here before the timer
     ' is touched, so nothing is written and the timer keeps its state.
-    If _Nalog.NalogSS(0).StatusNaloga <> 0 Then Exit Sub
+    If _Nalog.NalogSS(0).StatusNaloga <> NalogSS.EnumStatusNaloga.Kreiran Then Exit Sub
 
     ' The timer is stopped for the duration of the save. If SnimiNalogSS throws, the lines below
     ' are skipped: the timer stays stopped, NijeSnimljen keeps its value and the title is not
@@ -159,7 +159,7 @@ Partial Public Class frmNalogSS
         ' The copy is built by overwriting the row already loaded in this form, not by adding a
         ' new row.
         rNN = _Nalog.NalogSS(0)
-        rNN.TipNaloga = 1
+        rNN.TipNaloga = clsNalog.Tip.Lokalno_kreiran
         rNN.VrstaNalogaID = Forma.cboVrstaNaloga.SelectedValue
 
         rNN.BrojNaloga = ""
@@ -186,7 +186,7 @@ Partial Public Class frmNalogSS
         rNN.SpecIsprava = False
         rNN.SpecVozila = False
         ' Must be 0, or SnimanjeNaloga returns without saving the copy.
-        rNN.StatusNaloga = 0
+        rNN.StatusNaloga = NalogSS.EnumStatusNaloga.Kreiran
 
         rNN.NaTockovima = Forma.chkCarinjenjeNatockovima.Checked
         rNN.BrojPrijaveVozila = Forma.txtBrojPrijaveVozila.Text
@@ -246,8 +246,8 @@ Partial Public Class frmNalogSS
     rn.BrojJCI = ""
     rn.Datum = DateTime.Now
     rn.OrgJed = _Shared.UlogovanaOrgJed.OrgJedID
-    rn.Status = 0
-    rn.TipNaloga = 1
+    rn.Status = Logistic.General.clsNalog.Status.U_radu
+    rn.TipNaloga = Logistic.General.clsNalog.Tip.Lokalno_kreiran
     rn.VrstaNalogaID = 1
     rn = Nothing
 

@@ -162,7 +162,7 @@ Partial Public Class frmNalogSS
         Dim TipPosla As Integer = CInt(_Shared.Sifarnici.PosaoZaPostupak(_Nalog.NalogSS(0).Postupak))
         ' Only work types 1 and 2 may have a specification. Any other type stops here before a row
         ' is built.
-        If TipPosla <> 1 And TipPosla <> 2 Then
+        If TipPosla <> clsPosao.TipPosla.prodaja And TipPosla <> clsPosao.TipPosla.kupoprodaja Then
             MessageBox.Show("Ne možete dodavati specifikacije za izabrani postupak!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
@@ -234,7 +234,7 @@ Partial Public Class frmNalogSS
         Next
 
         Dim TipPosla As Integer = CInt(_Shared.Sifarnici.PosaoZaPostupak(_Nalog.NalogSS(0).Postupak))
-        If TipPosla <> 1 And TipPosla <> 2 Then
+        If TipPosla <> clsPosao.TipPosla.prodaja And TipPosla <> clsPosao.TipPosla.kupoprodaja Then
             MessageBox.Show("Ne možete dodavati specifikacije za izabrani postupak!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If

@@ -540,7 +540,7 @@ Partial Public Class frmNalogSS
 
         ' Only a TipNaloga of 1 puts the logged-in user's name in the handing-over column; for any
         ' other value that line stays blank, while the date below is always printed.
-        If _Nalog.NalogSS(0).TipNaloga = 1 Then
+        If _Nalog.NalogSS(0).TipNaloga = Logistic.General.clsNalog.Tip.Lokalno_kreiran Then
             Font = New Font("Arial", 9, FontStyle.Regular)
             FormatStyle.Alignment = StringAlignment.Near
             FormatStyle.LineAlignment = StringAlignment.Near

@@ -43,8 +43,9 @@ Public Class frmPodesavanje
         txtKontaktBroj.Text = _Shared.OsnovnaPodesavanja.KontaktBroj
     End Sub
     Private Sub SnimiIzmene()
-        ' Only role 0 may save. Any other role gets the warning before anything is written.
-        If _Shared.UlogovaniKorisnik.Uloga <> 0 Then
+        ' Only the Administrator role may save. Any other role gets the warning before anything is
+        ' written.
+        If _Shared.UlogovaniKorisnik.Uloga <> UlogeKorisnika.Administrator Then
             MessageBox.Show("Nemate pravo pristupa ovoj opciji!" & vbNewLine &
                             "Pozovite administratora za više informacija.", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -147,7 +148,7 @@ Public Class frmPodesavanje
         End Select
     End Sub
     Private Sub ProveriUloguKorisnika()
-        If _Shared.UlogovaniKorisnik.Uloga <> 0 Then
+        If _Shared.UlogovaniKorisnik.Uloga <> UlogeKorisnika.Administrator Then
 
         End If
     End Sub

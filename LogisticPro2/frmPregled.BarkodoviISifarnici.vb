@@ -314,9 +314,9 @@ Partial Public Class frmPregled
 
         Dim _barcodetype As BarcodeLib.TYPE
 
-        ' The symbology is fixed by its numeric enum value, so every barcode made here has the
+        ' The symbology is fixed at CODE128, so every barcode made here has the
         ' same type; the UNSPECIFIED check only matters if this value changes.
-        _barcodetype = CType(27, BarcodeLib.TYPE)
+        _barcodetype = BarcodeLib.TYPE.CODE128
 
         Try
             If _barcodetype <> BarcodeLib.TYPE.UNSPECIFIED Then
@@ -411,8 +411,8 @@ Partial Public Class frmPregled
     End Sub
 
     Private Sub PrikaziPodesavanjaPrograma()
-        ' Only role 0 may open program settings.
-        If _Shared.UlogovaniKorisnik.Uloga <> 0 Then
+        ' Only the Administrator role may open program settings.
+        If _Shared.UlogovaniKorisnik.Uloga <> UlogeKorisnika.Administrator Then
             MessageBox.Show("Nemate pravo pristupa ovoj opciji. Kontaktirajte administratora za više informacija!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If

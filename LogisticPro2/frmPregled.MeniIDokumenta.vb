@@ -717,7 +717,7 @@ Partial Public Class frmPregled
         pnlUlogovaniKorisnik.Text = "Korisnik: " & korisnik.ImePrezime
         pnlPreduzece.Text = _Shared.OsnovnaPodesavanja.NazivPreduzeca
         pnlUlogovanaOrgJed.Text = "Org. jed.: " & orgJed.OrgJedID & " - " & orgJed.Naziv
-        mnuAdministracija.Enabled = (korisnik.Uloga = 0)
+        mnuAdministracija.Enabled = (korisnik.Uloga = UlogeKorisnika.Administrator)
     End Sub
 
     Private Sub PodesiERP()

@@ -6,7 +6,7 @@ using ZXing.Common;
 
 namespace BarcodeLib
 {
-    public enum TYPE { UNSPECIFIED, CODE128 }
+    public enum TYPE { UNSPECIFIED, CODE128 = 27 }
 
     public class Barcode
     {
