@@ -824,8 +824,7 @@ Public Class DeclarationPrintMapper
         ' whole transformed XML.
         deklaracijaTrans = _Shared.NadjiDeklaraciju(xml, jci.BrojDokumenta)
 
-        Dim kontrolniBroj As String = JALVOLIABox.GetJALVOLIASignetUponString(deklaracijaTrans, jci.BrojDokumenta)
-        Return kontrolniBroj
+        Return JALVOLIABox.GetJALVOLIASignetUponString(deklaracijaTrans, jci.BrojDokumenta)
     End Function
 
 

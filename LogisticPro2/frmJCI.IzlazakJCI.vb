@@ -40,7 +40,7 @@ Partial Public Class frmJCI
             End If
         End If
 
-        Select Case CType(sender, Object).Name
+        Select Case sender.Name
 
             Case R5P1.Name
                 ObradiBrojNaimenovanja()

@@ -209,10 +209,7 @@ Partial Public Class frmNalogCarinjenje
 
     Private Function DajBrojNalogSS() As String
         Dim unos As New clsNalogUser
-        Dim BrojNalogaSS As String
-        BrojNalogaSS = unos.DajBrojNalogaSS(_Nalog.NalogCarinjenje(0).NalogID)
-
-        Return BrojNalogaSS
+        Return unos.DajBrojNalogaSS(_Nalog.NalogCarinjenje(0).NalogID)
     End Function
 
     ''' <summary>

@@ -559,7 +559,7 @@ Partial Public Class frmNalogSS
 
       SifarnikRobeUser.InsertRobaKomintent(rr)
     Catch ex As Exception
-      MessageBox.Show(ex.Message, "Greška pri snimanju robe: " & Chr(13) & Chr(10) & _Nalog.NalogSS(0).VrstaRobe, MessageBoxButtons.OK, MessageBoxIcon.Error)
+      MessageBox.Show(ex.Message, "Greška pri snimanju robe: " & vbCrLf & _Nalog.NalogSS(0).VrstaRobe, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
 
   End Sub

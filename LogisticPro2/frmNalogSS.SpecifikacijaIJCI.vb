@@ -124,10 +124,8 @@ Partial Public Class frmNalogSS
     ''' The status is queried by order number on every call and is not cached.
     ''' </summary>
     Private Function DajStatusERP() As Integer
-        Dim StatusERP As Integer
         Dim objNalog As New clsNalogSSUser
-        StatusERP = objNalog.DajStatusERP(_Nalog.NalogSS(0).BrojNaloga)
-        Return StatusERP
+        Return objNalog.DajStatusERP(_Nalog.NalogSS(0).BrojNaloga)
     End Function
     ''' <summary>
     ''' With no specification number, a new one is created only when the logged-in org unit is the
@@ -193,7 +191,7 @@ Partial Public Class frmNalogSS
             .Status = clsNalog.Status.U_radu
             .TipNaloga = clsNalog.Tip.Lokalno_kreiran
             .Valuta = _Nalog.NalogSS(0).VrednostValuta
-            .VrstaPoslaID = CInt(TipPosla)
+            .VrstaPoslaID = TipPosla
             .VrstaNalogaID = 1         '1-specifikacija
             .Paritet = _Nalog.NalogSS(0).ParitetSifra
             .MestoPariteta = _Nalog.NalogSS(0).ParitetMesto
@@ -262,7 +260,7 @@ Partial Public Class frmNalogSS
                 .Datum = Date.Now
                 .OrgJed = _Shared.UlogovanaOrgJed.OrgJedID
                 .Valuta = _Nalog.NalogSS(0).VrednostValuta
-                .VrstaPoslaID = CInt(TipPosla)
+                .VrstaPoslaID = TipPosla
 
                 .Paritet = _Nalog.NalogSS(0).ParitetSifra
                 .MestoPariteta = _Nalog.NalogSS(0).ParitetMesto

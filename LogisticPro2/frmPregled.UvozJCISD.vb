@@ -23,111 +23,111 @@ Partial Public Class frmPregled
             ' Descendants searches the whole document. The procedure type therefore comes from the
             ' first goods item anywhere in the file, not from the header.
             Dim Naimen = xmlData.Descendants("XmlModul_JCINaim").FirstOrDefault()
-            Dim sTip As String = Naimen.Elements("R37_1").FirstOrDefault().Value.ToString 'tip postupanja
+            Dim sTip As String = Naimen.Elements("R37_1").FirstOrDefault().Value 'tip postupanja
             Dim iTip = 0
             ' A failed parse leaves iTip at 0, so a missing or non-numeric R37_1 gives Postupak 0
             ' rather than an error.
             Integer.TryParse(sTip, iTip)
             Dekl = New clsDeklaracija
             Dekl.Postupak = iTip
-            Dekl.Opis = JCI.Elements("Opis").FirstOrDefault().Value.ToString
-            Dekl.Pozicija = JCI.Elements("Pozicija").FirstOrDefault().Value.ToString
-            Dekl.RUB1P1 = JCI.Elements("R01_1").FirstOrDefault().Value.ToString
-            Dekl.RUB1P2 = JCI.Elements("R01_2").FirstOrDefault().Value.ToString
-            Dekl.RUB1P3 = JCI.Elements("R01_3").FirstOrDefault().Value.ToString
-            Dekl.RUB2P1 = JCI.Elements("R02_1").FirstOrDefault().Value.ToString
-            Dekl.RUB2P2 = JCI.Elements("R02_2").FirstOrDefault().Value.ToString
-            Dekl.RUB2P3 = JCI.Elements("R02_3").FirstOrDefault().Value.ToString
-            Dekl.RUB2P4 = JCI.Elements("R02_4").FirstOrDefault().Value.ToString
-            Dekl.RUB3P1 = JCI.Elements("R03_1").FirstOrDefault().Value.ToString
-            Dekl.RUB3P2 = JCI.Elements("R03_2").FirstOrDefault().Value.ToString
-            Dekl.RUB5P1 = JCI.Elements("R05").FirstOrDefault().Value.ToString
+            Dekl.Opis = JCI.Elements("Opis").FirstOrDefault().Value
+            Dekl.Pozicija = JCI.Elements("Pozicija").FirstOrDefault().Value
+            Dekl.RUB1P1 = JCI.Elements("R01_1").FirstOrDefault().Value
+            Dekl.RUB1P2 = JCI.Elements("R01_2").FirstOrDefault().Value
+            Dekl.RUB1P3 = JCI.Elements("R01_3").FirstOrDefault().Value
+            Dekl.RUB2P1 = JCI.Elements("R02_1").FirstOrDefault().Value
+            Dekl.RUB2P2 = JCI.Elements("R02_2").FirstOrDefault().Value
+            Dekl.RUB2P3 = JCI.Elements("R02_3").FirstOrDefault().Value
+            Dekl.RUB2P4 = JCI.Elements("R02_4").FirstOrDefault().Value
+            Dekl.RUB3P1 = JCI.Elements("R03_1").FirstOrDefault().Value
+            Dekl.RUB3P2 = JCI.Elements("R03_2").FirstOrDefault().Value
+            Dekl.RUB5P1 = JCI.Elements("R05").FirstOrDefault().Value
             ' RUB6P1 is assigned only when R06 has text. Otherwise it keeps whatever a new
             ' clsDeklaracija holds.
-            If Not String.IsNullOrEmpty(JCI.Elements("R06").FirstOrDefault().Value.ToString) Then
-                Dekl.RUB6P1 = JCI.Elements("R06").FirstOrDefault().Value.ToString
+            If Not String.IsNullOrEmpty(JCI.Elements("R06").FirstOrDefault().Value) Then
+                Dekl.RUB6P1 = JCI.Elements("R06").FirstOrDefault().Value
             Else
             End If
-            Dekl.RUB7P1 = JCI.Elements("R07_1").FirstOrDefault().Value.ToString
-            Dekl.RUB7P2 = JCI.Elements("R07_2").FirstOrDefault().Value.ToString
-            Dekl.RUB8P1 = JCI.Elements("R08_1").FirstOrDefault().Value.ToString
-            Dekl.RUB8P2 = JCI.Elements("R08_2").FirstOrDefault().Value.ToString
-            Dekl.RUB8P3 = JCI.Elements("R08_3").FirstOrDefault().Value.ToString
-            Dekl.RUB8P4 = JCI.Elements("R08_4").FirstOrDefault().Value.ToString
-            Dekl.RUB14PP = JCI.Elements("R14_1").FirstOrDefault().Value.ToString
-            Dekl.RUB14P1 = JCI.Elements("R14_2").FirstOrDefault().Value.ToString
-            Dekl.RUB14P2 = JCI.Elements("R14_3").FirstOrDefault().Value.ToString
-            Dekl.RUB14P3 = JCI.Elements("R14_4").FirstOrDefault().Value.ToString
-            Dekl.RUB15P1 = JCI.Elements("R15").FirstOrDefault().Value.ToString
-            Dekl.RUB15P2 = JCI.Elements("R15A").FirstOrDefault().Value.ToString
-            Dekl.RUB16P1 = JCI.Elements("R16_1").FirstOrDefault().Value.ToString
-            Dekl.RUB16P2 = JCI.Elements("R16_1").FirstOrDefault().Value.ToString
-            Dekl.RUB17P3 = JCI.Elements("R17").FirstOrDefault().Value.ToString
-            Dekl.RUB17P1 = JCI.Elements("R17A").FirstOrDefault().Value.ToString
-            Dekl.RUB18P1 = JCI.Elements("R18_1").FirstOrDefault().Value.ToString
-            Dekl.RUB18P2 = JCI.Elements("R18_2").FirstOrDefault().Value.ToString
-            Dekl.RUB18P3 = JCI.Elements("R18_3").FirstOrDefault().Value.ToString
+            Dekl.RUB7P1 = JCI.Elements("R07_1").FirstOrDefault().Value
+            Dekl.RUB7P2 = JCI.Elements("R07_2").FirstOrDefault().Value
+            Dekl.RUB8P1 = JCI.Elements("R08_1").FirstOrDefault().Value
+            Dekl.RUB8P2 = JCI.Elements("R08_2").FirstOrDefault().Value
+            Dekl.RUB8P3 = JCI.Elements("R08_3").FirstOrDefault().Value
+            Dekl.RUB8P4 = JCI.Elements("R08_4").FirstOrDefault().Value
+            Dekl.RUB14PP = JCI.Elements("R14_1").FirstOrDefault().Value
+            Dekl.RUB14P1 = JCI.Elements("R14_2").FirstOrDefault().Value
+            Dekl.RUB14P2 = JCI.Elements("R14_3").FirstOrDefault().Value
+            Dekl.RUB14P3 = JCI.Elements("R14_4").FirstOrDefault().Value
+            Dekl.RUB15P1 = JCI.Elements("R15").FirstOrDefault().Value
+            Dekl.RUB15P2 = JCI.Elements("R15A").FirstOrDefault().Value
+            Dekl.RUB16P1 = JCI.Elements("R16_1").FirstOrDefault().Value
+            Dekl.RUB16P2 = JCI.Elements("R16_1").FirstOrDefault().Value
+            Dekl.RUB17P3 = JCI.Elements("R17").FirstOrDefault().Value
+            Dekl.RUB17P1 = JCI.Elements("R17A").FirstOrDefault().Value
+            Dekl.RUB18P1 = JCI.Elements("R18_1").FirstOrDefault().Value
+            Dekl.RUB18P2 = JCI.Elements("R18_2").FirstOrDefault().Value
+            Dekl.RUB18P3 = JCI.Elements("R18_3").FirstOrDefault().Value
             Dim ir19 = 0
             ' Numeric fields use TryParse, so empty or malformed text becomes 0 silently.
-            Integer.TryParse(JCI.Elements("R19").FirstOrDefault().Value.ToString, ir19)
+            Integer.TryParse(JCI.Elements("R19").FirstOrDefault().Value, ir19)
             Dekl.RUB19P1 = ir19
-            Dekl.RUB20P1 = JCI.Elements("R20_1").FirstOrDefault().Value.ToString
-            Dekl.RUB20P2 = JCI.Elements("R20_2").FirstOrDefault().Value.ToString
-            Dekl.RUB20P3 = JCI.Elements("R20_3").FirstOrDefault().Value.ToString
-            Dekl.RUB22P1 = JCI.Elements("R22_1").FirstOrDefault().Value.ToString
+            Dekl.RUB20P1 = JCI.Elements("R20_1").FirstOrDefault().Value
+            Dekl.RUB20P2 = JCI.Elements("R20_2").FirstOrDefault().Value
+            Dekl.RUB20P3 = JCI.Elements("R20_3").FirstOrDefault().Value
+            Dekl.RUB22P1 = JCI.Elements("R22_1").FirstOrDefault().Value
             Dim sr22_2 As Decimal = 0
             ' Decimal.TryParse without a culture uses the current culture's decimal and group
             ' separators, so the same file can give different values on differently configured
             ' machines.
-            Decimal.TryParse(JCI.Elements("R22_2").FirstOrDefault().Value.ToString, sr22_2)
+            Decimal.TryParse(JCI.Elements("R22_2").FirstOrDefault().Value, sr22_2)
             Dekl.RUB22P2 = sr22_2
             Dim sr23 As Decimal = 0
-            Decimal.TryParse(JCI.Elements("R23").FirstOrDefault().Value.ToString, sr23)
+            Decimal.TryParse(JCI.Elements("R23").FirstOrDefault().Value, sr23)
             Dekl.RUB23P1 = sr23
-            Dekl.RUB24P1 = JCI.Elements("R24_1").FirstOrDefault().Value.ToString
-            Dekl.RUB24P2 = JCI.Elements("R24_2").FirstOrDefault().Value.ToString
-            Dekl.RUB25P1 = JCI.Elements("R25").FirstOrDefault().Value.ToString
-            Dekl.RUB29P1 = JCI.Elements("R29").FirstOrDefault().Value.ToString
-            Dekl.RUB48P1 = JCI.Elements("R48_1").FirstOrDefault().Value.ToString
-            Dekl.RUB48P2 = JCI.Elements("R48_2").FirstOrDefault().Value.ToString
-            Dekl.RUB48P3 = JCI.Elements("R48_3").FirstOrDefault().Value.ToString
-            Dekl.RUB48P4 = JCI.Elements("R48_4").FirstOrDefault().Value.ToString
-            Dekl.RUB48P5 = JCI.Elements("R48_5").FirstOrDefault().Value.ToString
-            Dekl.RUB49P1 = JCI.Elements("R49_1").FirstOrDefault().Value.ToString
-            Dekl.RUB49P2 = JCI.Elements("R49_2").FirstOrDefault().Value.ToString
-            Dekl.RUB49P3 = JCI.Elements("R49_3").FirstOrDefault().Value.ToString
-            Dekl.RUB49P4 = JCI.Elements("R49_4").FirstOrDefault().Value.ToString
-            Dekl.RUB50P1 = JCI.Elements("R50_1").FirstOrDefault().Value.ToString
-            Dekl.RUB50P2 = JCI.Elements("R50_2").FirstOrDefault().Value.ToString
-            Dekl.RUB50P3 = JCI.Elements("R50_3").FirstOrDefault().Value.ToString
-            Dekl.RUB50P4 = JCI.Elements("R50_4").FirstOrDefault().Value.ToString
-            Dekl.RUB50P5 = JCI.Elements("R50_5").FirstOrDefault().Value.ToString
-            Dekl.RUB52P1 = JCI.Elements("R52_1").FirstOrDefault().Value.ToString
-            Dekl.RUB52P2 = JCI.Elements("R52_2").FirstOrDefault().Value.ToString
-            Dekl.RUB52P3 = JCI.Elements("R52_3").FirstOrDefault().Value.ToString
-            Dekl.RUB52P4 = JCI.Elements("R52_4").FirstOrDefault().Value.ToString
-            Dekl.RUB53P1 = JCI.Elements("R53").FirstOrDefault().Value.ToString
-            Dekl.RUB54P1 = JCI.Elements("R54_2").FirstOrDefault().Value.ToString
-            Dekl.RUB54P2 = JCI.Elements("R54_3").FirstOrDefault().Value.ToString
-            Dekl.RUB54P3 = JCI.Elements("R54_5").FirstOrDefault().Value.ToString
+            Dekl.RUB24P1 = JCI.Elements("R24_1").FirstOrDefault().Value
+            Dekl.RUB24P2 = JCI.Elements("R24_2").FirstOrDefault().Value
+            Dekl.RUB25P1 = JCI.Elements("R25").FirstOrDefault().Value
+            Dekl.RUB29P1 = JCI.Elements("R29").FirstOrDefault().Value
+            Dekl.RUB48P1 = JCI.Elements("R48_1").FirstOrDefault().Value
+            Dekl.RUB48P2 = JCI.Elements("R48_2").FirstOrDefault().Value
+            Dekl.RUB48P3 = JCI.Elements("R48_3").FirstOrDefault().Value
+            Dekl.RUB48P4 = JCI.Elements("R48_4").FirstOrDefault().Value
+            Dekl.RUB48P5 = JCI.Elements("R48_5").FirstOrDefault().Value
+            Dekl.RUB49P1 = JCI.Elements("R49_1").FirstOrDefault().Value
+            Dekl.RUB49P2 = JCI.Elements("R49_2").FirstOrDefault().Value
+            Dekl.RUB49P3 = JCI.Elements("R49_3").FirstOrDefault().Value
+            Dekl.RUB49P4 = JCI.Elements("R49_4").FirstOrDefault().Value
+            Dekl.RUB50P1 = JCI.Elements("R50_1").FirstOrDefault().Value
+            Dekl.RUB50P2 = JCI.Elements("R50_2").FirstOrDefault().Value
+            Dekl.RUB50P3 = JCI.Elements("R50_3").FirstOrDefault().Value
+            Dekl.RUB50P4 = JCI.Elements("R50_4").FirstOrDefault().Value
+            Dekl.RUB50P5 = JCI.Elements("R50_5").FirstOrDefault().Value
+            Dekl.RUB52P1 = JCI.Elements("R52_1").FirstOrDefault().Value
+            Dekl.RUB52P2 = JCI.Elements("R52_2").FirstOrDefault().Value
+            Dekl.RUB52P3 = JCI.Elements("R52_3").FirstOrDefault().Value
+            Dekl.RUB52P4 = JCI.Elements("R52_4").FirstOrDefault().Value
+            Dekl.RUB53P1 = JCI.Elements("R53").FirstOrDefault().Value
+            Dekl.RUB54P1 = JCI.Elements("R54_2").FirstOrDefault().Value
+            Dekl.RUB54P2 = JCI.Elements("R54_3").FirstOrDefault().Value
+            Dekl.RUB54P3 = JCI.Elements("R54_5").FirstOrDefault().Value
             ' R54_4 is never read; this field is always saved empty.
             Dekl.RUB54P4 = ""
-            Dekl.RUBAP1 = JCI.Elements("RA_1").FirstOrDefault().Value.ToString
-            Dekl.RUBAP2 = JCI.Elements("RA_2").FirstOrDefault().Value.ToString
-            Dekl.RUBAP3 = JCI.Elements("RA_3").FirstOrDefault().Value.ToString
-            Dekl.RUBCP1 = JCI.Elements("RC_1").FirstOrDefault().Value.ToString
-            Dekl.RUBCP2 = JCI.Elements("RC_2").FirstOrDefault().Value.ToString
-            Dekl.RUBCP3 = JCI.Elements("RC_3").FirstOrDefault().Value.ToString
-            Dekl.RUBDJP1 = JCI.Elements("RD_1").FirstOrDefault().Value.ToString
-            Dekl.RUBDJP2 = JCI.Elements("RD_2").FirstOrDefault().Value.ToString
+            Dekl.RUBAP1 = JCI.Elements("RA_1").FirstOrDefault().Value
+            Dekl.RUBAP2 = JCI.Elements("RA_2").FirstOrDefault().Value
+            Dekl.RUBAP3 = JCI.Elements("RA_3").FirstOrDefault().Value
+            Dekl.RUBCP1 = JCI.Elements("RC_1").FirstOrDefault().Value
+            Dekl.RUBCP2 = JCI.Elements("RC_2").FirstOrDefault().Value
+            Dekl.RUBCP3 = JCI.Elements("RC_3").FirstOrDefault().Value
+            Dekl.RUBDJP1 = JCI.Elements("RD_1").FirstOrDefault().Value
+            Dekl.RUBDJP2 = JCI.Elements("RD_2").FirstOrDefault().Value
 
             Dim irdjp3 = 0
-            Integer.TryParse(JCI.Elements("RD_3").FirstOrDefault().Value.ToString, irdjp3)
+            Integer.TryParse(JCI.Elements("RD_3").FirstOrDefault().Value, irdjp3)
             Dekl.RUBDJP3 = irdjp3
 
 
-            Dekl.RUBDJP4 = JCI.Elements("RD_4").FirstOrDefault().Value.ToString
-            Dekl.RUBDJP5 = JCI.Elements("RD_5").FirstOrDefault().Value.ToString
+            Dekl.RUBDJP4 = JCI.Elements("RD_4").FirstOrDefault().Value
+            Dekl.RUBDJP5 = JCI.Elements("RD_5").FirstOrDefault().Value
 
             For Each row In JCI.Elements("XmlModul_JCINaim")
                 Dim nm As New clsNaimenovanje(True)
@@ -135,48 +135,48 @@ Partial Public Class frmPregled
                 ' A goods item without a NaimRbr attribute throws here.
                 nm.RedniBroj = row.Attribute("NaimRbr").Value
                 Dim ir31 = 0
-                Integer.TryParse(row.Elements("R31_1").FirstOrDefault().Value.ToString, ir31)
+                Integer.TryParse(row.Elements("R31_1").FirstOrDefault().Value, ir31)
                 nm.RUB31P1 = ir31
-                nm.RUB31P2 = row.Elements("R31_2").FirstOrDefault().Value.ToString
-                nm.RUB31P3 = row.Elements("R31_3").FirstOrDefault().Value.ToString
-                nm.RUB31P4 = row.Elements("R31_4").FirstOrDefault().Value.ToString
-                nm.RUB33P1 = row.Elements("R33_1").FirstOrDefault().Value.ToString
-                nm.RUB33P2 = row.Elements("R33_2").FirstOrDefault().Value.ToString
-                nm.RUB33P3 = row.Elements("R33_3").FirstOrDefault().Value.ToString
-                nm.RUB33P4I = row.Elements("R33_41").FirstOrDefault().Value.ToString
-                nm.RUB33P4II = row.Elements("R33_42").FirstOrDefault().Value.ToString
-                nm.RUB33P5I = row.Elements("R33_51").FirstOrDefault().Value.ToString
-                nm.RUB33P5II = row.Elements("R33_52").FirstOrDefault().Value.ToString
-                nm.RUB34P1 = row.Elements("R34").FirstOrDefault().Value.ToString
+                nm.RUB31P2 = row.Elements("R31_2").FirstOrDefault().Value
+                nm.RUB31P3 = row.Elements("R31_3").FirstOrDefault().Value
+                nm.RUB31P4 = row.Elements("R31_4").FirstOrDefault().Value
+                nm.RUB33P1 = row.Elements("R33_1").FirstOrDefault().Value
+                nm.RUB33P2 = row.Elements("R33_2").FirstOrDefault().Value
+                nm.RUB33P3 = row.Elements("R33_3").FirstOrDefault().Value
+                nm.RUB33P4I = row.Elements("R33_41").FirstOrDefault().Value
+                nm.RUB33P4II = row.Elements("R33_42").FirstOrDefault().Value
+                nm.RUB33P5I = row.Elements("R33_51").FirstOrDefault().Value
+                nm.RUB33P5II = row.Elements("R33_52").FirstOrDefault().Value
+                nm.RUB34P1 = row.Elements("R34").FirstOrDefault().Value
                 Dim sr35 As Decimal = 0
-                Decimal.TryParse(row.Elements("R35").FirstOrDefault().Value.ToString, sr35)
+                Decimal.TryParse(row.Elements("R35").FirstOrDefault().Value, sr35)
                 nm.RUB35P1 = sr35
-                nm.RUB36P1 = row.Elements("R36").FirstOrDefault().Value.ToString
-                nm.RUB37P1I = row.Elements("R37_1").FirstOrDefault().Value.ToString
-                nm.RUB37P1II = row.Elements("R37_2").FirstOrDefault().Value.ToString
-                nm.RUB37P2 = row.Elements("R37_3").FirstOrDefault().Value.ToString
+                nm.RUB36P1 = row.Elements("R36").FirstOrDefault().Value
+                nm.RUB37P1I = row.Elements("R37_1").FirstOrDefault().Value
+                nm.RUB37P1II = row.Elements("R37_2").FirstOrDefault().Value
+                nm.RUB37P2 = row.Elements("R37_3").FirstOrDefault().Value
                 Dim sr38 As Decimal = 0
-                Decimal.TryParse(row.Elements("R38").FirstOrDefault().Value.ToString, sr38)
+                Decimal.TryParse(row.Elements("R38").FirstOrDefault().Value, sr38)
                 nm.RUB38P1 = sr38
-                nm.RUB39P1 = row.Elements("R39").FirstOrDefault().Value.ToString
-                nm.RUB40P1 = row.Elements("R40_1").FirstOrDefault().Value.ToString
-                nm.RUB40P2 = row.Elements("R40_2").FirstOrDefault().Value.ToString
-                nm.RUB40P3 = row.Elements("R40_3").FirstOrDefault().Value.ToString
-                nm.RUB40P4 = row.Elements("R40_4").FirstOrDefault().Value.ToString
+                nm.RUB39P1 = row.Elements("R39").FirstOrDefault().Value
+                nm.RUB40P1 = row.Elements("R40_1").FirstOrDefault().Value
+                nm.RUB40P2 = row.Elements("R40_2").FirstOrDefault().Value
+                nm.RUB40P3 = row.Elements("R40_3").FirstOrDefault().Value
+                nm.RUB40P4 = row.Elements("R40_4").FirstOrDefault().Value
                 Dim ir405 = 0
-                Integer.TryParse(row.Elements("R40_5").FirstOrDefault().Value.ToString, ir405)
+                Integer.TryParse(row.Elements("R40_5").FirstOrDefault().Value, ir405)
                 nm.RUB40P5 = ir405
                 Dim ir41 As Decimal = 0
-                Decimal.TryParse(row.Elements("R41").FirstOrDefault().Value.ToString, ir41)
+                Decimal.TryParse(row.Elements("R41").FirstOrDefault().Value, ir41)
                 nm.RUB41P1 = ir41
                 Dim rub42 As Decimal = 0
-                Decimal.TryParse(row.Elements("R42").FirstOrDefault().Value.ToString, rub42)
+                Decimal.TryParse(row.Elements("R42").FirstOrDefault().Value, rub42)
                 nm.RUB42P1 = rub42
                 Dim rub43 = 0
-                Integer.TryParse(row.Elements("R43").FirstOrDefault().Value.ToString, rub43)
+                Integer.TryParse(row.Elements("R43").FirstOrDefault().Value, rub43)
                 nm.RUB43P1 = rub43
                 Dim rub46 As Decimal = 0
-                Decimal.TryParse(row.Elements("R46").FirstOrDefault().Value.ToString, rub46)
+                Decimal.TryParse(row.Elements("R46").FirstOrDefault().Value, rub46)
                 nm.RUB46P1 = rub46
 
                 ' Attached documents are linked to an item when SpecRbr equals the item's
@@ -188,42 +188,42 @@ Partial Public Class frmPregled
                     isp.NaimRBr = nm.RedniBroj
                     ' Because of the filter above, this always equals the item's own number.
                     isp.RedniBroj = s.Attribute("SpecRbr").Value
-                    isp.Zbirni = s.Elements("S").FirstOrDefault().Value.ToString
-                    isp.Sifra = s.Elements("Tip").FirstOrDefault().Value.ToString
-                    isp.OriginalDok = s.Elements("Info").FirstOrDefault().Value.ToString
-                    isp.CI = s.Elements("CI").FirstOrDefault().Value.ToString
-                    isp.VrstaIsprave = s.Elements("Vrsta").FirstOrDefault().Value.ToString
-                    isp.Godina = s.Elements("Godina").FirstOrDefault().Value.ToString
-                    isp.BrojDok = s.Elements("Broj").FirstOrDefault().Value.ToString
-                    isp.Iznos = s.Elements("Iznos").FirstOrDefault().Value.ToString
-                    isp.Valuta = s.Elements("Valuta").FirstOrDefault().Value.ToString
-                    isp.PIB = s.Elements("PIB").FirstOrDefault().Value.ToString
-                    isp.Proizvod = s.Elements("RbrFP").FirstOrDefault().Value.ToString
+                    isp.Zbirni = s.Elements("S").FirstOrDefault().Value
+                    isp.Sifra = s.Elements("Tip").FirstOrDefault().Value
+                    isp.OriginalDok = s.Elements("Info").FirstOrDefault().Value
+                    isp.CI = s.Elements("CI").FirstOrDefault().Value
+                    isp.VrstaIsprave = s.Elements("Vrsta").FirstOrDefault().Value
+                    isp.Godina = s.Elements("Godina").FirstOrDefault().Value
+                    isp.BrojDok = s.Elements("Broj").FirstOrDefault().Value
+                    isp.Iznos = s.Elements("Iznos").FirstOrDefault().Value
+                    isp.Valuta = s.Elements("Valuta").FirstOrDefault().Value
+                    isp.PIB = s.Elements("PIB").FirstOrDefault().Value
+                    isp.Proizvod = s.Elements("RbrFP").FirstOrDefault().Value
                     nm.PrilozeneIsprave.Add(isp)
                 Next
                 ' Indexes 0 to 6 require nm.Obracuni to already hold at least seven entries.
-                nm.Obracuni(0).Vrsta = row.Elements("R47V_1").FirstOrDefault().Value.ToString
-                nm.Obracuni(1).Vrsta = row.Elements("R47V_2").FirstOrDefault().Value.ToString
-                nm.Obracuni(2).Vrsta = row.Elements("R47V_3").FirstOrDefault().Value.ToString
-                nm.Obracuni(3).Vrsta = row.Elements("R47V_4").FirstOrDefault().Value.ToString
-                nm.Obracuni(4).Vrsta = row.Elements("R47V_5").FirstOrDefault().Value.ToString
-                nm.Obracuni(5).Vrsta = row.Elements("R47V_6").FirstOrDefault().Value.ToString
-                nm.Obracuni(6).Vrsta = row.Elements("R47V_7").FirstOrDefault().Value.ToString
+                nm.Obracuni(0).Vrsta = row.Elements("R47V_1").FirstOrDefault().Value
+                nm.Obracuni(1).Vrsta = row.Elements("R47V_2").FirstOrDefault().Value
+                nm.Obracuni(2).Vrsta = row.Elements("R47V_3").FirstOrDefault().Value
+                nm.Obracuni(3).Vrsta = row.Elements("R47V_4").FirstOrDefault().Value
+                nm.Obracuni(4).Vrsta = row.Elements("R47V_5").FirstOrDefault().Value
+                nm.Obracuni(5).Vrsta = row.Elements("R47V_6").FirstOrDefault().Value
+                nm.Obracuni(6).Vrsta = row.Elements("R47V_7").FirstOrDefault().Value
 
-                nm.Obracuni(0).Osnovica = row.Elements("R47O_1").FirstOrDefault().Value.ToString
-                nm.Obracuni(1).Osnovica = row.Elements("R47O_2").FirstOrDefault().Value.ToString
-                nm.Obracuni(2).Osnovica = row.Elements("R47O_3").FirstOrDefault().Value.ToString
-                nm.Obracuni(3).Osnovica = row.Elements("R47O_4").FirstOrDefault().Value.ToString
-                nm.Obracuni(4).Osnovica = row.Elements("R47O_5").FirstOrDefault().Value.ToString
-                nm.Obracuni(5).Osnovica = row.Elements("R47O_6").FirstOrDefault().Value.ToString
-                nm.Obracuni(6).Osnovica = row.Elements("R47O_7").FirstOrDefault().Value.ToString
-                Dim rr47s1 As String = row.Elements("R47S_1").FirstOrDefault().Value.ToString
-                Dim rr47s2 As String = row.Elements("R47S_2").FirstOrDefault().Value.ToString
-                Dim rr47s3 As String = row.Elements("R47S_3").FirstOrDefault().Value.ToString
-                Dim rr47s4 As String = row.Elements("R47S_4").FirstOrDefault().Value.ToString
-                Dim rr47s5 As String = row.Elements("R47S_5").FirstOrDefault().Value.ToString
-                Dim rr47s6 As String = row.Elements("R47S_6").FirstOrDefault().Value.ToString
-                Dim rr47s7 As String = row.Elements("R47S_7").FirstOrDefault().Value.ToString
+                nm.Obracuni(0).Osnovica = row.Elements("R47O_1").FirstOrDefault().Value
+                nm.Obracuni(1).Osnovica = row.Elements("R47O_2").FirstOrDefault().Value
+                nm.Obracuni(2).Osnovica = row.Elements("R47O_3").FirstOrDefault().Value
+                nm.Obracuni(3).Osnovica = row.Elements("R47O_4").FirstOrDefault().Value
+                nm.Obracuni(4).Osnovica = row.Elements("R47O_5").FirstOrDefault().Value
+                nm.Obracuni(5).Osnovica = row.Elements("R47O_6").FirstOrDefault().Value
+                nm.Obracuni(6).Osnovica = row.Elements("R47O_7").FirstOrDefault().Value
+                Dim rr47s1 As String = row.Elements("R47S_1").FirstOrDefault().Value
+                Dim rr47s2 As String = row.Elements("R47S_2").FirstOrDefault().Value
+                Dim rr47s3 As String = row.Elements("R47S_3").FirstOrDefault().Value
+                Dim rr47s4 As String = row.Elements("R47S_4").FirstOrDefault().Value
+                Dim rr47s5 As String = row.Elements("R47S_5").FirstOrDefault().Value
+                Dim rr47s6 As String = row.Elements("R47S_6").FirstOrDefault().Value
+                Dim rr47s7 As String = row.Elements("R47S_7").FirstOrDefault().Value
                 ' Numeric rates are reformatted with "n", for example "5" becomes "5.00" in en-US.
                 ' Non-numeric text such as a specific duty is kept verbatim.
                 If IsNumeric(rr47s1) Then
@@ -262,16 +262,16 @@ Partial Public Class frmPregled
                     nm.Obracuni(6).Stopa = rr47s7
                 End If
 
-                nm.Obracuni(0).Iznos = row.Elements("R47I_1").FirstOrDefault().Value.ToString
-                nm.Obracuni(1).Iznos = row.Elements("R47I_2").FirstOrDefault().Value.ToString
-                nm.Obracuni(2).Iznos = row.Elements("R47I_3").FirstOrDefault().Value.ToString
-                nm.Obracuni(3).Iznos = row.Elements("R47I_4").FirstOrDefault().Value.ToString
-                nm.Obracuni(4).Iznos = row.Elements("R47I_5").FirstOrDefault().Value.ToString
-                nm.Obracuni(5).Iznos = row.Elements("R47I_6").FirstOrDefault().Value.ToString
-                nm.Obracuni(6).Iznos = row.Elements("R47I_7").FirstOrDefault().Value.ToString
+                nm.Obracuni(0).Iznos = row.Elements("R47I_1").FirstOrDefault().Value
+                nm.Obracuni(1).Iznos = row.Elements("R47I_2").FirstOrDefault().Value
+                nm.Obracuni(2).Iznos = row.Elements("R47I_3").FirstOrDefault().Value
+                nm.Obracuni(3).Iznos = row.Elements("R47I_4").FirstOrDefault().Value
+                nm.Obracuni(4).Iznos = row.Elements("R47I_5").FirstOrDefault().Value
+                nm.Obracuni(5).Iznos = row.Elements("R47I_6").FirstOrDefault().Value
+                nm.Obracuni(6).Iznos = row.Elements("R47I_7").FirstOrDefault().Value
 
                 ' Only the first calculation row gets a payment method from the file.
-                nm.Obracuni(0).NacinPlacanja = row.Elements("R47NP_1").FirstOrDefault().Value.ToString
+                nm.Obracuni(0).NacinPlacanja = row.Elements("R47NP_1").FirstOrDefault().Value
 
                 Dekl.Naimenovanja.Add(nm)
 
@@ -290,8 +290,8 @@ Partial Public Class frmPregled
                 ' These two are read again after the lookup so that the file's R36 and R33_51 stay
                 ' on the item, whatever the lookup left there. The other values passed to the
                 ' lookup are not restored.
-                nm.RUB36P1 = row.Elements("R36").FirstOrDefault().Value.ToString
-                nm.RUB33P5I = row.Elements("R33_51").FirstOrDefault().Value.ToString
+                nm.RUB36P1 = row.Elements("R36").FirstOrDefault().Value
+                nm.RUB33P5I = row.Elements("R33_51").FirstOrDefault().Value
             Next
 
             ' The document number starts empty when the declaration is saved.

@@ -22,7 +22,7 @@ Partial Public Class frmSazetaDeklaracija
         NijeSnimljen = True
         ' Shows the current length of the edited field.
         lblDuzinaTeksta.Text = "Ch " + DirectCast(sender, TextBoxEx).Text.Length.ToString
-        Select Case DirectCast(sender, Object).name
+        Select Case sender.name
             Case R1P1.Name : _SazetaDeklaracija.RUB1P1 = R1P1.Text
             Case R1P2.Name : _SazetaDeklaracija.RUB1P2 = R1P2.Text
             Case R1P3.Name : _SazetaDeklaracija.RUB1P3 = R1P3.Text
@@ -57,7 +57,7 @@ Partial Public Class frmSazetaDeklaracija
         If _SazetaDeklaracija.Ucitavanje Then Exit Sub
         NijeSnimljen = True
         lblDuzinaTeksta.Text = "Ch " + DirectCast(sender, TextBoxEx).Text.Length.ToString
-        Select Case DirectCast(sender, Object).name
+        Select Case sender.name
             ' Every field in this handler writes into the line item at _NaimenovanjeNDX, so that
             ' index must point at an existing item before any of these boxes can change.
             Case R8P2.Name : _SazetaDeklaracija.Naimenovanja(_NaimenovanjeNDX).RUB8P2 = R8P2.Text
@@ -216,8 +216,7 @@ Partial Public Class frmSazetaDeklaracija
     Private Sub PrikaziPrilozeneIsprave(txtIsprave As TextBoxEx, ByVal NaimenovanjeRB As Integer)
     End Sub
     Private Function PopuniPoljePrilozeneIsprave(RBNaimenovanje As Integer) As String
-        Dim sBrojIsprave As String = ""
-        Return sBrojIsprave
+        Return ""
     End Function
     ''' <summary>
     ''' Wraps the text so each line fits within txtPolje.Width. A break can fall only before a "/"

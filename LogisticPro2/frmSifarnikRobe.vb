@@ -521,7 +521,7 @@ Public Class frmSifarnikRobe
             ' For any other value, separator keeps the default Char value Chr(0).
             Select Case separatorPolja
                 Case "Tab"
-                    separator = Chr(9)
+                    separator = vbTab
                 Case ";"
                     separator = ";"
                 Case ","

@@ -60,9 +60,7 @@ Public Class frmVerzija
 
     Private Function VerzijeSifarnika() As String
         Dim datumi As New Logistic.User.clsSifarnikUser
-        Dim tekst As String = ""
-        tekst = datumi.UcitajDatumeSifarnika()
-        Return tekst
+        Return datumi.UcitajDatumeSifarnika()
     End Function
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click

@@ -409,10 +409,7 @@ Namespace SharedModule
 
         Private Function VerzijeSifarnika() As String
             Dim objUserSif As New Logistic.User.clsSifarnikUser
-            Dim strTekst As String = ""
-            strTekst = objUserSif.UcitajDatumeSifarnika()
-
-            Return strTekst
+            Return objUserSif.UcitajDatumeSifarnika()
 
         End Function
 
