@@ -80,7 +80,7 @@ namespace DRADENOR
             return output;
         }
 
-        public static string EncodeStringToBase64(string text)
+        public static string DecodeBase64ToString(string text)
         {
             return com.ms.vjsharp.lang.StringImpl.createString(DecodeToBytes(com.ms.vjsharp.lang.StringImpl.toCharArray(text)));
         }

@@ -22,9 +22,9 @@ namespace DRADENOR
         {
         }
 
-        public static string EncodeBase64Text(string text)
+        public static string DecodeBase64Text(string text)
         {
-            return Base64Codec.EncodeStringToBase64(text);
+            return Base64Codec.DecodeBase64ToString(text);
         }
 
         public static string EncodeBase64Bytes(string text)

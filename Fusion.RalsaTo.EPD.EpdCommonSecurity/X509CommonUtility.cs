@@ -265,9 +265,9 @@ namespace Fusion.RalsaTo.EPD.EpdCommonSecurity
                 {
                     byte[] splittedBytes = new byte[originalBytesLength - dataToDecript * i > dataToDecript ? dataToDecript : originalBytesLength - dataToDecript * i];
                     Buffer.BlockCopy(originalBytes, dataToDecript * i, splittedBytes, 0, splittedBytes.Length);
-                    byte[] encryptedSplittedBytes = rsa.Decrypt(splittedBytes, false);
+                    byte[] decryptedSplittedBytes = rsa.Decrypt(splittedBytes, false);
 
-                    decryptedBytes.AddRange(encryptedSplittedBytes);
+                    decryptedBytes.AddRange(decryptedSplittedBytes);
                 }
 
                 plainText.Append(Encoding.UTF8.GetString(decryptedBytes.ToArray()));

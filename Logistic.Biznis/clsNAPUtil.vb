@@ -18,16 +18,16 @@ Public Class clsNAPUtil
     ProveriIspravnostR47(objDSDeklaracija)
     Dim xmlOUT As New XmlDocument
     Dim xmlElOUT As XmlElement = xmlOUT.CreateElement("Dokumentacija")
-    Dim Elsert As XmlDocumentFragment
+    Dim xmlFragment As XmlDocumentFragment
     Dim RUB54P3 As String = ""
     RUB54P3 = objDSDeklaracija.Deklaracija(0).RUB54P3
 
     xmlOUT.AppendChild(xmlElOUT)
     ' This sets the namespace on the caller's dataset, so GetXml emits elements with no namespace.
     objDSDeklaracija.Namespace = ""
-    Elsert = xmlOUT.CreateDocumentFragment
-    Elsert.InnerXml = objDSDeklaracija.GetXml()
-    xmlOUT.ChildNodes(0).AppendChild(Elsert)
+    xmlFragment = xmlOUT.CreateDocumentFragment
+    xmlFragment.InnerXml = objDSDeklaracija.GetXml()
+    xmlOUT.ChildNodes(0).AppendChild(xmlFragment)
 
     Dim Tekst As String = ""
     Tekst = GenerisiXML(xmlOUT.InnerXml, BrojAgenta, Firma, PIB, RUB54P3, ApplicationID)

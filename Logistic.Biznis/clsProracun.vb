@@ -86,19 +86,19 @@ Public Class clsProracun
                 ' amounts by Kurs. Example: 11700 at a rate of 117 is stored as 100.
                 Iznos = Iznos / Kurs
             Case 3  'Sumira se tok rasporedjivanja dosadašnjih troškova
-                For Each strokr44 As clsTrosakR44 In Naim.Troskovi
+                For Each trosak As clsTrosakR44 In Naim.Troskovi
                     If Naim.RedniBroj = 1 Then
                         ' A percentage cost recomputes each existing cost from its OrigIznos, not
                         ' from its current Iznos, so a second percentage replaces the first
                         ' reduction rather than compounding it. On item 1 every cost is reduced.
-                        strokr44.Iznos = strokr44.OrigIznos - (strokr44.OrigIznos * (Iznos / 100))
+                        trosak.Iznos = trosak.OrigIznos - (trosak.OrigIznos * (Iznos / 100))
                     Else
                         ' On later items the only costs reduced are those spread from item 1 that
                         ' are not percentages themselves. They must also stand before this
                         ' percentage code in item 1's list.
-                        If (strokr44.Rasporedjeni = True And strokr44.TipTroska <> 3) Then
-                            If ProveriPozicijuTroskaNaPrvomNaimenovanju(_JCI, strokr44.Sifra, Sifra) Then
-                                strokr44.Iznos = strokr44.OrigIznos - (strokr44.OrigIznos * (Iznos / 100))
+                        If (trosak.Rasporedjeni = True And trosak.TipTroska <> 3) Then
+                            If ProveriPozicijuTroskaNaPrvomNaimenovanju(_JCI, trosak.Sifra, Sifra) Then
+                                trosak.Iznos = trosak.OrigIznos - (trosak.OrigIznos * (Iznos / 100))
                             End If
                         End If
                     End If
@@ -114,9 +114,9 @@ Public Class clsProracun
 
         ' An item holds at most one entry per code. A repeated code adds to the existing Iznos and
         ' leaves the entry's other fields as they were first set.
-        For Each shr44 As clsTrosakR44 In Naim.Troskovi
-            If shr44.Sifra = Sifra Then
-                shr44.Iznos += Iznos
+        For Each trosak As clsTrosakR44 In Naim.Troskovi
+            If trosak.Sifra = Sifra Then
+                trosak.Iznos += Iznos
                 Exit Sub
             End If
         Next
@@ -181,11 +181,11 @@ Public Class clsProracun
     ''' </summary>
     Private Function ObradiSifruPrilozeneIsprave(Sifra As String, ByRef TipTroska As Integer, ByRef DodatniOdbitni As Integer, ByRef CarinaPorez As Integer) As Boolean
 
-        For Each troskr44 As DSTroskoviR44.TroskoviR44Row In _Sifarnici.TroskoviR44.TroskoviR44
-            If troskr44.Sifra = Sifra Then
-                TipTroska = troskr44.Tip
-                DodatniOdbitni = troskr44.DodOdb
-                CarinaPorez = troskr44.CarPor
+        For Each trosak As DSTroskoviR44.TroskoviR44Row In _Sifarnici.TroskoviR44.TroskoviR44
+            If trosak.Sifra = Sifra Then
+                TipTroska = trosak.Tip
+                DodatniOdbitni = trosak.DodOdb
+                CarinaPorez = trosak.CarPor
                 Return True
             End If
         Next
@@ -698,7 +698,7 @@ Public Class clsProracun
         Dim UkupnoRAT As Decimal = 0
 
         Dim Osnovica As Decimal = 0
-        Dim UmesoDeduktivni As Decimal = 0
+        Dim OsnovicaCarine As Decimal = 0
         Dim IznosAkcizeDeduktivni As Decimal = 0
         Dim carinskaOsnovicaDeduktivniMetod As Decimal
         Dim StopaDeduktivni As Decimal
@@ -753,7 +753,7 @@ Public Class clsProracun
                         Ispis &= vbCrLf
                         ' Kept for the excise line, which adds this base to the deductive duty.
                         ' Both values stay 0 unless 01 comes before 10 in the procedure rows.
-                        UmesoDeduktivni = Osnovica
+                        OsnovicaCarine = Osnovica
 
                         ZajednickiDeoprorezuAkciza &= vbCrLf
                         ZajednickiDeoprorezuAkciza &= IzracunajCarinskuOsnovicuDeduktivniMetod(N, objPodeciDeduktivniMetod.BrojKU, objPodeciDeduktivniMetod.CenaKU, Kurs, carinskaOsnovicaDeduktivniMetod, StopaDeduktivni, IznosDeduktivni, objJCI.RUB16P1.Trim)
@@ -829,7 +829,7 @@ Public Class clsProracun
                                 If (N.RedniBroj = 1) Or (Dazbina.SamoPrvoNaim = False) Then
                                     ' The payment-line base is the rounded customs base plus the
                                     ' rounded deductive duty; Stopa is still 0 here.
-                                    PopuniStavkuObracuna(N, Dazbina.SifraDazbine, Math.Round(UmesoDeduktivni, 2) + Math.Round(IznosDeduktivni, 2), Stopa, Iznos, Dazbina.Osnovica, Dazbina.Stopa, Dazbina.Iznos)
+                                    PopuniStavkuObracuna(N, Dazbina.SifraDazbine, Math.Round(OsnovicaCarine, 2) + Math.Round(IznosDeduktivni, 2), Stopa, Iznos, Dazbina.Osnovica, Dazbina.Stopa, Dazbina.Iznos)
                                 End If
                                 UkupnoAkciza += Iznos
                             End If
@@ -1192,9 +1192,9 @@ Public Class clsProracun
 
         ' The new goods value is rounded to cents before conversion. Duty is the per-unit amount
         ' times BrojKU, in local currency. Example: 5.15 on 1000 units at 117 gives 602,550.
-        Dim noavrednostR As Decimal = Math.Round(cenaku * brojKU, 2)
+        Dim novaVrednostR As Decimal = Math.Round(cenaku * brojKU, 2)
 
-        Osnovica = noavrednostR * kurs
+        Osnovica = novaVrednostR * kurs
 
         Iznos = (Stopa * brojKU) * kurs
 
@@ -1208,7 +1208,7 @@ Public Class clsProracun
         Ispis &= vbCrLf
 
         NazivOp = "Nova vrednost robe"
-        Ispis &= NazivOp & noavrednostR.ToString("n").PadLeft(55 - NazivOp.Length, ".")
+        Ispis &= NazivOp & novaVrednostR.ToString("n").PadLeft(55 - NazivOp.Length, ".")
         Ispis &= vbCrLf
 
         NazivOp = "Carinska osnovica"
@@ -1248,12 +1248,12 @@ Public Class clsProracun
     Private Function CarinskaOsnovicaDeduktivni(Naimenovanje As clsNaimenovanje, kurs As Decimal, BrojKU As Decimal, CenaKU As Decimal) As Decimal
         Dim detStopa As Decimal = 0
         Dim CO As Decimal
-        Dim NoavrednostR As Decimal = CenaKU * BrojKU
+        Dim novaVrednostR As Decimal = CenaKU * BrojKU
 
 
         detStopa = Naimenovanje.StopaCarine
 
-        CO = NoavrednostR * kurs
+        CO = novaVrednostR * kurs
 
 
         Return CO
@@ -1535,19 +1535,17 @@ Public Class clsProracun
         End If
         'AKCIZA
         Dim IznosAkciza As Decimal = 0
-        Dim StopaAkcize As Decimal = 0
-        Dim JmAkciza As Decimal = 0
+        Dim AkcizaSpecificno As Decimal = 0
+        Dim AkcizaProcentualno As Decimal = 0
         Dim MeraAkcize As String = ""
 
 
         If Naimenovanje.SifraAkciza.Trim <> "" Then
-            ' By position, StopaAkcize receives the specific amount and JmAkciza the percentage,
-            ' matching AkcizaSpecificno and AkcizaProcentualno in ObracunajDazbine.
-            If Sifarnici.AkcizaZaTBroj(Naimenovanje.SifraAkciza, StopaAkcize, JmAkciza, MeraAkcize) Then
+            If Sifarnici.AkcizaZaTBroj(Naimenovanje.SifraAkciza, AkcizaSpecificno, AkcizaProcentualno, MeraAkcize) Then
 
                 ' Percentage excise is charged on the customs base raised by the duty rate; the
                 ' per-unit part is added below.
-                IznosAkciza = CarinskaOsnovica(Naimenovanje, Kurs) * (1 + (dazStopa / 100)) * (JmAkciza / 100)
+                IznosAkciza = CarinskaOsnovica(Naimenovanje, Kurs) * (1 + (dazStopa / 100)) * (AkcizaProcentualno / 100)
 
                 Dim EtanolPoseban As Boolean = False
                 ' For these three excise codes, a litre measure on LA goods is charged on RUB38P1
@@ -1557,19 +1555,19 @@ Public Class clsProracun
                 End If
 
                 If MeraAkcize.ToUpper = "KG" Then
-                    IznosAkciza += Naimenovanje.RUB38P1 * StopaAkcize
+                    IznosAkciza += Naimenovanje.RUB38P1 * AkcizaSpecificno
 
                 ElseIf MeraAkcize.ToUpper = "LT" And Naimenovanje.RUB33P3.ToUpper = "HT" Then
-                    IznosAkciza += (Naimenovanje.RUB41P1 * StopaAkcize) * 1000
+                    IznosAkciza += (Naimenovanje.RUB41P1 * AkcizaSpecificno) * 1000
 
                 ElseIf MeraAkcize.ToUpper = "LT" And Naimenovanje.RUB33P3.ToUpper = "M3" Then
-                    IznosAkciza += (Naimenovanje.RUB41P1 * StopaAkcize) * 1000
+                    IznosAkciza += (Naimenovanje.RUB41P1 * AkcizaSpecificno) * 1000
                 ElseIf MeraAkcize.ToUpper = "LT" And Naimenovanje.RUB33P3.ToUpper = "LA" And Not EtanolPoseban Then    'kombinovana
-                    IznosAkciza += Naimenovanje.RUB41P1 * StopaAkcize
+                    IznosAkciza += Naimenovanje.RUB41P1 * AkcizaSpecificno
                 ElseIf MeraAkcize.ToUpper = "LT" And Naimenovanje.RUB33P3.ToUpper = "LA" And EtanolPoseban Then    'kombinovana
-                    IznosAkciza += Naimenovanje.RUB38P1 * StopaAkcize
+                    IznosAkciza += Naimenovanje.RUB38P1 * AkcizaSpecificno
                 Else
-                    IznosAkciza += Naimenovanje.RUB41P1 * StopaAkcize
+                    IznosAkciza += Naimenovanje.RUB41P1 * AkcizaSpecificno
                 End If
             End If
         End If
@@ -1616,30 +1614,30 @@ Public Class clsProracun
 
         ' Same limits as in IzracunajCarinskuOsnovicuDeduktivniMetod, but applied at every rate,
         ' so the per-unit duty is at least 5.15 unless an agreement rate replaces it.
-        Dim CY As Decimal = CenaKU * (detStopa / 100)
-        If CDbl(CY) > 7.57 Then
-            CY = 7.57
-        ElseIf CDbl(CY) < 5.15 Then
-            CY = 5.15
+        Dim carinaPoKU As Decimal = CenaKU * (detStopa / 100)
+        If CDbl(carinaPoKU) > 7.57 Then
+            carinaPoKU = 7.57
+        ElseIf CDbl(carinaPoKU) < 5.15 Then
+            carinaPoKU = 5.15
         End If
-        Dim noavrednost As Decimal = Math.Round(CenaKU * BrojKU, 2)
+        Dim novaVrednost As Decimal = Math.Round(CenaKU * BrojKU, 2)
 
         Dim ZemljaPorekla As String = IIf(Naimenovanje.RUB34P1.Trim = "", JCIZP, Naimenovanje.RUB34P1)
         If Naimenovanje.RUB36P1.StartsWith(ZemljaPorekla) Or Naimenovanje.RUB36P1.StartsWith("EF") Or Naimenovanje.RUB36P1.StartsWith("CH") Then '(ovo je ok ako je ispravio EF bez TW grupa i sl)
-            CY = ProveriPovlasticuZaStopuSporazum(ZemljaPorekla, Naimenovanje.TarifnaOznaka)
+            carinaPoKU = ProveriPovlasticuZaStopuSporazum(ZemljaPorekla, Naimenovanje.TarifnaOznaka)
         End If
-        cenakY = noavrednost * Kurs
-        iznosCarineKY = (CY * BrojKU) * Kurs
+        cenakY = novaVrednost * Kurs
+        iznosCarineKY = (carinaPoKU * BrojKU) * Kurs
 
         ''''''''''AKCIZA''''''''''''''''''
         Dim IznosAkcize As Decimal = 0
-        Dim StopaAkcize As Decimal = 0
-        Dim JmAkciza As Decimal = 0
+        Dim AkcizaSpecificno As Decimal = 0
+        Dim AkcizaProcentualno As Decimal = 0
         Dim MeraAkcize As String = ""
         If Naimenovanje.SifraAkciza.Trim <> "" Then
-            If Sifarnici.AkcizaZaTBroj(Naimenovanje.SifraAkciza, StopaAkcize, JmAkciza, MeraAkcize) Then
-                IznosAkcize = MPCena * (JmAkciza / 100)
-                IznosAkcize += StopaAkcize
+            If Sifarnici.AkcizaZaTBroj(Naimenovanje.SifraAkciza, AkcizaSpecificno, AkcizaProcentualno, MeraAkcize) Then
+                IznosAkcize = MPCena * (AkcizaProcentualno / 100)
+                IznosAkcize += AkcizaSpecificno
                 IznosAkcize = IznosAkcize * Naimenovanje.RUB41P1
             End If
         End If
@@ -1747,15 +1745,15 @@ Public Class clsProracun
         Dim carinskastopa As Decimal = 0
         carinskastopa = Naimenovanje.StopaCarine
 
-        Dim NeovnovicaR As Decimal
-        Dim Ci As Decimal
+        Dim novaVrednostR As Decimal
+        Dim iznosCarine As Decimal
         Dim AkpStopa As Decimal = CenaKU * (carinskastopa / 100)
         If CDbl(AkpStopa) > 7.57 Then
             AkpStopa = 7.57
         ElseIf CDbl(AkpStopa) < 5.15 Then
             AkpStopa = 5.15
         End If
-        Dim noavnovica As Decimal = CenaKU * BrojKU
+        Dim novaVrednost As Decimal = CenaKU * BrojKU
 
         Dim Pstopa As Decimal = ProveriPovlasticuZaStopu(Naimenovanje.RUB36P1)
         If Pstopa > 0 Then
@@ -1769,8 +1767,8 @@ Public Class clsProracun
 
 
 
-        NeovnovicaR = Math.Round(noavnovica, 2) * Kurs
-        Ci = (AkpStopa * BrojKU) * Kurs
+        novaVrednostR = Math.Round(novaVrednost, 2) * Kurs
+        iznosCarine = (AkpStopa * BrojKU) * Kurs
         ' Excise per unit is the percentage of MPCena plus the specific amount, rounded to cents
         ' and then multiplied by RUB41P1. Example: a price of 200 at 10% plus 5 gives 25 per unit,
         ' and 100 units give 2,500. MPCena is not multiplied by Kurs.
@@ -1778,7 +1776,7 @@ Public Class clsProracun
         Iznos += IznosAkciza
         Iznos = Math.Round(Iznos, 2) * Naimenovanje.RUB41P1
         ' The excise base is the rounded new value plus the per-unit duty, both in local currency.
-        AkciznaOsnovica = Math.Round(NeovnovicaR, 2) + Math.Round(Ci, 2)
+        AkciznaOsnovica = Math.Round(novaVrednostR, 2) + Math.Round(iznosCarine, 2)
 
         Dim NazivOp As String = ""
         NazivOp = "Akcizna osnovica"

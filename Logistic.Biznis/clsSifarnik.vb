@@ -379,7 +379,7 @@ Public Class clsSifarnik
     ''' </summary>
     Private Sub PreradiPPDazbine()
         Dim KeyValue() As Object
-        Dim strEx, strNadredjeni, index As Integer
+        Dim pozicija, pozicijaNadredjenog, index As Integer
         Dim strNaziv, strNazivNad As String
         Dim ctrn, ctrv As Integer
         Dim dv As DataView
@@ -410,25 +410,25 @@ Public Class clsSifarnik
             End If
             ' Find returns a position in the sorted view, and the upward walk relies on that order
             ' placing headings directly above their sub-rows.
-            strEx = dv.Find(KeyValue)
-            If strEx <> -1 Then ' treba homogenizovati naziv roditelja i dece
-                strNadredjeni = strEx
-                strNaziv = dv(strEx)("Naimenovanje")
+            pozicija = dv.Find(KeyValue)
+            If pozicija <> -1 Then ' treba homogenizovati naziv roditelja i dece
+                pozicijaNadredjenog = pozicija
+                strNaziv = dv(pozicija)("Naimenovanje")
                 ' Brisi is not a sort column, so changing it leaves the view positions used by the
                 ' walk where they are.
-                dv(strEx)("Brisi") = 0
+                dv(pozicija)("Brisi") = 0
                 ctrn = IzbrojCrtice(strNaziv) ' ako nema '-' bice 0
                 ' Walks upward from the found row. A row with fewer leading dashes than the
                 ' current level is a heading, so it is kept and becomes the new level. Rows at the
                 ' same or a deeper level are siblings and stay marked 1. The walk stops at level 0
                 ' or at view position 1. Example: from "- - - a" (3), a "- - b" above is kept
                 ' (level 2), a "- - c" above that is skipped, and a "- d" is kept (level 1).
-                Do While ctrn > 0 And strNadredjeni > 1
-                    strNadredjeni = strNadredjeni - 1
-                    strNazivNad = dv(strNadredjeni)("Naimenovanje")
+                Do While ctrn > 0 And pozicijaNadredjenog > 1
+                    pozicijaNadredjenog = pozicijaNadredjenog - 1
+                    strNazivNad = dv(pozicijaNadredjenog)("Naimenovanje")
                     ctrv = IzbrojCrtice(strNazivNad)
                     If ctrn > ctrv Then
-                        dv(strNadredjeni)("Brisi") = 0
+                        dv(pozicijaNadredjenog)("Brisi") = 0
                         ctrn = ctrv
                     End If
                 Loop
@@ -451,7 +451,7 @@ Public Class clsSifarnik
     ''' </summary>
     Private Sub PreradiSezonskeStope()
         Dim KeyValue() As Object
-        Dim strEx, strNadredjeni, index As Integer
+        Dim pozicija, pozicijaNadredjenog, index As Integer
         Dim strNaziv, strNazivNad As String
         Dim ctrn, ctrv As Integer
         Dim dv As DataView
@@ -461,18 +461,18 @@ Public Class clsSifarnik
             KeyValue(0) = row.TarifniBroj
             KeyValue(1) = row.RedniBroj
             dv.Sort = "TB,RedniBroj"
-            strEx = dv.Find(KeyValue)
-            If strEx <> -1 Then ' treba homogenizovati naziv roditelja i dece
-                strNadredjeni = strEx
-                strNaziv = dv(strEx)("Naimenovanje")
-                dv(strEx)("Brisi") = 0
+            pozicija = dv.Find(KeyValue)
+            If pozicija <> -1 Then ' treba homogenizovati naziv roditelja i dece
+                pozicijaNadredjenog = pozicija
+                strNaziv = dv(pozicija)("Naimenovanje")
+                dv(pozicija)("Brisi") = 0
                 ctrn = IzbrojCrtice(strNaziv) ' ako nema '-' bice 0
-                Do While ctrn > 0 And strNadredjeni > 1
-                    strNadredjeni = strNadredjeni - 1
-                    strNazivNad = dv(strNadredjeni)("Naimenovanje")
+                Do While ctrn > 0 And pozicijaNadredjenog > 1
+                    pozicijaNadredjenog = pozicijaNadredjenog - 1
+                    strNazivNad = dv(pozicijaNadredjenog)("Naimenovanje")
                     ctrv = IzbrojCrtice(strNazivNad)
                     If ctrn > ctrv Then
-                        dv(strNadredjeni)("Brisi") = 0
+                        dv(pozicijaNadredjenog)("Brisi") = 0
                         ctrn = ctrv
                     End If
                 Loop
@@ -492,7 +492,7 @@ Public Class clsSifarnik
     ''' </summary>
     Private Sub PreradiAkcize()
         Dim KeyValue() As Object
-        Dim strEx, strNadredjeni, index As Integer
+        Dim pozicija, pozicijaNadredjenog, index As Integer
         Dim strNaziv, strNazivNad As String
         Dim ctrn, ctrv As Integer
         Dim dv As DataView
@@ -514,18 +514,18 @@ Public Class clsSifarnik
                 KeyValue(1) = strCMN
                 dv.Sort = "TarifniBroj,ExBroj"
             End If
-            strEx = dv.Find(KeyValue)
-            If strEx <> -1 Then ' treba homogenizovati naziv roditelja i dece
-                strNadredjeni = strEx
-                strNaziv = dv(strEx)("Naimenovanje")
-                dv(strEx)("Brisi") = 0
+            pozicija = dv.Find(KeyValue)
+            If pozicija <> -1 Then ' treba homogenizovati naziv roditelja i dece
+                pozicijaNadredjenog = pozicija
+                strNaziv = dv(pozicija)("Naimenovanje")
+                dv(pozicija)("Brisi") = 0
                 ctrn = IzbrojCrtice(strNaziv)
-                Do While ctrn > 0 And strNadredjeni > 1
-                    strNadredjeni = strNadredjeni - 1
-                    strNazivNad = dv(strNadredjeni)("Naimenovanje")
+                Do While ctrn > 0 And pozicijaNadredjenog > 1
+                    pozicijaNadredjenog = pozicijaNadredjenog - 1
+                    strNazivNad = dv(pozicijaNadredjenog)("Naimenovanje")
                     ctrv = IzbrojCrtice(strNazivNad)
                     If ctrn > ctrv Then
-                        dv(strNadredjeni)("Brisi") = 0
+                        dv(pozicijaNadredjenog)("Brisi") = 0
                         ctrn = ctrv
                     End If
                 Loop

@@ -35,21 +35,21 @@ Public Class clsX509NAP
   ''' subject in error.
   ''' </summary>
   Public Function SignXmlAndCheckSigner(ByVal xmlDoc As XmlDocument, ByRef [error] As String) As XmlDocument
-    Dim signature As String = String.Empty
+    Dim jmbg As String = String.Empty
     Dim splitted As String() = Certificate.Subject.Split(","c)
     For Each split As String In splitted
       If split.Contains("SERIALNUMBER=PNORS-") Then
         Dim jmbgIndex As Integer = split.IndexOf("SERIALNUMBER=PNORS-") + "SERIALNUMBER=PNORS-".Length
-        signature = split.Substring(jmbgIndex)
+        jmbg = split.Substring(jmbgIndex)
       End If
     Next
-    Dim jmbg As String = String.Empty
-    If String.IsNullOrEmpty(signature) Then
+    Dim part As String = String.Empty
+    If String.IsNullOrEmpty(jmbg) Then
       For i As Integer = 0 To splitted.Length - 1
-        jmbg = splitted(i).Trim()
-        If jmbg.StartsWith("CN") Then
+        part = splitted(i).Trim()
+        If part.StartsWith("CN") Then
           ' A CN with no '-' makes index 1 throw, and nothing here catches it.
-          signature = splitted(i).Split("-"c)(1)
+          jmbg = splitted(i).Split("-"c)(1)
           Exit For
         End If
       Next
@@ -57,8 +57,8 @@ Public Class clsX509NAP
 
     ' An empty value passes All but fails the length test. For example, "CN=Name-0101990123456"
     ' yields 13 digits and passes.
-    If Not signature.All(AddressOf [Char].IsDigit) OrElse signature.Length <> 13 Then
-      [error] = "Dokument mora da se potpiše digitalnim sertifikatom koji sadrži JMBG: " + signature + "" & vbLf & "" + Certificate.Subject
+    If Not jmbg.All(AddressOf [Char].IsDigit) OrElse jmbg.Length <> 13 Then
+      [error] = "Dokument mora da se potpiše digitalnim sertifikatom koji sadrži JMBG: " + jmbg + "" & vbLf & "" + Certificate.Subject
       Return Nothing
     End If
     Return SignXmlDocument(Certificate, xmlDoc, [error])

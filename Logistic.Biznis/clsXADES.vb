@@ -93,10 +93,10 @@ Public Class XAdESSigner
     Dim issuerData As X509IssuerSerial = New X509IssuerSerial()
     issuerData.IssuerName = Me.Certificate.IssuerName.Name
     issuerData.SerialNumber = Me.Certificate.SerialNumber
-    Dim xavier As New KeyInfoX509Data(Me.Certificate)
-    xavier.AddIssuerSerial(issuerData.IssuerName, issuerData.SerialNumber)
-    xavier.AddSubjectName(Me.Certificate.SubjectName.Name)
-    keyInfo.AddClause(xavier)
+    Dim x509Data As New KeyInfoX509Data(Me.Certificate)
+    x509Data.AddIssuerSerial(issuerData.IssuerName, issuerData.SerialNumber)
+    x509Data.AddSubjectName(Me.Certificate.SubjectName.Name)
+    keyInfo.AddClause(x509Data)
     keyInfo.AddClause(New RSAKeyValue(rsa))
     sgnXML.KeyInfo = keyInfo
   End Sub
