@@ -29,9 +29,7 @@ Public Class clsNAPUtil
     xmlFragment.InnerXml = objDSDeklaracija.GetXml()
     xmlOUT.ChildNodes(0).AppendChild(xmlFragment)
 
-    Dim Tekst As String = ""
-    Tekst = GenerisiXML(xmlOUT.InnerXml, BrojAgenta, Firma, PIB, RUB54P3, ApplicationID)
-    Return Tekst
+    Return GenerisiXML(xmlOUT.InnerXml, BrojAgenta, Firma, PIB, RUB54P3, ApplicationID)
   End Function
 
   ''' <summary>
@@ -47,7 +45,7 @@ Public Class clsNAPUtil
       dv2.Sort = "RedniBroj"
       ' Indexes 0 to 8 assume at least nine calculation rows per item; with fewer rows, dv2(i)
       ' throws.
-      For i As Int32 = 0 To 8
+      For i As Int32 = 0 To Logistic.Documents.clsNaimenovanje.BrojObracuna - 1
         If dv2(i)("RedniBroj") = 1 Then
           PomStr = dv2(i)("Vrsta") + dv2(i)("Osnovica") + dv2(i)("Iznos")
         Else

@@ -534,12 +534,12 @@ Public Class clsProracun
             If procenatStatistickaVrednost <> 1 Then
                 N.RUB46P1 *= procenatStatistickaVrednost
                 Ispis &= vbCrLf
-                Ispis &= "Procenat uveanja R46: " & (((procenatStatistickaVrednost - 1) * 100).ToString("n2") & "%").PadLeft(55 - "Procenat uveanja R46: ".Length, ".")
+                Ispis &= "Procenat uveanja R46: " & (((procenatStatistickaVrednost - 1) * 100).ToString("n2") & "%").PadLeft(sirinaLeve - "Procenat uveanja R46: ".Length, ".")
                 Ispis &= vbCrLf
             End If
 
             Ispis &= vbCrLf
-            Ispis &= "Statistička vrednost (R46): " & N.RUB46P1.ToString("n2").PadLeft(55 - "Statistička vrednost (R46): ".Length, ".")
+            Ispis &= "Statistička vrednost (R46): " & N.RUB46P1.ToString("n2").PadLeft(sirinaLeve - "Statistička vrednost (R46): ".Length, ".")
             Ispis &= vbCrLf
 
         Next
@@ -558,80 +558,80 @@ Public Class clsProracun
         ' Only positive totals are printed, but every total, negative ones included, enters the
         ' grand total.
         If UkupnoCarina > 0 Then
-            Ispis &= NTO & UkupnoCarina.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoCarina.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno sezonske stope"
         If UkupnoSezonskeStope > 0 Then
-            Ispis &= NTO & UkupnoSezonskeStope.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoSezonskeStope.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno dažbine 03"
         If UkupnoDazbine03 > 0 Then
-            Ispis &= NTO & UkupnoDazbine03.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoDazbine03.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno PP dažbine"
         If UkupnoPPDazbine > 0 Then
-            Ispis &= NTO & UkupnoPPDazbine.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoPPDazbine.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno obrada JCI 07"
         If UkupnoObradaJCI07 > 0 Then
-            Ispis &= NTO & UkupnoObradaJCI07.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoObradaJCI07.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno koletarna taksa"
         If UkupnoKoletarnaTaksa > 0 Then
-            Ispis &= NTO & UkupnoKoletarnaTaksa.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoKoletarnaTaksa.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno porez"
         If UkupnoPorez > 0 Then
-            Ispis &= NTO & UkupnoPorez.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoPorez.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno akciza"
         If UkupnoAkciza > 0 Then
-            Ispis &= NTO & UkupnoAkciza.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoAkciza.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno naknada 12"
         If UkupnoNaknada12 > 0 Then
-            Ispis &= NTO & UkupnoNaknada12.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoNaknada12.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno plombe"
         If UkupnoPlombe > 0 Then
-            Ispis &= NTO & UkupnoPlombe.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoPlombe.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "R.A.T."
         If UkupnoRAT > 0 Then
-            Ispis &= NTO & UkupnoRAT.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoRAT.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Naknada za rezerv.nafte"
         If UkupnoNaknadaRezerve > 0 Then
-            Ispis &= NTO & UkupnoNaknadaRezerve.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoNaknadaRezerve.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ekološka taksa"
         If UkupnoEkoTaksa > 0 Then
-            Ispis &= NTO & UkupnoEkoTaksa.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoEkoTaksa.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Naknada za energetsku efikasnost"
         If UkupnoENee > 0 Then
-            Ispis &= NTO & UkupnoENee.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoENee.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
 
         NTO = "Ukupno  dažbine"
 
         UkupnoDazbineUkupno = UkupnoCarina + UkupnoSezonskeStope + UkupnoDazbine03 + UkupnoPPDazbine + UkupnoObradaJCI07 + UkupnoKoletarnaTaksa + UkupnoPorez + UkupnoAkciza + UkupnoNaknada12 + UkupnoPlombe + UkupnoRAT + UkupnoNaknadaRezerve + UkupnoEkoTaksa + UkupnoENee
-        Ispis &= "".PadLeft(55, "-") & vbCrLf
-        Ispis &= NTO & UkupnoDazbineUkupno.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+        Ispis &= "".PadLeft(sirinaLeve, "-") & vbCrLf
+        Ispis &= NTO & UkupnoDazbineUkupno.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
 
         Return Ispis
     End Function
@@ -879,65 +879,65 @@ Public Class clsProracun
 
         Dim NTO As String = "Ukupno carina"
         If UkupnoCarina > 0 Then
-            Ispis &= NTO & UkupnoCarina.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoCarina.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno sezonske stope"
         If UkupnoSezonskeStope > 0 Then
-            Ispis &= NTO & UkupnoSezonskeStope.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoSezonskeStope.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno dažbine 03"
         If UkupnoDazbine03 > 0 Then
-            Ispis &= NTO & UkupnoDazbine03.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoDazbine03.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno PP dažbine"
         If UkupnoPPDazbine > 0 Then
-            Ispis &= NTO & UkupnoPPDazbine.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoPPDazbine.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno obrada JCI 07"
         If UkupnoObradaJCI07 > 0 Then
-            Ispis &= NTO & UkupnoObradaJCI07.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoObradaJCI07.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno koletarna taksa"
         If UkupnoKoletarnaTaksa > 0 Then
-            Ispis &= NTO & UkupnoKoletarnaTaksa.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoKoletarnaTaksa.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno porez"
         If UkupnoPorez > 0 Then
-            Ispis &= NTO & UkupnoPorez.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoPorez.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno akciza"
         If UkupnoAkciza > 0 Then
-            Ispis &= NTO & UkupnoAkciza.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoAkciza.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno naknada 12"
         If UkupnoNaknada12 > 0 Then
-            Ispis &= NTO & UkupnoNaknada12.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoNaknada12.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "Ukupno plombe"
         If UkupnoPlombe > 0 Then
-            Ispis &= NTO & UkupnoPlombe.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoPlombe.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
         NTO = "R.A.T."
         If UkupnoRAT > 0 Then
-            Ispis &= NTO & UkupnoRAT.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+            Ispis &= NTO & UkupnoRAT.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
         End If
 
 
         NTO = "Ukupno  dažbine"
 
         UkupnoDazbineUkupno = UkupnoCarina + UkupnoSezonskeStope + UkupnoDazbine03 + UkupnoPPDazbine + UkupnoObradaJCI07 + UkupnoKoletarnaTaksa + UkupnoPorez + UkupnoAkciza + UkupnoNaknada12 + UkupnoPlombe + UkupnoRAT
-        Ispis &= "".PadLeft(55, "-") & vbCrLf
-        Ispis &= NTO & UkupnoDazbineUkupno.ToString("n").PadLeft(55 - NTO.Length, ".") & vbCrLf
+        Ispis &= "".PadLeft(sirinaLeve, "-") & vbCrLf
+        Ispis &= NTO & UkupnoDazbineUkupno.ToString("n").PadLeft(sirinaLeve - NTO.Length, ".") & vbCrLf
 
         Return Ispis & "|" & IspisDeduktivni
     End Function
@@ -1895,11 +1895,7 @@ Public Class clsProracun
     End Function
 
     Private Function ProveriPovlasticuZaStopuSporazum(Drzava As String, TarifnaOznaka As String) As Decimal
-        Dim StopaSporazuma As Decimal = 0
-
-        StopaSporazuma = Sifarnici.CarinskaStopaSporazum(TarifnaOznaka, Drzava)
-
-        Return StopaSporazuma
+        Return Sifarnici.CarinskaStopaSporazum(TarifnaOznaka, Drzava)
 
     End Function
 

@@ -165,8 +165,7 @@ Public Class XAdESSigner
 
   Private Shared Function GetBytesSHA256(ByVal inputBytes() As Byte) As Byte()
     Dim SHA256 As SHA256Managed = New SHA256Managed
-    Dim SHA256Digest() As Byte = SHA256.ComputeHash(inputBytes)
-    Return SHA256Digest
+    Return SHA256.ComputeHash(inputBytes)
   End Function
 
   ''' <summary>

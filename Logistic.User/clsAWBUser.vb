@@ -10,8 +10,7 @@ Partial Public Class clsAWBUser
     End Sub
 
     Public Function UcitajAWB(ByVal BrojDokumenta As String) As clsAWB
-        Dim AWB As clsAWB = clsObrazacBaza.Ucitaj(Of clsAWB)("AWB", BrojDokumenta)
-        Return AWB
+        Return clsObrazacBaza.Ucitaj(Of clsAWB)("AWB", BrojDokumenta)
     End Function
 
 End Class

@@ -10,8 +10,7 @@ Partial Public Class clsCIMUser
     End Sub
 
     Public Function UcitajCIM(ByVal BrojDokumenta As String) As clsCIM
-        Dim CIM As clsCIM = clsObrazacBaza.Ucitaj(Of clsCIM)("CIM", BrojDokumenta)
-        Return CIM
+        Return clsObrazacBaza.Ucitaj(Of clsCIM)("CIM", BrojDokumenta)
     End Function
 
 End Class

@@ -10,8 +10,7 @@ Partial Public Class clsCMRUser
     End Sub
 
     Public Function UcitajCMR(ByVal BrojDokumenta As String) As clsCMR
-        Dim CMR As clsCMR = clsObrazacBaza.Ucitaj(Of clsCMR)("CMR", BrojDokumenta)
-        Return CMR
+        Return clsObrazacBaza.Ucitaj(Of clsCMR)("CMR", BrojDokumenta)
     End Function
 
     ''' <summary>Broj CMR-a napravljenog iz JCI, ili "" kada ga nema.</summary>

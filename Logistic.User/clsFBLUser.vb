@@ -10,8 +10,7 @@ Partial Public Class clsFBLUser
     End Sub
 
     Public Function UcitajFBL(ByVal BrojDokumenta As String) As clsFBL
-        Dim FBL As clsFBL = clsObrazacBaza.Ucitaj(Of clsFBL)("FBL", BrojDokumenta)
-        Return FBL
+        Return clsObrazacBaza.Ucitaj(Of clsFBL)("FBL", BrojDokumenta)
     End Function
 
 End Class

@@ -45,14 +45,7 @@ Public Class frmVerzija
     End Function
 
     Private Function VerzijeSifarnika() As String
-
-        Dim objSifarnikUser As New Logistic.User.clsSifarnikUser
-        Dim tekst As String = ""
-
-        tekst = objSifarnikUser.UcitajDatumeSifarnika()
-
-        Return tekst
-
+        Return (New Logistic.User.clsSifarnikUser).UcitajDatumeSifarnika()
     End Function
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
