@@ -1522,15 +1522,15 @@ INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, Blokirana, DuzinaTeksta, Tek
 INSERT INTO VrstaNaloga (VrstaNalogaID, Naziv) VALUES (1, 'NALOG SPOLJNOJ SLUŽBI'), (2, 'NALOG SERVISA');
 
 -- ==== jci ====
--- JCI (issue 9): dažbine za trajni izvoz (postupak 10): bez carine i PDV-a, samo obrada JCI na prvom
--- naimenovanju. Dažbine za postupak 40 i podešavanje rubrika su u dokumenti.data.sql.
+-- JCI: dažbine za trajni izvoz (postupak 10): bez carine i PDV-a, samo obrada JCI na prvom
+-- naimenovanju. Dažbine za postupak 40 i podešavanje rubrika su u odeljku "dokumenti".
 INSERT INTO PostupakDazbine (PostupakID, SifraDazbine, NazivDazbine, ObracunavaSe, Vrsta, Osnovica, Stopa, Iznos, SamoPrvoNaim, IznosDazbina) VALUES
     (10, '07', 'Obrada JCI', 1, 1, 0, 0, 1, 1, 0);
 
 -- ==== dokumenti2 ====
--- Ostali obrasci (dokumenti2.schema.sql): vrsta posla i postupak za CT-2 (kopiranje iz frmCT2 bira vrstu
+-- Ostali obrasci: vrsta posla i postupak za CT-2 (kopiranje iz frmCT2 bira vrstu
 -- posla 10), CMR i FBL (novi dokument iz pregleda) i standardni šabloni štampe za obrasce koji ih u
--- dokumenti.data.sql nemaju: CT-2 (ObrazacID 12), dodatni list CT-2 (13), CMR (5) i FBL (14). CT-2 polja
+-- odeljku "dokumenti" nemaju: CT-2 (ObrazacID 12), dodatni list CT-2 (13), CMR (5) i FBL (14). CT-2 polja
 -- stoje na mestima polja obrasca na ekranu; CMR i FBL
 -- nemaju nacrtan obrazac, pa su polja poređana u dve kolone.
 
@@ -1706,7 +1706,7 @@ INSERT INTO RubrikeStampa (PodesavanjeID, Oznaka, Polja, ZnakSpajanje, PozicijaX
     (24, 'Pozicija', 'Pozicija', '', 20, 110, 380, 18, 'Arial', 11, 0, 0);
 
 -- ==== nalozi ====
--- Nalozi i ugovori (issue 11): jedan granični ugovor sa cenama usluga, kamatom, OJ i vrstom usluge,
+-- Nalozi i ugovori: jedan granični ugovor sa cenama usluga, kamatom, OJ i vrstom usluge,
 -- da lista ugovora (frmPregledUgovora) i pregled ugovora (frmUgovor) imaju šta da prikažu.
 INSERT INTO Ugovor (UgovorID, TipUgovoraID, TipNaziv, TipSK, RBAneks, BrojUgovora, DelvBr, PIB, KomintentNaziv,
                     KomintentAdresa, KomintentMesto, OrgJedNaziv, DatumPotpisivanja, DatumVazenja, DepSredstva,
@@ -1731,7 +1731,7 @@ INSERT INTO Ugovor_VrstaUsluge (UgovorID, VrstaUslugeID, VrstaUslugeNaziv) VALUE
 -- ==== razmena ====
 -- Razmena (EPD, EPD sa sertifikatom, NAP, CD razmena, ERP, ažuriranje): adrese lokalnih zamena za
 -- spoljne servise (stubs/Servisi, `mono bin/LogisticServisi.exe &`), svi na 127.0.0.1.
--- Učitava se posle core.data.sql (red OsnovnaPodesavanjaID = 1).
+-- Učitava se posle odeljka "core" (red OsnovnaPodesavanjaID = 1).
 UPDATE OsnovnaPodesavanja SET
     EPDAdresa = 'http://127.0.0.1:8093/ElSubWS.asmx',
     EPDCertAdresa = 'http://127.0.0.1:8094/ElSubWS.asmx',

@@ -402,7 +402,7 @@ CREATE TABLE KodeksSifara (
 
 CREATE VIEW vKodeksSifara AS SELECT KodeksSifaraID, Sifra, Vrednost, RedniBroj FROM KodeksSifara;
 
--- OrgJed, Korisnik and vKorisnik (read by clsOrgJedUser and clsKorisnikUser) are in core.schema.sql.
+-- OrgJed, Korisnik and vKorisnik (read by clsOrgJedUser and clsKorisnikUser) are in the "core" section.
 
 -- ==== dokumenti ====
 -- Dokumenti: registar dokumenata (glavna lista, EPD), JCI i sažeta deklaracija (EPD, pretraga), šabloni
@@ -1148,16 +1148,16 @@ CREATE TABLE Formulari (
 );
 
 -- ==== jci ====
--- JCI (issue 9): tabele deklaracije, naimenovanja, obračuna, priloženih isprava, specifikacija,
--- garancija, podešavanja rubrika i dažbina po postupku su u dokumenti.schema.sql. Ovde samo kolona
+-- JCI: tabele deklaracije, naimenovanja, obračuna, priloženih isprava, specifikacija,
+-- garancija, podešavanja rubrika i dažbina po postupku su u odeljku "dokumenti". Ovde samo kolona
 -- koju clsJCIUser upisuje iz clsNaimenovanje.RUB47Ukupno (ukupno rubrike 47, polje R47P46).
 ALTER TABLE DeklaracijaNaimenovanje ADD COLUMN IF NOT EXISTS RUB47Ukupno VARCHAR(30) NOT NULL DEFAULT '';
 
 -- ==== dokumenti2 ====
 -- Ostali obrasci: EUR.1, EUR-CN, CT-2, CIM, AWB, CMR, DCV, FBL i spisak pošiljke (Logistic.User clsXUser).
 -- Kolone nose imena svojstava klasa Logistic.Documents (RUBxPy = polje RxPy na obrascu); svaki dokument ima i red
--- u registru Dokumentacija (dokumenti.schema.sql), VrstaDokumentaID: 3 DCV, 4 spisak pošiljke, 5 CMR, 6 EUR.1,
--- 7 CIM, 8 AWB, 9 FBL, 10 CT-2, 11 EUR-CN. Sažeta deklaracija je u dokumenti.schema.sql.
+-- u registru Dokumentacija (odeljak "dokumenti"), VrstaDokumentaID: 3 DCV, 4 spisak pošiljke, 5 CMR, 6 EUR.1,
+-- 7 CIM, 8 AWB, 9 FBL, 10 CT-2, 11 EUR-CN. Sažeta deklaracija je u odeljku "dokumenti".
 
 -- EUR.1 (frmEUR, clsEUR); BrojOriginalDokumenta je JCI iz koga je napravljen.
 CREATE TABLE EUR (
@@ -1854,7 +1854,7 @@ CREATE TABLE SpisakPosiljke (
 
 -- ==== razmena ====
 -- Razmena (EPD, NAP, CD razmena, ERP): tabele koje koriste samo razmene. Registar dokumenata
--- (Dokumentacija: EPDStatus, Poslat, NAP...), NAPPoruka i ERPPrimalac su u dokumenti.schema.sql.
+-- (Dokumentacija: EPDStatus, Poslat, NAP...), NAPPoruka i ERPPrimalac su u odeljku "dokumenti".
 
 -- Razmena carinskih dokumenata (clsCDExchangeUser): autorizacija JCI pre slanja (Autorizovan) i
 -- važenje dokumenta (Vazeci: 1 važeći, 0 nevažeći, NULL nije menjano) koje razmena šalje servisu

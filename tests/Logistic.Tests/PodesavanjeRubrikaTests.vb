@@ -1,8 +1,8 @@
 Imports Xunit
 Imports Logistic.User
 
-''' <summary>Ispravke posle pregleda: podešavanje rubrika za svaki postupak JCI.</summary>
-Public Class IspravkeTests
+''' <summary>Podešavanje rubrika za svaki postupak JCI.</summary>
+Public Class PodesavanjeRubrikaTests
 
     Private Const Sve As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
 
