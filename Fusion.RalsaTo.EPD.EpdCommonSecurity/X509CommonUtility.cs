@@ -245,7 +245,6 @@ namespace Fusion.RalsaTo.EPD.EpdCommonSecurity
         {
             try
             {
-                StringBuilder plainText = new StringBuilder() ;
                 List<byte> decryptedBytes = new List<byte>();
                 byte[] originalBytes = Convert.FromBase64String(encryptedStringToDecrypt);
                 
@@ -270,8 +269,7 @@ namespace Fusion.RalsaTo.EPD.EpdCommonSecurity
                     decryptedBytes.AddRange(decryptedSplittedBytes);
                 }
 
-                plainText.Append(Encoding.UTF8.GetString(decryptedBytes.ToArray()));
-                return plainText.ToString(); 
+                return Encoding.UTF8.GetString(decryptedBytes.ToArray());
             }
             catch (Exception exception)
             {
