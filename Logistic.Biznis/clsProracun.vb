@@ -378,11 +378,12 @@ Public Class clsProracun
                             ' -1 means the tariff has no per-unit agricultural duty. Goods within
                             ' a quota for the preference pay none either.
                             If pptStopa <> -1 And Not kvota Then
+                                Dim pptUmanjena As Decimal = pptStopa
                                 If (Not N.RUB36P1.ToUpper.StartsWith("EU")) And (Not N.RUB36P1.ToUpper.StartsWith("GB")) Then
-                                    pptStopa *= (1 - (ProveriPovlasticuZaProcenat(N.RUB36P1, N.TarifnaOznaka) / 100))
+                                    pptUmanjena *= (1 - (ProveriPovlasticuZaProcenat(N.RUB36P1, N.TarifnaOznaka) / 100))
                                 End If
                                 If (N.RedniBroj = 1) Or (Dazbina.SamoPrvoNaim = False) Then
-                                    If pptStopa <> 0 Then
+                                    If pptUmanjena <> 0 Then
                                         Ispis &= vbCrLf
                                         Ispis &= IzracunajPoljoprivrednuDazbinu(N, Kurs, Osnovica, Stopa, Iznos, pptStopa, pptJM)
                                         Ispis &= vbCrLf
@@ -798,7 +799,7 @@ Public Class clsProracun
                         Stopa = Sifarnici.VratiStopuZaSifruPoreza(N.RUB33P5I)
                         ' The normal tax text is printed first. IzracunajPorezDeduktivni then
                         ' replaces its base, and the payment line uses the deductive base.
-                        Ispis &= IzracunajPorez(N, Kurs, "", Osnovica, Stopa, Iznos)
+                        Ispis &= IzracunajPorez(N, Kurs, objJCI.RUB16P1.Trim, Osnovica, Stopa, Iznos)
                         ZajednickiDeoprorezuAkciza = vbCrLf
                         ZajednickiDeoprorezuAkciza &= IzracunajPorezDeduktivni(N, Kurs, objPodeciDeduktivniMetod.MPCena, objPodeciDeduktivniMetod.CenaKU, objPodeciDeduktivniMetod.BrojKU, objJCI.RUB16P1.Trim, Osnovica, Stopa, Iznos)
                         ZajednickiDeoprorezuAkciza &= vbCrLf
@@ -1045,9 +1046,9 @@ Public Class clsProracun
                         For Each p As clsPrilozeneIsprave In Naimenovanje.PrilozeneIsprave
                             Select Case p.Sifra
                                 Case "V11"
-                                    VZ11 &= " * Ne upisuje se V11" & vbCrLf 'Ne upisuje se
+                                    VZ11 = " * Ne upisuje se V11" & vbCrLf 'Ne upisuje se
                                 Case "V31"
-                                    VZ31 &= "Ok" 'MOra se upisati
+                                    VZ31 = "Ok" 'MOra se upisati
                             End Select
                         Next
                         If VZ11.Trim <> "" Then
@@ -1642,7 +1643,7 @@ Public Class clsProracun
             End If
         End If
         ' Each part is rounded to cents before adding. Costs counted only for tax are added after.
-        Osnovica = Math.Round(osnovicaCarine, 2) + Math.Round(iznosCarineKY, 2) + Math.Round(IznosAkcize, 2)
+        Osnovica = Math.Round(cenakY, 2) + Math.Round(iznosCarineKY, 2) + Math.Round(IznosAkcize, 2)
         'za obracun statistike KRV 
 
         Osnovica += (Naimenovanje.SumaTroskovaPorez * Kurs)

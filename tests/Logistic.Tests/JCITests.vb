@@ -161,6 +161,37 @@ Public Class JCITests
     End Sub
 
     <Fact>
+    Public Sub ObracunajDazbine_PPDazbinaUmanjenaZaPovlasticuJednom()
+        TestBaza.Povezi()
+        Dim proracun As New clsProracun
+        proracun.Sifarnici = New clsSifarnikUser().UcitajSifarnike()
+        proracun.PostupakDazbine = Dazbine("05")
+        Dim jci As clsDeklaracija = NovaDeklaracija(1)
+        jci.Naimenovanja(0).RUB33P1 = "07020000"
+        jci.Naimenovanja(0).RUB36P1 = "P50"
+
+        proracun.ObracunajDazbine(jci, jci.RUB23P1)
+
+        ' PP dažbina 25 po kg neto mase (R38 = 9 kg), umanjena za povlasticu P50 (50%) jednom.
+        Assert.Equal(112.5D, proracun.ListaDazbina.First(Function(d) d.Sifra = "05").Iznos)
+    End Sub
+
+    <Fact>
+    Public Sub ObracunajDazbineDeduktivni_PDVNaNovuVrednost()
+        TestBaza.Povezi()
+        Dim proracun As New clsProracun
+        proracun.Sifarnici = New clsSifarnikUser().UcitajSifarnike()
+        proracun.PostupakDazbine = Dazbine("09")
+        Dim jci As clsDeklaracija = NovaDeklaracija(1)
+
+        proracun.ObracunajDazbineDeduktivni(jci, jci.RUB23P1, New clsPodaciDeduktivniMetod With {.BrojKU = 1000D, .CenaKU = 2D})
+
+        ' Nova vrednost 1000 KU * 2 EUR * 117,15 = 234.300 i carina 5,15 po KU = 603.322,50; PDV 10% na njihov zbir.
+        Assert.Equal((837622.5D).ToString("n"), jci.Naimenovanja(0).Obracuni(0).Osnovica)
+        Assert.Equal((83762.25D).ToString("n"), jci.Naimenovanja(0).Obracuni(0).Iznos)
+    End Sub
+
+    <Fact>
     Public Sub ObracunajDazbine_SezonskaStopaSamoUSezoni()
         TestBaza.Povezi()
         Dim proracun As New clsProracun
