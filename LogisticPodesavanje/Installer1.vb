@@ -83,13 +83,15 @@ Imports System.Xml
 
         Try
             '--- da bi bilo HKEY_LOCAL_MACHINE, a ne HKEY_CURRENT_USER
-            Dim RegKey As RegistryKey = Registry.LocalMachine.OpenSubKey("Software", True)
-            ' CreateSubKey opens the key if it already exists, so a reinstall overwrites
-            ' LocalPath.
-            RegKey = RegKey.CreateSubKey("Logistic manager 2007")
-            Dim FilePath As String = assem.Location.Replace("LogisticPodesavanje.exe", "")
+            Using SoftwareKey As RegistryKey = Registry.LocalMachine.OpenSubKey("Software", True)
+                ' CreateSubKey opens the key if it already exists, so a reinstall overwrites
+                ' LocalPath.
+                Using RegKey As RegistryKey = SoftwareKey.CreateSubKey("Logistic manager 2007")
+                    Dim FilePath As String = assem.Location.Replace("LogisticPodesavanje.exe", "")
 
-            RegKey.SetValue("LocalPath", FilePath)
+                    RegKey.SetValue("LocalPath", FilePath)
+                End Using
+            End Using
 
         Catch ex As Exception
             Throw New InstallException(ex.Message)
