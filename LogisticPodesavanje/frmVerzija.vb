@@ -20,19 +20,19 @@ Public Class frmVerzija
         Me.rchVerzijaPrograma.Text &= "Logistic manager 2007" & vbNewLine & vbNewLine
         Me.rchVerzijaPrograma.Text &= "Proizvođač: " & """Primjer softver"" d.o.o. , Primjerna ulica 1" & vbNewLine
         Me.rchVerzijaPrograma.Text &= vbNewLine & "Verzija programskih fajlova:" & vbNewLine & vbNewLine
-        ' The file names are relative, so they resolve against the current working directory
-        ' rather than the program folder. A missing file does not throw; GetLastWriteTime returns
+        ' The file names are joined with the program folder, so they do not depend on the
+        ' current working directory. A missing file does not throw; GetLastWriteTime returns
         ' a fixed placeholder time instead.
-        Me.rchVerzijaPrograma.Text &= "    LogisticPro2.exe" & vbTab & vbTab & IO.File.GetLastWriteTime("LogisticPro2.exe") & vbNewLine
-        Me.rchVerzijaPrograma.Text &= "    Logistic.Biznis.dll" & vbTab & vbTab & IO.File.GetLastWriteTime("Logistic.Biznis.dll") & vbNewLine
-        Me.rchVerzijaPrograma.Text &= "    Logistic.Controls.dll" & vbTab & vbTab & IO.File.GetLastWriteTime("Logistic.Controls.dll") & vbNewLine
-        Me.rchVerzijaPrograma.Text &= "    Logistic.Data.dll" & vbTab & vbTab & IO.File.GetLastWriteTime("Logistic.Data.dll") & vbNewLine
-        Me.rchVerzijaPrograma.Text &= "    Logistic.Documents.dll" & vbTab & vbTab & IO.File.GetLastWriteTime("Logistic.Documents.dll") & vbNewLine
-        Me.rchVerzijaPrograma.Text &= "    Logistic.General.dll" & vbTab & vbTab & IO.File.GetLastWriteTime("Logistic.General.dll") & vbNewLine
-        Me.rchVerzijaPrograma.Text &= "    Logistic.User.dll" & vbTab & vbTab & IO.File.GetLastWriteTime("Logistic.User.dll") & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    LogisticPro2.exe" & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "LogisticPro2.exe")) & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    Logistic.Biznis.dll" & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "Logistic.Biznis.dll")) & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    Logistic.Controls.dll" & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "Logistic.Controls.dll")) & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    Logistic.Data.dll" & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "Logistic.Data.dll")) & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    Logistic.Documents.dll" & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "Logistic.Documents.dll")) & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    Logistic.General.dll" & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "Logistic.General.dll")) & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    Logistic.User.dll" & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "Logistic.User.dll")) & vbNewLine
         ' The extra tab keeps the short file name aligned with the longer names above it.
-        Me.rchVerzijaPrograma.Text &= "    DRADENOR.dll" & vbTab & vbTab & vbTab & IO.File.GetLastWriteTime("DRADENOR.dll") & vbNewLine
-        Me.rchVerzijaPrograma.Text &= "    LogisticPodesavanje.exe" & vbTab & IO.File.GetLastWriteTime("LogisticPodesavanje.exe") & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    DRADENOR.dll" & vbTab & vbTab & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "DRADENOR.dll")) & vbNewLine
+        Me.rchVerzijaPrograma.Text &= "    LogisticPodesavanje.exe" & vbTab & IO.File.GetLastWriteTime(IO.Path.Combine(Application.StartupPath, "LogisticPodesavanje.exe")) & vbNewLine
 
         Me.rchVerzijaPrograma.Text &= vbNewLine & "Verzija šifarnika:" & vbNewLine
         Me.rchVerzijaPrograma.Text &= VerzijeSifarnika()
