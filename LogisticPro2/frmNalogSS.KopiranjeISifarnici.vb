@@ -494,9 +494,10 @@ Partial Public Class frmNalogSS
             Me.txtPrilozeneIsprave.Text = PopuniPoljePrilozeneIsprave()
           End If
 
-          ' Written even when the user declines to update the list.
-          Me.txtTarifnaOznaka.Text = frmCT.R33P1 & frmCT.R33P2
         End If
+
+        ' Written even when the user declines to update the list.
+        Me.txtTarifnaOznaka.Text = frmCT.R33P1 & frmCT.R33P2
       End If
 
     Catch ex As Exception
