@@ -103,11 +103,13 @@ Public Class NAPEULASigner
             requestStream.Write(vJson, 0, vJson.Length)
             requestStream.Close()
             sgk = "et8: "
-            Dim responseObject As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
-            sgk = "et9: "
-            Dim sr As New StreamReader(responseObject.GetResponseStream)
-            Dim jsonReply As String = sr.ReadToEnd()
-            sr.Close() : responseObject.Close()
+            Dim jsonReply As String
+            Using responseObject As System.Net.HttpWebResponse = CType(request.GetResponse(), System.Net.HttpWebResponse)
+                sgk = "et9: "
+                Using sr As New StreamReader(responseObject.GetResponseStream)
+                    jsonReply = sr.ReadToEnd()
+                End Using
+            End Using
             sgk = "et10: " & jsonReply & " " & letter
             'Deserijalizacija 
             Dim statusnaPoruka As Logistic.General.EPDStatusnaPoruka = KreirajStatusnuPoruku(jsonReply)
