@@ -101,10 +101,10 @@ Public Class SDPrintMapper
             Dim SamoPrvaStranica As Boolean = True
 
             For Each Nai As clsSazetaNaimenovanje In dek.Naimenovanja
-                ' Adds this item's rows to the running Y: with redBrojNaimenovanja 0, RedniBroj 1
-                ' and BrojRedova 2 it adds 0 + 0 + 36. Each matched goods field below resets the
+                ' Adds this item's rows to the running Y: with redBrojNaimenovanja 0 and
+                ' BrojRedova 2 it adds 0 + 44. Each matched goods field below resets the
                 ' value to its layout Y, so the sum starts from the Y of the last matched field.
-                pozicijaYNaimenovanja = pozicijaYNaimenovanja + (redBrojNaimenovanja * 18 + (Nai.RedniBroj - 1) * 4) + Nai.BrojRedova * 18
+                pozicijaYNaimenovanja = pozicijaYNaimenovanja + redBrojNaimenovanja * 22 + Nai.BrojRedova * 22
 
                 ' Past 920 the current page's collection is closed and a new one is started.
                 ' Resetting the row counter puts the next item back at the layout Y.
