@@ -421,16 +421,20 @@ Namespace SharedModule
                 sOut = sOut & "greška: " & ex.Message & vbCrLf
                 sOut = sOut & "s.t.: " & ex.StackTrace & vbCrLf
                 sOut = sOut & "izvor: " & ex.Source & vbCrLf
-                sOut = sOut & ex.TargetSite.Module.Assembly.CodeBase & vbCrLf
-                sOut = sOut & ex.TargetSite.Module.Assembly.ToString() & vbCrLf
+                If Not ex.TargetSite Is Nothing Then
+                    sOut = sOut & ex.TargetSite.Module.Assembly.CodeBase & vbCrLf
+                    sOut = sOut & ex.TargetSite.Module.Assembly.ToString() & vbCrLf
+                End If
 
                 If Not ex.InnerException Is Nothing Then
                     sOut = sOut & vbCrLf
                     sOut = sOut & "-----inner exception----" & vbCrLf
                     sOut = sOut & ex.InnerException.Message & vbCrLf
                     sOut = sOut & ex.InnerException.StackTrace & vbCrLf
-                    sOut = sOut & ex.InnerException.TargetSite.Module.Assembly.CodeBase & vbCrLf
-                    sOut = sOut & ex.InnerException.TargetSite.Module.Assembly.ToString()
+                    If Not ex.InnerException.TargetSite Is Nothing Then
+                        sOut = sOut & ex.InnerException.TargetSite.Module.Assembly.CodeBase & vbCrLf
+                        sOut = sOut & ex.InnerException.TargetSite.Module.Assembly.ToString()
+                    End If
                 End If
 
                 sOut = sOut & vbCrLf
