@@ -16,6 +16,8 @@ Public Class SplashScreen
 
     Private Shared ms_oThread As System.Threading.Thread = Nothing
 
+    Private Shared ms_oReady As New System.Threading.ManualResetEvent(False)
+
     ''' <summary>
     ''' Runs the splash on its own thread with its own message loop, so it keeps painting while the
     ''' main thread loads.
@@ -24,6 +26,7 @@ Public Class SplashScreen
         If Not (ms_frmSplash Is Nothing) Then Return
         ' Make sure it's only launched once.
 
+        ms_oReady.Reset()
         ms_oThread = New System.Threading.Thread(AddressOf SplashScreen.ShowForm)
 
         ' A background thread never keeps the process alive once the main thread exits.
@@ -33,6 +36,7 @@ Public Class SplashScreen
         ms_oThread.ApartmentState = System.Threading.ApartmentState.STA
 
         ms_oThread.Start()
+        ms_oReady.WaitOne()
     End Sub
 
     Public Shared ReadOnly Property SplashForm() As SplashScreen
@@ -55,7 +59,7 @@ Public Class SplashScreen
 
         Set(ByVal Value As String)
 
-            If Not (ms_frmSplash Is Nothing) Then ms_frmSplash.lblStatus.Text = Value
+            If Not (ms_frmSplash Is Nothing) AndAlso ms_frmSplash.IsHandleCreated Then ms_frmSplash.Invoke(New Action(Of String)(AddressOf ms_frmSplash.SetStatus), Value)
 
         End Set
 
@@ -64,14 +68,23 @@ Public Class SplashScreen
     Private Shared Sub ShowForm()
 
         ms_frmSplash = New SplashScreen
+        AddHandler ms_frmSplash.Load, AddressOf SplashLoaded
 
         System.Windows.Forms.Application.Run(ms_frmSplash)
 
     End Sub
 
+    Private Shared Sub SplashLoaded(ByVal sender As Object, ByVal e As System.EventArgs)
+        ms_oReady.Set()
+    End Sub
+
+    Private Sub SetStatus(ByVal Value As String)
+        lblStatus.Text = Value
+    End Sub
+
     Public Shared Sub CloseForm()
 
-        If Not (ms_frmSplash Is Nothing) Then ms_frmSplash.Close()
+        If Not (ms_frmSplash Is Nothing) AndAlso ms_frmSplash.IsHandleCreated Then ms_frmSplash.Invoke(New MethodInvoker(AddressOf ms_frmSplash.Close))
 
         ms_oThread = Nothing
 
@@ -89,7 +102,7 @@ Public Class SplashScreen
 
         ' Width - 1 and Height - 1 keep the border inside the form: 442 wide draws from x = 0 to x
         ' = 441.
-        e.Graphics.DrawRectangle(New Pen(Color.Gainsboro), New Rectangle(0, 0, Width - 1, Height - 1))
+        e.Graphics.DrawRectangle(Pens.Gainsboro, New Rectangle(0, 0, Width - 1, Height - 1))
 
     End Sub
 
