@@ -43,8 +43,11 @@ Public Class clsCDExchangeManager
         If _exchangeTimer Is Nothing Then
             InitializeTimer()
         End If
-        ' The first exchange runs immediately instead of waiting for the first ten-minute tick.
-        _bgrWorker.RunWorkerAsync()
+        ' The first exchange runs immediately instead of waiting for the first ten-minute tick,
+        ' unless a previous run is still busy.
+        If Not _bgrWorker.IsBusy Then
+            _bgrWorker.RunWorkerAsync()
+        End If
         _exchangeTimer.Start()
         IsServiceRunning = True
     End Sub
@@ -90,7 +93,8 @@ Public Class clsCDExchangeManager
     End Sub
 
     Private Sub bgWorker_RunWorkCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles _bgrWorker.RunWorkerCompleted
-
-
+        If e.Error IsNot Nothing Then
+            RaiseEvent ServiceErrorEvent(CDExchangeMessages.Error)
+        End If
     End Sub
 End Class
