@@ -109,19 +109,21 @@ Public Class clsStampaDokumenta
         Dim NepoznatoPolje As Boolean = False
         Dim pom As Integer
         Dim Visina As Integer
+        Dim RedniNaStrani As Integer
         For Each Naimenovanje As clsSazetaNaimenovanje In objSD.Naimenovanja
             ' The page check uses the current pom plus this item's offset and height. Example:
-            ' with pom 300 from the last placed row, Visina 3, RedniBroj 2 and BrojRedova 2, the
-            ' check is 300 + (3*18 + 1*4) + 2*18 = 394.
-            pom = pom + (Visina * 18 + (Naimenovanje.RedniBroj - 1) * 4) + Naimenovanje.BrojRedova * 18
+            ' with pom 300 from the last placed row, Visina 3, one earlier item on the page and
+            ' BrojRedova 2, the check is 300 + (3*18 + 1*4) + 2*18 = 394.
+            pom = pom + (Visina * 18 + RedniNaStrani * 4) + Naimenovanje.BrojRedova * 18
             ' The check runs before the current item is placed, so an item that would pass 940
             ' opens the next page. If the first item already passes 940, the first entry in
             ' ListePodataka is an empty collection.
             If pom > 940 Then
                 pom = 0
-                ' Only Visina resets on a new page; RedniBroj keeps counting. On a fresh page the
-                ' offset is (RedniBroj-1)*4, so item 21 lands 80 below its configured Y.
+                ' Visina and the per-page item count reset on a new page, so the first item on a
+                ' fresh page lands at its configured Y.
                 Visina = 0
+                RedniNaStrani = 0
                 ListePodataka.Add(pz1)
                 pz1 = New PoljaZaStampuCollection
             End If
@@ -178,7 +180,7 @@ Public Class clsStampaDokumenta
                 End Select
                 If NepoznatoPolje = False Then
                     pzs.PozicijaX = rs.PozicijaX
-                    pzs.PozicijaY = rs.PozicijaY + (Visina * 18 + (Naimenovanje.RedniBroj - 1) * 4) 'razmak od 4pt izmedju redova
+                    pzs.PozicijaY = rs.PozicijaY + (Visina * 18 + RedniNaStrani * 4) 'razmak od 4pt izmedju redova
                     pzs.Sirina = rs.Sirina
                     pzs.NazivFonta = rs.NazivFonta
                     pzs.VelicinaFonta = rs.VelicinaFonta
@@ -196,6 +198,7 @@ Public Class clsStampaDokumenta
             ' The +1 adds one extra 18-unit line after each item, on top of the 4-unit gap. An
             ' item with BrojRedova 2 moves later items down by 3*18.
             Visina = Visina + (Naimenovanje.BrojRedova + 1)
+            RedniNaStrani = RedniNaStrani + 1
         Next
         ' The last page is always added, so ListePodataka holds at least one collection even when
         ' there are no items.
