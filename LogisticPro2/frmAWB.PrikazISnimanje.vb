@@ -44,11 +44,13 @@ Partial Public Class frmAWB
         Dim Assembly As Assembly = System.Reflection.Assembly.GetAssembly(Me.GetType)
         ' The resource name is the assembly name plus ".disk_blue_ok.ico". If the resource is
         ' missing, the stream is Nothing and Image.FromStream throws.
-        Dim Ikona As Image = Image.FromStream(Assembly.GetManifestResourceStream(Assembly.GetName().Name & ".disk_blue_ok.ico"))
-        _IkonaSnimanje = New Bitmap(Ikona, 16, 16)
+        Using Tok As System.IO.Stream = Assembly.GetManifestResourceStream(Assembly.GetName().Name & ".disk_blue_ok.ico"), Ikona As Image = Image.FromStream(Tok)
+            _IkonaSnimanje = New Bitmap(Ikona, 16, 16)
+        End Using
 
-        Ikona = Image.FromStream(Assembly.GetManifestResourceStream(Assembly.GetName().Name & ".disk_blue_warning.ico"))
-        _IkonaNijeSnimljen = New Bitmap(Ikona, 16, 16)
+        Using Tok As System.IO.Stream = Assembly.GetManifestResourceStream(Assembly.GetName().Name & ".disk_blue_warning.ico"), Ikona As Image = Image.FromStream(Tok)
+            _IkonaNijeSnimljen = New Bitmap(Ikona, 16, 16)
+        End Using
 
         ' The setting is in seconds and Interval is in milliseconds, so 30 gives 30000. A setting
         ' of 0 gives an interval the timer rejects.
