@@ -373,6 +373,7 @@ Partial Public Class frmAWB
             txtPolje.Text = Decimal.Parse(frmKalk.txtDisplej.Text.Trim).ToString("n")
             txtPolje.SelectAll()
         End If
+        frmKalk.Dispose()
     End Sub
 
     Private Sub PrikaziAdresar(ByVal txtPIB As TextBoxEx, ByVal txtNaziv As TextBoxEx, ByVal txtAdresa As TextBoxEx)
@@ -395,6 +396,7 @@ Partial Public Class frmAWB
             txtAdresa.Text = Adresa
 
         End If
+        frmSifAdrese.Dispose()
 
     End Sub
 
@@ -423,6 +425,7 @@ Partial Public Class frmAWB
                 txtPolje.SelectAll()
             Next
         End If
+        frmSif.Dispose()
     End Sub
 
 #End Region
