@@ -40,7 +40,11 @@ Partial Public Class frmAWB
                 .Datum = Date.Now
                 .BrojDokumenta = ""
             End With
+        Else
+            frmNoviDokumentNovi.Dispose()
+            Exit Sub
         End If
+        frmNoviDokumentNovi.Dispose()
 
         SnimiAWB()
         ' Prikaz dokumenta u zaglavlju i property forme
