@@ -1082,4 +1082,21 @@ Public Class SifarnikFormeTests
 
 #End Region
 
+    <Fact>
+    Public Sub Akcize_FilterSaProcentomITarifomBezRazmaka()
+        NaSTA(Sub()
+                  Using forma As Form = NovaForma("frmAkcize")
+                      forma.Show()
+                      Dim akcize As DataView = Sifarnici().AkcizePregled.vAkcize.DefaultView
+                      ' Znak % usred teksta je slovo naziva, ne džoker.
+                      Kontrola(Of TextBox)(forma, "txtNaimenovanje").Text = "pivo 5% alkohola"
+                      Assert.Equal(0, akcize.Count)
+                      ' Tarifni broj se kuca sa razmacima, kao što se štampa.
+                      Kontrola(Of TextBox)(forma, "txtTarifniBroj").Text = "2710 12"
+                      Assert.True(akcize.Count > 0)
+                      Assert.All(akcize.Cast(Of DataRowView)(), Sub(r) Assert.StartsWith("271012", CStr(r("TarifniBroj"))))
+                  End Using
+              End Sub)
+    End Sub
+
 End Class
