@@ -60,11 +60,13 @@ Partial Public Class frmCIM
 
         ' The icons must be embedded under the assembly name as prefix. If a resource is absent,
         ' the stream is Nothing and FromStream throws.
-        Dim icoAdd As Image = Image.FromStream(asm.GetManifestResourceStream(asm.GetName().Name + ".disk_blue_ok.ico"))
-        ' Icons are scaled to 16x16 to fit the status label.
-        _IkonaSnimanje = New Bitmap(icoAdd, 16, 16)
-        icoAdd = Image.FromStream(asm.GetManifestResourceStream(asm.GetName().Name + ".disk_blue_warning.ico"))
-        _IkonaNijeSnimljen = New Bitmap(icoAdd, 16, 16)
+        Using strAdd As System.IO.Stream = asm.GetManifestResourceStream(asm.GetName().Name + ".disk_blue_ok.ico"), icoAdd As Image = Image.FromStream(strAdd)
+            ' Icons are scaled to 16x16 to fit the status label.
+            _IkonaSnimanje = New Bitmap(icoAdd, 16, 16)
+        End Using
+        Using strWarn As System.IO.Stream = asm.GetManifestResourceStream(asm.GetName().Name + ".disk_blue_warning.ico"), icoWarn As Image = Image.FromStream(strWarn)
+            _IkonaNijeSnimljen = New Bitmap(icoWarn, 16, 16)
+        End Using
 
         ' The setting is multiplied by 1000 to get milliseconds, so 30 gives 30000. A result below
         ' 1 is rejected by the Windows Forms timer.
@@ -256,6 +258,7 @@ Partial Public Class frmCIM
             _timerSnimanje.Start()
         Catch Exc As Exception
             MessageBox.Show(Exc.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _timerSnimanje IsNot Nothing Then _timerSnimanje.Start()
         End Try
     End Sub
 
