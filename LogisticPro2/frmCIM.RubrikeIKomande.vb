@@ -123,6 +123,7 @@ Partial Public Class frmCIM
             txtPolje.Text = Decimal.Parse(frmKalkulator.txtDisplej.Text.Trim).ToString("n")
             txtPolje.SelectAll()
         End If
+        frmKalkulator.Dispose()
     End Sub
 
     Private Sub PrikaziAdresar(ByVal txtNaziv As TextBoxEx, ByVal txtAdresa As TextBoxEx)
@@ -139,6 +140,7 @@ Partial Public Class frmCIM
             pom += frmAdresar.txtAdresa.Text
             txtAdresa.Text = pom
         End If
+        frmAdresar.Dispose()
     End Sub
     Private Sub PrikaziSifarnik(txtPolje As TextBoxEx, objPoljeOpis As clsPoljeOpis)
 
@@ -155,6 +157,7 @@ Partial Public Class frmCIM
                 txtPolje.SelectAll()
             Next
         End If
+        frmSifarnik.Dispose()
     End Sub
     Private Sub KopirajCIM()
 
@@ -186,14 +189,14 @@ Partial Public Class frmCIM
                     ' Tag are read only after SnimiCIM, so they show the number the save leaves.
                     .BrojDokumenta = ""
                 End With
+                'Snimiti CIM
+                SnimiCIM()
+                'preimenovati formu i dokument...
+                Me.Text = "CIM: " & _CIM.BrojDokumenta & ", " & _CIM.Pozicija & ", " & _CIM.Opis
+                ' Tag must hold the current document number, because Closed uses it to remove
+                ' this form from the list of open documents.
+                Me.Tag = _CIM.BrojDokumenta
             End If
-            'Snimiti CIM
-            SnimiCIM()
-            'preimenovati formu i dokument...
-            Me.Text = "CIM: " & _CIM.BrojDokumenta & ", " & _CIM.Pozicija & ", " & _CIM.Opis
-            ' Tag must hold the current document number, because Closed uses it to remove this
-            ' form from the list of open documents.
-            Me.Tag = _CIM.BrojDokumenta
         End If
     End Sub
 
@@ -214,7 +217,9 @@ Partial Public Class frmCIM
             objStampaDokumenta = New clsStampaDokumenta(_CIM, d, frmIzborPodesavanje.Stampac, frmIzborPodesavanje.PodesavanjeID)
             frmStampa.StampaDokumenta = objStampaDokumenta
             frmStampa.ShowDialog()
+            frmStampa.Dispose()
         End If
+        frmIzborPodesavanje.Dispose()
     End Sub
     Private Sub PrikaziNapomenu()
         Dim frmNap As New frmNapomena
@@ -225,6 +230,7 @@ Partial Public Class frmCIM
             _CIM.Napomena = frmNap.rchPravilnik.Text
             SnimiCIM()
         End If
+        frmNap.Dispose()
     End Sub
     Private Sub cmdSnimi_Click(sender As Object, e As EventArgs) Handles cmdSnimi.Click
         SnimiCIM()
