@@ -11,7 +11,7 @@ Public Class frmDodajStavkeBroj
         ElseIf Not IsNumeric(txtBrojStavki.Text) Then
             MessageBox.Show("Morate uneti broj strana!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
-            Dim mBroj As Integer = CInt(txtBrojStavki.Text)
+            Dim mBroj As Double = Math.Round(CDbl(txtBrojStavki.Text))
             If mBroj > 500 Then
                 MessageBox.Show("Maksimalan broj stavki za jedan unos je 500!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else

@@ -575,6 +575,20 @@ Public Class JCITests
     End Sub
 
     <Fact>
+    Public Sub FrmDodajStavkeBroj_BrojVeciOdIntegeraDajePoruku()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmDodajStavkeBroj
+            frm.Show()
+            Kontrola(Of TextBox)(frm, "txtBrojStavki").Text = "99999999999"
+            Using d As New NaloziTests.Dijalozi(NaloziTests.Dijalozi.Potvrdi)
+                Pozovi(frm, "PotvrdiUnos")
+                Assert.Contains(d.Poruke, Function(p) p.Contains("500"))
+            End Using
+            Assert.NotEqual(DialogResult.OK, frm.DialogResult)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FrmIzborGarancije_PosleFilteraBezRedovaBiraDruguGaranciju()
         PripremiProgram()
         Dim user As New clsGarancijaUser
