@@ -33,12 +33,14 @@ Public Class frmERP
 
     Private Sub objERP_PosaoGreska(ByVal sender As System.Object, ByVal e As LogisticPro2.ERPEventArgs) Handles objERP.PosaoGreska
         rchIzvestajERP.Text += e.Odgovor
+        rchIzvestajERP.Select(Me.rchIzvestajERP.Text.Length, 0)
         rchIzvestajERP.ScrollToCaret()
     End Sub
 
 
     Private Sub objERP_PosaoUspesnoObavljen(ByVal sender As System.Object, ByVal e As LogisticPro2.ERPEventArgs) Handles objERP.PosaoUspesnoObavljen
         rchIzvestajERP.Text += e.Odgovor
+        rchIzvestajERP.Select(Me.rchIzvestajERP.Text.Length, 0)
         rchIzvestajERP.ScrollToCaret()
         If prgPrenos.Value < prgPrenos.Maximum Then
             prgPrenos.PerformStep()
@@ -107,7 +109,9 @@ Public Class frmERP
     ''' detaches every objERP handler, so later events no longer reach this form.
     ''' </summary>
     Private Sub frmERP_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        objERP.ZaustaviPrenos()
+        If Not objERP Is Nothing Then
+            objERP.ZaustaviPrenos()
+        End If
         objERP = Nothing
 
     End Sub
