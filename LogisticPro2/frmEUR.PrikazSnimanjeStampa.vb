@@ -62,9 +62,11 @@ Partial Public Class frmEUR
         Slika = Image.FromStream(sm.GetManifestResourceStream(sm.GetName.Name & ".disk_blue_ok.ico"))
         ' Both icons are scaled to 16x16 for the status label.
         _IkonaSnimanje = New Bitmap(Slika, 16, 16)
+        Slika.Dispose()
 
         Slika = Image.FromStream(sm.GetManifestResourceStream(sm.GetName.Name & ".disk_blue_warning.ico"))
         _IkonaNijeSnimljen = New Bitmap(Slika, 16, 16)
+        Slika.Dispose()
 
         ' The setting is in seconds and Interval is in milliseconds, so 30 becomes 30000. A
         ' setting of 0 or less makes the Interval setter throw, because a Windows Forms timer
@@ -283,7 +285,11 @@ Partial Public Class frmEUR
                 .BrojDokumenta = ""
             End With
 
+        Else
+            frm.Dispose()
+            Exit Sub
         End If
+        frm.Dispose()
 
         SnimiEUR()
         ' The title and Tag are refreshed after saving, so they show the document's number as it
@@ -322,8 +328,10 @@ Partial Public Class frmEUR
             Dim S As New clsStampaDokumenta(_EUR, PoljaStampe, frm.Stampac, frm.PodesavanjeID)
             ObjFormaZaStampu.StampaDokumenta = S
             ObjFormaZaStampu.ShowDialog()
+            ObjFormaZaStampu.Dispose()
 
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub StampajEURBIS()
@@ -343,8 +351,10 @@ Partial Public Class frmEUR
             Dim S As New clsStampaDokumenta(_EUR.EURBIS.Item(_EURBISNDX), PoljaStampe, frm.Stampac, frm.PodesavanjeID)
             ObjFormaZaStampu.StampaDokumenta = S
             ObjFormaZaStampu.ShowDialog()
+            ObjFormaZaStampu.Dispose()
 
         End If
+        frm.Dispose()
     End Sub
 
     Private Sub R1P1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
@@ -447,7 +457,7 @@ Partial Public Class frmEUR
     End Sub
 
     Private Sub Rubrika_Enter(ByVal sender As Object, ByVal e As System.EventArgs) _
-        Handles R11P7.Enter, R11P6.Enter, R11P5.Enter, R11P4.Enter, R11P3.Enter, R11P1.Enter, R10P1.Enter, _
+        Handles R11P7.Enter, R11P6.Enter, R11P5.Enter, R11P4.Enter, R11P3.Enter, R11P2.Enter, R11P1.Enter, R10P1.Enter, _
         R9P1.Enter, R8P1.Enter, R7P6.Enter, R7P5.Enter, R7P4.Enter, R7P3.Enter, R7P2.Enter, R7P1.Enter, _
         R6P6.Enter, R6P5.Enter, R6P4.Enter, R6P3.Enter, R6P2.Enter, R6P1.Enter, R1P4.Enter, R1P3.Enter, _
         R1P2.Enter, R1P1.Enter, R12P4.Enter, R12P3.Enter, R12P2.Enter, R12P1.Enter, R2P5.Enter, R2P4.Enter, _
