@@ -173,6 +173,7 @@ Partial Public Class frmEUR
             _EUR.Napomena = frmNapomena.rchPravilnik.Text
             SnimiEUR()
         End If
+        frmNapomena.Dispose()
 
     End Sub
 
@@ -257,6 +258,7 @@ Partial Public Class frmEUR
             txtPolje.Text = Decimal.Parse(frmKalkulator.txtDisplej.Text.Trim()).ToString("n")
             txtPolje.SelectAll()
         End If
+        frmKalkulator.Dispose()
     End Sub
 
     ''' <summary>
@@ -282,6 +284,7 @@ Partial Public Class frmEUR
             txtZemljaNaziv.Text = _Shared.Sifarnici.VratiNazivZaSifru(frmAdresar.txtZemlja.Text, eTipSifre.Zemlje)
 
         End If
+        frmAdresar.Dispose()
     End Sub
 
     Private Sub PrikaziSifarnik(ByVal txtPolje As TextBoxEx, ByVal objPoljeOpis As clsPoljeOpis)
@@ -293,8 +296,8 @@ Partial Public Class frmEUR
         frmSifarnik.Text = _Shared.Sifarnici.VratiNazivZaTipSifarnika(objPoljeOpis.TipSifarnika).ToUpper
 
         If (frmSifarnik.ShowDialog = DialogResult.OK) Then
-            ' Code and name targets are matched by control name among pnlEUR's direct children
-            ' only.
+            ' Code and name targets are matched by control name among the direct children of
+            ' pnlEUR and pnlEURDrugaStrana.
             For Each txtPom In Me.pnlEUR.Controls
                 If txtPom.Name = objPoljeOpis.Sifra Then
                     txtPom.Text = frmSifarnik.Sifra
@@ -304,7 +307,17 @@ Partial Public Class frmEUR
                 End If
                 txtPolje.SelectAll()
             Next
+            For Each txtPom In Me.pnlEURDrugaStrana.Controls
+                If txtPom.Name = objPoljeOpis.Sifra Then
+                    txtPom.Text = frmSifarnik.Sifra
+                End If
+                If txtPom.Name = objPoljeOpis.Naziv Then
+                    txtPom.Text = frmSifarnik.Naziv
+                End If
+                txtPolje.SelectAll()
+            Next
         End If
+        frmSifarnik.Dispose()
     End Sub
 
 #End Region
