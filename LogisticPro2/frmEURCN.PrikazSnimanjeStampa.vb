@@ -55,11 +55,13 @@ Partial Public Class frmEURCN
         End If
 
         Dim _assembly As Reflection.Assembly = Reflection.Assembly.GetAssembly(Me.[GetType]())
-        Dim _image As Image = Image.FromStream(_assembly.GetManifestResourceStream(_assembly.GetName().Name + ".disk_blue_ok.ico"))
-        ' The icons are scaled to 16x16 for the status label.
-        _IkonaSnimanje = New Bitmap(_image, 16, 16)
-        _image = Image.FromStream(_assembly.GetManifestResourceStream(_assembly.GetName().Name + ".disk_blue_warning.ico"))
-        _IkonaNijeSnimljen = New Bitmap(_image, 16, 16)
+        Using _stream As System.IO.Stream = _assembly.GetManifestResourceStream(_assembly.GetName().Name + ".disk_blue_ok.ico"), _image As Image = Image.FromStream(_stream)
+            ' The icons are scaled to 16x16 for the status label.
+            _IkonaSnimanje = New Bitmap(_image, 16, 16)
+        End Using
+        Using _stream As System.IO.Stream = _assembly.GetManifestResourceStream(_assembly.GetName().Name + ".disk_blue_warning.ico"), _image As Image = Image.FromStream(_stream)
+            _IkonaNijeSnimljen = New Bitmap(_image, 16, 16)
+        End Using
 
         ' The setting is in seconds and the timer works in milliseconds, e.g. 30 becomes 30000.
         _timerSnimanje.Interval = _Shared.OsnovnaPodesavanja.SnimanjeInterval * 1000
@@ -213,10 +215,11 @@ Partial Public Class frmEURCN
                 .BrojDokumenta = ""
             End With
 
+        Else
+            Exit Sub
         End If
 
-        ' This runs whether or not the dialog was confirmed. After a cancel, the current document
-        ' is saved unchanged and the title refreshed.
+        ' This runs only when the dialog was confirmed.
         SnimiEURCN()
 
         Me.Text = "EURCN: " + _EURCN.BrojDokumenta + ", " + _EURCN.Pozicija + ", " + _EURCN.Opis
