@@ -227,6 +227,7 @@ Public Class frmFilter
     Private Sub PopuniUslove(ByVal cboUslov As ComboBox, ByVal TipPolja As Type)
         cboUslov.ValueMember = "Komanda"
         cboUslov.DisplayMember = "Tekst"
+        cboUslov.Items.Clear()
         Select Case TipPolja.ToString
             Case "System.String"
                 cboUslov.Items.Clear()
@@ -236,7 +237,7 @@ Public Class frmFilter
                 cboUslov.Items.Add(New clsUslovStavka("!=", "RAZLIČITO", 1, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka("IN", "UNUTAR", 3, TipPolja.ToString))
 
-            Case "System.Int32", "System.Int64", "System.Decimal"
+            Case "System.Int32", "System.Int64", "System.Decimal", "System.Double", "System.Single"
                 cboUslov.Items.Clear()
                 cboUslov.Items.Add(New clsUslovStavka("=", "JEDNAKO", 1, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka("!=", "RAZLIČITO", 1, TipPolja.ToString))
@@ -245,6 +246,10 @@ Public Class frmFilter
                 cboUslov.Items.Add(New clsUslovStavka("IN", "UNUTAR", 3, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka("Between", "IZMEĐU", 2, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka("NOT Between", "NIJE IZMEĐU", 2, TipPolja.ToString))
+
+            Case "System.Boolean"
+                cboUslov.Items.Add(New clsUslovStavka("=", "JEDNAKO", 1, TipPolja.ToString))
+                cboUslov.Items.Add(New clsUslovStavka("!=", "RAZLIČITO", 1, TipPolja.ToString))
 
             ' Date columns get no conditions, and PopuniKolone never offers them.
             Case "System.DateTime"
@@ -460,7 +465,7 @@ Public Class frmFilter
                         txt1 = "N'"
                         txt2 = "'"
                     End If
-                Case "System.Int32", "System.Decimal"
+                Case "System.Int32", "System.Int64", "System.Decimal", "System.Double", "System.Single", "System.Boolean"
                     txt1 = ""
                     txt2 = ""
             End Select
@@ -520,8 +525,16 @@ Public Class frmFilter
             t.Dispose()
         Next
         _ListaTxtKriterijum2.Clear()
+        If _ListaOperatori IsNot Nothing Then
+            For Each c In _ListaOperatori
+                c.Dispose()
+            Next
+            _ListaOperatori.Clear()
+        End If
 
-        Me.CreateGraphics().Clear(Me.BackColor)
+        Using g As Graphics = Me.CreateGraphics()
+            g.Clear(Me.BackColor)
+        End Using
 
     End Sub
     ''' <summary>
@@ -531,9 +544,11 @@ Public Class frmFilter
     Private Sub frmPretraga_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         If _ListaComboKolone Is Nothing Then Exit Sub
         Dim i As Integer
-        For i = 1 To _ListaComboKolone.Count
-            e.Graphics.DrawLine(New Pen(Color.DimGray, 1), 2, 15 + (i * 30), Me.Width - 10, 15 + (i * 30))
-        Next
+        Using olovka As New Pen(Color.DimGray, 1)
+            For i = 1 To _ListaComboKolone.Count
+                e.Graphics.DrawLine(olovka, 2, 15 + (i * 30), Me.Width - 10, 15 + (i * 30))
+            Next
+        End Using
     End Sub
 
 End Class
