@@ -30,6 +30,7 @@ Public Class frmGarancijaUnos
             txtPolje.Text = obrazac.Sifra
             txtPolje.SelectAll()
         End If
+        obrazac.Dispose()
     End Sub
 
     Private Sub cmdIzlaz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdIzlaz.Click
