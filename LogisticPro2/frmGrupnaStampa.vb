@@ -115,6 +115,8 @@ Public Class frmGrupnaStampa
                     Dim format As New StringFormat
                     format.Alignment = polje.UravnanjeFonta
                     e.Graphics.DrawString(polje.Data, font, brush, prectangle, format)
+                    font.Dispose()
+                    format.Dispose()
                 End If
             Next
 
@@ -133,6 +135,8 @@ Public Class frmGrupnaStampa
                         Dim format As New StringFormat
                         format.Alignment = polje.UravnanjeFonta
                         e.Graphics.DrawString(polje.Data, font, brush, prectangle, format)
+                        font.Dispose()
+                        format.Dispose()
                     End If
                 Next
 
@@ -159,14 +163,21 @@ Public Class frmGrupnaStampa
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            brush.Dispose()
         End Try
     End Sub
 
     Private Sub Stampaj()
         ' The preview pass has already moved startPage past endPage, so the range is read again
         ' before printing. _BrojStrana is reset so it counts only this run's pages.
-        startPage = DajIndeksPrveStrane()
-        endPage = DajIndeksPoslednjeStrane()
+        Try
+            startPage = DajIndeksPrveStrane()
+            endPage = DajIndeksPoslednjeStrane()
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End Try
 
         _BrojStrana = 0
         Me._PrnDoc.PrintController = New clsKontrolerStampe
@@ -216,13 +227,16 @@ Public Class frmGrupnaStampa
 
     ''' <summary>
     ''' The end index matches the start parsing. For example, empty gives Count - 1, "3" gives 2,
-    ''' and "2-5" gives 4. In a range, the end may not exceed the number of documents.
+    ''' and "2-5" gives 4. The end may not exceed the number of documents.
     ''' </summary>
     Private Function DajIndeksPoslednjeStrane() As Integer
         If String.IsNullOrEmpty(txtPageNumbers.Text) Then
             Return DokumentiZaStampu.Count - 1
         Else
             If IsNumeric(txtPageNumbers.Text.Trim) AndAlso CInt(txtPageNumbers.Text) > 0 Then
+                If CInt(txtPageNumbers.Text) > Me.DokumentiZaStampu.Count Then
+                    Throw New Exception("Krajnja strana ne sme biti veća od ukupnog broja dokumenata!")
+                End If
                 Return CInt(txtPageNumbers.Text) - 1
             ElseIf txtPageNumbers.Text.Contains("-") Then
                 Dim tmpTokens = txtPageNumbers.Text.Replace(" ", "").Split("-"c)
@@ -262,8 +276,10 @@ Public Class frmGrupnaStampa
     Private Sub cboZoom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboZoom.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
-                ' A non-numeric entry makes CDbl throw here.
-                Me.PrnPrw.Zoom = CDbl(cboZoom.Text) / 100
+                ' A non-numeric entry is ignored.
+                If IsNumeric(cboZoom.Text) Then
+                    Me.PrnPrw.Zoom = CDbl(cboZoom.Text) / 100
+                End If
         End Select
     End Sub
 
@@ -290,8 +306,12 @@ Public Class frmGrupnaStampa
 
     Private Sub frmStampa_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
-            ' With KeyPreview on, Enter anywhere on the form starts printing.
-            Case Keys.Enter : Stampaj()
+            ' With KeyPreview on, Enter anywhere on the form except the zoom box starts printing.
+            Case Keys.Enter
+                If Not Me.cboZoom.Focused Then
+                    Stampaj()
+                    e.Handled = True
+                End If
             Case Keys.Escape : Me.Close()
         End Select
     End Sub
@@ -372,6 +392,7 @@ Public Class frmGrupnaStampa
     ''' </summary>
     Private Sub _PrnDoc_EndPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles _PrnDoc.EndPrint
         IspisiBrojStrane()
+        PodesiNavigaciju()
     End Sub
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPageNumbers.Click
