@@ -23,8 +23,8 @@ Public Class frmInicijalizacija
         tmpOJ.OrgJedID = txtSifraOJ.Text
 
         ' Shared settings are already overwritten above, so a mismatch leaves them changed. The
-        ' comparison trims both fields, but the untrimmed text is what gets stored.
-        If txtPassAdmin.Text.Trim <> txtPassAdminPotvrda.Text.Trim Then
+        ' comparison uses the exact text of both fields, the same text that gets stored.
+        If txtPassAdmin.Text <> txtPassAdminPotvrda.Text Then
             MessageBox.Show("Morate uneti istu vrednost za lozinku u oba polja (lozinka i potvrda)!", "Provera", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             _nezatvaraj = True
             Return

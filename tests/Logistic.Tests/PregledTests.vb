@@ -277,6 +277,25 @@ Public Class PregledTests
         End Using
     End Sub
 
+    ''' <summary>frmInicijalizacija: lozinka sa razmakom na kraju koji potvrda nema ne snima se, jer se prijava njome ne bi uspela.</summary>
+    <Fact>
+    Public Sub Inicijalizacija_LozinkaRazlicitaOdPotvrdeSamoZaRazmakSeNeSnima()
+        Using frm As New frmInicijalizacija, d As New PregledMeniTests.Dijalozi(DialogResult.OK)
+            Try
+                For Each polje As String() In {({"txtNazivPreduzeca", "Test špedicija d.o.o."}), ({"txtPIBPreduzeca", "101234567"}), ({"txtNazivOJ", "Prva"}), ({"txtSifraOJ", "T84"}), ({"txtMestoOJ", "Beograd"}), _
+                                              ({"txtImeAdmin", "Ana"}), ({"txtPassAdmin", "Tajna2 "}), ({"txtPassAdminPotvrda", "Tajna2"}), ({"txtJMBG", "0404990710084"}), ({"txtUserNameAdmin", "prvi.admin"})}
+                    Kontrola(frm, polje(0)).Text = polje(1)
+                Next
+                Call New ControlsTests.Klikac().Klikni(Kontrola(frm, "cmdOk"))
+                Assert.Equal({"Provera: Morate uneti istu vrednost za lozinku u oba polja (lozinka i potvrda)!"}, d.Poruke.ToArray())
+                Assert.Null(DBPristup.VratiVrednost("SELECT Lozinka FROM Korisnik WHERE KorisnickoIme = 'prvi.admin'"))
+            Finally
+                DBPristup.IzvrsiKomandu("DELETE FROM Korisnik WHERE KorisnikID = '0404990710084'")
+                DBPristup.IzvrsiKomandu("DELETE FROM OrgJed WHERE OrgJedID = 'T84'")
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>frmOrgJedinice: klik mišem na Novi otvara unos, pa Snimi upisuje novu jedinicu.</summary>
     <Fact>
     Public Sub OrgJedinice_KlikNaNoviPaSnimiUpisujeJedinicu()
