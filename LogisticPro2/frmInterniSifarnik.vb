@@ -331,6 +331,21 @@ Public Class frmInterniSifarnik
 
 #Region " Filteri "
 
+    Private Function EscapeLike(ByVal Vrednost As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In Vrednost
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
+
     ''' <summary>
     ''' Lets the row be moved from inside a filter box while focus stays there. The group box is not
     ''' wired to this handler.
@@ -366,6 +381,7 @@ Public Class frmInterniSifarnik
                 End If
                 If Not sender.Focused Then sender.focus()
             Case Keys.PageDown
+                If objDSSifarnik Is Nothing Then Exit Select
                 ' Example with 22 rows, row 5 current and 20 visible: 25 > 22, so PageDown jumps
                 ' to the last row, 21.
                 If (dtgInterniSifarnik.CurrentRowIndex + dtgInterniSifarnik.VisibleRowCount) > objDSSifarnik.InterniSifarnikRoba.DefaultView.Count Then
@@ -389,7 +405,7 @@ Public Class frmInterniSifarnik
     Private Sub txtFilter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTarifnaOznaka.TextChanged, txtNaimenovanje.TextChanged, txtTrgNaziv.TextChanged
         ' Only one column filter is active at a time. Entering a box clears the other two, so each
         ' new filter replaces the whole RowFilter.
-        If _Ciscenje = True Then Exit Sub
+        If _Ciscenje = True OrElse objDSSifarnik Is Nothing Then Exit Sub
 
         Select Case sender.Name
             Case txtNaimenovanje.Name
@@ -397,13 +413,13 @@ Public Class frmInterniSifarnik
                 ' apostrophes keeps a value such as O'Neil from ending the string literal. The
                 ' group text is read only here, so typing in the group box alone does not
                 ' refilter.
-                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "Naimenovanje LIKE '" & txtNaimenovanje.Text.Trim.Replace("'", "''") & "*'" & " AND Grupa LIKE '" & txtGrupaFilter.Text.Trim.Replace("'", "''") & "*'"
+                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "Naimenovanje LIKE '" & EscapeLike(txtNaimenovanje.Text.Trim) & "*'" & " AND Grupa LIKE '" & EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
 
             Case txtTrgNaziv.Name
-                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TrgovackiNaziv LIKE '" & txtTrgNaziv.Text.Trim.Replace("'", "''") & "*'" & " AND Grupa LIKE '" & txtGrupaFilter.Text.Trim.Replace("'", "''") & "*'"
+                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TrgovackiNaziv LIKE '" & EscapeLike(txtTrgNaziv.Text.Trim) & "*'" & " AND Grupa LIKE '" & EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
 
             Case txtTarifnaOznaka.Name
-                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TarifnaOznaka LIKE '" & txtTarifnaOznaka.Text.Trim.Replace("'", "''") & "*'" & " AND Grupa LIKE '" & txtGrupaFilter.Text.Trim.Replace("'", "''") & "*'"
+                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TarifnaOznaka LIKE '" & EscapeLike(txtTarifnaOznaka.Text.Trim) & "*'" & " AND Grupa LIKE '" & EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
 
 
         End Select
