@@ -46,19 +46,18 @@ Public Class frmIspraveSpecifikacija
         Dim arrIsprave() As String = prmIsprave.Split("|")
 
         ' Every stored row ends with "|", so the last split segment is empty. For example,
-        ' "A#1|B#22|" splits into "A#1", "B#22" and "". Reading stops at that first empty segment.
+        ' "A#1|B#22|" splits into "A#1", "B#22" and "". Empty segments are skipped.
         If arrIsprave.Length > 0 Then
             For Each sIsprava In arrIsprave
-                If sIsprava = "" Then Exit For 'Da u slucaju da je polje POVEZANE_ISPRAVE prazno, preskoci izvrsavanje narednog koda
+                If sIsprava = "" Then Continue For 'Da u slucaju da je polje POVEZANE_ISPRAVE prazno, preskoci izvrsavanje narednog koda
 
                 Dim Isprava As New Logistic.Documents.clsPrilozeneIsprave
 
-                ' Each non-empty segment must contain "#", because element 1 is read without a
-                ' check.
+                ' A segment without "#" gets an empty document number.
                 Dim arrPodaci() As String = sIsprava.Split("#")
 
                 Isprava.Sifra = arrPodaci(0)
-                Isprava.OriginalDok = arrPodaci(1)
+                Isprava.OriginalDok = If(arrPodaci.Length > 1, arrPodaci(1), "")
 
                 _ListaIsprava.Add(Isprava)
 
@@ -229,6 +228,7 @@ Public Class frmIspraveSpecifikacija
             dtgvIsprave.CurrentCell.Value = frmSifarnik.Sifra
 
         End If
+        frmSifarnik.Dispose()
     End Sub
 
     Private Sub frmPrilozeneIsprave_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown

@@ -526,6 +526,29 @@ Public Class DokumentaTests
         End Using
         Assert.Equal("posiljka 1", New clsSpisakPosiljkeUser().UcitajSpisakPosiljke(sp.BrojDokumenta)(0).RUB1P1)
     End Sub
+
+    ''' <summary>
+    ''' Priložene isprave stavke naloga: broj isprave upisan sa "|" ("1|2") se snima, a spisak
+    ''' se ponovo otvara sa svim ispravama.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmIspraveSpecifikacija_BrojSaUspravnomCrtom_PonovoSeOtvara()
+        Dim snimljeno As String
+        Using frm As New LogisticPro2.frmIspraveSpecifikacija
+            frm.Isprave = "A#1|B#3|"
+            frm.Show()
+            CType(Polje(frm, "dtgvIsprave"), DataGridView).Rows(0).Cells(1).Value = "1|2"
+            Pozovi(frm, "PrenesiPodatke")
+            snimljeno = frm.Isprave
+        End Using
+        Using frm As New LogisticPro2.frmIspraveSpecifikacija
+            frm.Isprave = snimljeno
+            frm.Show()
+            Dim grid As DataGridView = CType(Polje(frm, "dtgvIsprave"), DataGridView)
+            Assert.Equal("B", CStr(grid.Rows(grid.Rows.Count - 1).Cells(0).Value))
+            Assert.Equal("3", CStr(grid.Rows(grid.Rows.Count - 1).Cells(1).Value))
+        End Using
+    End Sub
 #End Region
 
 End Class
