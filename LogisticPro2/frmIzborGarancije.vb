@@ -201,6 +201,8 @@ Public Class frmIzborGarancije
             ' fields.
             objDSGarancije.RejectChanges()
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            objfrmGarancijaUnos.Dispose()
         End Try
     End Sub
 
@@ -241,6 +243,8 @@ Public Class frmIzborGarancije
         Catch ex As Exception
             objDSGarancije.RejectChanges()
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            objfrmGarancijaUnos.Dispose()
         End Try
     End Sub
 
@@ -392,25 +396,27 @@ Public Class frmIzborGarancije
         End Select
     End Sub
 
-    Private Sub txtBrojFilter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBrojFilter.TextChanged, txtCOFilter.TextChanged, txtGodinaFilter.TextChanged, txtOpisFilter.TextChanged, txtPIBFilter.TextChanged, txtSvrhaFilter.TextChanged
+    Private Sub txtBrojFilter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTipFilter.TextChanged, txtBrojFilter.TextChanged, txtCOFilter.TextChanged, txtGodinaFilter.TextChanged, txtOpisFilter.TextChanged, txtPIBFilter.TextChanged, txtSvrhaFilter.TextChanged
         ' Each box replaces RowFilter whole, so only one column filters at a time.
         If _CiscenjePolja Then Exit Sub
         Select Case CType(sender, TextBoxEx).Name
+            Case txtTipFilter.Name
+                objDSGarancije.Garancija.DefaultView.RowFilter = "Convert(TipGarancije, 'System.String') LIKE '" + SharedModule._Shared.EscapeLike(CType(sender, TextBoxEx).Text.Trim) + "*'"
             Case txtBrojFilter.Name
                 ' Doubling single quotes keeps the text inside the filter literal, and the
                 ' trailing * makes it a prefix match. For O'B the filter is BrojGarancije LIKE
                 ' 'O''B*'.
-                objDSGarancije.Garancija.DefaultView.RowFilter = "BrojGarancije LIKE '" + CType(sender, TextBoxEx).Text.Trim.Replace("'", "''") + "*'"
+                objDSGarancije.Garancija.DefaultView.RowFilter = "BrojGarancije LIKE '" + SharedModule._Shared.EscapeLike(CType(sender, TextBoxEx).Text.Trim) + "*'"
             Case txtCOFilter.Name
-                objDSGarancije.Garancija.DefaultView.RowFilter = "SifraCO LIKE '" + CType(sender, TextBoxEx).Text.Trim.Replace("'", "''") + "*'"
+                objDSGarancije.Garancija.DefaultView.RowFilter = "SifraCO LIKE '" + SharedModule._Shared.EscapeLike(CType(sender, TextBoxEx).Text.Trim) + "*'"
             Case txtGodinaFilter.Name
-                objDSGarancije.Garancija.DefaultView.RowFilter = "Godina LIKE '" + CType(sender, TextBoxEx).Text.Trim.Replace("'", "''") + "*'"
+                objDSGarancije.Garancija.DefaultView.RowFilter = "Godina LIKE '" + SharedModule._Shared.EscapeLike(CType(sender, TextBoxEx).Text.Trim) + "*'"
             Case txtOpisFilter.Name
-                objDSGarancije.Garancija.DefaultView.RowFilter = "Opis LIKE '" + CType(sender, TextBoxEx).Text.Trim.Replace("'", "''") + "*'"
+                objDSGarancije.Garancija.DefaultView.RowFilter = "Opis LIKE '" + SharedModule._Shared.EscapeLike(CType(sender, TextBoxEx).Text.Trim) + "*'"
             Case txtPIBFilter.Name
-                objDSGarancije.Garancija.DefaultView.RowFilter = "PIB LIKE '" + CType(sender, TextBoxEx).Text.Trim.Replace("'", "''") + "*'"
+                objDSGarancije.Garancija.DefaultView.RowFilter = "PIB LIKE '" + SharedModule._Shared.EscapeLike(CType(sender, TextBoxEx).Text.Trim) + "*'"
             Case txtSvrhaFilter.Name
-                objDSGarancije.Garancija.DefaultView.RowFilter = "Svrha LIKE '" + CType(sender, TextBoxEx).Text.Trim.Replace("'", "''") + "*'"
+                objDSGarancije.Garancija.DefaultView.RowFilter = "Svrha LIKE '" + SharedModule._Shared.EscapeLike(CType(sender, TextBoxEx).Text.Trim) + "*'"
         End Select
     End Sub
 
@@ -438,37 +444,50 @@ Public Class frmIzborGarancije
         ' the entered box's text changes.
         _CiscenjePolja = True
         Select Case CType(sender, TextBoxEx).Name
+            Case txtTipFilter.Name
+                txtBrojFilter.Text = ""
+                txtCOFilter.Text = ""
+                txtGodinaFilter.Text = ""
+                txtOpisFilter.Text = ""
+                txtPIBFilter.Text = ""
+                txtSvrhaFilter.Text = ""
             Case txtBrojFilter.Name
+                txtTipFilter.Text = ""
                 txtCOFilter.Text = ""
                 txtGodinaFilter.Text = ""
                 txtOpisFilter.Text = ""
                 txtPIBFilter.Text = ""
                 txtSvrhaFilter.Text = ""
             Case txtCOFilter.Name
+                txtTipFilter.Text = ""
                 txtBrojFilter.Text = ""
                 txtGodinaFilter.Text = ""
                 txtOpisFilter.Text = ""
                 txtPIBFilter.Text = ""
                 txtSvrhaFilter.Text = ""
             Case txtGodinaFilter.Name
+                txtTipFilter.Text = ""
                 txtCOFilter.Text = ""
                 txtBrojFilter.Text = ""
                 txtOpisFilter.Text = ""
                 txtPIBFilter.Text = ""
                 txtSvrhaFilter.Text = ""
             Case txtOpisFilter.Name
+                txtTipFilter.Text = ""
                 txtCOFilter.Text = ""
                 txtGodinaFilter.Text = ""
                 txtBrojFilter.Text = ""
                 txtPIBFilter.Text = ""
                 txtSvrhaFilter.Text = ""
             Case txtPIBFilter.Name
+                txtTipFilter.Text = ""
                 txtCOFilter.Text = ""
                 txtGodinaFilter.Text = ""
                 txtOpisFilter.Text = ""
                 txtBrojFilter.Text = ""
                 txtSvrhaFilter.Text = ""
             Case txtSvrhaFilter.Name
+                txtTipFilter.Text = ""
                 txtCOFilter.Text = ""
                 txtGodinaFilter.Text = ""
                 txtOpisFilter.Text = ""
