@@ -76,8 +76,8 @@ Public Class frmIzborPodesavanjeStampa
     Private Function DajPodesavanjeZaKorisnika(ByVal podesavanja As DSPodesavanjeStampa) As Integer
         For Each podesavanje As DSPodesavanjeStampa.PodesavanjeStampaRow In podesavanja.PodesavanjeStampa
             ' Rows with no Korisnik are skipped, and the first row whose Korisnik contains the
-            ' user's ID wins.
-            If Not podesavanje.IsKorisnikNull AndAlso podesavanje.Korisnik.Contains(_Shared.UlogovaniKorisnik.KorisnikID) Then
+            ' user's ID as a whole entry wins.
+            If Not podesavanje.IsKorisnikNull AndAlso podesavanje.Korisnik.Split(","c).Contains(_Shared.UlogovaniKorisnik.KorisnikID) Then
                 Return podesavanje.PodesavanjeID
             End If
         Next
@@ -98,7 +98,8 @@ Public Class frmIzborPodesavanjeStampa
             Call OznaciDefaultStampac()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.Close()
+            ' Still in the constructor: the form closes as it loads, so the caller's ShowDialog returns Cancel.
+            AddHandler Me.Load, Sub() Me.Close()
         End Try
     End Sub
 
