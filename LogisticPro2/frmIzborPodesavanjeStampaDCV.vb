@@ -112,9 +112,9 @@ Public Class frmIzborPodesavanjeStampaDCV
     Private Function DajPodesavanjeZaKorisnika(ByVal podesavanja As DSPodesavanjeStampa) As Integer
         For Each PodesavanjeRow As DSPodesavanjeStampa.PodesavanjeStampaRow In podesavanja.PodesavanjeStampa
             If Not PodesavanjeRow.IsKorisnikNull Then
-                ' The first row whose Korisnik contains the logged-in user's ID wins. A row with
+                ' The first row whose Korisnik lists the logged-in user's whole ID wins. A row with
                 ' no Korisnik never matches.
-                If PodesavanjeRow.Korisnik.Contains(_Shared.UlogovaniKorisnik.KorisnikID) Then
+                If PodesavanjeRow.Korisnik.Split(","c).Contains(_Shared.UlogovaniKorisnik.KorisnikID) Then
                     Return PodesavanjeRow.PodesavanjeID
                 End If
             End If
@@ -136,7 +136,8 @@ Public Class frmIzborPodesavanjeStampaDCV
             OznaciDefaultStampac()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Close()
+            ' Still in the constructor: the form closes as it loads, so the caller's ShowDialog returns Cancel.
+            AddHandler Load, Sub() Close()
         End Try
     End Sub
 
@@ -147,16 +148,16 @@ Public Class frmIzborPodesavanjeStampaDCV
         ListaTipovaStampe.Add(New StraneStampanje(1, "SVE STRANE"))
         ListaTipovaStampe.Add(New StraneStampanje(2, "TRENUTNA STRANA"))
         ' SelectedValue 1 is "SVE STRANE". Page text is only checked and kept for that choice.
-        cboStranaStampanje.DataSource = ListaTipovaStampe
         cboStranaStampanje.DisplayMember = "Naziv"
         cboStranaStampanje.ValueMember = "ID"
+        cboStranaStampanje.DataSource = ListaTipovaStampe
         cboStranaStampanje.SelectedValue = 1
     End Sub
 
     Private Sub OznaciDefaultStampac()
-        ' ObrazacID 1 takes the printer from the DCV template. Any other value takes it from the
+        ' ObrazacID 4 takes the printer from the DCV template. Any other value takes it from the
         ' DCV DCVBIS template.
-        If ObrazacID = 1 Then
+        If ObrazacID = 4 Then
             OznaciDefaultStampacDCV()
         Else
             OznaciDefaultStampacDCVBIS()
@@ -208,11 +209,11 @@ Public Class frmIzborPodesavanjeStampaDCV
         If String.IsNullOrEmpty(str) Then Return True
 
         If IsNumeric(str.Trim) Then
-            If CInt(str) < 1 Then
+            If CDbl(str) < 1 Then
                 MessageBox.Show("Raspon strana ne sme biti manji od jedan!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                 Return False
-            ElseIf CInt(str) > MaxPages Then
+            ElseIf CDbl(str) > MaxPages Then
                 MessageBox.Show("Raspon strana prekoračuje maksimum!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                 Return False
@@ -237,8 +238,8 @@ Public Class frmIzborPodesavanjeStampaDCV
                     Return False
                 End If
 
-                Dim n1 As Integer = CInt(arr(0))
-                Dim n2 As Integer = CInt(arr(1))
+                Dim n1 As Double = CDbl(arr(0))
+                Dim n2 As Double = CDbl(arr(1))
 
                 If n1 - 1 < 0 Then
                     MessageBox.Show("Početna strana ne sme biti manja od jedan!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
