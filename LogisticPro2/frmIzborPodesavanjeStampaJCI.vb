@@ -151,10 +151,10 @@ Public Class frmIzborPodesavanjeStampaJCI
     Private Function DajPodesavanjeZaKorisnika(ByVal podesavanja As DSPodesavanjeStampa) As Integer
         For Each pod As DSPodesavanjeStampa.PodesavanjeStampaRow In podesavanja.PodesavanjeStampa
             If Not pod.IsKorisnikNull Then
-                ' Returns the first template whose Korisnik field contains the logged-in user's
-                ' ID. -1 means no match, and Inicijalizacija then falls back to the default
+                ' Returns the first template whose Korisnik field lists the logged-in user's
+                ' ID as a whole entry. -1 means no match, and Inicijalizacija then falls back to the default
                 ' template.
-                If pod.Korisnik.Contains(_Shared.UlogovaniKorisnik.KorisnikID) Then
+                If pod.Korisnik.Split(","c).Contains(_Shared.UlogovaniKorisnik.KorisnikID) Then
                     Return pod.PodesavanjeID
                 End If
             End If
@@ -174,8 +174,17 @@ Public Class frmIzborPodesavanjeStampaJCI
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' If reading installed printers fails, the error is shown and the dialog is closed.
-            Me.Close()
+            If Me.IsHandleCreated Then
+                Me.Close()
+            Else
+                AddHandler Me.Load, AddressOf ZatvoriPriUcitavanju
+            End If
         End Try
+    End Sub
+
+    Private Sub ZatvoriPriUcitavanju(ByVal sender As Object, ByVal e As System.EventArgs)
+        RemoveHandler Me.Load, AddressOf ZatvoriPriUcitavanju
+        Me.Close()
     End Sub
 
     Private Sub PopuniListuTipovaStampe()
@@ -188,9 +197,9 @@ Public Class frmIzborPodesavanjeStampaJCI
         aListOfSampleobjects.Add(sve_strane)
         aListOfSampleobjects.Add(trenutna_strana)
 
-        cboStranaStampanje.DataSource = aListOfSampleobjects
         cboStranaStampanje.DisplayMember = "Naziv"
         cboStranaStampanje.ValueMember = "ID"
+        cboStranaStampanje.DataSource = aListOfSampleobjects
         ' IDs 1 (all pages) and 2 (current page) are the values tested in cmdOK_Click and
         ' cboStranaStampanje_SelectedIndexChanged.
         cboStranaStampanje.SelectedValue = 1
@@ -255,13 +264,13 @@ Public Class frmIzborPodesavanjeStampaJCI
         ' and gets the "less than one" message, not a range error.
         If IsNumeric(input.Trim) Then 'tek sada moze pravi da se pokrene validacija inputa
 
-            If CInt(input) < 1 Then
+            If CDbl(input) < 1 Then
                 MessageBox.Show("Raspon strana ne sme biti manji od jedan!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
             End If
             ' MaxPages starts at 0. Unless the caller sets it, every typed page number is
             ' rejected.
-            If CInt(input) > MaxPages Then
+            If CDbl(input) > MaxPages Then
                 MessageBox.Show("Raspon strana prekoračuje maksimum!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
             End If
@@ -285,8 +294,8 @@ Public Class frmIzborPodesavanjeStampaJCI
             End If
 
 
-            Dim startPage As Integer = CInt(listOfNumbers(0))
-            Dim endPage As Integer = CInt(listOfNumbers(1))
+            Dim startPage As Double = CDbl(listOfNumbers(0))
+            Dim endPage As Double = CDbl(listOfNumbers(1))
 
             ' Written as startPage - 1 < 0, this is the same as startPage < 1. A range such as
             ' "0-3" stops here.
