@@ -241,7 +241,7 @@ Public Class frmIzborTBKC
                 sender.focus()
             End If
         ElseIf e.KeyCode = Keys.Enter Then
-            IzaberiTB()
+            If Not Me.KeyPreview Then IzaberiTB()
         End If
 
     End Sub
