@@ -84,12 +84,17 @@ Partial Public Class frmJCI
         End If
 
         Dim ass = System.Reflection.Assembly.GetAssembly(Me.GetType)
-        Dim i As System.Drawing.Image = System.Drawing.Image.FromStream(ass.GetManifestResourceStream(ass.GetName.Name & ".disk_blue_ok.ico"))
+        Using s As System.IO.Stream = ass.GetManifestResourceStream(ass.GetName.Name & ".disk_blue_ok.ico")
+            Using i As System.Drawing.Image = System.Drawing.Image.FromStream(s)
+                _IkonaSnimanje = New Bitmap(i, 16, 16)
+            End Using
+        End Using
 
-        _IkonaSnimanje = New Bitmap(i, 16, 16)
-
-        i = System.Drawing.Image.FromStream(ass.GetManifestResourceStream(ass.GetName.Name & ".disk_blue_warning.ico"))
-        _IkonaNijeSnimljen = New Bitmap(i, 16, 16)
+        Using s As System.IO.Stream = ass.GetManifestResourceStream(ass.GetName.Name & ".disk_blue_warning.ico")
+            Using i As System.Drawing.Image = System.Drawing.Image.FromStream(s)
+                _IkonaNijeSnimljen = New Bitmap(i, 16, 16)
+            End Using
+        End Using
 
         ' The setting is in seconds and Interval takes milliseconds, so 30 becomes 30000; a
         ' setting of 0 makes Interval throw.
