@@ -257,6 +257,7 @@ Partial Public Class frmJCI
                 R47P5.Text = "W"
             End If
         End If
+        frmTarifa.Dispose()
 
     End Sub
 
@@ -264,6 +265,7 @@ Partial Public Class frmJCI
         Dim frmPregled As New frmPregledNaimenovanja
         frmPregled.JCI = _JCI
         frmPregled.ShowDialog()
+        frmPregled.Dispose()
         ' The overview dialog works on the same declaration object, so the active view is redrawn
         ' afterwards to show any changes. A negative value redraws nothing.
         If _AktivniBis = 0 Then
@@ -294,6 +296,7 @@ Partial Public Class frmJCI
                 txtPolje.SelectAll()
             Next
         End If
+        frmSifarnik.Dispose()
     End Sub
     ''' <summary>
     ''' Same as PrikaziSifarnik, but matches controls on the additional-sheet panel pnlBIS.
@@ -313,5 +316,6 @@ Partial Public Class frmJCI
                 txtPolje.SelectAll()
             Next
         End If
+        frmSifarnik.Dispose()
     End Sub
 End Class
