@@ -130,6 +130,8 @@ Partial Public Class frmJCI
             ' Fields assigned before a failure stay changed. The user gets the message, and the
             ' remaining steps of that branch are skipped.
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Forma.Dispose()
         End Try
 
     End Sub
@@ -242,6 +244,8 @@ Partial Public Class frmJCI
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            Forma.Dispose()
         End Try
 
     End Sub
