@@ -25,6 +25,7 @@ Partial Public Class frmJCI
             ' txtZP may be Nothing for forms without a country field.
             If txtZP IsNot Nothing Then txtZP.Text = frmA.txtZemlja.Text.Trim
         End If
+        frmA.Dispose()
     End Sub
 
     ''' <summary>
@@ -230,6 +231,7 @@ Partial Public Class frmJCI
         Dim i As Integer
         Dim j As Integer
         Dim p As String
+        Dim g As System.Drawing.Graphics = txtBrojBIS.CreateGraphics
 
         For Each c As Char In pom.ToCharArray
             ' p stays Nothing for the first character, so no pair is matched there.
@@ -240,8 +242,8 @@ Partial Public Class frmJCI
             End If
             k &= c
             ' Width is measured with the target field's font.
-            Linija = txtBrojBIS.CreateGraphics.MeasureString(k, txtPolje.Font).Width
-            If Linija > txtPolje.Width Then
+            Linija = g.MeasureString(k, txtPolje.Font).Width
+            If Linija > txtPolje.Width AndAlso j > f.Replace(vbCrLf, "").Length Then
                 ' Text already moved to f is located by its length without line breaks. This keeps
                 ' that length aligned with positions in the original string.
                 f &= pom.Substring(f.Replace(vbCrLf, "").Length, j - f.Replace(vbCrLf, "").Length) & vbCrLf
@@ -249,6 +251,7 @@ Partial Public Class frmJCI
             End If
             i += 1
         Next
+        g.Dispose()
 
         f &= k
 
