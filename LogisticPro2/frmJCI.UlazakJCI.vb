@@ -52,7 +52,7 @@ Partial Public Class frmJCI
         ' clsPoljeOpis, with no function-key hint.
         Select Case CType(sender, Logistic.Controls.TextBoxEx).Name
             ' These boxes, including R31P3, offer the customs tariff lookup on F4.
-            Case R33P1.Name, R33P2.Name, R33P1.Name, R33P4I.Name, R33P4II.Name, R33P5I.Name, R33P5II.Name, R31P3.Name
+            Case R33P1.Name, R33P2.Name, R33P3.Name, R33P4I.Name, R33P4II.Name, R33P5I.Name, R33P5II.Name, R31P3.Name
                 ' A blank or whitespace-only message is replaced by the hint. Any other message
                 ' keeps its text and gets four spaces plus the hint. For example, a message "X"
                 ' becomes "X    (F4) - Mesto", while "  " becomes "(F4) - Mesto".
