@@ -140,7 +140,7 @@ Partial Public Class frmJCI
                 If R33P3.Text.Trim.ToUpper = "KG" Then
                     R41P1.Text = R38P1.Text
                 ElseIf R33P3.Text.Trim.ToUpper = "TN" Then
-                    R41P1.Text = CDbl(R38P1.Text) / 1000
+                    R41P1.Text = If(R38P1.Text.Trim = "", "", (CDbl(R38P1.Text) / 1000).ToString())
                 End If
 
             Case R34P1.Name, R36P1.Name
@@ -158,7 +158,7 @@ Partial Public Class frmJCI
                 If R33P3.Text.Trim.ToUpper = "KG" Then
                     R41P1.Text = R38P1.Text
                 ElseIf R33P3.Text.Trim.ToUpper = "TN" Then
-                    R41P1.Text = CDbl(R38P1.Text) / 1000
+                    R41P1.Text = If(R38P1.Text.Trim = "", "", (CDbl(R38P1.Text) / 1000).ToString())
                 End If
                 ProveriBrutoMasu()
 
@@ -167,7 +167,7 @@ Partial Public Class frmJCI
                 ' back, and a failed change reverts the box.
                 If R37P1.Text.Trim = "" And _JCI.Postupak < 100 Then
                     R37P1.Text = _JCI.Postupak
-                ElseIf CDbl(R37P1.Text) <> _JCI.Postupak And _JCI.Postupak < 100 Then
+                ElseIf _JCI.Postupak < 100 AndAlso CDbl(R37P1.Text) <> _JCI.Postupak Then
                     Try
                         PromeniPostupak(CInt(R37P1.Text))
                     Catch ex As Exception

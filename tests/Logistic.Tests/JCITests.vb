@@ -366,6 +366,27 @@ Public Class JCITests
         End Using
     End Sub
 
+    ''' <summary>Jedinica TN i prazna neto masa: izlazak iz mase i iz jedinice prazni dopunsku količinu (kao KG).</summary>
+    <Fact>
+    Public Sub FrmJCI_TonePraznaMasaPrazniKolicinu()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmJCI
+            frm.JCI = NovaDeklaracija(1)
+            frm.Show()
+            Dim jedinica As Logistic.Controls.TextBoxEx = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R33P3")
+            Dim masa As Logistic.Controls.TextBoxEx = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R38P1")
+            Dim kolicina As Logistic.Controls.TextBoxEx = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R41P1")
+            jedinica.Text = "TN"
+            masa.Text = ""
+            kolicina.Text = "1"
+            Pozovi(frm, "JCI_Leave", masa, EventArgs.Empty)
+            Assert.Equal("", kolicina.Text)
+            kolicina.Text = "1"
+            Pozovi(frm, "JCI_Leave", jedinica, EventArgs.Empty)
+            Assert.Equal("", kolicina.Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub FrmJCI_BrisanjeNaimenovanjaBriseIzBazeIPrenumerise()
         PripremiProgram()
