@@ -31,7 +31,7 @@ Partial Public Class frmJCI
         , R147P32.Enter, R147P37.Enter, R147P42.Enter, R147P43.Enter, R147P18.Enter, R147P3.Enter, R147P38.Enter, R147P13.Enter, R147P23.Enter, R147P8.Enter _
         , R147P33.Enter, R147P28.Enter, R147P9.Enter, R147P34.Enter, R147P29.Enter, R147P39.Enter, R147P14.Enter, R147P24.Enter, R147P19.Enter, R147P4.Enter _
         , R147P44.Enter, R147P1.Enter, R147P6.Enter, R147P11.Enter, R147P16.Enter, R147P21.Enter, R147P26.Enter, R147P31.Enter, R147P36.Enter, R147P41.Enter _
-        , R147P46.Enter, R347P22.Enter, R347P17.Enter, R347P12.Enter, R347P7.Enter, R347P2.Enter, R347P23.Enter, R347P33.Enter, R347P28.Enter, R347P9.Enter _
+        , R147P46.Enter, R347P22.Enter, R347P17.Enter, R347P12.Enter, R347P7.Enter, R347P2.Enter, R347P23.Enter, R347P8.Enter, R347P33.Enter, R347P28.Enter, R347P9.Enter _
         , R347P34.Enter, R347P29.Enter, R347P39.Enter, R347P14.Enter, R347P24.Enter, R347P19.Enter, R347P4.Enter, R347P44.Enter, R347P1.Enter, R347P6.Enter _
         , R347P11.Enter, R347P16.Enter, R347P21.Enter, R347P26.Enter, R347P31.Enter, R347P36.Enter, R347P41.Enter, R347P46.Enter, R347P13.Enter, R347P38.Enter _
         , R347P3.Enter, R347P18.Enter, R347P43.Enter, R347P42.Enter, R347P37.Enter, R347P32.Enter, R347P27.Enter, BRCP1.Enter, BRCP3.Enter, BRCP2.Enter _
@@ -83,8 +83,8 @@ Partial Public Class frmJCI
             ' This group covers the fields that get the customs tariff lookup on F4. The name is
             ' what is matched, so renaming a control without updating this list silently drops its
             ' hint.
-            Case R133P1.Name, R133P2.Name, R133P1.Name, R133P4I.Name, R133P4II.Name, R133P5I.Name, R133P5II.Name, R131P3.Name, R233P1.Name, R233P2.Name, R233P1.Name _
-                , R233P4I.Name, R233P4II.Name, R233P5I.Name, R233P5II.Name, R231P3.Name, R333P1.Name, R333P2.Name, R333P1.Name, R333P4I.Name _
+            Case R133P1.Name, R133P2.Name, R133P3.Name, R133P4I.Name, R133P4II.Name, R133P5I.Name, R133P5II.Name, R131P3.Name, R233P1.Name, R233P2.Name, R233P3.Name _
+                , R233P4I.Name, R233P4II.Name, R233P5I.Name, R233P5II.Name, R231P3.Name, R333P1.Name, R333P2.Name, R333P3.Name, R333P4I.Name _
                 , R333P4II.Name, R333P5I.Name, R333P5II.Name, R331P3.Name
 
                 If lblStatusnaPoruka.Text.Trim = "" Then
