@@ -94,22 +94,22 @@ Partial Public Class frmJCI
                 ' unchanged. Any unit other than KG or TN leaves R141P1 untouched.
                 If CType(R133P3, TextBox).Text.Trim.ToUpper = "KG" Then
                     CType(R141P1, TextBox).Text = CType(R138P1, TextBox).Text
-                ElseIf CType(R133P3, TextBox).Text.Trim.ToUpper = "TN" Then
+                ElseIf CType(R133P3, TextBox).Text.Trim.ToUpper = "TN" AndAlso IsNumeric(CType(R138P1, TextBox).Text) Then
                     ' The mass text is converted to Double and divided by 1000, e.g. 2500 becomes
-                    ' 2.5. Both the parse and the result string follow the current culture, so the
-                    ' text must be numeric in that culture or the conversion throws.
+                    ' 2.5. Both the parse and the result string follow the current culture; mass
+                    ' text that is not numeric in that culture leaves R141P1 untouched.
                     CType(R141P1, TextBox).Text = CType(CType(R138P1, TextBox).Text / 1000, String)
                 End If
             Case R233P3.Name
                 If CType(R233P3, TextBox).Text.Trim.ToUpper = "KG" Then
                     CType(R241P1, TextBox).Text = CType(R238P1, TextBox).Text
-                ElseIf CType(R233P3, TextBox).Text.Trim.ToUpper = "TN" Then
+                ElseIf CType(R233P3, TextBox).Text.Trim.ToUpper = "TN" AndAlso IsNumeric(CType(R238P1, TextBox).Text) Then
                     CType(R241P1, TextBox).Text = CType(CType(R238P1, TextBox).Text / 1000, String)
                 End If
             Case R333P3.Name
                 If CType(R333P3, TextBox).Text.Trim.ToUpper = "KG" Then
                     CType(R341P1, TextBox).Text = CType(R338P1, TextBox).Text
-                ElseIf CType(R333P3, TextBox).Text.Trim.ToUpper = "TN" Then
+                ElseIf CType(R333P3, TextBox).Text.Trim.ToUpper = "TN" AndAlso IsNumeric(CType(R338P1, TextBox).Text) Then
                     CType(R341P1, TextBox).Text = CType(CType(R338P1, TextBox).Text / 1000, String)
                 End If
             Case R134P1.Name, R136P1.Name
@@ -132,21 +132,21 @@ Partial Public Class frmJCI
                 ' sees the updated quantity.
                 If CType(R133P3, TextBox).Text.Trim.ToUpper = "KG" Then
                     CType(R141P1, TextBox).Text = CType(R138P1, TextBox).Text
-                ElseIf CType(R133P3, TextBox).Text.Trim.ToUpper = "TN" Then
+                ElseIf CType(R133P3, TextBox).Text.Trim.ToUpper = "TN" AndAlso IsNumeric(CType(R138P1, TextBox).Text) Then
                     CType(R141P1, TextBox).Text = CType(CType(R138P1, TextBox).Text / 1000, String)
                 End If
                 ProveriBrutoMasu()
             Case R238P1.Name
                 If CType(R233P3, TextBox).Text.Trim.ToUpper = "KG" Then
                     CType(R241P1, TextBox).Text = CType(R238P1, TextBox).Text
-                ElseIf CType(R233P3, TextBox).Text.Trim.ToUpper = "TN" Then
+                ElseIf CType(R233P3, TextBox).Text.Trim.ToUpper = "TN" AndAlso IsNumeric(CType(R238P1, TextBox).Text) Then
                     CType(R241P1, TextBox).Text = CType(CType(R238P1, TextBox).Text / 1000, String)
                 End If
                 ProveriBrutoMasu()
             Case R338P1.Name
                 If CType(R333P3, TextBox).Text.Trim.ToUpper = "KG" Then
                     CType(R341P1, TextBox).Text = CType(R338P1, TextBox).Text
-                ElseIf CType(R333P3, TextBox).Text.Trim.ToUpper = "TN" Then
+                ElseIf CType(R333P3, TextBox).Text.Trim.ToUpper = "TN" AndAlso IsNumeric(CType(R338P1, TextBox).Text) Then
                     CType(R341P1, TextBox).Text = CType(CType(R338P1, TextBox).Text / 1000, String)
                 End If
                 ProveriBrutoMasu()

@@ -387,6 +387,26 @@ Public Class JCITests
         End Using
     End Sub
 
+    ''' <summary>Isto na dodatnom listu: jedinica TN i prazna bruto masa ne ruše izlazak iz polja.</summary>
+    <Fact>
+    Public Sub FrmJCI_BISTonePraznaMasaNeRusiIzlazak()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmJCI
+            frm.JCI = NovaDeklaracija(2)
+            frm.Show()
+            Pozovi(frm, "PrikaziPodatkeBIS", 2)
+            Dim jedinica As Logistic.Controls.TextBoxEx = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R133P3")
+            Dim masa As Logistic.Controls.TextBoxEx = Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R138P1")
+            jedinica.Text = "TN"
+            masa.Text = ""
+            Pozovi(frm, "BIS_Leave", masa, EventArgs.Empty)
+            Pozovi(frm, "BIS_Leave", jedinica, EventArgs.Empty)
+            masa.Text = "2500"
+            Pozovi(frm, "BIS_Leave", masa, EventArgs.Empty)
+            Assert.Equal((2.5).ToString(), Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "R141P1").Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub FrmJCI_BrisanjeNaimenovanjaBriseIzBazeIPrenumerise()
         PripremiProgram()
