@@ -11,9 +11,9 @@ Partial Public Class frmJCI
     Inherits System.Windows.Forms.Form
 
     Private Sub PrikaziBis(ByVal RedniBroj As Integer)
-        ' Numbers past the sheet returned for the last item are rejected, and the page box is
-        ' restored for another entry.
-        If RedniBroj > VratiBrojJCIBISZaNaimenovanje(JCI.Naimenovanja.Count) Then
+        ' Numbers below 1 or past the sheet returned for the last item are rejected, and the page
+        ' box is restored for another entry.
+        If RedniBroj < 1 OrElse RedniBroj > VratiBrojJCIBISZaNaimenovanje(JCI.Naimenovanja.Count) Then
             MessageBox.Show("Ne postoji BIS obrazac sa tim rednim brojem!", "Obaveštenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' The box shows one-based pages with the main sheet counted, and _AktivniBis 0 is the
             ' main sheet. So continuation sheet 2 of 3 reads "3 od 4".
@@ -122,6 +122,9 @@ Partial Public Class frmJCI
             _greskaSnimanje = True
             ' The item is put back at the zero-based position of its own number, which this
             ' handler leaves unchanged.
+            For Each NaimenovanjeItem As Logistic.Documents.clsNaimenovanje In JCI.Naimenovanja
+                If NaimenovanjeItem IsNot e.Naimenovanje AndAlso NaimenovanjeItem.RedniBroj >= e.Naimenovanje.RedniBroj Then NaimenovanjeItem.RedniBroj += 1
+            Next
             If Not JCI.Naimenovanja.Contains(e.Naimenovanje) Then JCI.Naimenovanja.Insert(e.Naimenovanje.RedniBroj - 1, e.Naimenovanje)
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -249,7 +252,7 @@ Partial Public Class frmJCI
         PrikaziBis(_AktivniBis + 1)
     End Sub
     Private Sub PrikaziPrethodniBIS()
-        ' Sheet 1 steps back through PrikaziJCI, not PrikaziBis(0), which would compute pod as -1.
+        ' Sheet 1 steps back through PrikaziJCI, not PrikaziBis(0), which rejects sheet 0.
         If _AktivniBis = 1 Then
             PrikaziJCI()
         ElseIf _AktivniBis > 1 Then
@@ -472,6 +475,7 @@ Partial Public Class frmJCI
                 StampajJCISve(frStrana.Stampac, frStrana.PodesavanjeIDJCI, frStrana.PodesavanjeIDBIS, frStrana.PageNumbers)
             End If
         End If
+        frStrana.Dispose()
     End Sub
 
     Private Sub StampajJCIIzabranuStranu(ByVal stampac As String, ByVal podesavanje As Integer)
@@ -491,6 +495,7 @@ Partial Public Class frmJCI
             Dim stampaDokumenta As New clsStampaDokumenta(JCI, listaPolja, stampac, podesavanje)
             frStampa.StampaDokumenta = stampaDokumenta
             frStampa.ShowDialog()
+            frStampa.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -513,6 +518,7 @@ Partial Public Class frmJCI
                 StampajJCISve(frStrana.Stampac, frStrana.PodesavanjeIDJCI, frStrana.PodesavanjeIDBIS, frStrana.PageNumbers)
             End If
         End If
+        frStrana.Dispose()
     End Sub
 
 End Class

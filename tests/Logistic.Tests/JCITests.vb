@@ -407,6 +407,21 @@ Public Class JCITests
         End Using
     End Sub
 
+    ''' <summary>Strana 0 u polju za broj strane: poruka da nema tog dodatnog lista.</summary>
+    <Fact>
+    Public Sub FrmJCI_StranaNulaDajePoruku()
+        PripremiProgram()
+        Using frm As New LogisticPro2.frmJCI
+            frm.JCI = NovaDeklaracija(2)
+            frm.Show()
+            Kontrola(Of Logistic.Controls.TextBoxEx)(frm, "txtBrojBIS").Text = "0"
+            Using d As New NaloziTests.Dijalozi(NaloziTests.Dijalozi.Potvrdi)
+                Pozovi(frm, "PrikaziObrazacZaUnetuVrednost")
+                Assert.Contains(d.Poruke, Function(p) p.Contains("Ne postoji BIS"))
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub FrmJCI_BrisanjeNaimenovanjaBriseIzBazeIPrenumerise()
         PripremiProgram()
