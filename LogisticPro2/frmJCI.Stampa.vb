@@ -57,6 +57,7 @@ Partial Public Class frmJCI
             frmStampaSve.StampaDokumenta = clsStampa
 
             frmStampaSve.ShowDialog()
+            frmStampaSve.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -90,6 +91,7 @@ Partial Public Class frmJCI
             frmStampa.NazivStampaca = stampac
 
             frmStampa.ShowDialog()
+            frmStampa.Dispose()
 
 
         Catch ex As Exception
@@ -113,6 +115,7 @@ Partial Public Class frmJCI
             Dim frmStamp As New frmStampaTabele
             frmStamp.Document = prnDok1
             frmStamp.ShowDialog()
+            frmStamp.Dispose()
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -156,6 +159,13 @@ Partial Public Class frmJCI
 
         Dim img_Barkod As Image = KreirajBarkodImage(sourceString)
 
+        If img_Barkod Is Nothing Then
+            crnaFont14.Dispose()
+            SF.Dispose()
+            SB.Dispose()
+            Exit Sub
+        End If
+
         visinaStavke = b.EncodedImage.Height
 
         Dim spacingBarkod As Integer = 65
@@ -166,6 +176,10 @@ Partial Public Class frmJCI
         Dim barkodY As Integer = spacingBarkod
 
         e.Graphics.DrawImage(img_Barkod, barkodX, barkodY)
+
+        crnaFont14.Dispose()
+        SF.Dispose()
+        SB.Dispose()
 
 
     End Sub
@@ -318,6 +332,11 @@ Partial Public Class frmJCI
 
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
+        Finally
+
+            cmd.Dispose()
+            conn.Dispose()
+
         End Try
 
     End Sub
@@ -328,29 +347,33 @@ Partial Public Class frmJCI
     ''' </summary>
     Private Sub pnlJCI_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlJCI.Paint
 
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 0, Convert.ToInt32(36), Convert.ToInt32(382), Convert.ToInt32(196))
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), Convert.ToInt32(382), Convert.ToInt32(22), Convert.ToInt32(166), Convert.ToInt32(106))
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 384, 232, 170, 52)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 554, 282, 208, 48)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 0, 328, 384, 118)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 51, 488, 428, 313)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 568, 528, 116, 80)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 479, 608, 282, 64)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 51, 1010, 435, 194)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 486, 1130, 276, 74)
+        Using cetka As New SolidBrush(Color.PaleTurquoise)
+        e.Graphics.FillRectangle(cetka, 0, Convert.ToInt32(36), Convert.ToInt32(382), Convert.ToInt32(196))
+        e.Graphics.FillRectangle(cetka, Convert.ToInt32(382), Convert.ToInt32(22), Convert.ToInt32(166), Convert.ToInt32(106))
+        e.Graphics.FillRectangle(cetka, 384, 232, 170, 52)
+        e.Graphics.FillRectangle(cetka, 554, 282, 208, 48)
+        e.Graphics.FillRectangle(cetka, 0, 328, 384, 118)
+        e.Graphics.FillRectangle(cetka, 51, 488, 428, 313)
+        e.Graphics.FillRectangle(cetka, 568, 528, 116, 80)
+        e.Graphics.FillRectangle(cetka, 479, 608, 282, 64)
+        e.Graphics.FillRectangle(cetka, 51, 1010, 435, 194)
+        e.Graphics.FillRectangle(cetka, 486, 1130, 276, 74)
+        End Using
 
     End Sub
 
     Private Sub pnlBIS_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlBIS.Paint
 
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 56, 36, 478, 78)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 56, 114, 426, 788)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 572, 152, 116, 76)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 482, 221, 282, 51)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 572, 414, 116, 76)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 482, 479, 282, 54)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 572, 676, 116, 76)
-        e.Graphics.FillRectangle(New SolidBrush(Color.PaleTurquoise), 482, 746, 282, 52)
+        Using cetka As New SolidBrush(Color.PaleTurquoise)
+        e.Graphics.FillRectangle(cetka, 56, 36, 478, 78)
+        e.Graphics.FillRectangle(cetka, 56, 114, 426, 788)
+        e.Graphics.FillRectangle(cetka, 572, 152, 116, 76)
+        e.Graphics.FillRectangle(cetka, 482, 221, 282, 51)
+        e.Graphics.FillRectangle(cetka, 572, 414, 116, 76)
+        e.Graphics.FillRectangle(cetka, 482, 479, 282, 54)
+        e.Graphics.FillRectangle(cetka, 572, 676, 116, 76)
+        e.Graphics.FillRectangle(cetka, 482, 746, 282, 52)
+        End Using
 
     End Sub
 
