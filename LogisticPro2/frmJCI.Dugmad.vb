@@ -59,6 +59,7 @@ Partial Public Class frmJCI
             Forma.Top = 1
             Forma.Show()
         End If
+        frmPrenos.Dispose()
 
     End Sub
     Private Sub PopuniEUR(objEUR As clsEUR, ByVal samoporeklo As Boolean)
@@ -262,6 +263,7 @@ Partial Public Class frmJCI
             ' The pasted item takes this declaration's procedure rather than the source's.
             JCI.Naimenovanja(RBroj - 1).RUB37P1I = CStr(JCI.Postupak)
         End If
+        frmKopiranje.Dispose()
         ' The display is refreshed even when the dialog is cancelled.
         If RBroj = 1 Then
             PrikaziPodatkePrvoNaimenovanje()
