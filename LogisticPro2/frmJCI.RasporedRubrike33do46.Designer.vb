@@ -545,7 +545,7 @@ Partial Class frmJCI
         Me.MRN.ForeColor = System.Drawing.SystemColors.WindowText
         Me.MRN.Greska = False
         Me.MRN.Location = New System.Drawing.Point(563, 648)
-        Me.MRN.MaxLength = 2
+        Me.MRN.MaxLength = 18
         Me.MRN.Name = "MRN"
         Me.MRN.NumberOnly = False
         Me.MRN.SelectOnEnter = True

@@ -1399,7 +1399,7 @@ INSERT INTO RubrikeJCI (Oznaka, DuzinaTeksta) VALUES
     ('R50P1', 15), ('R50P2', 80), ('R50P3', 80), ('R50P4', 80), ('R50P5', 80), ('R50P6', 80), ('R51P1', 15),
     ('R51P2', 15), ('R51P3', 15), ('R51P4', 15), ('R51P5', 15), ('R51P6', 15), ('R52P1', 15), ('R52P2', 15),
     ('R52P3', 15), ('R52P4', 1), ('R53P1', 5), ('R54P1', 30), ('R54P2', 15), ('R54P3', 30), ('R54P4', 30),
-    ('R54P5', 30), ('R54P6', 30), ('MRN', 2), ('R14PP', 1), ('RAP1', 20), ('RAP2', 5), ('RAP3', 30), ('RBP1', 300),
+    ('R54P5', 30), ('R54P6', 30), ('MRN', 18), ('R14PP', 1), ('RAP1', 20), ('RAP2', 5), ('RAP3', 30), ('RBP1', 300),
     ('RCP1', 20), ('RCP2', 5), ('RCP3', 30), ('RDP1', 50), ('RDP2', 10), ('RDP3', 50), ('RDP4', 50);
 INSERT IGNORE INTO PodesavanjeRubrika (PostupakID, Oznaka, DuzinaTeksta)
     SELECT p.PostupakID, r.Oznaka, r.DuzinaTeksta FROM Postupak p CROSS JOIN RubrikeJCI r WHERE p.PosaoVrstaID IN (1, 2);
