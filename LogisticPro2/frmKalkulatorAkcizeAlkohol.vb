@@ -18,14 +18,14 @@ Public Class frmKalkulatorAkcizeAlkohol
 
     Private Sub txt_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtKolicina.Leave, txtPakovanje.Leave, txtAklohol.Leave
         Try
-            Dim kol As Integer = IIf(String.IsNullOrEmpty(txtKolicina.Text), 0, CInt(txtKolicina.Text))
-            Dim alk As Decimal = IIf(String.IsNullOrEmpty(txtAklohol.Text), 0, CDec(txtAklohol.Text))
-            Dim pak As Decimal = IIf(String.IsNullOrEmpty(txtPakovanje.Text), 0, CDec(txtPakovanje.Text))
+            Dim kol As Integer = If(String.IsNullOrEmpty(txtKolicina.Text), 0, CInt(txtKolicina.Text))
+            Dim alk As Decimal = If(String.IsNullOrEmpty(txtAklohol.Text), 0, CDec(txtAklohol.Text))
+            Dim pak As Decimal = If(String.IsNullOrEmpty(txtPakovanje.Text), 0, CDec(txtPakovanje.Text))
             ' Pieces times litres times percent over 100, e.g. 12 × 0.70 × 40 = 3.36 litres. If
-            ' any field fails to convert, the exception is swallowed and the previous result stays
-            ' shown.
+            ' any field fails to convert, the exception is swallowed and the result is cleared.
             txtIznosAkcize.Text = kol * (alk / 100) * pak
         Catch ex As Exception
+            txtIznosAkcize.Text = String.Empty
         End Try
     End Sub
 

@@ -569,6 +569,40 @@ Public Class JCITests
     End Sub
 
     <Fact>
+    Public Sub FrmPregledNaimenovanja_PraznaCelijaSeSnimaKaoPrazna()
+        PripremiProgram()
+        Dim jci As clsDeklaracija = NovaDeklaracija(2)
+        Using frm As New LogisticPro2.frmPregledNaimenovanja
+            frm.JCI = jci
+            Dim tabela As DataTable = CType(Kontrola(Of DataGridView)(frm, "dtgvNaimenovanja").DataSource, DataTable)
+            ' Obrisane ćelije zemlje porekla i dopunske jedinice u gridu su DBNull.
+            tabela.Rows(0)("ZP") = DBNull.Value
+            tabela.Rows(0)("DopJedinica") = DBNull.Value
+            tabela.Rows(1)("Cena") = 2500D
+            Pozovi(frm, "Snimi")
+        End Using
+        Assert.Equal("", jci.Naimenovanja(0).RUB34P1)
+        Assert.Equal(0D, jci.Naimenovanja(0).RUB41P1)
+        Assert.Equal(2500D, jci.Naimenovanja(1).RUB42P1)
+    End Sub
+
+    <Fact>
+    Public Sub FrmKalkulatorAkcizeAlkohol_PraznoPoljeRacunaNulu()
+        Using frm As New LogisticPro2.frmKalkulatorAkcizeAlkohol
+            Dim kolicina As TextBox = Kontrola(Of TextBox)(frm, "txtKolicina")
+            kolicina.Text = "12"
+            Kontrola(Of TextBox)(frm, "txtAklohol").Text = "40"
+            Kontrola(Of TextBox)(frm, "txtPakovanje").Text = "1"
+            Pozovi(frm, "txt_Leave", kolicina, EventArgs.Empty)
+            Assert.Equal(4.8D, CDec(Kontrola(Of TextBox)(frm, "txtIznosAkcize").Text))
+            ' Obrisana količina: iznos je nula, ne prethodni.
+            kolicina.Text = ""
+            Pozovi(frm, "txt_Leave", kolicina, EventArgs.Empty)
+            Assert.Equal(0D, CDec(Kontrola(Of TextBox)(frm, "txtIznosAkcize").Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FrmObracunDazbina_ObracunPunjenjeRubrike47()
         PripremiProgram()
         Dim jci As clsDeklaracija = NovaDeklaracija(2)
