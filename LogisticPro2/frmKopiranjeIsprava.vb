@@ -290,7 +290,7 @@ Public Class frmKopiranjeIsprava
 
         ' ndx is -1 when no row is current. Both this and an empty list leave the items untouched,
         ' but the grid is still refreshed.
-        If Not ndx = (-1) And _Shared.ListaKopiranihIsprava.Count > 0 Then
+        If Not ndx = (-1) AndAlso _Shared.ListaKopiranihIsprava IsNot Nothing AndAlso _Shared.ListaKopiranihIsprava.Count > 0 Then
             ' Izabrana is a 0/1 flag: 0 becomes 1, and any other value becomes 0.
             If _Shared.ListaKopiranihIsprava.Item(ndx).Izabrana = 0 Then
                 _Shared.ListaKopiranihIsprava.Item(ndx).Izabrana = 1

@@ -772,6 +772,19 @@ Public Class JCITests
         Assert.Equal(New String() {"271"}, cilj.Naimenovanja(0).PrilozeneIsprave.Select(Function(p) p.Sifra).ToArray())
     End Sub
 
+    ''' <summary>Nalepi bez kopiranih isprava: razmak u praznom spisku ne menja ništa.</summary>
+    <Fact>
+    Public Sub FrmKopiranjeIsprava_RazmakBezKopiranihIspravaNeRusi()
+        PripremiProgram()
+        Dim lista As Reflection.FieldInfo = GetType(LogisticPro2.frmJCI).Assembly.GetType("LogisticPro2.SharedModule._Shared").GetField("ListaKopiranihIsprava")
+        lista.SetValue(Nothing, Nothing)
+        Using frm As New LogisticPro2.frmKopiranjeIsprava
+            frm.Show()
+            Pozovi(frm, "frmKopiranjeNaimenovanja_KeyDown", frm, New KeyEventArgs(Keys.Space))
+            Assert.Null(lista.GetValue(Nothing))
+        End Using
+    End Sub
+
     ''' <summary>Rubrika 44 bez tekućeg reda: dva izbora rešenja KC (F4) daju jedan red sa rešenjem.</summary>
     <Fact>
     Public Sub FrmPrilozeneIsprave_DvaIzboraResenjaKCDajuJedanRed()
