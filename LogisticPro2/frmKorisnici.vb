@@ -172,6 +172,7 @@ Public Class frmKorisnici
         txtPass.Text = ""
         txtPassPotvrda.Text = ""
         txtBrojAgenta.Text = ""
+        txtPristupniKod.Text = ""
         txtSNSertifikat.Text = ""
         ' Ne diramo druga polja jer ih ne popunjavamo prilikom unosa novog Korisnika
     End Sub
@@ -436,9 +437,9 @@ Public Class frmKorisnici
         'Like '" & Sifra & "*'
         Select Case sender.Name
             Case Me.txtSifraFilter.Name
-                _objDSKorisnici.vKorisnik.DefaultView.RowFilter = "KorisnikID LIKE '" & Me.txtSifraFilter.Text.Trim.Replace("'", "''") & "*'"
+                _objDSKorisnici.vKorisnik.DefaultView.RowFilter = "KorisnikID LIKE '" & SharedModule._Shared.EscapeLike(Me.txtSifraFilter.Text.Trim) & "*'"
             Case Me.txtNazivFilter.Name
-                _objDSKorisnici.vKorisnik.DefaultView.RowFilter = "Ime LIKE '" & Me.txtNazivFilter.Text.Trim.Replace("'", "''") & "*'"
+                _objDSKorisnici.vKorisnik.DefaultView.RowFilter = "Ime LIKE '" & SharedModule._Shared.EscapeLike(Me.txtNazivFilter.Text.Trim) & "*'"
         End Select
 
     End Sub

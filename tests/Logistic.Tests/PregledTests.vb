@@ -321,6 +321,33 @@ Public Class PregledTests
         End Using
     End Sub
 
+    ''' <summary>frmKorisnici: novi korisnik, unet posle izabranog, ne dobija pristupni kod izabranog.</summary>
+    <Fact>
+    Public Sub Korisnici_NoviPosleIzabranogSeSnimaBezNjegovogPristupnogKoda()
+        DBPristup.IzvrsiKomandu("UPDATE Korisnik SET PristupniKod = 'PK-81' WHERE KorisnikID = @ID", "@ID", JMBG)
+        ' Novi korisnik dobija OJ prijavljenog administratora.
+        PrijavljenPregled().Dispose()
+        Using frm As New frmKorisnici
+            Dim mis As New ControlsTests.Klikac()
+            frm.Show()
+            Application.DoEvents()
+            Dim grid As DataGrid = Kontrola(frm, "dtgKorisnik")
+            Dim korisnici As DataView = CType(grid.DataSource, DataTable).DefaultView
+            grid.CurrentRowIndex = korisnici.Cast(Of DataRowView)().ToList().FindIndex(Function(r) CStr(r("KorisnikID")) = JMBG)
+            Assert.Equal("PK-81", Kontrola(frm, "txtPristupniKod").Text)
+            mis.Klikni(Kontrola(frm, "cmdNovi"))
+            For Each polje As String() In {({"txtIme", "Ana"}), ({"txtPrezime", "Anić"}), ({"txtJMBG", DrugiJMBG}), ({"txtUserName", "ana.anic"}), ({"txtPass", "Tajna3"}), ({"txtPassPotvrda", "Tajna3"})}
+                Kontrola(frm, polje(0)).Text = polje(1)
+            Next
+            CType(Kontrola(frm, "cboUloga"), ComboBox).SelectedIndex = 1
+            Using d As New PregledMeniTests.Dijalozi(DialogResult.OK)
+                mis.Klikni(Kontrola(frm, "cmdSnimi"))
+                Assert.Equal({"Poruka: Snimanje uspešno!"}, d.Poruke.ToArray())
+            End Using
+            Assert.Equal("", CStr(DBPristup.VratiVrednost("SELECT PristupniKod FROM Korisnik WHERE KorisnikID = @ID", "@ID", DrugiJMBG)))
+        End Using
+    End Sub
+
 #End Region
 
 #Region "Lista dokumenata"
