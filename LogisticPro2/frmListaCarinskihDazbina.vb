@@ -272,13 +272,17 @@ Public Class frmListaCarinskihDazbina
             Color2 = Color.FromArgb(130, 170, 225)
 
             ' An angle of 90 gives a vertical gradient, light at the top and darker at the bottom.
-            e.Graphics.FillRectangle(New System.Drawing.Drawing2D.LinearGradientBrush(e.CellBounds, Color1, Color2, 90!), e.CellBounds)
+            Using GradBrush As New System.Drawing.Drawing2D.LinearGradientBrush(e.CellBounds, Color1, Color2, 90!)
+                e.Graphics.FillRectangle(GradBrush, e.CellBounds)
+            End Using
 
             Dim LineLeft As Integer = e.CellBounds.Left + e.CellBounds.Width - 1
 
             ' This draws a separator one pixel inside the cell's right edge, inset 4 pixels from
             ' the top and bottom.
-            e.Graphics.DrawLine(New Pen(Brushes.LightSteelBlue), New Point(LineLeft, 4), New Point(LineLeft, e.CellBounds.Height - 4))
+            Using LinePen As New Pen(Brushes.LightSteelBlue)
+                e.Graphics.DrawLine(LinePen, New Point(LineLeft, 4), New Point(LineLeft, e.CellBounds.Height - 4))
+            End Using
 
             ' The header text and glyphs are drawn after the background, so they stay on top.
             e.PaintContent(e.CellBounds)
