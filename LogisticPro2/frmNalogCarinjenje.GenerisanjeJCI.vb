@@ -130,13 +130,13 @@ Partial Public Class frmNalogCarinjenje
 
                                 For Each Isprava In Isprave
 
-                                    ' Entries are "code#document" separated by "|". An empty
-                                    ' entry, such as the one after a trailing "|", stops all
-                                    ' remaining entries. Every non-empty entry must contain "#",
-                                    ' because Jedna(1) is read without a check.
-                                    If Isprava = "" Then Exit For
+                                    ' Entries are "code#document" separated by "|". Empty
+                                    ' entries, such as the one after a trailing "|", are skipped.
+                                    ' An entry without "#" gets an empty document number.
+                                    If Isprava = "" Then Continue For
                                     ' Izvuci Sifre i OrigDokument iz prve stavke
                                     Jedna = Isprava.Split("#")
+                                    If Jedna.Length < 2 Then Jedna = New String() {Jedna(0), ""}
 
                                     ' Idemo da proverimo da li vec postoji ova sifra - ispreva
                                     For Each PI As clsPrilozeneIsprave In Naimenovanje.PrilozeneIsprave
@@ -222,6 +222,7 @@ Partial Public Class frmNalogCarinjenje
                             .Pomocni.Add(Niz)
                         End If
                     End With
+                    Exit For
                 End If
             Next
 
@@ -284,9 +285,10 @@ Partial Public Class frmNalogCarinjenje
                         If Isprave.Length > 0 Then
                             For Each Isprava In Isprave
 
-                                If Isprava = "" Then Exit For
+                                If Isprava = "" Then Continue For
                                 ' Izvuci Sifre i OrigDokument iz prve stavke
                                 Jedna = Isprava.Split("#")
+                                If Jedna.Length < 2 Then Jedna = New String() {Jedna(0), ""}
                                 ' Idemo da proverimo da li vec postoji ova sifra - ispreva
                                 For Each PI As clsPrilozeneIsprave In .PrilozeneIsprave
 
@@ -347,7 +349,7 @@ Partial Public Class frmNalogCarinjenje
                             ' of exactly 3 characters after trimming that are not yet attached get
                             ' added. They carry no OriginalDok, since the invoice is not known
                             ' here.
-                            If sifraIsprave.Trim.Length = 3 AndAlso Not .PrilozeneIsprave.Cast(Of clsPrilozeneIsprave).Any(Function(x) x.Sifra = sifraIsprave) Then
+                            If sifraIsprave.Trim.Length = 3 AndAlso Not .PrilozeneIsprave.Cast(Of clsPrilozeneIsprave).Any(Function(x) x.Sifra = sifraIsprave.Trim) Then
                                 Dim clsPI As New clsPrilozeneIsprave
                                 clsPI.Sifra = sifraIsprave.Trim
                                 ' Odavde ne znamo jos broj stavke fakture za -> Originali

@@ -609,6 +609,48 @@ Public Class NaloziTests
             If brojJCI <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojJCI, 1)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub FrmNalogCarinjenje_StavkaSaPoreklomIzZaglavljaSabiraSeJednom()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Dim id As String = ds.NalogCarinjenje(0).NalogID
+        Dim brojJCI As String = ""
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                For Each cena As Decimal In New Decimal() {100D, 200D, 400D}
+                    Pozovi(frm, "DodajStavku")
+                    With ds.NalogCarinjenjeStavka(ds.NalogCarinjenjeStavka.Count - 1)
+                        .BrojFakture = "F-1" : .RBFaktura = ds.NalogCarinjenjeStavka.Count : .NazivRobe = "KAFA" : .TarifnaOznaka = "090121000000"
+                        .ZemljaPorekla = "CN" : .JM = "KG" : .Kolicina = 1D : .Tezina = 10D : .BrutoTezina = 11D : .Cena = cena
+                    End With
+                Next
+                ' Sve stavke iz Kine: poreklo CN prelazi u zaglavlje JCI (rubrika 16).
+                Using d As New Dijalozi(Dijalozi.NoviDokument(2, 40))
+                    Pozovi(frm, "cmdJCI_Click", frm, EventArgs.Empty)
+                End Using
+                brojJCI = ds.NalogCarinjenje(0).BrojJCI
+                ZatvoriOtvorene(Of frmJCI)()
+                ' Ponovo popunjen JCI: stavke iz Nemačke i Turske daju dva naimenovanja, stavka iz Kine ide u prvo.
+                ds.NalogCarinjenjeStavka(0).ZemljaPorekla = "DE"
+                ds.NalogCarinjenjeStavka(1).ZemljaPorekla = "TR"
+                Using d As New Dijalozi(Dijalozi.Da)
+                    Pozovi(frm, "cmdJCI_Click", frm, EventArgs.Empty)
+                    Assert.DoesNotContain(d.Poruke, Function(p) p.StartsWith("Neočekivan") OrElse p.StartsWith("Greška") OrElse p.StartsWith("Upozorenje"))
+                End Using
+            End Using
+
+            Dim jci As clsDeklaracija = New clsJCIUser().OtvoriDeklraciju(brojJCI)
+            Assert.Equal(2, jci.Naimenovanja.Count)
+            Assert.Equal(700D, jci.Naimenovanja.Sum(Function(n) n.RUB42P1))
+        Finally
+            ZatvoriOtvorene(Of frmJCI)()
+            ObrisiSpecifikaciju(id)
+            If brojJCI <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojJCI, 1)
+        End Try
+    End Sub
     <Fact>
     Public Sub FrmNalogCarinjenje_KontrolaOznacavaNeispravnuStavku()
         PripremiProgram()
@@ -777,5 +819,46 @@ Public Class NaloziTests
         End Sub
     End Class
 #End Region
+
+    <Fact>
+    Public Sub FrmNalogCarinjenje_RazdvajacUkucanUBrojIspraveNeGubiIsprave()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Dim id As String = ds.NalogCarinjenje(0).NalogID
+        Dim brojJCI As String = ""
+        Dim csv As String = Path.Combine(Path.GetTempPath(), "spec_" & id & ".csv")
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                ' Brojevi isprava ukucani sa "|": "C-1|" i "P-3|4".
+                For Each isprave As String In New String() {"N730#C-1||N325#P-2|", "N380#P-3|4|"}
+                    Pozovi(frm, "DodajStavku")
+                    With ds.NalogCarinjenjeStavka(ds.NalogCarinjenjeStavka.Count - 1)
+                        .BrojFakture = "F-1" : .RBFaktura = ds.NalogCarinjenjeStavka.Count : .NazivRobe = "KAFA" : .TarifnaOznaka = "090121000000"
+                        .ZemljaPorekla = "CN" : .JM = "KG" : .Kolicina = 1D : .Tezina = 10D : .BrutoTezina = 11D : .Cena = 100D : .Isprave = isprave
+                    End With
+                Next
+                Using d As New Dijalozi(Dijalozi.NoviDokument(2, 40))
+                    Pozovi(frm, "cmdJCI_Click", frm, EventArgs.Empty)
+                    Assert.DoesNotContain(d.Poruke, Function(p) p.StartsWith("Neočekivan") OrElse p.StartsWith("Greška"))
+                End Using
+                brojJCI = ds.NalogCarinjenje(0).BrojJCI
+                Using d As New Dijalozi(Dijalozi.Potvrdi)
+                    Pozovi(frm, "Export", csv, ".", ";", 65001)
+                End Using
+            End Using
+
+            Dim sifre As List(Of String) = New clsJCIUser().OtvoriDeklraciju(brojJCI).Naimenovanja(0).PrilozeneIsprave.Cast(Of clsPrilozeneIsprave)().Select(Function(i) i.Sifra).ToList()
+            Assert.Contains("N325", sifre)
+            Assert.Contains("N380", sifre)
+            Assert.EndsWith(";N730,N325", File.ReadAllText(csv).Split(vbLf)(1))
+        Finally
+            ZatvoriOtvorene(Of frmJCI)()
+            File.Delete(csv)
+            ObrisiSpecifikaciju(id)
+            If brojJCI <> "" Then Call New clsPregledDokumenataUser().ObrisiDokument(brojJCI, 1)
+        End Try
+    End Sub
 
 End Class
