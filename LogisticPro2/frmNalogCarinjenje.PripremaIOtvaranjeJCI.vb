@@ -89,7 +89,7 @@ Partial Public Class frmNalogCarinjenje
         CharACAPOgrac = chars.ToCharArray()
 
         For i As Integer = 0 To CharACAPOgrac.Length - 1
-            If (AscW(CharACAPOgrac(i)) >= 128) AndAlso (AscW(CharACAPOgrac(i)) <> 353) AndAlso (AscW(CharACAPOgrac(i)) <> 352) AndAlso (AscW(CharACAPOgrac(i)) <> &H111) AndAlso (AscW(CharACAPOgrac(i)) <> 208) AndAlso (AscW(CharACAPOgrac(i)) <> &H106) AndAlso (AscW(CharACAPOgrac(i)) <> 200) AndAlso (AscW(CharACAPOgrac(i)) <> &H107) AndAlso (CharACAPOgrac(i) <> "?"c) AndAlso (AscW(CharACAPOgrac(i)) <> &H17E) AndAlso (AscW(CharACAPOgrac(i)) <> &H17D) Then
+            If (AscW(CharACAPOgrac(i)) >= 128) AndAlso (AscW(CharACAPOgrac(i)) <> 353) AndAlso (AscW(CharACAPOgrac(i)) <> 352) AndAlso (AscW(CharACAPOgrac(i)) <> &H111) AndAlso (AscW(CharACAPOgrac(i)) <> &H110) AndAlso (AscW(CharACAPOgrac(i)) <> &H106) AndAlso (AscW(CharACAPOgrac(i)) <> &H10C) AndAlso (AscW(CharACAPOgrac(i)) <> &H10D) AndAlso (AscW(CharACAPOgrac(i)) <> &H107) AndAlso (CharACAPOgrac(i) <> "?"c) AndAlso (AscW(CharACAPOgrac(i)) <> &H17E) AndAlso (AscW(CharACAPOgrac(i)) <> &H17D) Then
                 imaNedozvkarater = True
                 ' One bad character is enough to reject the whole text.
                 Exit For
@@ -110,7 +110,7 @@ Partial Public Class frmNalogCarinjenje
         ' The value is written back through DefaultView by position. The view must therefore be in
         ' the same order as the table, or the wrong line is filled.
         For Each red As DSNalogCarinjenje.NalogCarinjenjeStavkaRow In _Nalog.NalogCarinjenjeStavka
-            Dim isprave As String
+            Dim isprave As String = ""
             Try
                 isprave = _Shared.Sifarnici.IspraveZaTB(red.TarifnaOznaka, _Nalog.NalogCarinjenje(0).VrstaPoslaID)
             Catch ex As Exception
@@ -288,18 +288,17 @@ Partial Public Class frmNalogCarinjenje
                     Isti = False
                 End If
                 If DozvBrojeveFaktura.Count > 0 Then
+                    Dim BrojeviStavke As New ArrayList
                     For Each p As clsPrilozeneIsprave In red.PrilozeneIsprave
                         If p.Sifra = "F01" Then
-                            For Each bf As String In DozvBrojeveFaktura
-                                ' Exit For directly after Remove keeps the loop from moving to the
-                                ' next element of a list that has just changed. Because of this,
-                                ' at most one number is dropped per F01 document of an item.
-                                If bf <> p.OriginalDok Then
-                                    DozvBrojeveFaktura.Remove(bf)
-                                    DozvBrojeveFaktura.GetEnumerator.Reset()
-                                    Exit For
-                                End If
-                            Next
+                            BrojeviStavke.Add(p.OriginalDok)
+                        End If
+                    Next
+                    ' Every number that this item's F01 documents do not contain is dropped,
+                    ' walking backwards so removal does not skip elements.
+                    For k As Integer = DozvBrojeveFaktura.Count - 1 To 0 Step -1
+                        If Not BrojeviStavke.Contains(DozvBrojeveFaktura(k)) Then
+                            DozvBrojeveFaktura.RemoveAt(k)
                         End If
                     Next
                 End If
@@ -502,6 +501,8 @@ Partial Public Class frmNalogCarinjenje
                 .Height = Screen.PrimaryScreen.Bounds.Height - 30
                 .StartPosition = FormStartPosition.CenterScreen
                 .Top = 1
+                .Tag = JCI.BrojDokumenta
+                _Shared.ListaOtvorenihDokumenata.Add(FrmJCI)
                 .Show()
             End With
         End If
