@@ -246,7 +246,7 @@ Partial Public Class frmNalogSS
                             If isprava.Trim.Length = 3 Then
                                 nadjena = False
                                 For Each pi As clsPrilozeneIsprave In .PrilozeneIsprave
-                                    If pi.Sifra = isprava Then
+                                    If pi.Sifra = isprava.Trim Then
                                         nadjena = True
                                         Exit For
                                     End If
