@@ -108,7 +108,7 @@ Partial Class frmNaprednaPretraga
             End If
             If strFilterR44.Trim <> "" Then
                 If strFilter.Trim <> "" Then
-                    strFilter &= "OR "
+                    strFilter &= "AND "
                 End If
                 ' TrimEnd with "AND" strips any trailing A, N or D characters, not the word. It is
                 ' only safe because every clause ends in a quote before " AND ", which stops the
@@ -132,6 +132,7 @@ Partial Class frmNaprednaPretraga
             ' The tariff code is the two parts from the tariff dialog joined with no separator.
             txtPolje.Text = oFrm.R33P1 & oFrm.R33P2
         End If
+        oFrm.Dispose()
     End Sub
 
     Private Sub PrikaziSifarnik(ByVal txtPolje As TextBoxEx, ByVal TipSifarnika As Integer)
@@ -144,6 +145,7 @@ Partial Class frmNaprednaPretraga
             ' Selecting the picked code lets the next keystroke replace it.
             txtPolje.SelectAll()
         End If
+        oFrm.Dispose()
     End Sub
 
     Private Sub PrikaziAdresar(ByVal txtPIB As TextBoxEx, ByVal txtNaziv As TextBoxEx)
@@ -156,6 +158,7 @@ Partial Class frmNaprednaPretraga
             txtPIB.Text = oFrm.txtPIB.Text
             txtNaziv.Text = oFrm.txtNaziv.Text
         End If
+        oFrm.Dispose()
     End Sub
 
     Private Sub frmNaprednaPretraga_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
