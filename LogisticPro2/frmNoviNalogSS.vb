@@ -84,37 +84,39 @@ Partial Public Class frmNoviNalogSS
 
 
     Private Sub OtvoriAdresar()
-        Dim ofrmAd As New frmAdresar
-        ofrmAd.IzborZaObrazac = True
-        If ofrmAd.ShowDialog = DialogResult.OK Then
+        Using ofrmAd As New frmAdresar
+            ofrmAd.IzborZaObrazac = True
+            If ofrmAd.ShowDialog = DialogResult.OK Then
 
-            txtOpis.Text = ofrmAd.txtNaziv.Text
+                txtOpis.Text = ofrmAd.txtNaziv.Text
 
-            ' Created on the first confirmed pick and reused after that, so a later pick
-            ' overwrites the fields. It stays Nothing if the address book is never confirmed.
-            If _IzabraniKomintent Is Nothing Then _IzabraniKomintent = New clsKomintent
-            With _IzabraniKomintent
-                .Adresa = ofrmAd.txtAdresa.Text
-                .Email = ofrmAd.txtEmail.Text
-                .Kontakt = ofrmAd.txtKontakt.Text
-                .Mesto = ofrmAd.txtMesto.Text
-                .Naziv = ofrmAd.txtNaziv.Text
-                .PIB = ofrmAd.txtPIB.Text
-                .PostBroj = ofrmAd.txtPostBroj.Text
-                .Telefon = ofrmAd.txtTelefon.Text
-            End With
-        End If
+                ' Created on the first confirmed pick and reused after that, so a later pick
+                ' overwrites the fields. It stays Nothing if the address book is never confirmed.
+                If _IzabraniKomintent Is Nothing Then _IzabraniKomintent = New clsKomintent
+                With _IzabraniKomintent
+                    .Adresa = ofrmAd.txtAdresa.Text
+                    .Email = ofrmAd.txtEmail.Text
+                    .Kontakt = ofrmAd.txtKontakt.Text
+                    .Mesto = ofrmAd.txtMesto.Text
+                    .Naziv = ofrmAd.txtNaziv.Text
+                    .PIB = ofrmAd.txtPIB.Text
+                    .PostBroj = ofrmAd.txtPostBroj.Text
+                    .Telefon = ofrmAd.txtTelefon.Text
+                End With
+            End If
+        End Using
 
     End Sub
     Private Sub PrikaziOrgJedinice(ByVal txtSifra As Logistic.Controls.TextBoxEx, ByVal txtNaziv As Logistic.Controls.TextBoxEx)
         Try
-            Dim frmOrgJed As New frmOJSifarnik
-            If frmOrgJed.ShowDialog = DialogResult.OK Then
-                txtSifra.Text = frmOrgJed.Sifra
-                txtNaziv.Text = frmOrgJed.Naziv
-                txtSifra.Focus()
-                txtSifra.SelectAll()
-            End If
+            Using frmOrgJed As New frmOJSifarnik
+                If frmOrgJed.ShowDialog = DialogResult.OK Then
+                    txtSifra.Text = frmOrgJed.Sifra
+                    txtNaziv.Text = frmOrgJed.Naziv
+                    txtSifra.Focus()
+                    txtSifra.SelectAll()
+                End If
+            End Using
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
