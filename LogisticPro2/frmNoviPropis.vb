@@ -43,9 +43,16 @@ Public Class frmNoviPropis
                 ' CITANJE PDF-DOKUMENTA U _PropisDATA POMOCU FILESTREAMA
                 '===========================================================================================================
                 Dim fDataStream As New IO.FileStream(FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                ' VB ReDim takes the upper bound, not the count, so a 1000-byte file gives
-                ' elements 0 to 1000.
-                ReDim _PropisDATA(fDataStream.Length) : fDataStream.Read(_PropisDATA, 0, fDataStream.Length)
+                ' VB ReDim takes the upper bound, not the count, so the bound is Length - 1 and a
+                ' 1000-byte file gives elements 0 to 999.
+                ReDim _PropisDATA(CInt(fDataStream.Length) - 1)
+                Dim procitano As Integer = 0
+                Do While procitano < _PropisDATA.Length
+                    Dim n As Integer = fDataStream.Read(_PropisDATA, procitano, _PropisDATA.Length - procitano)
+                    If n = 0 Then Exit Do
+                    procitano += n
+                Loop
+                If procitano < _PropisDATA.Length Then ReDim Preserve _PropisDATA(procitano - 1)
                 Me.Cursor = Cursors.WaitCursor() : fDataStream.Close()
                 Me.Cursor = Cursors.Default
             Else
@@ -54,8 +61,8 @@ Public Class frmNoviPropis
                 '===========================================================================================================
             End If
         End With
-        ' This also runs after Cancel; FileName is then Nothing and the path box is emptied.
-        txtPutanja.Text = FileName
+        ' After Cancel FileName is Nothing, so the path box keeps the earlier file that is still loaded.
+        If FileName IsNot Nothing Then txtPutanja.Text = FileName
     End Sub
     Private Function ProveriNaziv() As Boolean
         ' Blank or whitespace-only names fail, as does any of \ / : * < > ? " |. Trim serves only
