@@ -159,10 +159,10 @@ Public Class frmOJSifarnik
                 ' This is a prefix match, and doubling single quotes keeps the RowFilter literal
                 ' valid. For example, "AB" gives OrgJedID LIKE 'AB*'. Each box's filter replaces
                 ' the other's.
-                _orgJed.DefaultView.RowFilter = " OrgJedID LIKE '" & txtSifra.Text.Trim.Replace("'", "''") & "*'"
+                _orgJed.DefaultView.RowFilter = " OrgJedID LIKE '" & System.Text.RegularExpressions.Regex.Replace(txtSifra.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''") & "*'"
             Case txtNaziv.Name
                 ' This matches the text anywhere in the name.
-                _orgJed.DefaultView.RowFilter = " Naziv LIKE '*" & txtNaziv.Text.Trim.Replace("'", "''") & "*'"
+                _orgJed.DefaultView.RowFilter = " Naziv LIKE '*" & System.Text.RegularExpressions.Regex.Replace(txtNaziv.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''") & "*'"
         End Select
     End Sub
 
@@ -213,8 +213,10 @@ Public Class frmOJSifarnik
                 Me.Close()
             Case Keys.F11
                 If Me.Opacity > 0.0 Then Me.Opacity -= 0.01
+                e.Handled = True
             Case Keys.F12
                 If Me.Opacity < 1.0 Then Me.Opacity += 0.01
+                e.Handled = True
             Case Else
 
         End Select
