@@ -169,7 +169,7 @@ Public Class frmPodesavanjeRubrika
 
             PrikaziPoljaZaPostupak(PostupakID)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -180,11 +180,16 @@ Public Class frmPodesavanjeRubrika
     Private Function IzracunajSirinuPostupak() As Integer
         Dim iWidth As Integer, iMaxWidth As Integer
         Dim PostojacaLista As Object
-        For Each PostojacaLista In Me.cmbPostupak.Items
-            iWidth = Me.cmbPostupak.CreateGraphics.MeasureString(Me.cmbPostupak.GetItemText( _
-               PostojacaLista), Me.cmbPostupak.Font).Width
-            If iWidth > iMaxWidth Then iMaxWidth = iWidth
-        Next
+        Dim g As System.Drawing.Graphics = Me.cmbPostupak.CreateGraphics
+        Try
+            For Each PostojacaLista In Me.cmbPostupak.Items
+                iWidth = g.MeasureString(Me.cmbPostupak.GetItemText( _
+                   PostojacaLista), Me.cmbPostupak.Font).Width
+                If iWidth > iMaxWidth Then iMaxWidth = iWidth
+            Next
+        Finally
+            g.Dispose()
+        End Try
         Return iMaxWidth
     End Function
 
@@ -198,7 +203,8 @@ Public Class frmPodesavanjeRubrika
 
     Private Sub PrikaziPoljaZaPostupak(ByVal PostupakID As Integer)
         ' Unsaved edits must be resolved before the set is replaced below. Yes saves, No rejects.
-        ' Either way the set is then reloaded for the new PostupakID.
+        ' If the save fails, the edits are kept and no reload happens; otherwise the set is then
+        ' reloaded for the new PostupakID.
         If Not objPodesavanjeRubrika Is Nothing Then
             If Not objPodesavanjeRubrika.GetChanges Is Nothing Then
 
@@ -206,6 +212,7 @@ Public Class frmPodesavanjeRubrika
                 "Da li želite da snimite napravljene izmene?", "Potvrdi", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                     Case Windows.Forms.DialogResult.Yes
                         SnimiPodesavanjeRubrika()
+                        If Not objPodesavanjeRubrika.GetChanges Is Nothing Then Exit Sub
                     Case Windows.Forms.DialogResult.No
                         objPodesavanjeRubrika.RejectChanges()
                 End Select
@@ -249,6 +256,7 @@ Public Class frmPodesavanjeRubrika
             "Da li želite da snimite napravljene izmene?", "Potvrdi", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     SnimiPodesavanjeRubrika()
+                    If Not objPodesavanjeRubrika.GetChanges Is Nothing Then e.Cancel = True
                 Case Windows.Forms.DialogResult.No
                     objPodesavanjeRubrika.RejectChanges()
                 Case Windows.Forms.DialogResult.Cancel
@@ -305,6 +313,7 @@ Public Class frmPodesavanjeRubrika
             ' GetChanges would miss them and no save prompt would appear.
             objPodesavanjeRubrika.PodesavanjeRubrika.DefaultView.Item(CurrentRed).EndEdit()
         End If
+        oFrmPodesiRubriku.Dispose()
 
     End Sub
 
@@ -318,6 +327,8 @@ Public Class frmPodesavanjeRubrika
             oFrmPostupakDazbine.ShowDialog()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            oFrmPostupakDazbine.Dispose()
         End Try
 
     End Sub
