@@ -109,6 +109,7 @@ Partial Public Class frmPodesavanjeStampe
         & "Y: " & (Polje.TopInMilimeters / Convert.ToDouble(_Shared.Razmera)).ToString("n") & "   " _
         & "Širina: " & (Polje.WidthInMilimeters / Convert.ToDouble(_Shared.Razmera)).ToString("n") & "   " _
         & "Visina: " & (Polje.HeightInMilimeters / Convert.ToDouble(_Shared.Razmera)).ToString("n")
+        myGraphics.Dispose()
     End Sub
 
     Private Sub editStampa_SelectionCleared(ByVal sender As Object, ByVal e As System.EventArgs) Handles editStampa.SelectionCleared
