@@ -172,13 +172,15 @@ Partial Public Class frmPostupakDazbine
     End Sub
 
     Private Sub PodesiOpciju()
-        ' Red indexes the table directly, so it picks the right row only while the grid shows rows
-        ' in table order.
+        ' Red starts as the grid position in the default view and is turned into the table index,
+        ' so the right row is picked whatever the sort order.
         Dim Red As Integer = dtgPostupak.CurrentRowIndex
         If Red = -1 Then
             MessageBox.Show("Morate označiti stavku koju želite da menjate!", "Obaveštenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
+
+        Red = _PostupakDazbine.PostupakDazbine.Rows.IndexOf(_PostupakDazbine.PostupakDazbine.DefaultView(Red).Row)
 
         Dim PodDazb As New frmPostupakDazbineOpcije
         PodDazb.lblSifra.Text = _PostupakDazbine.PostupakDazbine(Red).SifraDazbine

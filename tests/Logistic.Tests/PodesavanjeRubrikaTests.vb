@@ -38,4 +38,26 @@ Public Class PodesavanjeRubrikaTests
         End Using
     End Sub
 
+    ''' <summary>frmPostupakDazbine (dugme dažbina u podešavanju rubrika): posle sortiranja grida
+    ''' menja se dažbina iz izabranog reda.</summary>
+    <Fact>
+    Public Sub PostupakDazbine_PosleSortiranjaOtvaraIzabranuDazbinu()
+        TestBaza.Povezi()
+        Using frm As New LogisticPro2.frmPostupakDazbine
+            frm.PostupakDazbine = New clsPodesavanjeRubrikaUser().UcitajDazbineZaPostupak(40)
+            frm.Show()
+            ' Klik na zaglavlje šifre: opadajuće, pa je prvi red grida PDV (09).
+            frm.PostupakDazbine.PostupakDazbine.DefaultView.Sort = "SifraDazbine DESC"
+            Polje(Of DataGrid)(frm, "dtgPostupak").CurrentRowIndex = 0
+            Dim sifra As String = ""
+            Using New NaloziTests.Dijalozi(Sub(f)
+                                               sifra = CType(PregledTests.Kontrola(f, "lblSifra"), Label).Text
+                                               f.DialogResult = DialogResult.Cancel
+                                           End Sub)
+                DokumentaTests.Pozovi(frm, "PodesiOpciju")
+            End Using
+            Assert.Equal("09", sifra)
+        End Using
+    End Sub
+
 End Class
