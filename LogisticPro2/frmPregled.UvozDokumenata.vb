@@ -277,7 +277,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
     End Sub
@@ -329,7 +329,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
 
@@ -379,7 +379,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
 
@@ -427,7 +427,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
     End Sub
@@ -474,7 +474,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
     End Sub
@@ -521,7 +521,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
     End Sub
@@ -566,7 +566,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
 
@@ -635,7 +635,7 @@ Partial Public Class frmPregled
             Throw New Exception(ex.Message)
 
         Finally
-            objStreamReader.Close()
+            objStreamReader?.Close()
         End Try
 
 
