@@ -125,9 +125,9 @@ Partial Public Class frmPregled
 
             Dim rub49 As String() = (From x In jci_deklaracija.Elements("r49") Select x).FirstOrDefault.Value.Split(CChar("/"))
             If rub49.Length > 0 Then clsJCI.RUB49P1 = rub49(0)
-            If rub49.Length > 1 Then clsJCI.RUB49P1 = rub49(1)
-            If rub49.Length > 2 Then clsJCI.RUB49P1 = rub49(2)
-            If rub49.Length > 3 Then clsJCI.RUB49P1 = rub49(3)
+            If rub49.Length > 1 Then clsJCI.RUB49P2 = rub49(1)
+            If rub49.Length > 2 Then clsJCI.RUB49P3 = rub49(2)
+            If rub49.Length > 3 Then clsJCI.RUB49P4 = rub49(3)
 
 
             Dim rub50 As String() = (From x In jci_deklaracija.Elements("r50") Select x).FirstOrDefault.Value.Split(CChar("/"))
@@ -150,9 +150,9 @@ Partial Public Class frmPregled
             If (From x In jci_deklaracija.Elements("r52") Select x).FirstOrDefault.Value <> "" Then
                 Dim rub52 As String() = (From x In jci_deklaracija.Elements("r52") Select x).FirstOrDefault.Value.Split(CChar("/"))
                 If rub52.Length > 0 Then clsJCI.RUB52P1 = rub52(0)
-                If rub52.Length > 1 Then clsJCI.RUB52P1 = rub52(1)
-                If rub52.Length > 2 Then clsJCI.RUB52P1 = rub52(2)
-                If rub52.Length > 3 Then clsJCI.RUB52P1 = rub52(3)
+                If rub52.Length > 1 Then clsJCI.RUB52P2 = rub52(1)
+                If rub52.Length > 2 Then clsJCI.RUB52P3 = rub52(2)
+                If rub52.Length > 3 Then clsJCI.RUB52P4 = rub52(3)
             End If
             If (From x In jci_deklaracija.Elements("r54") Select x).FirstOrDefault.Value <> "" Then
                 Dim rub54 As String() = (From x In jci_deklaracija.Elements("r54") Select x).FirstOrDefault.Value.Split(CChar("/"))
@@ -164,12 +164,12 @@ Partial Public Class frmPregled
 
 
             'Administracija
-            Dim RUBA As String() = (From x In jci_deklaracija.Elements("r_a") Select x).FirstOrDefault.Value.Split(CChar(vbCrLf))
+            Dim RUBA As String() = (From x In jci_deklaracija.Elements("r_a") Select x).FirstOrDefault.Value.Split(CChar(vbLf))
             If RUBA.Length > 0 Then clsJCI.RUBAP1 = RUBA(0)
             If RUBA.Length > 1 Then clsJCI.RUBAP2 = RUBA(1)
             clsJCI.RUBAP3 = ""
 
-            Dim RUBC As String() = (From x In jci_deklaracija.Elements("r_c") Select x).FirstOrDefault.Value.Split(CChar(vbCrLf))
+            Dim RUBC As String() = (From x In jci_deklaracija.Elements("r_c") Select x).FirstOrDefault.Value.Split(CChar(vbLf))
             If RUBC.Length > 0 Then clsJCI.RUBCP1 = RUBC(0)
             If RUBC.Length > 1 Then clsJCI.RUBCP2 = RUBC(1)
             clsJCI.RUBCP3 = ""
