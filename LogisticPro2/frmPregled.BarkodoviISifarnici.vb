@@ -182,6 +182,7 @@ Partial Public Class frmPregled
                         End If
 
                         Dim BarcodeImage As Image = KreirajBarkodImage(BarkodKontrolniBrojSD, True)
+                        If BarcodeImage Is Nothing Then Exit Sub
                         _listaBarkodova.Add(BarcodeImage)
                     ElseIf VrstaDok = 2 Then
                         If _SSUser Is Nothing Then
@@ -205,6 +206,7 @@ Partial Public Class frmPregled
                         End If
 
                         Dim BarcodeImage As Image = KreirajBarkodImage(BarkodKontrolniBrojSD, True)
+                        If BarcodeImage Is Nothing Then Exit Sub
                         _listaBarkodova.Add(BarcodeImage)
                     End If
                 End If
@@ -284,6 +286,10 @@ Partial Public Class frmPregled
 
                 e.Graphics.DrawImage(slika, xPoz, yPozBarkod)
 
+                fnt.Dispose()
+                sf.Dispose()
+                brush.Dispose()
+
                 stampabarkodindex += 1
 
                 If stampabarkodindex = _listaBarkodova.Count Then
@@ -298,6 +304,8 @@ Partial Public Class frmPregled
                 End If
             End While
         Catch ex As Exception
+            stampabarkodindex = 0
+            e.HasMorePages = False
             MessageBox.Show("Greška štampanje!" & ControlChars.CrLf & ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -431,10 +439,12 @@ Partial Public Class frmPregled
             MessageBox.Show(ex.Message, "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
             Application.Exit()
+            Exit Sub
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Application.Exit()
+            Exit Sub
         End Try
 
         ' Selecting the first node refreshes the main view under the new settings.
