@@ -168,13 +168,13 @@ Public Class frmPregledNaimenovanja
         For Each Row As DataRow In _Naimenovanja.Rows
             _JCI.Naimenovanja(Index).TarifnaOznaka = CStr(Row("TarifnaOznaka"))
             _JCI.Naimenovanja(Index).RUB31P4 = CStr(Row("TrgovackiNaziv"))
-            _JCI.Naimenovanja(Index).RUB34P1 = CStr(IIf(String.IsNullOrEmpty(CStr(Row("ZP"))), "", Row("ZP")))
-            _JCI.Naimenovanja(Index).RUB33P3 = CStr(Row("JM"))
-            _JCI.Naimenovanja(Index).RUB35P1 = CDec(Row("BrutoMasa"))
-            _JCI.Naimenovanja(Index).RUB38P1 = CDec(Row("NetoMasa"))
-            _JCI.Naimenovanja(Index).RUB31P1 = CInt(Row("BrojKoleta"))
-            _JCI.Naimenovanja(Index).RUB41P1 = CDec(Row("DopJedinica"))
-            _JCI.Naimenovanja(Index).RUB42P1 = CDec(Row("Cena"))
+            _JCI.Naimenovanja(Index).RUB34P1 = CStr(IIf(IsDBNull(Row("ZP")), "", Row("ZP")))
+            _JCI.Naimenovanja(Index).RUB33P3 = CStr(IIf(IsDBNull(Row("JM")), "", Row("JM")))
+            _JCI.Naimenovanja(Index).RUB35P1 = If(IsDBNull(Row("BrutoMasa")), 0D, CDec(Row("BrutoMasa")))
+            _JCI.Naimenovanja(Index).RUB38P1 = If(IsDBNull(Row("NetoMasa")), 0D, CDec(Row("NetoMasa")))
+            _JCI.Naimenovanja(Index).RUB31P1 = If(IsDBNull(Row("BrojKoleta")), 0, CInt(Row("BrojKoleta")))
+            _JCI.Naimenovanja(Index).RUB41P1 = If(IsDBNull(Row("DopJedinica")), 0D, CDec(Row("DopJedinica")))
+            _JCI.Naimenovanja(Index).RUB42P1 = If(IsDBNull(Row("Cena")), 0D, CDec(Row("Cena")))
 
             Index += 1
         Next
@@ -352,11 +352,11 @@ Public Class frmPregledNaimenovanja
 
             ' Sums run over all rows of the table, not the filtered view, so the totals do not
             ' change with the filter.
-            lblUkBruto.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) CDec(n("BrutoMasa"))).ToString("n")
-            lblUkNeto.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) CDec(n("NetoMasa"))).ToString("n")
-            lblUkKoleta.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) CDec(n("BrojKoleta"))).ToString("n")
-            lblUkCena.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) CDec(n("Cena"))).ToString("n")
-            lblUkDopJed.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) CDec(n("DopJedinica"))).ToString("n")
+            lblUkBruto.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) If(IsDBNull(n("BrutoMasa")), 0D, CDec(n("BrutoMasa")))).ToString("n")
+            lblUkNeto.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) If(IsDBNull(n("NetoMasa")), 0D, CDec(n("NetoMasa")))).ToString("n")
+            lblUkKoleta.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) If(IsDBNull(n("BrojKoleta")), 0D, CDec(n("BrojKoleta")))).ToString("n")
+            lblUkCena.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) If(IsDBNull(n("Cena")), 0D, CDec(n("Cena")))).ToString("n")
+            lblUkDopJed.Text = _Naimenovanja.Rows.Cast(Of DataRow).Sum(Function(n As DataRow) If(IsDBNull(n("DopJedinica")), 0D, CDec(n("DopJedinica")))).ToString("n")
         Catch ex As Exception
         End Try
     End Sub
@@ -455,15 +455,19 @@ Public Class frmPregledNaimenovanja
 
             ' A vertical gradient at 90 degrees, from the lighter colour at the top to the darker
             ' one at the bottom.
-            g.FillRectangle(New Drawing2D.LinearGradientBrush(e.CellBounds, _
+            Using Cetka As New Drawing2D.LinearGradientBrush(e.CellBounds, _
                 GradientColor1, _
                 GradientColor2, _
-                90.0F), e.CellBounds)
+                90.0F)
+                g.FillRectangle(Cetka, e.CellBounds)
+            End Using
 
             ' A separator line on the right edge of the cell, inset 4 pixels at the top and
             ' bottom.
             Dim Pozicija As Integer = e.CellBounds.Left + e.CellBounds.Width - 1
-            g.DrawLine(New Pen(Brushes.LightSteelBlue), New Point(Pozicija, 4), New Point(Pozicija, e.CellBounds.Height - 4))
+            Using Olovka As New Pen(Brushes.LightSteelBlue)
+                g.DrawLine(Olovka, New Point(Pozicija, 4), New Point(Pozicija, e.CellBounds.Height - 4))
+            End Using
 
             e.PaintContent(e.CellBounds)
             ' Skips the grid's own background painting, which would cover the gradient.
@@ -473,6 +477,21 @@ Public Class frmPregledNaimenovanja
     Private Sub cmdResetFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetFilter.Click
         ResetujFilter()
     End Sub
+
+    Private Function PripremiZaLike(ByVal Tekst As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In Tekst
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     ''' <summary>
     ''' Rebuilds the whole row filter from all ten boxes whenever any one of them changes.
@@ -500,7 +519,7 @@ Public Class frmPregledNaimenovanja
         If Not String.IsNullOrEmpty(txtTBFilter.Text) Then
             ' Text filters match anywhere in the value. Single quotes are doubled so they stay
             ' inside the quoted pattern of the filter expression.
-            OneMoreFilter = "TarifnaOznaka LIKE '*" & txtTBFilter.Text.Replace("'", "''") & "*'"
+            OneMoreFilter = "TarifnaOznaka LIKE '*" & PripremiZaLike(txtTBFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else
@@ -509,7 +528,7 @@ Public Class frmPregledNaimenovanja
         End If
 
         If Not String.IsNullOrEmpty(txtZPFilter.Text) Then
-            OneMoreFilter = "ZP LIKE '*" & txtZPFilter.Text.Replace("'", "''") & "*'"
+            OneMoreFilter = "ZP LIKE '*" & PripremiZaLike(txtZPFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else
@@ -518,7 +537,7 @@ Public Class frmPregledNaimenovanja
         End If
 
         If Not String.IsNullOrEmpty(txtJMFilter.Text) Then
-            OneMoreFilter = "JM LIKE '*" & txtJMFilter.Text.Replace("'", "''") & "*'"
+            OneMoreFilter = "JM LIKE '*" & PripremiZaLike(txtJMFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else
@@ -527,7 +546,7 @@ Public Class frmPregledNaimenovanja
         End If
 
         If Not String.IsNullOrEmpty(txtTrgNazivFilter.Text) Then
-            OneMoreFilter = "TrgovackiNaziv LIKE '*" & txtTrgNazivFilter.Text.Replace("'", "''") & "*'"
+            OneMoreFilter = "TrgovackiNaziv LIKE '*" & PripremiZaLike(txtTrgNazivFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else
