@@ -174,7 +174,7 @@ Public Class frmPregledUgovora
     ''' KeyPreview is on, so the form's KeyDown runs first. F11/F12 pressed in one of these boxes
     ''' therefore changes opacity twice, by 0.02 in all.
     ''' </summary>
-    Private Sub txtFilter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtGranicni.KeyDown, txtBroj.KeyDown, txtDBroj.KeyDown, txtPIB.KeyDown, txtNaziv.KeyDown, txtOJ.KeyDown
+    Private Sub txtFilter_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtTip.KeyDown, txtGranicni.KeyDown, txtBroj.KeyDown, txtDBroj.KeyDown, txtPIB.KeyDown, txtNaziv.KeyDown, txtSediste.KeyDown, txtOJ.KeyDown
         Select Case e.KeyCode
             Case Keys.Up
                 Try
@@ -253,21 +253,21 @@ Public Class frmPregledUgovora
         If _Ciscenje Then Exit Sub
         Select Case sender.Name
             Case txtTip.Name
-                _Ugovori.DefaultView.RowFilter = "TipSK LIKE '" & txtTip.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "TipSK LIKE '" & SharedModule._Shared.EscapeLike(txtTip.Text.Trim) & "*'"
             Case txtGranicni.Name
-                _Ugovori.DefaultView.RowFilter = "Granicni LIKE '" & txtGranicni.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "Granicni LIKE '" & SharedModule._Shared.EscapeLike(txtGranicni.Text.Trim) & "*'"
             Case txtBroj.Name
-                _Ugovori.DefaultView.RowFilter = "BrojUgovora LIKE '" & txtBroj.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "BrojUgovora LIKE '" & SharedModule._Shared.EscapeLike(txtBroj.Text.Trim) & "*'"
             Case txtDBroj.Name
-                _Ugovori.DefaultView.RowFilter = "DelvBr LIKE '" & txtDBroj.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "DelvBr LIKE '" & SharedModule._Shared.EscapeLike(txtDBroj.Text.Trim) & "*'"
             Case txtPIB.Name
-                _Ugovori.DefaultView.RowFilter = "PIB LIKE '" & txtPIB.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "PIB LIKE '" & SharedModule._Shared.EscapeLike(txtPIB.Text.Trim) & "*'"
             Case txtNaziv.Name
-                _Ugovori.DefaultView.RowFilter = "KomintentNaziv LIKE '*" & txtNaziv.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "KomintentNaziv LIKE '*" & SharedModule._Shared.EscapeLike(txtNaziv.Text.Trim) & "*'"
             Case txtSediste.Name
-                _Ugovori.DefaultView.RowFilter = "KomintentMesto LIKE '*" & txtSediste.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "KomintentMesto LIKE '*" & SharedModule._Shared.EscapeLike(txtSediste.Text.Trim) & "*'"
             Case txtOJ.Name
-                _Ugovori.DefaultView.RowFilter = "OrgJedNaziv LIKE '" & txtOJ.Text.Trim.Replace("'", "''") & "*'"
+                _Ugovori.DefaultView.RowFilter = "OrgJedNaziv LIKE '" & SharedModule._Shared.EscapeLike(txtOJ.Text.Trim) & "*'"
         End Select
 
     End Sub
@@ -368,7 +368,7 @@ Public Class frmPregledUgovora
     ''' <summary>
     ''' Any change to a listed column's width lays out the filter boxes again.
     ''' </summary>
-    Private Sub KolonaBroj_WidthChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KolonaBroj.WidthChanged, KolonaDelBroj.WidthChanged, KolonaPIB.WidthChanged, KolonaKomintent.WidthChanged, KolonaDatum.WidthChanged, KolonaDatumVazenja.WidthChanged, KolonaOrgJed.WidthChanged, KolonaGranicni.WidthChanged
+    Private Sub KolonaBroj_WidthChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles KolonaTip.WidthChanged, KolonaBroj.WidthChanged, KolonaDelBroj.WidthChanged, KolonaPIB.WidthChanged, KolonaKomintent.WidthChanged, KolonaSediste.WidthChanged, KolonaDatum.WidthChanged, KolonaDatumVazenja.WidthChanged, KolonaOrgJed.WidthChanged, KolonaGranicni.WidthChanged
         PodesiFilter()
     End Sub
 
