@@ -69,9 +69,13 @@ Partial Public Class frmSazetaDeklaracija
         Dim ioStrim As IO.Stream = oAsm.GetManifestResourceStream(oAsm.GetName().Name + ".disk_blue_ok.ico")
         Dim icoTemp As Image = Image.FromStream(ioStrim)
         _IkonaSnimanje = New Bitmap(icoTemp, 16, 16)
+        icoTemp.Dispose()
+        ioStrim.Dispose()
         ioStrim = oAsm.GetManifestResourceStream(oAsm.GetName().Name + ".disk_blue_warning.ico")
         icoTemp = Image.FromStream(ioStrim)
         _IkonaNijeSnimljen = New Bitmap(icoTemp, 16, 16)
+        icoTemp.Dispose()
+        ioStrim.Dispose()
 
         ' The setting is in seconds and Interval is in milliseconds, so 30 becomes 30000. A
         ' Windows Forms Timer rejects an Interval below 1.
@@ -311,9 +315,10 @@ Partial Public Class frmSazetaDeklaracija
                 .BrojDokumenta = ""
             End With
 
+        Else
+            Exit Sub
         End If
-        ' This runs whether the dialog returned OK or not. Without OK it saves the document
-        ' unchanged.
+        ' This runs only when the dialog returned OK.
         SnimiDeklaraciju()
         ' The title and Tag are rebuilt after saving so they show BrojDokumenta as it stands after
         ' the save.
@@ -389,6 +394,8 @@ Partial Public Class frmSazetaDeklaracija
             r = New frmStampaTabele
             r.Document = prnDok1
             r.ShowDialog()
+            r.Dispose()
+            prnDok1.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -416,6 +423,10 @@ Partial Public Class frmSazetaDeklaracija
         ' from the top.
         Dim X As Integer = CInt((840 - b.EncodedImage.Width) / 2)
         e.Graphics.DrawImage(img, X, Visina)
+        img.Dispose()
+        drawFont.Dispose()
+        centerFormat.Dispose()
+        drawBrush.Dispose()
 
     End Sub
 
