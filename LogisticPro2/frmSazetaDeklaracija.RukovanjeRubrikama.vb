@@ -229,17 +229,19 @@ Partial Public Class frmSazetaDeklaracija
         Dim sLinija As String = ""
         Dim NWidth As Integer, PoslednjaPrelomLinija As Integer = 0, Pozicija As Integer = 0
         Dim ss As String = Nothing
+        Dim grMerenje As System.Drawing.Graphics = Me.txtBrojBIS.CreateGraphics
         For Each s As Char In Tekst.ToCharArray
             If Pozicija > 0 Then ss = New String(Tekst.ToCharArray(Pozicija - 1, 1))
             If ss + CStr(s) = ")/" Then PoslednjaPrelomLinija = Pozicija
             sLinija += CStr(s)
-            NWidth = CInt(Me.txtBrojBIS.CreateGraphics.MeasureString(sLinija, txtPolje.Font).Width)
-            If NWidth > txtPolje.Width Then
+            NWidth = CInt(grMerenje.MeasureString(sLinija, txtPolje.Font).Width)
+            If NWidth > txtPolje.Width AndAlso PoslednjaPrelomLinija > ShortStr.Replace(vbCrLf, "").Length Then
                 ShortStr = ShortStr + Tekst.Substring(ShortStr.Replace(vbCrLf, "").Length, PoslednjaPrelomLinija - ShortStr.Replace(vbCrLf, "").Length) + vbCrLf
                 sLinija = Tekst.Substring(PoslednjaPrelomLinija, Pozicija - PoslednjaPrelomLinija + 1)
             End If
             Pozicija += 1
         Next
+        grMerenje.Dispose()
         ShortStr += sLinija : txtPolje.Text = ShortStr
     End Sub
     Private Sub PrikaziGarancije()
@@ -255,9 +257,10 @@ Partial Public Class frmSazetaDeklaracija
         End If
     End Sub
     Private Sub PrikaziPravilnik(txt As String)
-        Dim Forma As New frmPravilnik
-        Forma.rchPravilnik.Text = txt
-        Forma.ShowDialog()
+        Using Forma As New frmPravilnik
+            Forma.rchPravilnik.Text = txt
+            Forma.ShowDialog()
+        End Using
     End Sub
     Private Sub UpisiMesto(txtPolje As TextBoxEx)
         ' The place comes from the logged-in organisational unit.
