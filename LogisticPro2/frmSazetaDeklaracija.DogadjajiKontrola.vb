@@ -74,6 +74,7 @@ Partial Public Class frmSazetaDeklaracija
             Me._SazetaDeklaracija.Napomena = frmNapomena.rchPravilnik.Text
             SnimiDeklaraciju()
         End If
+        frmNapomena.Dispose()
     End Sub
 
 
@@ -119,6 +120,7 @@ Partial Public Class frmSazetaDeklaracija
         Else
             SazetaDeklaracija.SpecifikacijaVozila = False
         End If
+        Specifikacija.Dispose()
 
         ProveriZaSpecifikacijuVozila()
         SnimiDeklaraciju()
