@@ -1099,4 +1099,21 @@ Public Class SifarnikFormeTests
               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Sifarnik_FilterNazivaSaZvezdicomUsredTeksta()
+        NaSTA(Sub()
+                  Using forma As Form = NovaForma("frmSifarnik")
+                      Dim frm As Object = forma
+                      frm.Sifarnik = Sifarnici().Sifarnik.Sifarnik
+                      frm.SifarnikTip = 2
+                      forma.Show()
+                      Kontrola(Of TextBox)(forma, "txtNaziv").Text = "Nem*ka"
+                      Assert.Equal(0, CType(frm.Sifarnik, DataTable).DefaultView.Count)
+                      Kontrola(Of TextBox)(forma, "txtNaziv").Text = "mačk"
+                      Pozovi(forma, "frmSifarnik_KeyDown", forma, New KeyEventArgs(Keys.Enter))
+                      Assert.Equal("DE", CStr(frm.Sifra))
+                  End Using
+              End Sub)
+    End Sub
+
 End Class
