@@ -368,8 +368,8 @@ Public Class frmSifarnikKC
             ' Accepting right after the database insert keeps SnimiSifarnik from inserting this
             ' row a second time.
             Me._SifarnikKC.SifarnikKC.AddSifarnikKCRow(novRed)
-            Me._SifarnikKC.AcceptChanges()
-            dtgvSifarnik.CurrentCell = dtgvSifarnik.Rows(Me._SifarnikKC.SifarnikKC.DefaultView.Count - 1).Cells(0)
+            novRed.AcceptChanges()
+            IzaberiRedGrida(novRed)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -450,10 +450,11 @@ Public Class frmSifarnikKC
         ' The database row is removed by RID before the local one. If that call throws, the row
         ' stays in the grid.
         ksu.ObrisiRobaKomintent(CInt(Me._SifarnikKC.SifarnikKC.DefaultView.Item(ndx)("RID")))
+        Dim brisaniRed As DataRow = Me._SifarnikKC.SifarnikKC.DefaultView.Item(ndx).Row
         Me._SifarnikKC.SifarnikKC.DefaultView.Delete(ndx)
         ' AcceptChanges removes the deleted row from the table, so SnimiSifarnik does not send the
         ' delete again.
-        Me._SifarnikKC.AcceptChanges()
+        If brisaniRed.RowState <> DataRowState.Detached Then brisaniRed.AcceptChanges()
     End Sub
 
     Private Sub IzaberiRobu()
@@ -553,9 +554,10 @@ Public Class frmSifarnikKC
             Exit Sub
         End If
 
-        Dim sw As New StreamWriter(nazivFajla, False, System.Text.Encoding.GetEncoding(kodnaStrana))
+        Dim sw As StreamWriter = Nothing
 
         Try
+            sw = New StreamWriter(nazivFajla, False, System.Text.Encoding.GetEncoding(kodnaStrana))
             ' Only "Tab", ";" and "," are mapped; any other value leaves separator as Chr(0).
             Select Case separatorPolja
                 Case "Tab"
@@ -634,8 +636,8 @@ Public Class frmSifarnikKC
         End Try
     End Sub
     Private Sub PasteNoveRedove()
-        ' With a filter active the grid shows fewer rows than the table holds, and
-        ' NalepiNovuStavku positions the grid by table count.
+        ' With a filter active the grid shows fewer rows than the table holds, so pasted rows
+        ' that the filter hides are not shown.
         If Not String.IsNullOrEmpty(_SifarnikKC.SifarnikKC.DefaultView.RowFilter) Then
             If MessageBox.Show("Na šifarnik je primenjen filter!" + vbNewLine + "Ako želite da kopirate stavke morate poništiti filter." + vbNewLine + "Da li želite da poništite filter?", "Potvrdi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.No Then
                 Exit Sub
@@ -647,7 +649,7 @@ Public Class frmSifarnikKC
         Dim frm2 As New frmNalepiStavku
         Dim decimalniSeparator As String
 
-        frm2.ShowDialog()
+        If frm2.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         decimalniSeparator = frm2.DecimalniSeparator
 
         Dim listaRedova As List(Of List(Of String)) = VratiTabeluClipboard(frm2.SeparatorPolja)
@@ -811,10 +813,19 @@ Public Class frmSifarnikKC
         ' paste stops there, while rows inserted before it remain.
         ksu.InsertRobaKomintent(novaStavka)
         Me._SifarnikKC.SifarnikKC.AddSifarnikKCRow(novaStavka)
-        Me._SifarnikKC.AcceptChanges()
-        ' The table count is used as a grid row index, which only matches when no filter hides
-        ' rows.
-        dtgvSifarnik.CurrentCell = dtgvSifarnik.Rows(_SifarnikKC.SifarnikKC.Count - 1).Cells(0)
+        novaStavka.AcceptChanges()
+        IzaberiRedGrida(novaStavka)
+    End Sub
+
+    ''' <summary>
+    ''' Makes the grid row bound to red current, whatever the sort; a row hidden by the filter is
+    ''' not selected.
+    ''' </summary>
+    Private Sub IzaberiRedGrida(ByVal red As DataRow)
+        For Each gr As DataGridViewRow In dtgvSifarnik.Rows
+            Dim drv As DataRowView = TryCast(gr.DataBoundItem, DataRowView)
+            If drv IsNot Nothing AndAlso drv.Row Is red Then dtgvSifarnik.CurrentCell = gr.Cells(0) : Exit For
+        Next
     End Sub
 
 #End Region
@@ -930,36 +941,56 @@ Public Class frmSifarnikKC
             ' Each filter box replaces the whole RowFilter, so only the box typed in last filters.
             ' Text left in the other boxes stays visible but has no effect. Matching is by prefix:
             ' "12" becomes LIKE '12*', and empty text gives LIKE '*', which matches every non-null
-            ' value. Quotes are doubled so they cannot end the string literal.
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "BrojResenja LIKE '" + txtBrojResenja.Text.Trim.Replace("'", "''") + "*'"
+            ' value. The text is matched literally (EscapeLikeVrednost).
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "BrojResenja LIKE '" + EscapeLikeVrednost(txtBrojResenja.Text.Trim) + "*'"
 
         ElseIf kontrola = txtGodinaResenja.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Godina LIKE '" + txtGodinaResenja.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Godina LIKE '" + EscapeLikeVrednost(txtGodinaResenja.Text.Trim) + "*'"
 
         ElseIf kontrola = txtTarifniBroj.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TarifniBroj LIKE '" + txtTarifniBroj.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TarifniBroj LIKE '" + EscapeLikeVrednost(txtTarifniBroj.Text.Trim) + "*'"
 
         ElseIf kontrola = txtRedniBroj.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "RedniBroj LIKE '" + txtRedniBroj.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "RedniBroj LIKE '" + EscapeLikeVrednost(txtRedniBroj.Text.Trim) + "*'"
 
         ElseIf kontrola = txtTrgNaziv.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TrgNaziv LIKE '" + txtTrgNaziv.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TrgNaziv LIKE '" + EscapeLikeVrednost(txtTrgNaziv.Text.Trim) + "*'"
 
         ElseIf kontrola = txtStraniNaziv.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "StraniNaziv LIKE '" + txtStraniNaziv.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "StraniNaziv LIKE '" + EscapeLikeVrednost(txtStraniNaziv.Text.Trim) + "*'"
 
         ElseIf kontrola = txtSifraRobe.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "SifraRobe LIKE '" + txtSifraRobe.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "SifraRobe LIKE '" + EscapeLikeVrednost(txtSifraRobe.Text.Trim) + "*'"
 
         ElseIf kontrola = txtPostupak.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Postupak LIKE '" + txtPostupak.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Postupak LIKE '" + EscapeLikeVrednost(txtPostupak.Text.Trim) + "*'"
 
         ElseIf kontrola = txtCIResenja.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "CIResenja LIKE '" + txtCIResenja.Text.Trim.Replace("'", "''") + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "CIResenja LIKE '" + EscapeLikeVrednost(txtCIResenja.Text.Trim) + "*'"
 
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Makes user text literal inside a DataView LIKE expression. *, %, [ and ] are wrapped in
+    ''' brackets and a quote is doubled, e.g. "50%'x" becomes "50[%]''x".
+    ''' </summary>
+    Private Function EscapeLikeVrednost(ByVal vrednost As String) As String
+        Dim sb As New System.Text.StringBuilder()
+
+        For Each c As Char In vrednost
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub txtNaziv_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBrojResenja.Enter, _
         txtGodinaResenja.Enter, txtTarifniBroj.Enter, txtSifraRobe.Enter, txtPostupak.Enter, txtRedniBroj.Enter, _

@@ -1116,4 +1116,31 @@ Public Class SifarnikFormeTests
               End Sub)
     End Sub
 
+#Region "Nesnimljene izmene i novi red"
+
+    <Fact>
+    Public Sub SifarnikKC_NoviRedCuvaNesnimljeneIzmene()
+        Try
+            NaSTA(Sub()
+                      Using forma As Form = NovaForma("frmSifarnikKC")
+                          Dim frm As Object = forma
+                          frm.PIB = "101987654"
+                          frm.Postupak = "40"
+                          frm.UcitajPodatke()
+                          forma.Show()
+                          ' Izmena bez snimanja, pa F7 (novi red se odmah upisuje), pa F9.
+                          CType(Kontrola(Of DataGridView)(forma, "dtgvSifarnik").DataSource, DataTable).Rows(1)("TrgNaziv") = "Izmenjen naziv"
+                          Pozovi(forma, "frmSifarnikKC_KeyDown", forma, New KeyEventArgs(Keys.F7))
+                          Pozovi(forma, "frmSifarnikKC_KeyDown", forma, New KeyEventArgs(Keys.F9))
+                      End Using
+                  End Sub)
+            Assert.Equal("Izmenjen naziv", CStr(DBPristup.VratiVrednost("SELECT TrgNaziv FROM SifarnikKC WHERE BrojResenja = '148-02-2026'")))
+        Finally
+            DBPristup.IzvrsiKomandu("UPDATE SifarnikKC SET TrgNaziv = 'Pržena kafa' WHERE BrojResenja = '148-02-2026'")
+            DBPristup.IzvrsiKomandu("DELETE FROM SifarnikKC WHERE PIB = '101987654' AND BrojResenja = ''")
+        End Try
+    End Sub
+
+#End Region
+
 End Class
