@@ -228,7 +228,8 @@ Public Class frmSifarnikRobe
     End Sub
 
     ''' <summary>
-    ''' If loading fails the error is shown and the form is closed.
+    ''' If loading fails the error is shown and the form is closed, or closed on Load when it is
+    ''' not shown yet.
     ''' </summary>
     Private Sub UcitajPodatke()
         Dim u As New clsSifarnikRobeUser
@@ -238,13 +239,21 @@ Public Class frmSifarnikRobe
             dtgvSifarnik.DataSource = _SifarnikRobe.SifarnikRobe
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Close()
+            If IsHandleCreated Then Close()
         End Try
     End Sub
 
     Private Sub SifraLeave(ByVal sender As Object, ByVal e As EventArgs)
 
     End Sub
+
+    Private Function NadjiRedGrida(ByVal red As System.Data.DataRow) As DataGridViewRow
+        For Each gr As DataGridViewRow In dtgvSifarnik.Rows
+            Dim drv As System.Data.DataRowView = TryCast(gr.DataBoundItem, System.Data.DataRowView)
+            If drv IsNot Nothing AndAlso drv.Row Is red Then Return gr
+        Next
+        Return Nothing
+    End Function
 
     Private Sub DodajNovuRobu()
         Dim u As New clsSifarnikRobeUser
@@ -268,10 +277,11 @@ Public Class frmSifarnikRobe
             _SifarnikRobe.SifarnikRobe.AddSifarnikRobeRow(Roba)
             ' Accepting here keeps the new row from being sent again by SnimiSifarnik, because it
             ' is already in the database.
-            _SifarnikRobe.AcceptChanges()
+            Roba.AcceptChanges()
             ''takodje je bitno da se promeni i CurrentCell na Grid-u za prvu kolonu
             ''u dotičnom redu što će izazvati da taj novi red postane selektovan red
-            dtgvSifarnik.CurrentCell = dtgvSifarnik.Rows(_SifarnikRobe.SifarnikRobe.DefaultView.Count - 1).Cells(0)
+            Dim noviRed As DataGridViewRow = NadjiRedGrida(Roba)
+            If noviRed IsNot Nothing Then dtgvSifarnik.CurrentCell = noviRed.Cells(0)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -344,9 +354,10 @@ Public Class frmSifarnikRobe
         'delete pozivi
         u.ObrisiRobaKomintent(_SifarnikRobe.SifarnikRobe.DefaultView(ndx)("RobaID"))
 
+        Dim red As System.Data.DataRow = _SifarnikRobe.SifarnikRobe.DefaultView(ndx).Row
         _SifarnikRobe.SifarnikRobe.DefaultView.Delete(ndx)
         ' Commits the local deletion so a later save does not send it as a delete again.
-        _SifarnikRobe.AcceptChanges()
+        If red.RowState = System.Data.DataRowState.Deleted Then red.AcceptChanges()
     End Sub
 
     Private Sub IzaberiRobu()
@@ -474,9 +485,11 @@ Public Class frmSifarnikRobe
         'Prikaz grešaka
         If Stavke.Count > 0 Then
             For Each gr As StavkaGreska In Stavke
-                ' Marks a row in grid row order by the stored table index.
-                dtgvSifarnik.Rows(gr.Index).DefaultCellStyle.BackColor = Drawing.Color.Tomato
-                For Each c As DataGridViewCell In dtgvSifarnik.Rows(gr.Index).Cells
+                ' Marks the grid row bound to the table row at the stored table index.
+                Dim red As DataGridViewRow = NadjiRedGrida(_SifarnikRobe.SifarnikRobe(gr.Index))
+                If red Is Nothing Then Continue For
+                red.DefaultCellStyle.BackColor = Drawing.Color.Tomato
+                For Each c As DataGridViewCell In red.Cells
                     c.ToolTipText = gr.OpisGreske
                 Next
             Next
@@ -502,7 +515,7 @@ Public Class frmSifarnikRobe
     End Sub
 
     Private Sub Export(ByVal nazivFajla As String, ByVal decimalniSeparator As String, ByVal separatorPolja As String, ByVal kodnaStrana As Integer)
-        Dim sw As StreamWriter
+        Dim sw As StreamWriter = Nothing
         Dim myString As String
         Dim separator As Char
         ' Directory part of the full name, e.g. "C:\Izvoz\Sifarnik.123.csv" gives "C:\Izvoz".
@@ -513,11 +526,10 @@ Public Class frmSifarnikRobe
             Exit Sub
         End If
 
-        ' False overwrites an existing file. kodnaStrana is a code page number passed to
-        ' Encoding.GetEncoding.
-        sw = New StreamWriter(nazivFajla, False, System.Text.Encoding.GetEncoding(kodnaStrana))
-
         Try
+            ' False overwrites an existing file. kodnaStrana is a code page number passed to
+            ' Encoding.GetEncoding.
+            sw = New StreamWriter(nazivFajla, False, System.Text.Encoding.GetEncoding(kodnaStrana))
             ' For any other value, separator keeps the default Char value Chr(0).
             Select Case separatorPolja
                 Case "Tab"
@@ -627,12 +639,15 @@ Public Class frmSifarnikRobe
         If Not txt Is Nothing Then
             Dim currKeeColumnName As String = dtgvSifarnik.Columns(dtgvSifarnik.CurrentCell.ColumnIndex).Name
 
+            ' The DataGridView reuses one editing control across cells. Removing all handlers
+            ' first stops a handler from staying attached or being attached twice.
+            RemoveHandler txt.KeyDown, AddressOf TarifaKeyDown
+            RemoveHandler txt.KeyDown, AddressOf ZemljaKeyDown
+            RemoveHandler txt.KeyDown, AddressOf JMKeyDown
             Select Case currKeeColumnName
-                ' The DataGridView reuses one editing control across cells. Removing the handler
-                ' first stops the same handler from being attached twice.
-                Case colTarifnaOznaka.Name : RemoveHandler txt.KeyDown, AddressOf TarifaKeyDown : AddHandler txt.KeyDown, AddressOf TarifaKeyDown
-                Case colZemljaPorekla.Name : RemoveHandler txt.KeyDown, AddressOf ZemljaKeyDown : AddHandler txt.KeyDown, AddressOf ZemljaKeyDown
-                Case colJM.Name : RemoveHandler txt.KeyDown, AddressOf JMKeyDown : AddHandler txt.KeyDown, AddressOf JMKeyDown
+                Case colTarifnaOznaka.Name : AddHandler txt.KeyDown, AddressOf TarifaKeyDown
+                Case colZemljaPorekla.Name : AddHandler txt.KeyDown, AddressOf ZemljaKeyDown
+                Case colJM.Name : AddHandler txt.KeyDown, AddressOf JMKeyDown
             End Select
         End If
     End Sub
@@ -835,7 +850,7 @@ Public Class frmSifarnikRobe
         ' EndEdit first so the value in the cell being edited counts in HasChanges.
         dtgvSifarnik.EndEdit()
 
-        If _SifarnikRobe.HasChanges Then
+        If _SifarnikRobe IsNot Nothing AndAlso _SifarnikRobe.HasChanges Then
             Dim ret As DialogResult = MessageBox.Show("Da li želite da snimite izmene?", "Potvrdi", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
 
             Select Case ret
@@ -853,5 +868,6 @@ Public Class frmSifarnikRobe
     End Sub
 
     Private Sub frmSifarnikRobe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If _SifarnikRobe Is Nothing Then Close()
     End Sub
 End Class

@@ -1141,6 +1141,32 @@ Public Class SifarnikFormeTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SifarnikRobe_NoviRedCuvaNesnimljeneIzmene()
+        Try
+            NaSTA(Sub()
+                      Using forma As Form = NovaForma("frmSifarnikRobe")
+                          Dim frm As Object = forma
+                          frm.PIB = "101987654"
+                          forma.Show()
+                          ' Izmena bez snimanja, pa F7 (novi red se odmah upisuje), pa F9.
+                          CType(Kontrola(Of DataGridView)(forma, "dtgvSifarnik").DataSource, DataTable).Rows(0)("NazivRobe") = "Izmenjen naziv"
+                          Pozovi(forma, "frmSifarnikRobe_KeyDown", forma, New KeyEventArgs(Keys.F7))
+                          Dim d As New Dijalozi(Dijalozi.Potvrdi)
+                          Try
+                              Pozovi(forma, "frmSifarnikRobe_KeyDown", forma, New KeyEventArgs(Keys.F9))
+                          Finally
+                              d.Dispose()
+                          End Try
+                      End Using
+                  End Sub)
+            Assert.Equal("Izmenjen naziv", CStr(DBPristup.VratiVrednost("SELECT NazivRobe FROM SifarnikRobe WHERE PIB = '101987654' AND SifraRobe = 'KF-250'")))
+        Finally
+            DBPristup.IzvrsiKomandu("UPDATE SifarnikRobe SET NazivRobe = 'Pržena kafa u zrnu 250 g' WHERE PIB = '101987654' AND SifraRobe = 'KF-250'")
+            DBPristup.IzvrsiKomandu("DELETE FROM SifarnikRobe WHERE PIB = '101987654' AND SifraRobe = ''")
+        End Try
+    End Sub
+
 #End Region
 
 End Class
