@@ -76,10 +76,16 @@ Public Class frmSpisakPosiljke
         Dim _assembly As Reflection.Assembly = Reflection.Assembly.GetAssembly(Me.GetType)
 
         Dim imgTmp As Image
-        imgTmp = Image.FromStream(_assembly.GetManifestResourceStream(_assembly.GetName.Name & ".disk_blue_ok.ico"))
-        _IkonaSnimanje = New Bitmap(imgTmp, 16, 16)
-        imgTmp = Image.FromStream(_assembly.GetManifestResourceStream(_assembly.GetName.Name & ".disk_blue_warning.ico"))
-        _IkonaNijeSnimljen = New Bitmap(imgTmp, 16, 16)
+        Using s1 As IO.Stream = _assembly.GetManifestResourceStream(_assembly.GetName.Name & ".disk_blue_ok.ico")
+            imgTmp = Image.FromStream(s1)
+            _IkonaSnimanje = New Bitmap(imgTmp, 16, 16)
+            imgTmp.Dispose()
+        End Using
+        Using s2 As IO.Stream = _assembly.GetManifestResourceStream(_assembly.GetName.Name & ".disk_blue_warning.ico")
+            imgTmp = Image.FromStream(s2)
+            _IkonaNijeSnimljen = New Bitmap(imgTmp, 16, 16)
+            imgTmp.Dispose()
+        End Using
 
         ' The setting is in seconds. For example, 30 becomes 30000 ms. A value of 0 or less is
         ' rejected by the timer's Interval.
@@ -209,7 +215,9 @@ Public Class frmSpisakPosiljke
             Dim Sdok As New clsStampaDokumenta(_ListaSpisakPosiljke(_SPNDX), Polja, frmPodesavanja.Stampac, frmPodesavanja.PodesavanjeID)
             formaZaStampu.StampaDokumenta = Sdok
             formaZaStampu.ShowDialog()
+            formaZaStampu.Dispose()
         End If
+        frmPodesavanja.Dispose()
 
 
     End Sub
@@ -303,6 +311,9 @@ Public Class frmSpisakPosiljke
             Select Case MessageBox.Show("Da li želite da snimite napravljene izmene?", "Potvrdi", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
                 Case Windows.Forms.DialogResult.Yes
                     SnimiSpisakPosiljke()
+                    If NijeSnimljen Then
+                        e.Cancel = True
+                    End If
                 Case Windows.Forms.DialogResult.Cancel
                     _timerSnimanje.Start()
                     e.Cancel = True
@@ -499,6 +510,9 @@ R6P1.TextChanged, R7P1.TextChanged, R7P2.TextChanged, R7P3.TextChanged
         _Shared.ObrisiFormuIzListeOtvornihDokumenata(Me.Tag)
         _timerSnimanje.Stop()
         _timerSnimanje.Dispose()
+        lblStatusSnimanja.Image = Nothing
+        _IkonaSnimanje.Dispose()
+        _IkonaNijeSnimljen.Dispose()
         _ListaSpisakPosiljke = Nothing
     End Sub
 
