@@ -84,7 +84,7 @@ Public Class frmStampa
 
         Dim font As Font
         Dim pos As RectangleF
-        Dim myBrush As New SolidBrush(Color.Black)
+        Dim myBrush As Brush = Brushes.Black
         Dim printFormat As StringFormat
         _BrojStrana += 1
 
@@ -99,10 +99,11 @@ Public Class frmStampa
                     printFormat = New StringFormat
                     printFormat.Alignment = polje.UravnanjeFonta
                     e.Graphics.DrawString(polje.Data, font, myBrush, pos, printFormat)
+                    font.Dispose()
                     ' Test mode outlines each field's box so positions can be checked against the
                     ' form.
                     If _Test Then
-                        e.Graphics.DrawRectangle(New Pen(System.Drawing.Color.Black), pos.X, pos.Y, pos.Width, pos.Height)
+                        e.Graphics.DrawRectangle(Pens.Black, pos.X, pos.Y, pos.Width, pos.Height)
 
                     End If
                 End If
@@ -124,8 +125,9 @@ Public Class frmStampa
                         printFormat = New StringFormat
                         printFormat.Alignment = polje.UravnanjeFonta
                         e.Graphics.DrawString(polje.Data, font, myBrush, pos, printFormat)
+                        font.Dispose()
                         If _Test Then
-                            e.Graphics.DrawRectangle(New Pen(System.Drawing.Color.Black), pos.X, pos.Y, pos.Width, pos.Height)
+                            e.Graphics.DrawRectangle(Pens.Black, pos.X, pos.Y, pos.Width, pos.Height)
 
                         End If
                     End If
@@ -167,7 +169,10 @@ Public Class frmStampa
         Select Case e.KeyCode
             Case Keys.Enter
                 ' Typed text is accepted too, so "75" followed by Enter gives 0.75.
-                PrnPrw.Zoom = cboZoom.Text / 100
+                Dim zoom As Double
+                If Double.TryParse(cboZoom.Text, zoom) AndAlso zoom > 0 Then
+                    PrnPrw.Zoom = zoom / 100
+                End If
         End Select
     End Sub
 
@@ -203,7 +208,11 @@ Public Class frmStampa
             Case Keys.Escape
                 Me.Close()
             Case Keys.Enter
-                Stampaj()
+                ' With KeyPreview on, Enter in the zoom box only applies the zoom.
+                If Not cboZoom.Focused Then
+                    Stampaj()
+                    e.Handled = True
+                End If
         End Select
     End Sub
 
@@ -297,6 +306,7 @@ Public Class frmStampa
     ''' </summary>
     Private Sub _PrnDoc_EndPrint(ByVal sender As Object, ByVal e As Drawing.Printing.PrintEventArgs) Handles _PrnDoc.EndPrint
         IspisiBrojStrane()
+        PodesiNavigaciju()
     End Sub
 
 End Class

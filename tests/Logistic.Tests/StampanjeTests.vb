@@ -158,6 +158,21 @@ Public Class StampanjeTests
         End Using
     End Sub
 
+    ''' <summary>Posle pregleda dokumenta na više strana, na prvoj strani dugmad za prvu i prethodnu stranu nisu dostupna.</summary>
+    <Fact>
+    Public Sub Stampa_NaPrvojStraniNemaPrethodne()
+        Dim sd As New clsSazetaDeklaracija
+        For i As Integer = 1 To 40
+            sd.Naimenovanja.Add(New clsSazetaNaimenovanje With {.RedniBroj = i, .BrojRedova = 1, .MRN = ""})
+        Next
+        Using frm As New frmStampa
+            frm.StampaDokumenta = New clsStampaDokumenta(sd, New PoljaZaStampuCollection, New PrinterSettings().PrinterName, New clsPodesavanjeStampeUser().UcitajDefaultPodesavanjeID(3))
+            Assert.True(Strane(Clan(Of PrintPreviewControl)(frm, "PrnPrw").Document).Length > 1)
+            Assert.False(Clan(Of Control)(frm, "cmdPrethodni").Enabled)
+            Assert.False(Clan(Of Control)(frm, "cmdPrvi").Enabled)
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Grupna štampa JCI sa pet naimenovanja: glavni list (prvo naimenovanje) i dve BIS strane po tri
     ''' naimenovanja, svaka nacrtana kao svoja strana u frmGrupnaStampa.
