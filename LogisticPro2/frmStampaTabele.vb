@@ -87,8 +87,11 @@ Public Class frmStampaTabele
     Private Sub cboZoom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboZoom.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
-                ' Typed text that is not a number makes CDbl throw.
-                Me.PrnPrw.Zoom = CDbl(Me.cboZoom.Text) / 100
+                ' Typed text that is not a positive number is ignored.
+                Dim zoom As Double
+                If Double.TryParse(Me.cboZoom.Text, zoom) AndAlso zoom > 0 Then
+                    Me.PrnPrw.Zoom = zoom / 100
+                End If
             Case Else
         End Select
     End Sub
@@ -112,7 +115,7 @@ Public Class frmStampaTabele
 
     Private Sub Stampaj()
         _BrojStrana = 0
-        _PrnDoc.PrinterSettings.Copies = Me.txtBrojKopija.Text
+        _PrnDoc.PrinterSettings.Copies = Me._brojKopija
         If Not String.IsNullOrEmpty(cboStampac.Text) Then
             _PrnDoc.DefaultPageSettings.PrinterSettings.PrinterName = Me.cboStampac.Text
         End If
@@ -127,7 +130,9 @@ Public Class frmStampaTabele
     End Sub
 
     Private Sub PrikaziPrethodnuStranu()
-        Me.PrnPrw.StartPage -= 1
+        If Me.PrnPrw.StartPage > 0 Then
+            Me.PrnPrw.StartPage -= 1
+        End If
         Me.IspisiBrojStrane()
     End Sub
 
@@ -180,7 +185,10 @@ Public Class frmStampaTabele
         If Me.txtBrojKopija.Text.Trim = "" Then
             Me._brojKopija = 1
         Else
-            Me._brojKopija = Me.txtBrojKopija.Text
+            Dim kopije As Integer
+            If Integer.TryParse(Me.txtBrojKopija.Text, kopije) Then
+                Me._brojKopija = kopije
+            End If
         End If
     End Sub
 
