@@ -130,12 +130,16 @@ Partial Public Class frmNalogCarinjenje
             gradientBrushColor1 = Color.FromArgb(200, 220, 250)
             gradientBrushColor2 = Color.FromArgb(130, 170, 225)
             ' An angle of 90 degrees runs the gradient from top to bottom.
-            e.Graphics.FillRectangle(New Drawing2D.LinearGradientBrush(e.CellBounds, gradientBrushColor1, gradientBrushColor2, 90.0F), e.CellBounds)
+            Using gradientBrush As New Drawing2D.LinearGradientBrush(e.CellBounds, gradientBrushColor1, gradientBrushColor2, 90.0F)
+                e.Graphics.FillRectangle(gradientBrush, e.CellBounds)
+            End Using
 
             ' This is the last pixel column of the cell. For example, Left 100 and Width 80 give x
             ' = 179. The separator is inset 4 px at the top and bottom.
             Dim x As Integer = e.CellBounds.Left + e.CellBounds.Width - 1
-            e.Graphics.DrawLine(New Pen(Brushes.LightSteelBlue), New Point(x, 4), New Point(x, e.CellBounds.Height - 4))
+            Using linePen As New Pen(Brushes.LightSteelBlue)
+                e.Graphics.DrawLine(linePen, New Point(x, 4), New Point(x, e.CellBounds.Height - 4))
+            End Using
             ' The header text is drawn over the gradient. Handled stops the grid from painting the
             ' default header over it.
             e.PaintContent(e.CellBounds)
@@ -273,9 +277,9 @@ Partial Public Class frmNalogCarinjenje
         Dim noviRowFilter As String = ""
 
         If Not String.IsNullOrEmpty(txtBrojFaktureFilter.Text) Then
-            ' LIKE with '*' on both sides matches the text anywhere in the value. Single quotes
-            ' are doubled so the text stays inside the literal: O'Neil becomes 'O''Neil'.
-            rowFilter = Me.colBrojFakture.DataPropertyName & " LIKE '*" & txtBrojFaktureFilter.Text.Replace("'", "''") & "*'"
+            ' LIKE with '*' on both sides matches the text anywhere in the value. EscapeLike doubles
+            ' single quotes, so the text stays inside the literal: O'Neil becomes 'O''Neil'.
+            rowFilter = Me.colBrojFakture.DataPropertyName & " LIKE '*" & SharedModule._Shared.EscapeLike(txtBrojFaktureFilter.Text) & "*'"
         End If
         If Not String.IsNullOrEmpty(txtRBFaktureFilter.Text) Then
             ' Text that is not numeric adds no term, so a half-typed number does not change the
@@ -291,7 +295,7 @@ Partial Public Class frmNalogCarinjenje
             End If
         End If
         If Not String.IsNullOrEmpty(txtSifraFilter.Text) Then
-            noviRowFilter = Me.colSifraRobe.DataPropertyName & " LIKE '*" & txtSifraFilter.Text.Replace("'", "''") & "*'"
+            noviRowFilter = Me.colSifraRobe.DataPropertyName & " LIKE '*" & SharedModule._Shared.EscapeLike(txtSifraFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(rowFilter) Then
                 rowFilter &= " AND " & noviRowFilter
             Else
@@ -299,7 +303,7 @@ Partial Public Class frmNalogCarinjenje
             End If
         End If
         If Not String.IsNullOrEmpty(txtNazivFilter.Text) Then
-            noviRowFilter = Me.colNazivRobe.DataPropertyName & " LIKE '*" & txtNazivFilter.Text.Replace("'", "''") & "*'"
+            noviRowFilter = Me.colNazivRobe.DataPropertyName & " LIKE '*" & SharedModule._Shared.EscapeLike(txtNazivFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(rowFilter) Then
                 rowFilter &= " AND " & noviRowFilter
             Else
@@ -307,7 +311,7 @@ Partial Public Class frmNalogCarinjenje
             End If
         End If
         If Not String.IsNullOrEmpty(txtTOznakaFilter.Text) Then
-            noviRowFilter = Me.colTarifnaOznaka.DataPropertyName & " LIKE '*" & txtTOznakaFilter.Text.Replace("'", "''") & "*'"
+            noviRowFilter = Me.colTarifnaOznaka.DataPropertyName & " LIKE '*" & SharedModule._Shared.EscapeLike(txtTOznakaFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(rowFilter) Then
                 rowFilter &= " AND " & noviRowFilter
             Else
@@ -315,7 +319,7 @@ Partial Public Class frmNalogCarinjenje
             End If
         End If
         If Not String.IsNullOrEmpty(txtZPFilter.Text) Then
-            noviRowFilter = Me.colZemljaPorekla.DataPropertyName & " LIKE '*" & txtZPFilter.Text.Replace("'", "''") & "*'"
+            noviRowFilter = Me.colZemljaPorekla.DataPropertyName & " LIKE '*" & SharedModule._Shared.EscapeLike(txtZPFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(rowFilter) Then
                 rowFilter &= " AND " & noviRowFilter
             Else
@@ -333,7 +337,7 @@ Partial Public Class frmNalogCarinjenje
         End If
 
         If Not String.IsNullOrEmpty(txtJMFilter.Text) Then
-            noviRowFilter = Me.colJM.DataPropertyName & " LIKE '*" & txtJMFilter.Text.Replace("'", "''") & "*'"
+            noviRowFilter = Me.colJM.DataPropertyName & " LIKE '*" & SharedModule._Shared.EscapeLike(txtJMFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(rowFilter) Then
                 rowFilter &= " AND " & noviRowFilter
             Else

@@ -162,6 +162,25 @@ Namespace SharedModule
 
         End Function
 
+        ''' <summary>
+        ''' Text for a LIKE pattern of a RowFilter: *, %, [ and ] are put in brackets so they match
+        ''' themselves, and quotes are doubled. Example: 5*[a]'b gives 5[*][[]a[]]''b.
+        ''' </summary>
+        Public Function EscapeLike(ByVal tekst As String) As String
+            Dim sb As New System.Text.StringBuilder()
+            For Each c As Char In tekst
+                Select Case c
+                    Case "*"c, "%"c, "["c, "]"c
+                        sb.Append("[").Append(c).Append("]")
+                    Case "'"c
+                        sb.Append("''")
+                    Case Else
+                        sb.Append(c)
+                End Select
+            Next
+            Return sb.ToString()
+        End Function
+
         Public Function MilimeterToPixelWidth(ByVal value As Decimal, ByVal gr As Graphics) As Integer
 
             Return Math.Ceiling(((value / 25.4) * gr.DpiX))
