@@ -161,9 +161,9 @@ Public Class frmEUPovlastica
             Exit Sub
         End If
         If sender Is Me.txtSifra Then
-            Me._Aneks.EUPovlastica.DefaultView.RowFilter = "TB LIKE '" & Me.txtSifra.Text.Replace(" ", "").Replace("'", "''") & "*'"
+            Me._Aneks.EUPovlastica.DefaultView.RowFilter = "TB LIKE '" & SharedModule._Shared.EscapeLike(Me.txtSifra.Text.Replace(" ", "")) & "*'"
         Else
-            Me._Aneks.EUPovlastica.DefaultView.RowFilter = "Naimenovanje LIKE '*" & Me.txtNaziv.Text.Trim.Replace("'", "''") & "*'"
+            Me._Aneks.EUPovlastica.DefaultView.RowFilter = "Naimenovanje LIKE '*" & SharedModule._Shared.EscapeLike(Me.txtNaziv.Text.Trim) & "*'"
         End If
     End Sub
 
