@@ -1541,11 +1541,14 @@ Public Class frmEPD
                 ' darker one. These are the same two colours as the toolbar.
                 gradientBrush = New LinearGradientBrush(e.CellBounds, hotColor, coldColor, CType(90, Single))
                 e.Graphics.FillRectangle(gradientBrush, e.CellBounds)
+                gradientBrush.Dispose()
 
                 ' Add the right border.
                 Dim rightX As Integer = e.CellBounds.Left + e.CellBounds.Width() - 1
                 ' The border line is inset 4 pixels at the top and bottom of the header cell.
-                e.Graphics.DrawLine(New Pen(Brushes.LightSteelBlue), New Point(rightX, 4), New Point(rightX, e.CellBounds.Height - 4))
+                Using linePen As New Pen(Brushes.LightSteelBlue)
+                    e.Graphics.DrawLine(linePen, New Point(rightX, 4), New Point(rightX, e.CellBounds.Height - 4))
+                End Using
 
                 ' Draw the text content of the cell, ignoring alignment. 
                 e.PaintContent(e.CellBounds)
@@ -1575,10 +1578,13 @@ Public Class frmEPD
                 Dim gradientBrush As LinearGradientBrush
                 gradientBrush = New LinearGradientBrush(e.CellBounds, hotColor, coldColor, CType(90, Single))
                 e.Graphics.FillRectangle(gradientBrush, e.CellBounds)
+                gradientBrush.Dispose()
 
                 ' Add the right border.
                 Dim rightX As Integer = e.CellBounds.Left + e.CellBounds.Width() - 1
-                e.Graphics.DrawLine(New Pen(Brushes.LightSteelBlue), New Point(rightX, 4), New Point(rightX, e.CellBounds.Height - 4))
+                Using linePen As New Pen(Brushes.LightSteelBlue)
+                    e.Graphics.DrawLine(linePen, New Point(rightX, 4), New Point(rightX, e.CellBounds.Height - 4))
+                End Using
 
                 ' Draw the text content of the cell, ignoring alignment. 
                 e.PaintContent(e.CellBounds)
