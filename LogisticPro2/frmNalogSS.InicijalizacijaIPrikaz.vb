@@ -69,15 +69,16 @@ Partial Public Class frmNalogSS
         End If
 
         Dim asm As Reflection.Assembly = System.Reflection.Assembly.GetAssembly(Me.GetType)
-        Dim img As Image
         ' The manifest resource name is the assembly name plus the file name. If the icon is not
         ' embedded under that name, the stream is Nothing and FromStream throws.
-        img = Drawing.Image.FromStream(asm.GetManifestResourceStream(asm.GetName.Name & ".disk_blue_ok.ico"))
-        ' Icons are rescaled to 16x16 for the status label.
-        _IkonaSnimanje = New Bitmap(img, 16, 16)
+        Using tok As System.IO.Stream = asm.GetManifestResourceStream(asm.GetName.Name & ".disk_blue_ok.ico"), img As Image = Drawing.Image.FromStream(tok)
+            ' Icons are rescaled to 16x16 for the status label.
+            _IkonaSnimanje = New Bitmap(img, 16, 16)
+        End Using
 
-        img = Drawing.Image.FromStream(asm.GetManifestResourceStream(asm.GetName.Name & ".disk_blue_warning.ico"))
-        _IkonaNijeSnimljen = New Bitmap(img, 16, 16)
+        Using tok As System.IO.Stream = asm.GetManifestResourceStream(asm.GetName.Name & ".disk_blue_warning.ico"), img As Image = Drawing.Image.FromStream(tok)
+            _IkonaNijeSnimljen = New Bitmap(img, 16, 16)
+        End Using
 
         ' SnimanjeInterval is in seconds and Interval in milliseconds, e.g. 30 gives 30000. A
         ' Windows Forms timer rejects an interval below 1, so a setting of 0 throws here.
