@@ -59,10 +59,12 @@ Partial Public Class frmCT2
         End If
 
         Dim sm As Reflection.Assembly = Reflection.Assembly.GetAssembly(Me.GetType)
-        Dim Slika As Image = Image.FromStream(sm.GetManifestResourceStream(sm.GetName.Name & ".disk_blue_ok.ico"))
-        _IkonaSnimanje = New Bitmap(Slika, 16, 16)
-        Slika = Image.FromStream(sm.GetManifestResourceStream(sm.GetName.Name & ".disk_blue_warning.ico"))
-        _IkonaNijeSnimljen = New Bitmap(Slika, 16, 16)
+        Using Tok As System.IO.Stream = sm.GetManifestResourceStream(sm.GetName.Name & ".disk_blue_ok.ico"), Slika As Image = Image.FromStream(Tok)
+            _IkonaSnimanje = New Bitmap(Slika, 16, 16)
+        End Using
+        Using Tok As System.IO.Stream = sm.GetManifestResourceStream(sm.GetName.Name & ".disk_blue_warning.ico"), Slika As Image = Image.FromStream(Tok)
+            _IkonaNijeSnimljen = New Bitmap(Slika, 16, 16)
+        End Using
 
         _timerSnimanje.Interval = _Shared.OsnovnaPodesavanja.SnimanjeInterval * 1000
         NijeSnimljen = False
