@@ -135,7 +135,8 @@ Partial Public Class frmEURCN
                 For Each PodesavanjeRow As DSPodesavanjeRubrika.PodesavanjeRubrikaRow In DSPodesavanje.PodesavanjeRubrika
                     ' Settings rows name the first-page fields, so the extra panel's controls are
                     ' matched by inserting a 1 after every R in the row name: row "R3P2" matches
-                    ' control "R13P2", and "R1P1" matches "R11P1".
+                    ' control "R13P2", and "R1P1" matches "R11P1". The code-list targets in Sifra
+                    ' and Naziv are renamed the same way, so they name this panel's fields.
                     If PodesavanjeRow.Oznaka.Replace("R", "R1") = ctl.Name Then
                         CType(ctl, TextBoxEx).Blokirano = CBool(IIf(PodesavanjeRow.Blokirana = 0, False, True))
                         CType(ctl, TextBoxEx).MaxLength = PodesavanjeRow.DuzinaTeksta
@@ -144,8 +145,8 @@ Partial Public Class frmEURCN
                             .PredefinisanTekst = PodesavanjeRow.Tekst
                             .TipSifarnika = PodesavanjeRow.SifarnikTip
                             .Blokirano = PodesavanjeRow.Blokirana
-                            .Sifra = PodesavanjeRow.Sifra
-                            .Naziv = PodesavanjeRow.Naziv
+                            .Sifra = PodesavanjeRow.Sifra.Replace("R", "R1")
+                            .Naziv = PodesavanjeRow.Naziv.Replace("R", "R1")
                             .Kalkulator = PodesavanjeRow.Kalkulator
                             .Pravilnik = PodesavanjeRow.Pravilnik
                         End With
@@ -189,9 +190,9 @@ Partial Public Class frmEURCN
         frmSifarnik.SifarnikTip = objPoljeOpis.TipSifarnika
         frmSifarnik.Text = _Shared.Sifarnici.VratiNazivZaTipSifarnika(objPoljeOpis.TipSifarnika).ToUpper()
         If frmSifarnik.ShowDialog() = DialogResult.OK Then
-            ' Sifra and Naziv hold control names. Only pnlEURCN is searched, so targets on
-            ' pnlEURCNBis are not filled.
-            For Each ctl As Control In pnlEURCN.Controls
+            ' Sifra and Naziv hold control names on the panel of the field itself (pnlEURCN or
+            ' pnlEURCNBis).
+            For Each ctl As Control In txtPolje.Parent.Controls
                 If ctl.Name = objPoljeOpis.Sifra Then ctl.Text = frmSifarnik.Sifra
                 If ctl.Name = objPoljeOpis.Naziv Then ctl.Text = frmSifarnik.Naziv
                 txtPolje.SelectAll()
