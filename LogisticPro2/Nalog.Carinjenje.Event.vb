@@ -191,14 +191,14 @@ Partial Public Class frmNalogCarinjenje
                 linija &= akciza.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
 
                 ' Isprave holds entries separated by "|", each in the form "code#details". Only
-                ' the code part is written, joined with commas, and reading stops at the first
-                ' empty entry. For example, "A#x|B#y" is written as "A,B".
+                ' the code part is written, joined with commas, and empty entries are skipped.
+                ' For example, "A#x|B#y" is written as "A,B".
                 Dim listaISPV As String() = red.Isprave.Split("|")
                 Dim tisp() As String
                 Dim tmp As String = ""
                 If listaISPV.Length > 0 Then
                     For Each isp As String In listaISPV
-                        If isp = "" Then Exit For
+                        If isp = "" Then Continue For
                         tisp = isp.Split("#")
                         tmp &= tisp(0) & ","
                     Next
