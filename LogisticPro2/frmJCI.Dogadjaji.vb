@@ -266,7 +266,7 @@ Partial Public Class frmJCI
         R147P9.KeyDown, R147P34.KeyDown, R147P29.KeyDown, R147P39.KeyDown, R147P14.KeyDown, R147P24.KeyDown, R147P19.KeyDown, R147P4.KeyDown, _
         R147P44.KeyDown, R147P1.KeyDown, R147P6.KeyDown, R147P11.KeyDown, R147P16.KeyDown, R147P21.KeyDown, R147P26.KeyDown, R147P31.KeyDown, _
         R147P36.KeyDown, R147P41.KeyDown, R147P46.KeyDown, R347P22.KeyDown, R347P17.KeyDown, R347P12.KeyDown, R347P7.KeyDown, R347P2.KeyDown, _
-        R347P23.KeyDown, R347P33.KeyDown, R347P28.KeyDown, R347P9.KeyDown, R347P34.KeyDown, R347P29.KeyDown, R347P39.KeyDown, R347P14.KeyDown, _
+        R347P23.KeyDown, R347P8.KeyDown, R347P33.KeyDown, R347P28.KeyDown, R347P9.KeyDown, R347P34.KeyDown, R347P29.KeyDown, R347P39.KeyDown, R347P14.KeyDown, _
         R347P24.KeyDown, R347P19.KeyDown, R347P4.KeyDown, R347P44.KeyDown, R347P1.KeyDown, R347P6.KeyDown, R347P11.KeyDown, R347P16.KeyDown, _
         R347P21.KeyDown, R347P26.KeyDown, R347P31.KeyDown, R347P36.KeyDown, R347P41.KeyDown, R347P46.KeyDown, R347P13.KeyDown, R347P38.KeyDown, _
         R347P3.KeyDown, R347P18.KeyDown, R347P43.KeyDown, R347P42.KeyDown, R347P37.KeyDown, R347P32.KeyDown, R347P27.KeyDown, BRCP1.KeyDown, _
