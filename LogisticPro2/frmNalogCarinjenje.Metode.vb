@@ -176,7 +176,7 @@ Partial Public Class frmNalogCarinjenje
     Private Sub DodajViseStavki()
         Dim frm As New frmDodajStavkeBroj
         If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
-        For i As Integer = 1 To CInt(frm.txtBrojStavki.Text)
+        For i As Integer = 1 To CInt(Math.Max(0, CDbl(frm.txtBrojStavki.Text)))
             DodajStavku()
         Next
     End Sub

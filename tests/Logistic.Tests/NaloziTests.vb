@@ -861,4 +861,25 @@ Public Class NaloziTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FrmNalogCarinjenje_VelikiNegativanBrojStavkiNeDodajeStavke()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Using d As New Dijalozi(Sub(f)
+                                            f.Controls.Find("txtBrojStavki", True)(0).Text = "-99999999999"
+                                            CType(f.Controls.Find("cmdOK", True)(0), IButtonControl).PerformClick()
+                                        End Sub)
+                    Pozovi(frm, "DodajViseStavki")
+                End Using
+                Assert.Equal(0, ds.NalogCarinjenjeStavka.Count)
+            End Using
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
 End Class
