@@ -356,28 +356,13 @@ Public Class frmAdresar
                 ' RowFilter holds one expression, so only one filter is active at a time. Single
                 ' quotes are doubled so a name with an apostrophe keeps the expression valid. The
                 ' trailing * makes it a prefix match; for example "Mar" gives Naziv LIKE 'Mar*'.
-                _TebelaKomintenti.DefaultView.RowFilter = "PIB LIKE '" & PripremiZaLike(txtPIBFilter.Text.Trim) & "*'"
+                _TebelaKomintenti.DefaultView.RowFilter = "PIB LIKE '" & SharedModule._Shared.EscapeLike(txtPIBFilter.Text.Trim) & "*'"
             Case txtNazivFilter.Name
-                _TebelaKomintenti.DefaultView.RowFilter = "Naziv LIKE '" & PripremiZaLike(txtNazivFilter.Text.Trim) & "*'"
+                _TebelaKomintenti.DefaultView.RowFilter = "Naziv LIKE '" & SharedModule._Shared.EscapeLike(txtNazivFilter.Text.Trim) & "*'"
         End Select
         'Ispunja polja sa selektovanim komintentom
         PopuniPodatke()
     End Sub
-    Private Function PripremiZaLike(ByVal s As String) As String
-        'Znakovi *, %, [ i ] se stavljaju u zagrade, a apostrof se udvostrucuje
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In s
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
     Private Sub PodesiPoljaFilter()
         txtNazivFilter.Left = 2
         ' The filter boxes line up with the columns. With widths 415 and 100, Naziv spans 2 to 417

@@ -186,11 +186,11 @@ Public Class frmAkcize
             Case txtTarifniBroj.Name
                 ' Prefix match with spaces removed and quotes doubled for the RowFilter syntax,
                 ' e.g. "27 10" gives "TarifniBroj LIKE '2710*'".
-                _Shared.Sifarnici.AkcizePregled.vAkcize.DefaultView.RowFilter = "TarifniBroj LIKE '" & System.Text.RegularExpressions.Regex.Replace(txtTarifniBroj.Text.Trim.Replace(" ", ""), "[\[\]\*%]", "[$0]").Replace("'", "''") & "*'"
+                _Shared.Sifarnici.AkcizePregled.vAkcize.DefaultView.RowFilter = "TarifniBroj LIKE '" & SharedModule._Shared.EscapeLike(txtTarifniBroj.Text.Trim.Replace(" ", "")) & "*'"
             Case txtNaimenovanje.Name
                 ' Contains match on the name, with quotes doubled so the text cannot end the
                 ' literal early.
-                _Shared.Sifarnici.AkcizePregled.vAkcize.DefaultView.RowFilter = "Naimenovanje LIKE '*" & System.Text.RegularExpressions.Regex.Replace(txtNaimenovanje.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''") & "*'"
+                _Shared.Sifarnici.AkcizePregled.vAkcize.DefaultView.RowFilter = "Naimenovanje LIKE '*" & SharedModule._Shared.EscapeLike(txtNaimenovanje.Text.Trim) & "*'"
         End Select
 
     End Sub

@@ -178,32 +178,14 @@ Public Class frmCarinskaTarifa
     Private Sub txtFilter_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtTarifniBroj.TextChanged, txtNaimenovanje.TextChanged
         Try
             If sender Is txtTarifniBroj Then
-                _Tarifa.RowFilter = "TB + ExBroj LIKE '" & EscapeLike(txtTarifniBroj.Text.Replace(" ", "")) & "*'"
+                _Tarifa.RowFilter = "TB + ExBroj LIKE '" & SharedModule._Shared.EscapeLike(txtTarifniBroj.Text.Replace(" ", "")) & "*'"
             Else
-                _Tarifa.RowFilter = "Naimenovanje LIKE '*" & EscapeLike(txtNaimenovanje.Text.Trim) & "*'"
+                _Tarifa.RowFilter = "Naimenovanje LIKE '*" & SharedModule._Shared.EscapeLike(txtNaimenovanje.Text.Trim) & "*'"
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-
-    ''' <summary>
-    ''' Brackets the LIKE wildcards and doubles a quote, so the typed text is matched literally.
-    ''' </summary>
-    Private Shared Function EscapeLike(ByVal vrednost As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In vrednost
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub txtFilter_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtTarifniBroj.KeyDown, txtNaimenovanje.KeyDown
         If dtgvTB.CurrentRow Is Nothing Then Exit Sub

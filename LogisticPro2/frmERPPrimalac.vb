@@ -236,26 +236,13 @@ Public Class frmERPPrimalac
             Case txtIDFilter.Name
                 ' Quotes are doubled so the text stays a valid literal, and the trailing * makes
                 ' it a prefix match. For example, typing O'B gives "OrgJedID LIKE 'O''B*'".
-                _DSOrgJed.OrgJed.DefaultView.RowFilter = "OrgJedID LIKE '" & EscapeLike(txtIDFilter.Text.Trim.Replace("'", "''")) & "*'"
+                _DSOrgJed.OrgJed.DefaultView.RowFilter = "OrgJedID LIKE '" & SharedModule._Shared.EscapeLike(txtIDFilter.Text.Trim) & "*'"
             Case txtNazivFilter.Name
-                _DSOrgJed.OrgJed.DefaultView.RowFilter = "Naziv LIKE '" & EscapeLike(txtNazivFilter.Text.Trim.Replace("'", "''")) & "*'"
+                _DSOrgJed.OrgJed.DefaultView.RowFilter = "Naziv LIKE '" & SharedModule._Shared.EscapeLike(txtNazivFilter.Text.Trim) & "*'"
             Case txtMestoFilter.Name
-                _DSOrgJed.OrgJed.DefaultView.RowFilter = "Mesto LIKE '" & EscapeLike(txtMestoFilter.Text.Trim.Replace("'", "''")) & "*'"
+                _DSOrgJed.OrgJed.DefaultView.RowFilter = "Mesto LIKE '" & SharedModule._Shared.EscapeLike(txtMestoFilter.Text.Trim) & "*'"
         End Select
     End Sub
-
-    Private Function EscapeLike(ByVal tekst As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In tekst
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub txtIDFilter_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIDFilter.Enter, txtMestoFilter.Enter, txtNazivFilter.Enter
         ' Only one filter applies at a time, because each box replaces RowFilter rather than

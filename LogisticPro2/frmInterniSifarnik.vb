@@ -331,21 +331,6 @@ Public Class frmInterniSifarnik
 
 #Region " Filteri "
 
-    Private Function EscapeLike(ByVal Vrednost As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In Vrednost
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
-
     ''' <summary>
     ''' Lets the row be moved from inside a filter box while focus stays there. The group box is not
     ''' wired to this handler.
@@ -413,13 +398,13 @@ Public Class frmInterniSifarnik
                 ' apostrophes keeps a value such as O'Neil from ending the string literal. The
                 ' group text is read only here, so typing in the group box alone does not
                 ' refilter.
-                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "Naimenovanje LIKE '" & EscapeLike(txtNaimenovanje.Text.Trim) & "*'" & " AND Grupa LIKE '" & EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
+                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "Naimenovanje LIKE '" & SharedModule._Shared.EscapeLike(txtNaimenovanje.Text.Trim) & "*'" & " AND Grupa LIKE '" & SharedModule._Shared.EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
 
             Case txtTrgNaziv.Name
-                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TrgovackiNaziv LIKE '" & EscapeLike(txtTrgNaziv.Text.Trim) & "*'" & " AND Grupa LIKE '" & EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
+                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TrgovackiNaziv LIKE '" & SharedModule._Shared.EscapeLike(txtTrgNaziv.Text.Trim) & "*'" & " AND Grupa LIKE '" & SharedModule._Shared.EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
 
             Case txtTarifnaOznaka.Name
-                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TarifnaOznaka LIKE '" & EscapeLike(txtTarifnaOznaka.Text.Trim) & "*'" & " AND Grupa LIKE '" & EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
+                objDSSifarnik.InterniSifarnikRoba.DefaultView.RowFilter = "TarifnaOznaka LIKE '" & SharedModule._Shared.EscapeLike(txtTarifnaOznaka.Text.Trim) & "*'" & " AND Grupa LIKE '" & SharedModule._Shared.EscapeLike(txtGrupaFilter.Text.Trim) & "*'"
 
 
         End Select

@@ -183,24 +183,11 @@ Public Class frmIzborAkcize
                 ' Each filter replaces RowFilter, so only one of code or name filters at a time.
                 ' Code matches as a prefix, name anywhere: "AB" gives "Sifra LIKE 'AB*'". Quotes
                 ' are doubled so that O'B becomes 'O''B*' and stays valid filter syntax.
-                _Akcize.DefaultView.RowFilter = "Sifra LIKE '" & EscapeLike(txtSifra.Text.Trim.Replace("'", "''")) & "*'"
+                _Akcize.DefaultView.RowFilter = "Sifra LIKE '" & SharedModule._Shared.EscapeLike(txtSifra.Text.Trim) & "*'"
             Case txtNaziv.Name
-                _Akcize.DefaultView.RowFilter = "Naziv LIKE '*" & EscapeLike(txtNaziv.Text.Trim.Replace("'", "''")) & "*'"
+                _Akcize.DefaultView.RowFilter = "Naziv LIKE '*" & SharedModule._Shared.EscapeLike(txtNaziv.Text.Trim) & "*'"
         End Select
     End Sub
-
-    Private Function EscapeLike(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In s
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("["c).Append(c).Append("]"c)
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
 #End Region
 

@@ -247,36 +247,17 @@ Public Class frmIzborTBKC
     End Sub
 
     ''' <summary>
-    ''' Makes user text literal inside a RowFilter LIKE pattern. "[", "]", "*" and "%" are bracketed
-    ''' and a quote is doubled, e.g. "50%" becomes "50[%]".
-    ''' </summary>
-    Private Shared Function EscapeLike(value As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In value
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
-
-    ''' <summary>
     ''' Only one filter is active at a time. Typing in either box replaces the other box's filter
     ''' and any range set by FiltrirajTarifu.
     ''' </summary>
     Private Sub txtNaimenovanje_TextChanged(sender As Object, e As EventArgs) Handles txtNaimenovanje.TextChanged, txtTarifniBroj.TextChanged
         Select Case sender.Name
             Case txtNaimenovanje.Name
-                _Tarifa.vCarinskaTarifa.DefaultView.RowFilter = "Naimenovanje LIKE '*" & EscapeLike(txtNaimenovanje.Text) & "*'"
+                _Tarifa.vCarinskaTarifa.DefaultView.RowFilter = "Naimenovanje LIKE '*" & SharedModule._Shared.EscapeLike(txtNaimenovanje.Text) & "*'"
             Case txtTarifniBroj.Name
                 ' Matches the code as a prefix with spaces removed, so "8471 30" finds "847130…".
                 ' The description filter matches anywhere in the text.
-                _Tarifa.vCarinskaTarifa.DefaultView.RowFilter = "TB LIKE '" & EscapeLike(txtTarifniBroj.Text.Trim.Replace(" ", "")) & "*'"
+                _Tarifa.vCarinskaTarifa.DefaultView.RowFilter = "TB LIKE '" & SharedModule._Shared.EscapeLike(txtTarifniBroj.Text.Trim.Replace(" ", "")) & "*'"
         End Select
     End Sub
 

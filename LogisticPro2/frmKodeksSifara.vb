@@ -119,26 +119,12 @@ Public Class frmKodeksSifara
             Case txtSifra.Name
                 ' Quotes are doubled for the filter expression, and the trailing * makes a prefix
                 ' match. Empty text gives LIKE '*', which shows all rows.
-                objDS.vKodeksSifara.DefaultView.RowFilter = "Sifra LIKE '" & ZastitiLike(txtSifra.Text.Trim.Replace("'", "''")) & "*'"
+                objDS.vKodeksSifara.DefaultView.RowFilter = "Sifra LIKE '" & SharedModule._Shared.EscapeLike(txtSifra.Text.Trim) & "*'"
             Case txtNaziv.Name
-                objDS.vKodeksSifara.DefaultView.RowFilter = "Vrednost LIKE '" & ZastitiLike(txtNaziv.Text.Trim.Replace("'", "''")) & "*'"
+                objDS.vKodeksSifara.DefaultView.RowFilter = "Vrednost LIKE '" & SharedModule._Shared.EscapeLike(txtNaziv.Text.Trim) & "*'"
         End Select
 
     End Sub
-
-    ' Wraps the LIKE special characters in brackets so they match literally.
-    Private Function ZastitiLike(ByVal s As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In s
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("["c).Append(c).Append("]"c)
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub frmSifarnik_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         Select Case e.KeyCode

@@ -159,10 +159,10 @@ Public Class frmOJSifarnik
                 ' This is a prefix match, and doubling single quotes keeps the RowFilter literal
                 ' valid. For example, "AB" gives OrgJedID LIKE 'AB*'. Each box's filter replaces
                 ' the other's.
-                _orgJed.DefaultView.RowFilter = " OrgJedID LIKE '" & System.Text.RegularExpressions.Regex.Replace(txtSifra.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''") & "*'"
+                _orgJed.DefaultView.RowFilter = " OrgJedID LIKE '" & SharedModule._Shared.EscapeLike(txtSifra.Text.Trim) & "*'"
             Case txtNaziv.Name
                 ' This matches the text anywhere in the name.
-                _orgJed.DefaultView.RowFilter = " Naziv LIKE '*" & System.Text.RegularExpressions.Regex.Replace(txtNaziv.Text.Trim, "[\[\]\*%]", "[$0]").Replace("'", "''") & "*'"
+                _orgJed.DefaultView.RowFilter = " Naziv LIKE '*" & SharedModule._Shared.EscapeLike(txtNaziv.Text.Trim) & "*'"
         End Select
     End Sub
 

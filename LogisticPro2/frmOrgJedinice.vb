@@ -271,32 +271,12 @@ Public Class frmOrgJedinice
             Case txtSifraFilter.Name
                 ' Only one filter applies at a time, and each one replaces the other's RowFilter.
                 ' The trailing * makes this a prefix match, so empty text shows every row.
-                _objDSOrgJed.OrgJed.DefaultView.RowFilter = "Sifra LIKE '" & EscapeLikeValue(txtSifraFilter.Text.Trim) & "*'"
+                _objDSOrgJed.OrgJed.DefaultView.RowFilter = "Sifra LIKE '" & SharedModule._Shared.EscapeLike(txtSifraFilter.Text.Trim) & "*'"
 
             Case txtNazivFilter.Name
-                _objDSOrgJed.OrgJed.DefaultView.RowFilter = "Naziv LIKE '" & EscapeLikeValue(txtNazivFilter.Text.Trim) & "*'"
+                _objDSOrgJed.OrgJed.DefaultView.RowFilter = "Naziv LIKE '" & SharedModule._Shared.EscapeLike(txtNazivFilter.Text.Trim) & "*'"
         End Select
     End Sub
-
-    ''' <summary>
-    ''' Escapes a value for a DataView LIKE pattern. *, %, [ and ] are wrapped in brackets so they
-    ''' match literally, and a single quote is doubled so it stays inside the string literal. For
-    ''' example, a'b* becomes a''b[*].
-    ''' </summary>
-    Private Function EscapeLikeValue(ByVal value As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In value
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString
-    End Function
 
     Private Sub PodesiPoljaFilter()
         'Šifra

@@ -33,7 +33,7 @@ Public Class frmOtrovi
     End Sub
 
     Private Sub txtTrazi_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtTrazi.TextChanged
-        Dim tekst As String = txtTrazi.Text.Trim.Replace("'", "''").Replace("[", "[[]").Replace("*", "[*]").Replace("%", "[%]")
+        Dim tekst As String = SharedModule._Shared.EscapeLike(txtTrazi.Text.Trim)
         _Shared.Sifarnici.Otrovi.Otrov.DefaultView.RowFilter = IIf(tekst = "", "", "TarifniBroj LIKE '" & tekst.Replace(" ", "") & "*' OR Naziv LIKE '*" & tekst & "*'")
     End Sub
 

@@ -175,33 +175,14 @@ Public Class frmPPDazbine
                 ' Only one filter is active at a time, because each box replaces the whole
                 ' RowFilter. Spaces are removed and the code is matched as a prefix. Example: "84
                 ' 71" gives "TarifniBroj LIKE '8471*'".
-                _Shared.Sifarnici.PPDazbinePregled.vPPDazbine.DefaultView.RowFilter = "TarifniBroj LIKE '" & EscapeLike(txtTarifniBroj.Text.Trim.Replace(" ", "")) & "*'"
+                _Shared.Sifarnici.PPDazbinePregled.vPPDazbine.DefaultView.RowFilter = "TarifniBroj LIKE '" & SharedModule._Shared.EscapeLike(txtTarifniBroj.Text.Trim.Replace(" ", "")) & "*'"
 
             Case txtNaimenovanje.Name
                 ' The description is matched anywhere in the text, not only at the start.
-                _Shared.Sifarnici.PPDazbinePregled.vPPDazbine.DefaultView.RowFilter = "Naimenovanje LIKE '*" & EscapeLike(txtNaimenovanje.Text.Trim) & "*'"
+                _Shared.Sifarnici.PPDazbinePregled.vPPDazbine.DefaultView.RowFilter = "Naimenovanje LIKE '*" & SharedModule._Shared.EscapeLike(txtNaimenovanje.Text.Trim) & "*'"
         End Select
 
     End Sub
-
-    ''' <summary>
-    ''' Escapes text for a DataView LIKE literal. Wildcards and brackets are wrapped in brackets,
-    ''' and a single quote is doubled. Example: "50%" gives "50[%]" and "O'K" gives "O''K".
-    ''' </summary>
-    Private Function EscapeLike(ByVal tekst As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In tekst
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString
-    End Function
 
     Private Sub frmSifarnik_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Inicijalizacija()

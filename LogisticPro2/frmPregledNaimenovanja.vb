@@ -478,21 +478,6 @@ Public Class frmPregledNaimenovanja
         ResetujFilter()
     End Sub
 
-    Private Function PripremiZaLike(ByVal Tekst As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In Tekst
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
-
     ''' <summary>
     ''' Rebuilds the whole row filter from all ten boxes whenever any one of them changes.
     ''' Conditions are combined with AND.
@@ -519,7 +504,7 @@ Public Class frmPregledNaimenovanja
         If Not String.IsNullOrEmpty(txtTBFilter.Text) Then
             ' Text filters match anywhere in the value. Single quotes are doubled so they stay
             ' inside the quoted pattern of the filter expression.
-            OneMoreFilter = "TarifnaOznaka LIKE '*" & PripremiZaLike(txtTBFilter.Text) & "*'"
+            OneMoreFilter = "TarifnaOznaka LIKE '*" & SharedModule._Shared.EscapeLike(txtTBFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else
@@ -528,7 +513,7 @@ Public Class frmPregledNaimenovanja
         End If
 
         If Not String.IsNullOrEmpty(txtZPFilter.Text) Then
-            OneMoreFilter = "ZP LIKE '*" & PripremiZaLike(txtZPFilter.Text) & "*'"
+            OneMoreFilter = "ZP LIKE '*" & SharedModule._Shared.EscapeLike(txtZPFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else
@@ -537,7 +522,7 @@ Public Class frmPregledNaimenovanja
         End If
 
         If Not String.IsNullOrEmpty(txtJMFilter.Text) Then
-            OneMoreFilter = "JM LIKE '*" & PripremiZaLike(txtJMFilter.Text) & "*'"
+            OneMoreFilter = "JM LIKE '*" & SharedModule._Shared.EscapeLike(txtJMFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else
@@ -546,7 +531,7 @@ Public Class frmPregledNaimenovanja
         End If
 
         If Not String.IsNullOrEmpty(txtTrgNazivFilter.Text) Then
-            OneMoreFilter = "TrgovackiNaziv LIKE '*" & PripremiZaLike(txtTrgNazivFilter.Text) & "*'"
+            OneMoreFilter = "TrgovackiNaziv LIKE '*" & SharedModule._Shared.EscapeLike(txtTrgNazivFilter.Text) & "*'"
             If Not String.IsNullOrEmpty(RowFilterStr) Then
                 RowFilterStr &= " AND " & OneMoreFilter
             Else

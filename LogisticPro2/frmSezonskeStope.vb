@@ -128,22 +128,6 @@ Public Class frmSezonskeStope
         End Select
     End Sub
 
-    ''' <summary>
-    ''' Escapes user text for a DataView LIKE filter. Wildcard and bracket characters are wrapped in
-    ''' brackets and quotes are doubled, e.g. "50%" becomes "50[%]" and "O'B" becomes "O''B".
-    ''' </summary>
-    Private Shared Function EscapeFilter(ByVal value As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In value
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c : sb.Append("[").Append(c).Append("]")
-                Case "'"c : sb.Append("''")
-                Case Else : sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString
-    End Function
-
     Private Sub txtFilter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTarifniBroj.TextChanged, txtNaimenovanje.TextChanged
         ' Skips the change raised by the Clear in the Enter handler; the filter already in place
         ' stays until the user types.
@@ -151,9 +135,9 @@ Public Class frmSezonskeStope
         Select Case sender.Name
             ' Tariff code is a prefix match with all spaces removed, so "01 02" finds codes
             ' starting with "0102".
-            Case txtTarifniBroj.Name : _Shared.Sifarnici.SezonskeStopePregled.vSezonskeStope.DefaultView.RowFilter = "TB LIKE '" & EscapeFilter(txtTarifniBroj.Text.Trim.Replace(" ", "")) & "*'"
+            Case txtTarifniBroj.Name : _Shared.Sifarnici.SezonskeStopePregled.vSezonskeStope.DefaultView.RowFilter = "TB LIKE '" & SharedModule._Shared.EscapeLike(txtTarifniBroj.Text.Trim.Replace(" ", "")) & "*'"
             ' Name is a contains match: the text may appear anywhere in the name.
-            Case txtNaimenovanje.Name : _Shared.Sifarnici.SezonskeStopePregled.vSezonskeStope.DefaultView.RowFilter = "Naimenovanje LIKE '*" & EscapeFilter(txtNaimenovanje.Text.Trim) & "*'"
+            Case txtNaimenovanje.Name : _Shared.Sifarnici.SezonskeStopePregled.vSezonskeStope.DefaultView.RowFilter = "Naimenovanje LIKE '*" & SharedModule._Shared.EscapeLike(txtNaimenovanje.Text.Trim) & "*'"
         End Select
     End Sub
     Private Sub frmSifarnik_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

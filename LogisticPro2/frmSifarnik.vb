@@ -175,27 +175,14 @@ Public Class frmSifarnik
                 ' Each box rebuilds the whole filter, so only the last-edited box filters, always
                 ' together with the type. Quotes are doubled for the RowFilter literal. For
                 ' example, O'K becomes Sifra LIKE 'O''K*', a prefix match.
-                _Sifarnik.DefaultView.RowFilter = "SifarnikTip = " & _SifarnikTip.ToString & " AND Sifra LIKE '" & EscapeLike(txtSifra.Text.Trim.Replace("'", "''")) & "*'"
+                _Sifarnik.DefaultView.RowFilter = "SifarnikTip = " & _SifarnikTip.ToString & " AND Sifra LIKE '" & SharedModule._Shared.EscapeLike(txtSifra.Text.Trim) & "*'"
             Case txtNaziv.Name
                 ' The name filter matches anywhere in Vrednost, because the text has a wildcard on
                 ' both sides.
-                _Sifarnik.DefaultView.RowFilter = "SifarnikTip = " & _SifarnikTip.ToString & " AND Vrednost LIKE '*" & EscapeLike(txtNaziv.Text.Trim.Replace("'", "''")) & "*'"
+                _Sifarnik.DefaultView.RowFilter = "SifarnikTip = " & _SifarnikTip.ToString & " AND Vrednost LIKE '*" & SharedModule._Shared.EscapeLike(txtNaziv.Text.Trim) & "*'"
         End Select
 
     End Sub
-
-    Private Function EscapeLike(ByVal tekst As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In tekst
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString
-    End Function
 
     Private Sub frmSifarnik_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PodesiGrid()

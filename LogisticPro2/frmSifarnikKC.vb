@@ -941,56 +941,36 @@ Public Class frmSifarnikKC
             ' Each filter box replaces the whole RowFilter, so only the box typed in last filters.
             ' Text left in the other boxes stays visible but has no effect. Matching is by prefix:
             ' "12" becomes LIKE '12*', and empty text gives LIKE '*', which matches every non-null
-            ' value. The text is matched literally (EscapeLikeVrednost).
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "BrojResenja LIKE '" + EscapeLikeVrednost(txtBrojResenja.Text.Trim) + "*'"
+            ' value. The text is matched literally (EscapeLike).
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "BrojResenja LIKE '" + SharedModule._Shared.EscapeLike(txtBrojResenja.Text.Trim) + "*'"
 
         ElseIf kontrola = txtGodinaResenja.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Godina LIKE '" + EscapeLikeVrednost(txtGodinaResenja.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Godina LIKE '" + SharedModule._Shared.EscapeLike(txtGodinaResenja.Text.Trim) + "*'"
 
         ElseIf kontrola = txtTarifniBroj.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TarifniBroj LIKE '" + EscapeLikeVrednost(txtTarifniBroj.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TarifniBroj LIKE '" + SharedModule._Shared.EscapeLike(txtTarifniBroj.Text.Trim) + "*'"
 
         ElseIf kontrola = txtRedniBroj.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "RedniBroj LIKE '" + EscapeLikeVrednost(txtRedniBroj.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "RedniBroj LIKE '" + SharedModule._Shared.EscapeLike(txtRedniBroj.Text.Trim) + "*'"
 
         ElseIf kontrola = txtTrgNaziv.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TrgNaziv LIKE '" + EscapeLikeVrednost(txtTrgNaziv.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "TrgNaziv LIKE '" + SharedModule._Shared.EscapeLike(txtTrgNaziv.Text.Trim) + "*'"
 
         ElseIf kontrola = txtStraniNaziv.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "StraniNaziv LIKE '" + EscapeLikeVrednost(txtStraniNaziv.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "StraniNaziv LIKE '" + SharedModule._Shared.EscapeLike(txtStraniNaziv.Text.Trim) + "*'"
 
         ElseIf kontrola = txtSifraRobe.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "SifraRobe LIKE '" + EscapeLikeVrednost(txtSifraRobe.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "SifraRobe LIKE '" + SharedModule._Shared.EscapeLike(txtSifraRobe.Text.Trim) + "*'"
 
         ElseIf kontrola = txtPostupak.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Postupak LIKE '" + EscapeLikeVrednost(txtPostupak.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "Postupak LIKE '" + SharedModule._Shared.EscapeLike(txtPostupak.Text.Trim) + "*'"
 
         ElseIf kontrola = txtCIResenja.Name Then
-            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "CIResenja LIKE '" + EscapeLikeVrednost(txtCIResenja.Text.Trim) + "*'"
+            Me._SifarnikKC.SifarnikKC.DefaultView.RowFilter = "CIResenja LIKE '" + SharedModule._Shared.EscapeLike(txtCIResenja.Text.Trim) + "*'"
 
         End If
 
     End Sub
-
-    ''' <summary>
-    ''' Makes user text literal inside a DataView LIKE expression. *, %, [ and ] are wrapped in
-    ''' brackets and a quote is doubled, e.g. "50%'x" becomes "50[%]''x".
-    ''' </summary>
-    Private Function EscapeLikeVrednost(ByVal vrednost As String) As String
-        Dim sb As New System.Text.StringBuilder()
-
-        For Each c As Char In vrednost
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub txtNaziv_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBrojResenja.Enter, _
         txtGodinaResenja.Enter, txtTarifniBroj.Enter, txtSifraRobe.Enter, txtPostupak.Enter, txtRedniBroj.Enter, _

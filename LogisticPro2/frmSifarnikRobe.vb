@@ -744,26 +744,6 @@ Public Class frmSifarnikRobe
         End Select
     End Sub
 
-    ''' <summary>
-    ''' Makes user text literal inside a DataView LIKE expression. *, %, [ and ] are wrapped in
-    ''' brackets and a quote is doubled, e.g. "50%'x" becomes "50[%]''x".
-    ''' </summary>
-    Private Function EscapeLikeVrednost(ByVal vrednost As String) As String
-        Dim sb As New System.Text.StringBuilder()
-
-        For Each c As Char In vrednost
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
-
     Private Sub txtFilter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSifra.TextChanged, txtNaziv.TextChanged, txtTarifa.TextChanged
         ' Clearing the other boxes in txtNaziv_Enter raises TextChanged. Without this guard that
         ' clearing would replace the active filter.
@@ -772,9 +752,9 @@ Public Class frmSifarnikRobe
         Select Case sender.Name
             ' Each box replaces RowFilter, so only one prefix filter is active at a time, e.g.
             ' "ab" keeps codes that start with "ab".
-            Case txtSifra.Name : _SifarnikRobe.SifarnikRobe.DefaultView.RowFilter = "SifraRobe LIKE '" & EscapeLikeVrednost(txtSifra.Text.Trim) & "*'"
-            Case txtNaziv.Name : _SifarnikRobe.SifarnikRobe.DefaultView.RowFilter = "NazivRobe LIKE '" & EscapeLikeVrednost(txtNaziv.Text.Trim) & "*'"
-            Case txtTarifa.Name : _SifarnikRobe.SifarnikRobe.DefaultView.RowFilter = "TarifnaOznaka LIKE '" & EscapeLikeVrednost(txtTarifa.Text.Trim) & "*'"
+            Case txtSifra.Name : _SifarnikRobe.SifarnikRobe.DefaultView.RowFilter = "SifraRobe LIKE '" & SharedModule._Shared.EscapeLike(txtSifra.Text.Trim) & "*'"
+            Case txtNaziv.Name : _SifarnikRobe.SifarnikRobe.DefaultView.RowFilter = "NazivRobe LIKE '" & SharedModule._Shared.EscapeLike(txtNaziv.Text.Trim) & "*'"
+            Case txtTarifa.Name : _SifarnikRobe.SifarnikRobe.DefaultView.RowFilter = "TarifnaOznaka LIKE '" & SharedModule._Shared.EscapeLike(txtTarifa.Text.Trim) & "*'"
         End Select
     End Sub
 

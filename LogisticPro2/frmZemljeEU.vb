@@ -156,9 +156,9 @@ Public Class frmZemljeEU
       Case Me.txtSifra.Name
         ' Quotes are doubled so the text stays inside the literal; the code matches as a prefix
         ' and the name matches anywhere. Example: O'B gives " Sifra LIKE 'O''B*'".
-        Me._ZemljeEU.vZemljeEU.DefaultView.RowFilter = " Sifra LIKE '" & Me.PripremiZaLike(Me.txtSifra.Text.Trim) & "*'"
+        Me._ZemljeEU.vZemljeEU.DefaultView.RowFilter = " Sifra LIKE '" & SharedModule._Shared.EscapeLike(Me.txtSifra.Text.Trim) & "*'"
       Case Me.txtNaziv.Name
-        Me._ZemljeEU.vZemljeEU.DefaultView.RowFilter = " Naziv LIKE '*" & Me.PripremiZaLike(Me.txtNaziv.Text.Trim) & "*'"
+        Me._ZemljeEU.vZemljeEU.DefaultView.RowFilter = " Naziv LIKE '*" & SharedModule._Shared.EscapeLike(Me.txtNaziv.Text.Trim) & "*'"
     End Select
   End Sub
 
@@ -190,21 +190,6 @@ Public Class frmZemljeEU
     End Select
     Me._Ciscenje = False
   End Sub
-
-  Private Function PripremiZaLike(ByVal tekst As String) As String
-    Dim sb As New System.Text.StringBuilder
-    For Each c As Char In tekst
-      Select Case c
-        Case "*"c, "%"c, "["c, "]"c
-          sb.Append("[").Append(c).Append("]")
-        Case "'"c
-          sb.Append("''")
-        Case Else
-          sb.Append(c)
-      End Select
-    Next
-    Return sb.ToString()
-  End Function
 
   Private Sub PodesiFilter()
     ' Keeps each filter box under its grid column, one pixel apart.
