@@ -348,16 +348,16 @@ Partial Public Class frmJCI
     Private Sub pnlJCI_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlJCI.Paint
 
         Using cetka As New SolidBrush(Color.PaleTurquoise)
-        e.Graphics.FillRectangle(cetka, 0, Convert.ToInt32(36), Convert.ToInt32(382), Convert.ToInt32(196))
-        e.Graphics.FillRectangle(cetka, Convert.ToInt32(382), Convert.ToInt32(22), Convert.ToInt32(166), Convert.ToInt32(106))
-        e.Graphics.FillRectangle(cetka, 384, 232, 170, 52)
-        e.Graphics.FillRectangle(cetka, 554, 282, 208, 48)
-        e.Graphics.FillRectangle(cetka, 0, 328, 384, 118)
-        e.Graphics.FillRectangle(cetka, 51, 488, 428, 313)
-        e.Graphics.FillRectangle(cetka, 568, 528, 116, 80)
-        e.Graphics.FillRectangle(cetka, 479, 608, 282, 64)
-        e.Graphics.FillRectangle(cetka, 51, 1010, 435, 194)
-        e.Graphics.FillRectangle(cetka, 486, 1130, 276, 74)
+            e.Graphics.FillRectangle(cetka, 0, 36, 382, 196)
+            e.Graphics.FillRectangle(cetka, 382, 22, 166, 106)
+            e.Graphics.FillRectangle(cetka, 384, 232, 170, 52)
+            e.Graphics.FillRectangle(cetka, 554, 282, 208, 48)
+            e.Graphics.FillRectangle(cetka, 0, 328, 384, 118)
+            e.Graphics.FillRectangle(cetka, 51, 488, 428, 313)
+            e.Graphics.FillRectangle(cetka, 568, 528, 116, 80)
+            e.Graphics.FillRectangle(cetka, 479, 608, 282, 64)
+            e.Graphics.FillRectangle(cetka, 51, 1010, 435, 194)
+            e.Graphics.FillRectangle(cetka, 486, 1130, 276, 74)
         End Using
 
     End Sub
@@ -365,14 +365,14 @@ Partial Public Class frmJCI
     Private Sub pnlBIS_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles pnlBIS.Paint
 
         Using cetka As New SolidBrush(Color.PaleTurquoise)
-        e.Graphics.FillRectangle(cetka, 56, 36, 478, 78)
-        e.Graphics.FillRectangle(cetka, 56, 114, 426, 788)
-        e.Graphics.FillRectangle(cetka, 572, 152, 116, 76)
-        e.Graphics.FillRectangle(cetka, 482, 221, 282, 51)
-        e.Graphics.FillRectangle(cetka, 572, 414, 116, 76)
-        e.Graphics.FillRectangle(cetka, 482, 479, 282, 54)
-        e.Graphics.FillRectangle(cetka, 572, 676, 116, 76)
-        e.Graphics.FillRectangle(cetka, 482, 746, 282, 52)
+            e.Graphics.FillRectangle(cetka, 56, 36, 478, 78)
+            e.Graphics.FillRectangle(cetka, 56, 114, 426, 788)
+            e.Graphics.FillRectangle(cetka, 572, 152, 116, 76)
+            e.Graphics.FillRectangle(cetka, 482, 221, 282, 51)
+            e.Graphics.FillRectangle(cetka, 572, 414, 116, 76)
+            e.Graphics.FillRectangle(cetka, 482, 479, 282, 54)
+            e.Graphics.FillRectangle(cetka, 572, 676, 116, 76)
+            e.Graphics.FillRectangle(cetka, 482, 746, 282, 52)
         End Using
 
     End Sub
