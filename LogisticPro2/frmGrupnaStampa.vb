@@ -276,9 +276,10 @@ Public Class frmGrupnaStampa
     Private Sub cboZoom_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboZoom.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
-                ' A non-numeric entry is ignored.
-                If IsNumeric(cboZoom.Text) Then
-                    Me.PrnPrw.Zoom = CDbl(cboZoom.Text) / 100
+                ' Typed text that is not a positive number is ignored.
+                Dim zoom As Double
+                If Double.TryParse(cboZoom.Text, zoom) AndAlso zoom > 0 Then
+                    Me.PrnPrw.Zoom = zoom / 100
                 End If
         End Select
     End Sub
