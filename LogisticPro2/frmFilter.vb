@@ -230,7 +230,6 @@ Public Class frmFilter
         cboUslov.Items.Clear()
         Select Case TipPolja.ToString
             Case "System.String"
-                cboUslov.Items.Clear()
                 cboUslov.Items.Add(New clsUslovStavka("=", "JEDNAKO", 1, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka("LIKE", "SADRŽI", 1, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka("NOT LIKE", "NE SADRŽI", 1, TipPolja.ToString))
@@ -238,7 +237,6 @@ Public Class frmFilter
                 cboUslov.Items.Add(New clsUslovStavka("IN", "UNUTAR", 3, TipPolja.ToString))
 
             Case "System.Int32", "System.Int64", "System.Decimal", "System.Double", "System.Single"
-                cboUslov.Items.Clear()
                 cboUslov.Items.Add(New clsUslovStavka("=", "JEDNAKO", 1, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka("!=", "RAZLIČITO", 1, TipPolja.ToString))
                 cboUslov.Items.Add(New clsUslovStavka(">", "VEĆE OD", 1, TipPolja.ToString))
