@@ -174,17 +174,9 @@ Public Class frmIzborPodesavanjeStampaJCI
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' If reading installed printers fails, the error is shown and the dialog is closed.
-            If Me.IsHandleCreated Then
-                Me.Close()
-            Else
-                AddHandler Me.Load, AddressOf ZatvoriPriUcitavanju
-            End If
+            ' Still in the constructor: the form closes as it loads, so the caller's ShowDialog returns Cancel.
+            AddHandler Me.Load, Sub() Me.Close()
         End Try
-    End Sub
-
-    Private Sub ZatvoriPriUcitavanju(ByVal sender As Object, ByVal e As System.EventArgs)
-        RemoveHandler Me.Load, AddressOf ZatvoriPriUcitavanju
-        Me.Close()
     End Sub
 
     Private Sub PopuniListuTipovaStampe()
