@@ -159,23 +159,18 @@ Partial Public Class frmJCI
 
         Dim img_Barkod As Image = KreirajBarkodImage(sourceString)
 
-        If img_Barkod Is Nothing Then
-            crnaFont14.Dispose()
-            SF.Dispose()
-            SB.Dispose()
-            Exit Sub
+        If img_Barkod IsNot Nothing Then
+            visinaStavke = b.EncodedImage.Height
+
+            Dim spacingBarkod As Integer = 65
+
+            ' Centres the barcode across 860 page units. A 500-wide image gives x = (860 - 500) / 2 =
+            ' 180. An odd width such as 501 gives 179.5, which CInt rounds to even, so 180.
+            Dim barkodX As Integer = (860 - b.EncodedImage.Width) / 2
+            Dim barkodY As Integer = spacingBarkod
+
+            e.Graphics.DrawImage(img_Barkod, barkodX, barkodY)
         End If
-
-        visinaStavke = b.EncodedImage.Height
-
-        Dim spacingBarkod As Integer = 65
-
-        ' Centres the barcode across 860 page units. A 500-wide image gives x = (860 - 500) / 2 =
-        ' 180. An odd width such as 501 gives 179.5, which CInt rounds to even, so 180.
-        Dim barkodX As Integer = (860 - b.EncodedImage.Width) / 2
-        Dim barkodY As Integer = spacingBarkod
-
-        e.Graphics.DrawImage(img_Barkod, barkodX, barkodY)
 
         crnaFont14.Dispose()
         SF.Dispose()
