@@ -822,10 +822,8 @@ Public Class frmSifarnikKC
     ''' not selected.
     ''' </summary>
     Private Sub IzaberiRedGrida(ByVal red As DataRow)
-        For Each gr As DataGridViewRow In dtgvSifarnik.Rows
-            Dim drv As DataRowView = TryCast(gr.DataBoundItem, DataRowView)
-            If drv IsNot Nothing AndAlso drv.Row Is red Then dtgvSifarnik.CurrentCell = gr.Cells(0) : Exit For
-        Next
+        Dim gr As DataGridViewRow = SharedModule._Shared.NadjiRedGrida(dtgvSifarnik, red)
+        If gr IsNot Nothing Then dtgvSifarnik.CurrentCell = gr.Cells(0)
     End Sub
 
 #End Region

@@ -247,14 +247,6 @@ Public Class frmSifarnikRobe
 
     End Sub
 
-    Private Function NadjiRedGrida(ByVal red As System.Data.DataRow) As DataGridViewRow
-        For Each gr As DataGridViewRow In dtgvSifarnik.Rows
-            Dim drv As System.Data.DataRowView = TryCast(gr.DataBoundItem, System.Data.DataRowView)
-            If drv IsNot Nothing AndAlso drv.Row Is red Then Return gr
-        Next
-        Return Nothing
-    End Function
-
     Private Sub DodajNovuRobu()
         Dim u As New clsSifarnikRobeUser
         Dim Roba As SifarnikRobeRow
@@ -280,7 +272,7 @@ Public Class frmSifarnikRobe
             Roba.AcceptChanges()
             ''takodje je bitno da se promeni i CurrentCell na Grid-u za prvu kolonu
             ''u dotičnom redu što će izazvati da taj novi red postane selektovan red
-            Dim noviRed As DataGridViewRow = NadjiRedGrida(Roba)
+            Dim noviRed As DataGridViewRow = SharedModule._Shared.NadjiRedGrida(dtgvSifarnik, Roba)
             If noviRed IsNot Nothing Then dtgvSifarnik.CurrentCell = noviRed.Cells(0)
 
         Catch ex As Exception
@@ -486,7 +478,7 @@ Public Class frmSifarnikRobe
         If Stavke.Count > 0 Then
             For Each gr As StavkaGreska In Stavke
                 ' Marks the grid row bound to the table row at the stored table index.
-                Dim red As DataGridViewRow = NadjiRedGrida(_SifarnikRobe.SifarnikRobe(gr.Index))
+                Dim red As DataGridViewRow = SharedModule._Shared.NadjiRedGrida(dtgvSifarnik, _SifarnikRobe.SifarnikRobe(gr.Index))
                 If red Is Nothing Then Continue For
                 red.DefaultCellStyle.BackColor = Drawing.Color.Tomato
                 For Each c As DataGridViewCell In red.Cells

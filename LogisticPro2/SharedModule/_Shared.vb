@@ -181,6 +181,17 @@ Namespace SharedModule
             Return sb.ToString()
         End Function
 
+        ''' <summary>
+        ''' The grid row bound to red, whatever the sort; Nothing when the filter hides it.
+        ''' </summary>
+        Public Function NadjiRedGrida(ByVal grid As DataGridView, ByVal red As DataRow) As DataGridViewRow
+            For Each gr As DataGridViewRow In grid.Rows
+                Dim drv As DataRowView = TryCast(gr.DataBoundItem, DataRowView)
+                If drv IsNot Nothing AndAlso drv.Row Is red Then Return gr
+            Next
+            Return Nothing
+        End Function
+
         Public Function MilimeterToPixelWidth(ByVal value As Decimal, ByVal gr As Graphics) As Integer
 
             Return Math.Ceiling(((value / 25.4) * gr.DpiX))
