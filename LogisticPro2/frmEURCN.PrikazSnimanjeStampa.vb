@@ -172,7 +172,7 @@ Partial Public Class frmEURCN
         Try
             ' Stopping and restarting around the save restarts the countdown, so the next
             ' automatic save comes a full interval after this one. If saving throws, the error is
-            ' shown, the unsaved mark stays and the timer is not restarted.
+            ' shown, the unsaved mark stays and the timer is started again for the next try.
             _timerSnimanje.Stop()
 
             user.SnimiEURCN(_EURCN)
@@ -181,6 +181,7 @@ Partial Public Class frmEURCN
             _timerSnimanje.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _timerSnimanje IsNot Nothing Then _timerSnimanje.Start()
         End Try
 
     End Sub

@@ -549,6 +549,37 @@ Public Class DokumentaTests
             Assert.Equal("3", CStr(grid.Rows(grid.Rows.Count - 1).Cells(1).Value))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Snimanje koje ne uspe (baza na trenutak nedostupna) javlja grešku, a automatsko snimanje
+    ''' obrasca (tajmer) radi i dalje.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmEURCN_FrmCIM_NeuspeloSnimanje_AutomatskoSnimanjeSeNastavlja()
+        PripremiProgram()
+        Dim eurcn As New clsEURCN
+        Zaglavlje(eurcn, "EURCN greska") : eurcn.Postupak = 204
+        Dim cim As New clsCIM
+        Zaglavlje(cim, "CIM greska") : cim.Postupak = 202
+        Using frmE As New LogisticPro2.frmEURCN, frmC As New LogisticPro2.frmCIM
+            frmE.EURCN = eurcn
+            frmC.CIM = cim
+            Try
+                GeneralFunctions.Inicijalizacija("127.0.0.1", "nema_te_baze", "logistic", "logistic")
+                Using dijalozi As New NaloziTests.Dijalozi(NaloziTests.Dijalozi.Potvrdi, NaloziTests.Dijalozi.Potvrdi)
+                    Pozovi(frmE, "SnimiEURCN")
+                    Pozovi(frmC, "SnimiCIM")
+                    Assert.Equal(2, dijalozi.Poruke.Count)
+                End Using
+            Finally
+                TestBaza.Povezi()
+            End Try
+            For Each frm As Form In New Form() {frmE, frmC}
+                Dim tajmer As Windows.Forms.Timer = CType(frm.GetType().GetField("_timerSnimanje", Sve).GetValue(frm), Windows.Forms.Timer)
+                Assert.True(tajmer.Enabled, frm.Name)
+            Next
+        End Using
+    End Sub
 #End Region
 
 End Class
