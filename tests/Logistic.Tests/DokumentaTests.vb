@@ -580,6 +580,37 @@ Public Class DokumentaTests
             Next
         End Using
     End Sub
+
+    ''' <summary>
+    ''' F2 u polju druge strane EUR.1 sa šifarnikom zemalja (šifra i naziv u poljima druge strane):
+    ''' izabrana zemlja se upisuje u ta polja i u list.
+    ''' </summary>
+    <Fact>
+    Public Sub FrmEUR_F2NaDrugojStrani_UpisujeSifruINaziv()
+        PripremiProgram()
+        DBPristup.IzvrsiKomandu("INSERT INTO PodesavanjeRubrika (PostupakID, Oznaka, DuzinaTeksta, SifarnikTip, Sifra, Naziv) " &
+                                "VALUES (201, 'RB2P1', 2, 2, 'RB2P1', 'RB2P2')")
+        Try
+            Dim eur As New clsEUR
+            Zaglavlje(eur, "EUR F2") : eur.Postupak = 201
+            eur.EURBIS.Add(New clsEURBIS)
+            Using frm As New LogisticPro2.frmEUR
+                frm.EUR = eur
+                Pozovi(frm, "cmdSledeci_Click", frm, EventArgs.Empty)
+                Using New NaloziTests.Dijalozi(Sub(f)
+                                                   CType(f.Controls.Find("txtSifra", True)(0), TextBox).Text = "DE"
+                                                   Pozovi(f, "frmSifarnik_KeyDown", f, New KeyEventArgs(Keys.Enter))
+                                               End Sub)
+                    Pozovi(frm, "EURBIS_KeyDown", Polje(frm, "RB2P1"), New KeyEventArgs(Keys.F2))
+                End Using
+                Assert.Equal("DE", Polje(frm, "RB2P1").Text)
+                Assert.Equal("Nemačka", Polje(frm, "RB2P2").Text)
+                Assert.Equal("Nemačka", eur.EURBIS(0).RUB2P2)
+            End Using
+        Finally
+            DBPristup.IzvrsiKomandu("DELETE FROM PodesavanjeRubrika WHERE PostupakID = 201 AND Oznaka = 'RB2P1'")
+        End Try
+    End Sub
 #End Region
 
 End Class
