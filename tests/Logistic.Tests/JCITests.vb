@@ -808,6 +808,35 @@ Public Class JCITests
             Assert.Equal("148-01-2026", CStr(Kontrola(Of DataGridView)(frm, "dtgvIsprave").Rows(0).Cells("BrojDok").Value))
         End Using
     End Sub
+
+    ''' <summary>Brisanje naimenovanja koje baza ne primi: naimenovanje se vraća, a brojevi ostaju 1, 2, 3.</summary>
+    <Fact>
+    Public Sub FrmJCI_NeuspeloBrisanjeNaimenovanjaVracaBrojeve()
+        PripremiProgram()
+        Dim jci As clsDeklaracija = NovaDeklaracija(3)
+        Dim user As New clsJCIUser
+        user.SnimiDeklaraciju(jci)
+        Try
+            Using frm As New LogisticPro2.frmJCI
+                frm.JCI = user.OtvoriDeklraciju(jci.BrojDokumenta)
+                frm.Show()
+                Dim veza As String = Logistic.Data.DBPristup.ConnString
+                Logistic.Data.DBPristup.ConnString = New MySqlConnector.MySqlConnectionStringBuilder(veza) With {.Database = "nema_baze"}.ConnectionString
+                Try
+                    Using d As New NaloziTests.Dijalozi(NaloziTests.Dijalozi.Potvrdi)
+                        frm.JCI.Naimenovanja.RemoveAt(1)
+                        Assert.Single(d.Poruke)
+                    End Using
+                Finally
+                    Logistic.Data.DBPristup.ConnString = veza
+                End Try
+                Assert.Equal(New String() {"Roba 1", "Roba 2", "Roba 3"}, frm.JCI.Naimenovanja.Select(Function(n) n.RUB31P4).ToArray())
+                Assert.Equal(New Integer() {1, 2, 3}, frm.JCI.Naimenovanja.Select(Function(n) n.RedniBroj).ToArray())
+            End Using
+        Finally
+            Call New clsPregledDokumenataUser().ObrisiDokument(jci.BrojDokumenta, 1)
+        End Try
+    End Sub
 #End Region
 
 End Class
