@@ -257,13 +257,14 @@ Partial Public Class frmNalogCarinjenje
 
                     carinaStavka = red.Cena * (_Shared.Sifarnici.CarinskaStopaZaTB(red.TarifnaOznaka) / 100)
                     linija = "Faktura br: " & red.BrojFakture.ToString & ", stavka: " & red.RBFaktura.ToString & "(" & red.Cena.ToString("n") & "), Carina: "
-                    ' Dots pad the amount so every line ends at character 65.
-                    tekst &= linija & carinaStavka.ToString("n").PadLeft(65 - linija.Length, ".") & vbNewLine
+                    ' Dots pad the amount so every line ends at character 65; a longer label gets
+                    ' no dots.
+                    tekst &= linija & carinaStavka.ToString("n").PadLeft(Math.Max(0, 65 - linija.Length), ".") & vbNewLine
 
                     'izračunavamo iznos PDV-a
                     pdvStavja = (red.Cena + carinaStavka) * (_Shared.Sifarnici.PDVStopaZaTB(red.TarifnaOznaka) / 100)
                     linija = "Faktura br: " & red.BrojFakture.ToString & ", stavka: " & red.RBFaktura.ToString & "(" & red.Cena.ToString("n") & "), PDV: "
-                    tekst &= linija & pdvStavja.ToString("n").PadLeft(65 - linija.Length, ".") & vbNewLine
+                    tekst &= linija & pdvStavja.ToString("n").PadLeft(Math.Max(0, 65 - linija.Length), ".") & vbNewLine
 
                     carina += carinaStavka
                     pdv += pdvStavja

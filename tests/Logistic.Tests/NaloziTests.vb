@@ -882,4 +882,31 @@ Public Class NaloziTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FrmNalogCarinjenje_ProcenaDazbinaSaDugimBrojemFakture()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Pozovi(frm, "DodajStavku")
+                With ds.NalogCarinjenjeStavka(0)
+                    .BrojFakture = "INV-2026-00012345678" : .RBFaktura = 1 : .TarifnaOznaka = "090121000000" : .Cena = 1234567.89D
+                End With
+                Dim tekst As String = ""
+                Using d As New Dijalozi(Sub(f)
+                                            If TypeOf f Is frmIznosDazbinaSpecifikacija Then tekst = CType(Polje(f, "rchDazbine"), RichTextBox).Text
+                                            f.Close()
+                                        End Sub)
+                    Pozovi(frm, "cmdTroskovi_Click", frm, EventArgs.Empty)
+                    Assert.DoesNotContain(d.Poruke, Function(p) p.StartsWith("Greška"))
+                End Using
+                Assert.Contains("Faktura br: INV-2026-00012345678, stavka: 1", tekst)
+            End Using
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
 End Class
