@@ -120,6 +120,10 @@ Partial Public Class frmNalogCarinjenje
                 Case ";" : separator = ";"
                 Case "," : separator = ","
             End Select
+            ' A field that holds the separator, a quote or a line break is written in quotes, with
+            ' its quotes doubled, so it stays one column. For example, with "," the name KAFA, ZRNO
+            ' is written as "KAFA, ZRNO".
+            Dim Polje = Function(v As String) If(v.IndexOfAny({separator, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0, """" & v.Replace("""", """""") & """", v)
             Dim linija As String = ""
             linija &= "Broj fakutre" & separator
             linija &= "Stavka" & separator
@@ -142,24 +146,23 @@ Partial Public Class frmNalogCarinjenje
             Fajl.Write(linija)
             For Each red As DSNalogCarinjenje.NalogCarinjenjeStavkaRow In _Nalog.NalogCarinjenjeStavka
                 linija = Nothing
-                ' A leading line feed is removed from the invoice number, because lines end in a
-                ' bare line feed and it would split the row.
-                linija &= red.BrojFakture.TrimStart(vbLf) & separator
+                ' A leading line feed is removed from the invoice number.
+                linija &= Polje(red.BrojFakture.TrimStart(vbLf)) & separator
                 linija &= red.RBFaktura.ToString & separator
-                linija &= red.SifraRobe & separator
-                linija &= red.NazivRobe & separator
-                linija &= red.TarifnaOznaka & separator
-                linija &= red.TarifnaOznakaK & separator
-                linija &= red.ZemljaPorekla & separator
-                linija &= red.JM & separator
+                linija &= Polje(red.SifraRobe) & separator
+                linija &= Polje(red.NazivRobe) & separator
+                linija &= Polje(red.TarifnaOznaka) & separator
+                linija &= Polje(red.TarifnaOznakaK) & separator
+                linija &= Polje(red.ZemljaPorekla) & separator
+                linija &= Polje(red.JM) & separator
                 ' Numbers are formatted in the current culture, then its decimal separator is
                 ' swapped for the chosen one. For example, "1234,5" becomes "1234.5" when "." is
                 ' chosen on a culture that uses ",".
-                linija &= red.Kolicina.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
-                linija &= red.Tezina.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
-                linija &= red.Cena.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
+                linija &= Polje(red.Kolicina.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
+                linija &= Polje(red.Tezina.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
+                linija &= Polje(red.Cena.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
                 Dim stopa As Decimal = _Shared.Sifarnici.CarinskaStopaZaTB(red.TarifnaOznaka)
-                linija &= stopa.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
+                linija &= Polje(stopa.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
                 ' The preferential rate starts as the full rate, and only lines marked EUR get a
                 ' different one.
                 Dim preferencijal As Decimal = stopa
@@ -178,17 +181,17 @@ Partial Public Class frmNalogCarinjenje
                         If preferencijal = -1 Then preferencijal = stopa 'Zemlja ne postoji u šifarniku
                     End If
                 End If
-                linija &= preferencijal.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
+                linija &= Polje(preferencijal.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
                 Dim pdv As Decimal = _Shared.Sifarnici.PDVStopaZaTB(red.TarifnaOznaka)
-                linija &= pdv.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
+                linija &= Polje(pdv.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
 
                 Dim PPDazbina As Decimal = _Shared.Sifarnici.PPDazbinaZaTBroj(red.TarifnaOznaka)
                 ' The lookup returns -1 when there is no value, and the file shows that as 0.
                 If PPDazbina = -1 Then PPDazbina = 0
-                linija &= PPDazbina.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
+                linija &= Polje(PPDazbina.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
 
                 Dim akciza As Decimal = _Shared.Sifarnici.AkcizaZaTBroj(red.TarifnaOznaka)
-                linija &= akciza.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator) & separator
+                linija &= Polje(akciza.ToString.Replace(Application.CurrentCulture.NumberFormat.NumberDecimalSeparator, decimalniSeparator)) & separator
 
                 ' Isprave holds entries separated by "|", each in the form "code#details". Only
                 ' the code part is written, joined with commas, and empty entries are skipped.
@@ -203,7 +206,7 @@ Partial Public Class frmNalogCarinjenje
                         tmp &= tisp(0) & ","
                     Next
                 End If
-                linija &= tmp.TrimEnd(",") & vbLf
+                linija &= Polje(tmp.TrimEnd(",")) & vbLf
                 Fajl.Write(linija)
             Next
             MessageBox.Show("Završeno eksportovanje podataka!", "Info", MessageBoxButtons.OK, MessageBoxIcon.Information)

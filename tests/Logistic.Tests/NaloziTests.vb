@@ -909,4 +909,32 @@ Public Class NaloziTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FrmNalogCarinjenje_CSVPoljeSaRazdvajacemOstajeJednaKolona()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Dim csv As String = Path.Combine(Path.GetTempPath(), "spec_" & ds.NalogCarinjenje(0).NalogID & ".csv")
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Pozovi(frm, "DodajStavku")
+                With ds.NalogCarinjenjeStavka(0)
+                    .BrojFakture = "F-1" : .RBFaktura = 1 : .SifraRobe = "K-01" : .NazivRobe = "KAFA, ZRNO" : .TarifnaOznaka = "090121000000"
+                    .ZemljaPorekla = "BR" : .JM = "KG" : .Kolicina = 10D : .Tezina = 12.5D : .Cena = 2500D : .Isprave = "N730#C-1|N325#P-2|"
+                End With
+                Using d As New Dijalozi(Dijalozi.Potvrdi)
+                    Pozovi(frm, "Export", csv, ",", ",", 65001)
+                End Using
+            End Using
+            Dim linija As String = File.ReadAllText(csv).Split(vbLf)(1)
+            Assert.StartsWith("F-1,1,K-01,""KAFA, ZRNO"",090121000000,", linija)
+            Assert.Contains(",KG,10,""12,5"",2500,", linija)
+            Assert.EndsWith(",""N730,N325""", linija)
+        Finally
+            File.Delete(csv)
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
 End Class
