@@ -328,11 +328,13 @@ Partial Public Class frmNalogCarinjenje
         End If
 
         If Not String.IsNullOrEmpty(txtEURFilter.Text) Then 'filter za eur/din
-            noviRowFilter = Me.colEUR.DataPropertyName & "=" & txtEURFilter.Text
-            If Not String.IsNullOrEmpty(rowFilter) Then
-                rowFilter &= " AND " & noviRowFilter
-            Else
-                rowFilter = noviRowFilter
+            If IsNumeric(txtEURFilter.Text) Then
+                noviRowFilter = Me.colEUR.DataPropertyName & "=" & txtEURFilter.Text
+                If Not String.IsNullOrEmpty(rowFilter) Then
+                    rowFilter &= " AND " & noviRowFilter
+                Else
+                    rowFilter = noviRowFilter
+                End If
             End If
         End If
 

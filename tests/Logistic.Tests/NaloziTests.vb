@@ -937,4 +937,23 @@ Public Class NaloziTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FrmNalogCarinjenje_EURFilterBezBrojaNeMenjaFilter()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Pozovi(frm, "DodajStavku")
+                ' Minus je jedini znak osim cifara koji numeričko polje pušta sa tastature.
+                CType(Polje(frm, "txtEURFilter"), TextBox).Text = "-"
+                Assert.Equal("", ds.NalogCarinjenjeStavka.DefaultView.RowFilter)
+                Assert.False(CBool(Polje(frm, "_filtering")))
+            End Using
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
 End Class
