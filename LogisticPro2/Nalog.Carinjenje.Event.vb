@@ -349,6 +349,7 @@ Partial Public Class frmNalogCarinjenje
         txtNazivFilter.Clear()
         txtTOznakaFilter.Clear()
         txtZPFilter.Clear()
+        txtEURFilter.Clear()
         txtJMFilter.Clear()
         txtKolFilter.Clear()
         txtTezinaFilter.Clear()

@@ -956,4 +956,25 @@ Public Class NaloziTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FrmNalogCarinjenje_PonistenFilterSkidaIEURFilter()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                Pozovi(frm, "frmNalogCarinjenje_Load", frm, EventArgs.Empty)
+                Pozovi(frm, "DodajStavku")
+                Pozovi(frm, "DodajStavku")
+                ds.NalogCarinjenjeStavka(0).EUR = True
+                CType(Polje(frm, "txtEURFilter"), TextBox).Text = "1"
+                Assert.Equal(1, ds.NalogCarinjenjeStavka.DefaultView.Count)
+                Pozovi(frm, "cmdResetFilter_Click", frm, EventArgs.Empty)
+                Assert.Equal(2, ds.NalogCarinjenjeStavka.DefaultView.Count)
+            End Using
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
 End Class
