@@ -194,6 +194,8 @@ Partial Public Class frmNalogCarinjenje
         End If
     End Sub
     Private Sub dtgvStavke_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dtgvStavke.KeyDown
+        ' After a click on the empty area (MouseDown) there is no current cell for the keys below.
+        If dtgvStavke.CurrentCell Is Nothing Then Exit Sub
         Select Case e.KeyCode
             Case Keys.Space
                 Dim coloana As String = dtgvStavke.Columns(dtgvStavke.CurrentCell.ColumnIndex).Name

@@ -977,4 +977,26 @@ Public Class NaloziTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FrmNalogCarinjenje_TasterPosleKlikaUPrazanDeoMrezeNePuca()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                frm.Show()
+                Dim mreza As DataGridView = CType(Polje(frm, "dtgvStavke"), DataGridView)
+                Pozovi(frm, "DodajStavku")
+                Pozovi(frm, "dtgvStavke_MouseDown", mreza, New MouseEventArgs(MouseButtons.Left, 1, 5, mreza.Height - 5, 0))
+                Assert.Null(mreza.CurrentCell)
+                For Each taster As Keys In New Keys() {Keys.Space, Keys.F4, Keys.F10, Keys.Enter}
+                    Pozovi(frm, "dtgvStavke_KeyDown", mreza, New KeyEventArgs(taster))
+                Next
+                Assert.Equal(1, ds.NalogCarinjenjeStavka.Count)
+            End Using
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
 End Class
