@@ -306,21 +306,22 @@ Partial Public Class frmPregled
                 ' r47_dazbine is optional. Without it the item keeps its initial calculation.
                 If Not naimn.Element("r47_dazbine") Is Nothing Then
 
-                    ' Relies on Obracuni already holding an entry at index 0 when the item is
-                    ' created. The payment method is taken from the first dazbina only.
+                    ' Relies on Obracuni already holding its nine entries when the item is
+                    ' created; each dazbina fills the next one. The payment method is taken from
+                    ' the first dazbina only.
                     novoNaimenovanje.Obracuni(0).NacinPlacanja = (From x In naimn.Element("r47_dazbine").Elements("dazbina") Select x).FirstOrDefault.Element("nac_plac").Value
 
                     For Each dazbine As System.Xml.Linq.XElement In naimn.Element("r47_dazbine").Elements("dazbina")
                         Dim stopa As String = dazbine.Element("stopa").Value
-                        novoNaimenovanje.Obracuni(0).Vrsta = dazbine.Element("stopa").Value
-                        novoNaimenovanje.Obracuni(0).Osnovica = dazbine.Element("stopa").Value
+                        novoNaimenovanje.Obracuni(brojacDazbina).Vrsta = dazbine.Element("vrsta").Value
+                        novoNaimenovanje.Obracuni(brojacDazbina).Osnovica = dazbine.Element("osnovica").Value
                         ' IsNumeric and the "n" format both follow the current culture. For
                         ' example, "10" becomes "10.00" under en-US. Non-numeric rates are kept as
                         ' text.
                         If IsNumeric(stopa) Then
-                            novoNaimenovanje.Obracuni(0).Stopa = Decimal.Parse(stopa).ToString("n")
+                            novoNaimenovanje.Obracuni(brojacDazbina).Stopa = Decimal.Parse(stopa).ToString("n")
                         Else
-                            novoNaimenovanje.Obracuni(0).Stopa = stopa
+                            novoNaimenovanje.Obracuni(brojacDazbina).Stopa = stopa
                         End If
 
                         brojacDazbina = brojacDazbina + 1

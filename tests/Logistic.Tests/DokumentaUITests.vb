@@ -104,4 +104,30 @@ Public Class DokumentaUITests
         End Using
     End Sub
 
+    ''' <summary>Uvoz JCI iz Intermex XML-a kroz frmPregled.ImportujJCIIMX: svaka dažbina rubrike 47 u svoj red obračuna.</summary>
+    <Fact>
+    Public Sub IntermexJCI_Uvoz_DazbineUSvojeRedove()
+        Dim jci As String = "<r01_a/><r01_b/><r02/><r02_id/><r03_a>1</r03_a><r03_b>1</r03_b><r05>1</r05><r06>1</r06><r07/><r08_pib/><r08/><r08_id/><r14>" & vbLf & "Primalac" & vbLf & "Adresa</r14><r14_pib/>" & _
+            "<r15/><r15_a/><r18_a/><r18_b/><r19/><r20_paritet/><r20_mesto/><r20_sifra/><r22_valuta/><r22_iznos/><r23/><r24/><r25/><r29/><r48/><r49/><r50/><r51/><r52/><r54/><r_a/><r_c/>"
+        Dim stavka As String = "<naimenovanje><r32>1</r32><r31/><r31_trg/><r33_tar_ozn>870190500000</r33_tar_ozn><r33_jed_mere/><r33_rezim/><r33_namena/><r34_a/><r35/><r37_a>4000</r37_a>" & _
+            "<r38/><r40/><r41/><r42/><r43/><r46/><r44spec/><r47_dazbine>" & _
+            "<dazbina><vrsta>01</vrsta><osnovica>1000</osnovica><stopa>10</stopa><nac_plac>1</nac_plac></dazbina>" & _
+            "<dazbina><vrsta>08</vrsta><osnovica>1100</osnovica><stopa>20</stopa><nac_plac>1</nac_plac></dazbina></r47_dazbine></naimenovanje>"
+        Dim doc As New Xml.XmlDocument
+        doc.LoadXml("<Intermex_CAR4><JCI>" & jci & stavka & "</JCI></Intermex_CAR4>")
+        Dim otvoreni As ArrayList = CType(Deljeno().GetField("ListaOtvorenihDokumenata").GetValue(Nothing), ArrayList)
+        Using pregled As New LogisticPro2.frmPregled
+            pregled.GetType().GetMethod("ImportujJCIIMX", Sve).Invoke(pregled, New Object() {doc})
+        End Using
+        Dim frm As LogisticPro2.frmJCI = CType(otvoreni(otvoreni.Count - 1), LogisticPro2.frmJCI)
+        Dim broj As String = frm.JCI.BrojDokumenta
+        frm.Close()
+        otvoreni.Remove(frm)
+        Dim obracuni As clsObracunDazbina() = New clsJCIUser().OtvoriDeklraciju(broj).Naimenovanja(0).Obracuni
+        Call New clsPregledDokumenataUser().ObrisiDokument(broj, 1)
+        Assert.Equal({"01", "08", ""}, obracuni.Take(3).Select(Function(o) o.Vrsta).ToArray())
+        Assert.Equal({"1000", "1100"}, obracuni.Take(2).Select(Function(o) o.Osnovica).ToArray())
+        Assert.Equal(20D.ToString("n"), obracuni(1).Stopa)
+    End Sub
+
 End Class
