@@ -234,9 +234,10 @@ Partial Public Class frmAWB
             NijeSnimljen = False
             _timerSnimanje.Start()
         Catch ex As Exception
-            ' If the save fails, the timer stays stopped and NijeSnimljen keeps its value.
-            ' Autosave resumes only after a later successful save.
+            ' If the save fails, NijeSnimljen keeps its value and the timer starts again, so the
+            ' next tick tries again.
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _timerSnimanje IsNot Nothing Then _timerSnimanje.Start()
         End Try
 
     End Sub

@@ -172,6 +172,7 @@ Partial Public Class frmCT2
             _timerSnimanje.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _timerSnimanje IsNot Nothing Then _timerSnimanje.Start()
         End Try
     End Sub
 

@@ -240,8 +240,8 @@ Partial Public Class frmEUR
     End Sub
 
     ''' <summary>
-    ''' The timer is stopped while saving and restarted only after a successful save. If the save
-    ''' throws, the error is shown, the unsaved flag keeps its value and the timer stays stopped.
+    ''' The timer is stopped while saving and started again after it. If the save throws, the
+    ''' error is shown, the unsaved flag keeps its value and the next tick tries again.
     ''' </summary>
     Private Sub SnimiEUR()
         Dim Ks As New User.clsEURUser
@@ -252,6 +252,7 @@ Partial Public Class frmEUR
             _timerSnimanje.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _timerSnimanje IsNot Nothing Then _timerSnimanje.Start()
         End Try
     End Sub
 

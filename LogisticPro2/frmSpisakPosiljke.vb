@@ -181,8 +181,8 @@ Public Class frmSpisakPosiljke
     Private Sub SnimiSpisakPosiljke()
         Dim _SpisakPosiljkeUser As New clsSpisakPosiljkeUser
         Try
-            ' The timer is stopped for the length of the save. On failure it stays stopped and the
-            ' page stays marked unsaved, so autosave resumes only after the next successful save.
+            ' The timer is stopped for the length of the save. On failure the page stays marked
+            ' unsaved and the timer starts again, so the next tick tries again.
             _timerSnimanje.Stop()
             _SpisakPosiljkeUser.SnimiSpisakPosiljke(_ListaSpisakPosiljke)
 
@@ -190,6 +190,7 @@ Public Class frmSpisakPosiljke
             _timerSnimanje.Start()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If _timerSnimanje IsNot Nothing Then _timerSnimanje.Start()
         End Try
 
     End Sub

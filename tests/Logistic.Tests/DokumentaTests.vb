@@ -555,28 +555,48 @@ Public Class DokumentaTests
     ''' obrasca (tajmer) radi i dalje.
     ''' </summary>
     <Fact>
-    Public Sub FrmEURCN_FrmCIM_NeuspeloSnimanje_AutomatskoSnimanjeSeNastavlja()
+    Public Sub Obrasci_NeuspeloSnimanje_AutomatskoSnimanjeSeNastavlja()
         PripremiProgram()
         Dim eurcn As New clsEURCN
         Zaglavlje(eurcn, "EURCN greska") : eurcn.Postupak = 204
         Dim cim As New clsCIM
         Zaglavlje(cim, "CIM greska") : cim.Postupak = 202
-        Using frmE As New LogisticPro2.frmEURCN, frmC As New LogisticPro2.frmCIM
+        Dim eur As New clsEUR
+        Zaglavlje(eur, "EUR greska") : eur.Postupak = 201
+        Dim awb As New clsAWB
+        Zaglavlje(awb, "AWB greska") : awb.Postupak = 203
+        Dim ct2 As New clsCT2
+        Zaglavlje(ct2, "CT2 greska") : ct2.Postupak = 205
+        Dim lista As New SpisakPosiljkeCollection
+        Dim sp As New clsSpisakPosiljke
+        Zaglavlje(sp, "SP greska") : sp.RedniBroj = 1
+        lista.Add(sp)
+        Using frmE As New LogisticPro2.frmEURCN, frmC As New LogisticPro2.frmCIM, frmU As New LogisticPro2.frmEUR,
+              frmA As New LogisticPro2.frmAWB, frmT As New LogisticPro2.frmCT2, frmS As New LogisticPro2.frmSpisakPosiljke
             frmE.EURCN = eurcn
             frmC.CIM = cim
+            frmU.EUR = eur
+            frmA.AWB = awb
+            frmT.CT2 = ct2
+            frmS.ListaSpisakPosiljke = lista
             Try
                 GeneralFunctions.Inicijalizacija("127.0.0.1", "nema_te_baze", "logistic", "logistic")
-                Using dijalozi As New NaloziTests.Dijalozi(NaloziTests.Dijalozi.Potvrdi, NaloziTests.Dijalozi.Potvrdi)
+                Using dijalozi As New NaloziTests.Dijalozi(Enumerable.Repeat(NaloziTests.Dijalozi.Potvrdi, 6).ToArray())
                     Pozovi(frmE, "SnimiEURCN")
                     Pozovi(frmC, "SnimiCIM")
-                    Assert.Equal(2, dijalozi.Poruke.Count)
+                    Pozovi(frmU, "SnimiEUR")
+                    Pozovi(frmA, "SnimiAWB")
+                    Pozovi(frmT, "SnimiCT2")
+                    Pozovi(frmS, "SnimiSpisakPosiljke")
+                    Assert.Equal(6, dijalozi.Poruke.Count)
                 End Using
             Finally
                 TestBaza.Povezi()
             End Try
-            For Each frm As Form In New Form() {frmE, frmC}
+            For Each frm As Form In New Form() {frmE, frmC, frmU, frmA, frmT, frmS}
                 Dim tajmer As Windows.Forms.Timer = CType(frm.GetType().GetField("_timerSnimanje", Sve).GetValue(frm), Windows.Forms.Timer)
                 Assert.True(tajmer.Enabled, frm.Name)
+                tajmer.Stop()
             Next
         End Using
     End Sub
