@@ -513,12 +513,12 @@ Partial Public Class frmNalogSS
         Font = New Font("Arial", 9, FontStyle.Regular)
         FormatStyle.Alignment = StringAlignment.Near
         FormatStyle.LineAlignment = StringAlignment.Near
-        rect = New RectangleF(41, 790, PapirW - 20, 110)
+        rect = New RectangleF(41, 790, PapirW - 60, 110)
         e.Graphics.DrawString(_Nalog.NalogSS(0).PrimedbaCR, Font, myB, rect, FormatStyle)
 
         e.Graphics.DrawLine(New Pen(Color.Black, 2), 40, 900, PapirW - 20, 900)
         e.Graphics.DrawLine(LinijaV1, 40, 920, PapirW - 20, 920)
-        rect = New RectangleF(41, 922, PapirW - 20, 110)
+        rect = New RectangleF(41, 922, PapirW - 60, 110)
         e.Graphics.DrawString(_Nalog.NalogSS(0).PrimedbaIzvrsilac, Font, myB, rect, FormatStyle)
 
         ' The signature box is 80 high from y 1040: a 20-high heading row, then three columns

@@ -999,4 +999,41 @@ Public Class NaloziTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FrmNalogSS_DugaPrimedbaSePrelamaUnutarOkvira()
+        PripremiProgram()
+        Dim nalog As DSNalogSS = NoviNalog()
+        Dim broj As String = nalog.NalogSS(0).BrojNaloga
+        nalog.NalogSS(0).PrimedbaCR = String.Join(" ", Enumerable.Repeat("Roba pregledana", 40))
+        nalog.NalogSS(0).PrimedbaIzvrsilac = String.Join(" ", Enumerable.Repeat("Roba predata", 40))
+        Try
+            Using frm As New frmNalogSS
+                frm.Nalog = nalog
+                Dim van As Integer = -1
+                Using d As New Dijalozi(Sub(f)
+                                            Dim dok As PrintDocument = CType(f, frmStampaTabele).Document
+                                            Dim sirina As Integer = dok.DefaultPageSettings.PaperSize.Width
+                                            ' Strana sa 60 tačaka viška desno; desno od okvira (PapirW - 20) nema teksta.
+                                            Using slika As New Bitmap(sirina + 60, 1200), g As Graphics = Graphics.FromImage(slika)
+                                                g.Clear(Color.White)
+                                                Dim strana As New Rectangle(0, 0, sirina, 1200)
+                                                Pozovi(frm, "StampajNalog", dok, New PrintPageEventArgs(g, strana, strana, dok.DefaultPageSettings))
+                                                van = 0
+                                                For x As Integer = sirina - 16 To slika.Width - 1
+                                                    For Each y As Integer In Enumerable.Range(792, 106).Concat(Enumerable.Range(924, 108))
+                                                        If slika.GetPixel(x, y).GetBrightness() < 0.5 Then van += 1
+                                                    Next
+                                                Next
+                                            End Using
+                                            f.DialogResult = DialogResult.Cancel
+                                        End Sub)
+                    Pozovi(frm, "cmdStampaj_Click", frm, EventArgs.Empty)
+                End Using
+                Assert.Equal(0, van)
+            End Using
+        Finally
+            Obrisi(broj)
+        End Try
+    End Sub
+
 End Class
