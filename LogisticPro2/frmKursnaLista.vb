@@ -331,14 +331,12 @@ Public Class frmKursnaLista
     End Sub
 
     ''' <summary>
-    ''' From the grid, F4 only sets cmdNova.Pushed. The form's KeyDown is what calls
-    ''' OtpocniUnosNove.
+    ''' F4 is left to the form's KeyDown, which toggles cmdNova.Pushed and calls OtpocniUnosNove.
     ''' </summary>
     Private Sub dtgKursnaLista_KeyPressed(ByVal sender As Object, ByVal e As System.Windows.Forms.Keys) Handles dtgKursnaLista.KeyPressed
         Select Case e
             Case Keys.Escape : Me.Close()
             Case Keys.Enter : If cmdSnimi.Enabled = True Then SnimiKursnuListu()
-            Case Keys.F4 : cmdNova.Pushed = True
         End Select
     End Sub
 
@@ -352,7 +350,7 @@ Public Class frmKursnaLista
         Select Case e.KeyCode
             Case Keys.Escape : Me.Close()
             Case Keys.Enter : If cmdSnimi.Enabled = True Then SnimiKursnuListu()
-            Case Keys.F4 : OtpocniUnosNove()
+            Case Keys.F4 : cmdNova.Pushed = Not cmdNova.Pushed : OtpocniUnosNove()
         End Select
     End Sub
     Private Sub dtDatum_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtDatum.ValueChanged

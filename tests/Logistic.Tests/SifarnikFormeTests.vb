@@ -1169,4 +1169,29 @@ Public Class SifarnikFormeTests
 
 #End Region
 
+    <Fact>
+    Public Sub KursnaLista_F4UlaziUUnosNoveIIzlaziIzNjega()
+        NaSTA(Sub()
+                  Using forma As Form = NovaForma("frmKursnaLista")
+                      forma.Show()
+                      Kontrola(Of DateTimePicker)(forma, "dtDatum").Value = New Date(2025, 6, 20)
+                      ' F4 dok je fokus na datumu: unos nove liste.
+                      Pozovi(forma, "frmKursnaLista_KeyDown", forma, New KeyEventArgs(Keys.F4))
+                      Dim lista As DataTable = CType(Kontrola(Of DataGrid)(forma, "dtgKursnaLista").DataSource, DataTable)
+                      Assert.True(Kontrola(Of Control)(forma, "cmdSnimi").Enabled)
+                      Assert.Equal(0D, CDec(lista.Select("Valuta = 'EUR'")(0)("Kurs")))
+                      ' F4 u tabeli (tabela ga vidi pre forme): izlaz iz unosa, lista za dan se ponovo učita.
+                      Pozovi(forma, "dtgKursnaLista_KeyPressed", Kontrola(Of Control)(forma, "dtgKursnaLista"), Keys.F4)
+                      Pozovi(forma, "frmKursnaLista_KeyDown", forma, New KeyEventArgs(Keys.F4))
+                      lista = CType(Kontrola(Of DataGrid)(forma, "dtgKursnaLista").DataSource, DataTable)
+                      Assert.False(Kontrola(Of Control)(forma, "cmdSnimi").Enabled)
+                      Assert.Equal(117.15D, CDec(lista.Select("Valuta = 'EUR'")(0)("Kurs")))
+                      ' Ponovo F4 u tabeli: opet unos nove liste.
+                      Pozovi(forma, "dtgKursnaLista_KeyPressed", Kontrola(Of Control)(forma, "dtgKursnaLista"), Keys.F4)
+                      Pozovi(forma, "frmKursnaLista_KeyDown", forma, New KeyEventArgs(Keys.F4))
+                      Assert.True(Kontrola(Of Control)(forma, "cmdSnimi").Enabled)
+                  End Using
+              End Sub)
+    End Sub
+
 End Class
