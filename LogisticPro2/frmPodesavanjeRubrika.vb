@@ -174,7 +174,8 @@ Public Class frmPodesavanjeRubrika
     End Sub
 
     Private Sub cmbPostupak_DropDown(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPostupak.DropDown
-        cmbPostupak.DropDownWidth = IzracunajSirinuPostupak()
+        Dim Sirina As Integer = IzracunajSirinuPostupak()
+        If Sirina > 0 Then cmbPostupak.DropDownWidth = Sirina
     End Sub
 
     Private Function IzracunajSirinuPostupak() As Integer

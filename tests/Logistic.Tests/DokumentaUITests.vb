@@ -130,27 +130,31 @@ Public Class DokumentaUITests
         Assert.Equal(20D.ToString("n"), obracuni(1).Stopa)
     End Sub
 
-    ''' <summary>Podvrsta posla koja još nema postupak: lista postupaka je prazna i otvara se.</summary>
+    ''' <summary>Podvrsta posla koja još nema postupak: lista postupaka je prazna i otvara se (novi dokument, podešavanje rubrika).</summary>
     <Fact>
     Public Sub NoviDokument_PodvrstaBezPostupkaOtvaraPraznuListu()
         Dim sifarnici As Logistic.Biznis.clsSifarnik = CType(Deljeno().GetField("Sifarnici").GetValue(Nothing), Logistic.Biznis.clsSifarnik)
         Dim podvrsta As DataRow = sifarnici.VrstaPosla.PosaoPodvrsta.NewRow()
         podvrsta("PodvrstaID") = 13 : podvrsta("PosaoVrstaID") = 2 : podvrsta("Naziv") = "Privremeni uvoz" : podvrsta("NazivID") = "13 - Privremeni uvoz"
         sifarnici.VrstaPosla.PosaoPodvrsta.Rows.Add(podvrsta)
-        Using frm As New LogisticPro2.frmNoviDokument
-            frm.Show()
-            Polje(Of ComboBox)(frm, "cmbPosaoVrsta").SelectedValue = 2
-            Polje(Of ComboBox)(frm, "cmbPosaoPodvrsta").SelectedValue = 13
-            Dim postupak As ComboBox = Polje(Of ComboBox)(frm, "cmbPostupak")
-            Assert.Equal(0, postupak.Items.Count)
-            Try
-                frm.GetType().GetMethod("cmbPostupak_DropDown", Sve).Invoke(frm, New Object() {postupak, EventArgs.Empty})
-            Catch ex As Reflection.TargetInvocationException
-                Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
-            Finally
-                sifarnici.VrstaPosla.PosaoPodvrsta.Rows.Remove(podvrsta)
-            End Try
-        End Using
+        Try
+            For Each frm As Form In New Form() {New LogisticPro2.frmNoviDokument, New LogisticPro2.frmPodesavanjeRubrika}
+                Using frm
+                    frm.Show()
+                    Polje(Of ComboBox)(frm, "cmbPosaoVrsta").SelectedValue = 2
+                    Polje(Of ComboBox)(frm, "cmbPosaoPodvrsta").SelectedValue = 13
+                    Dim postupak As ComboBox = Polje(Of ComboBox)(frm, "cmbPostupak")
+                    Assert.Equal(0, postupak.Items.Count)
+                    Try
+                        frm.GetType().GetMethod("cmbPostupak_DropDown", Sve).Invoke(frm, New Object() {postupak, EventArgs.Empty})
+                    Catch ex As Reflection.TargetInvocationException
+                        Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+                    End Try
+                End Using
+            Next
+        Finally
+            sifarnici.VrstaPosla.PosaoPodvrsta.Rows.Remove(podvrsta)
+        End Try
     End Sub
 
 End Class
