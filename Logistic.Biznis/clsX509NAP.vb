@@ -48,8 +48,9 @@ Public Class clsX509NAP
       For i As Integer = 0 To splitted.Length - 1
         part = splitted(i).Trim()
         If part.StartsWith("CN") Then
-          ' A CN with no '-' makes index 1 throw, and nothing here catches it.
-          jmbg = splitted(i).Split("-"c)(1)
+          ' A CN with no '-' leaves jmbg empty, which the length test below rejects.
+          Dim delovi As String() = splitted(i).Split("-"c)
+          If delovi.Length > 1 Then jmbg = delovi(1)
           Exit For
         End If
       Next

@@ -149,6 +149,16 @@ Public Class SigningTests
         Assert.Equal(Logistic.General.CertificateErrorType.SIGNATURE_INVALID, err)
     End Sub
 
+    <Fact>
+    Public Sub X509NAPOdbijaSertifikatBezCrticeUImenu()
+        Dim s As TestSertifikat = Novi(False, "2.5.4.3", "Petar Petrovic")
+        clsX509NAP.Current.Certificate = s.IzSkladista()
+        Dim greska As String = ""
+
+        Assert.Null(clsX509NAP.Current.SignXmlAndCheckSigner(Ucitaj(Dokument), greska))
+        Assert.StartsWith("Dokument mora da se potpiše digitalnim sertifikatom koji sadrži JMBG: " & vbLf, greska)
+    End Sub
+
 End Class
 
 ''' <summary>
