@@ -162,10 +162,9 @@ Public Class frmEPDIzvestaj
         If DS Is Nothing Then DS = New DSListaGresaka()
         Dim GreskaElement As Xml.XmlElement
         ' The loop variable is typed XmlElement, so every child of Body must be an element.
-        ' Because And does not short-circuit, DocumentNumber is read on every child, not only on
-        ' ErrorResponse.
+        ' DocumentNumber is read only on ErrorResponse children.
         For Each GreskaElement In _XMLOdgvor.SelectSingleNode("//CusResMessage/Body").ChildNodes
-            If GreskaElement.Name = "ErrorResponse" And _
+            If GreskaElement.Name = "ErrorResponse" AndAlso _
                     GreskaElement.Attributes("DocumentNumber").InnerText = _BrojDeklaracije Then
                 Dim NovaGreska As DSListaGresaka.ListaGresakaRow = DS.ListaGresaka.NewRow()
                 With NovaGreska

@@ -838,4 +838,26 @@ Public Class RazmenaTests
 
 #End Region
 
+#Region "Izveštaj o slanju"
+
+    ''' <summary>
+    ''' Odgovor čiji Response nema atribut DocumentNumber: lista grešaka ipak prikazuje greške isprave.
+    ''' </summary>
+    <Fact>
+    Public Sub EPD_IzvestajResponseBezBrojaDokumenta()
+        Dim odgovor As New XmlDocument
+        odgovor.LoadXml("<CusResMessage><Body><Response><Code>12002</Code><Description>Kontrola završena, postoje greške.</Description></Response>" &
+                        "<ErrorResponse DocumentNumber=""RZ-EPD-7"" GoodsItemNumber=""1"" DeclarationBoxNumber=""33"" MessageNumber=""415""><severity>NG</severity><text>Tarifni broj</text></ErrorResponse></Body></CusResMessage>")
+        Using izvestaj As New LogisticPro2.frmEPDIzvestaj
+            izvestaj.BrojDeklaracije = "RZ-EPD-7"
+            izvestaj.XMLOdgovor = odgovor
+            izvestaj.Show()
+            Dim grid As DataGrid = CType(izvestaj.Controls.Find("dtgListaGresaka", True)(0), DataGrid)
+            Assert.Equal(1, grid.VisibleRowCount)
+            Assert.Equal("Tarifni broj", CStr(grid(0, 2)))
+        End Using
+    End Sub
+
+#End Region
+
 End Class
