@@ -77,6 +77,11 @@ Partial Public Class frmPregled
                 vdid = _Dokumentacija.DefaultView(R.Index)("VrstaDokumentaID")
                 BrojDok = _Dokumentacija.DefaultView(R.Index)("BrojDokumenta")
 
+                If _Dokumentacija.DefaultView(R.Index)("NAP") <> 0 Then
+                    MessageBox.Show("Za EPD ne možete označavati dokument koji je već označen za NAP! Broj dokumenta: " & BrojDok, "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Continue For
+                End If
+
                 If _Dokumentacija.DefaultView(R.Index)("TipDokumenta") = TipDokumenta.Importni Then
                     MessageBox.Show("Za EPD možete označavati samo lokalne dokumente!", "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Continue For
@@ -208,7 +213,7 @@ Partial Public Class frmPregled
 
     Private Sub NAPClientMessageReceived(ByVal message As String)
         If message.StartsWith("PROMENJEN STATUS") Then
-            message = message.TrimStart("PROMENJEN STATUS".ToCharArray)
+            message = message.Substring("PROMENJEN STATUS".Length)
 
             ' The text after the prefix must hold at least four '|'-separated fields in this
             ' order: document number, NAP status, control number, message. Fewer fields throw
@@ -224,9 +229,10 @@ Partial Public Class frmPregled
             ' the grid row index, so the grid is rebound below to keep its rows in the same order
             ' as the view.
             _Dokumentacija.DefaultView.Sort = "BrojDokumenta"
-            ' Find returns -1 when no row has this document number, and the indexing below then
-            ' throws. This handler has no Try, so the document must be in the loaded list.
+            ' Find returns -1 when no row has this document number: a document that is not in the
+            ' loaded list has nothing to update here.
             Dim Sd As Integer = _Dokumentacija.DefaultView.Find(BrojDok)
+            If Sd = -1 Then Exit Sub
 
             _Dokumentacija.DefaultView(Sd)("NAPStatus") = NAPStatus
             _Dokumentacija.DefaultView(Sd)("NAPPoruka") = NAPPoruka

@@ -403,4 +403,43 @@ Public Class PregledMeniTests
         End Using
     End Sub
 
+    ''' <summary>Označavanje za prosleđivanje (EPD) preskače dokument već označen za NAP i ne menja mu status.</summary>
+    <Fact>
+    Public Sub OznaciProsledjivanje_DokumentZaNAPSePreskace()
+        DodajDokument("T83-DOK-1", 1, "NAP", Date.Today)
+        DBPristup.IzvrsiKomandu("UPDATE Dokumentacija SET NAP = 1, EPDStatus = 11 WHERE BrojDokumenta = 'T83-DOK-1'")
+        CType(Deljeno("OsnovnaPodesavanja").GetValue(Nothing), clsOsnovnaPodesavanja).EPDTip = 0
+        Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.OK)
+            Izaberi(frm, "BrojDokumenta", "T83-DOK-1")
+            CType(Kontrola(frm, "mnuOznaciProsledjivanje"), ToolStripItem).PerformClick()
+            Assert.Equal(New String() {"Upozorenje: Za EPD ne možete označavati dokument koji je već označen za NAP! Broj dokumenta: T83-DOK-1"}, d.Poruke.ToArray())
+            Assert.Equal(11, CInt(DBPristup.VratiVrednost("SELECT EPDStatus FROM Dokumentacija WHERE BrojDokumenta = 'T83-DOK-1'")))
+        End Using
+    End Sub
+
+    ''' <summary>Poruka NAP razmene o promeni statusa upisuje status, kontrolni broj i poruku u red dokumenta u listi.</summary>
+    <Fact>
+    Public Sub NAPPoruka_PromenjenStatusUpisujeSeURedListe()
+        DodajDokument("T83-DOK-1", 1, "NAP", Date.Today)
+        Using frm As frmPregled = Pregled(0)
+            Pozovi(frm, "NAPPorukaPrimljena", "PROMENJEN STATUST83-DOK-1|KONT|KB-1|Kontrola u toku")
+            Dim red As DataRow = CType(Polje(frm, "_Dokumentacija"), DataTable).Select("BrojDokumenta = 'T83-DOK-1'")(0)
+            Assert.Equal("KONT", CStr(red("NAPStatus")))
+            Assert.Equal("KB-1", CStr(red("NAPBrojKontrolnik")))
+            Assert.Equal("Kontrola u toku", CStr(red("NAPPoruka")))
+        End Using
+    End Sub
+
+    ''' <summary>Poruka o promeni statusa dokumenta koji nije u listi ne menja listu i ne upisuje grešku.</summary>
+    <Fact>
+    Public Sub NAPPoruka_DokumentVanListeBezGreske()
+        DodajDokument("T83-DOK-1", 1, "NAP", Date.Today)
+        Using frm As frmPregled = Pregled(0)
+            Dim log As String = If(File.Exists("ErrorLog.txt"), File.ReadAllText("ErrorLog.txt"), "")
+            Pozovi(frm, "NAPPorukaPrimljena", "PROMENJEN STATUST83-NEMA|KONT|KB-2|Nije u listi")
+            Assert.Equal(log, If(File.Exists("ErrorLog.txt"), File.ReadAllText("ErrorLog.txt"), ""))
+            Assert.Equal("", CStr(CType(Polje(frm, "_Dokumentacija"), DataTable).Select("BrojDokumenta = 'T83-DOK-1'")(0)("NAPStatus")))
+        End Using
+    End Sub
+
 End Class
