@@ -459,6 +459,10 @@ Partial Public Class frmPregled
                 ' view in the same order.
                 VrstaDokID = CInt(Me._Dokumentacija.DefaultView(Row.Index)("VrstaDokumentaID"))
                 BrojDokumenta = CStr(Me._Dokumentacija.DefaultView(Row.Index)("BrojDokumenta"))
+                If Me._Dokumentacija.DefaultView(Row.Index)("NAP") <> 0 Then
+                    MessageBox.Show("Za EPD ne možete označavati dokument koji je već označen za NAP! Broj dokumenta: " & BrojDokumenta, "Upozorenje", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Continue For
+                End If
                 ' Imported IMX documents cannot be marked. They are reported by number and
                 ' skipped.
                 If Me._Dokumentacija.DefaultView(Row.Index)("TipDokumenta") = TipDokumenta.ImportovanIMX Then

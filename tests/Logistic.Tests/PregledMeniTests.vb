@@ -403,18 +403,20 @@ Public Class PregledMeniTests
         End Using
     End Sub
 
-    ''' <summary>Označavanje za prosleđivanje (EPD) preskače dokument već označen za NAP i ne menja mu status.</summary>
+    ''' <summary>Označavanje za prosleđivanje i za kontrolu (EPD) preskače dokument već označen za NAP i ne menja mu status.</summary>
     <Fact>
     Public Sub OznaciProsledjivanje_DokumentZaNAPSePreskace()
         DodajDokument("T83-DOK-1", 1, "NAP", Date.Today)
         DBPristup.IzvrsiKomandu("UPDATE Dokumentacija SET NAP = 1, EPDStatus = 11 WHERE BrojDokumenta = 'T83-DOK-1'")
         CType(Deljeno("OsnovnaPodesavanja").GetValue(Nothing), clsOsnovnaPodesavanja).EPDTip = 0
-        Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.OK)
-            Izaberi(frm, "BrojDokumenta", "T83-DOK-1")
-            CType(Kontrola(frm, "mnuOznaciProsledjivanje"), ToolStripItem).PerformClick()
-            Assert.Equal(New String() {"Upozorenje: Za EPD ne možete označavati dokument koji je već označen za NAP! Broj dokumenta: T83-DOK-1"}, d.Poruke.ToArray())
-            Assert.Equal(11, CInt(DBPristup.VratiVrednost("SELECT EPDStatus FROM Dokumentacija WHERE BrojDokumenta = 'T83-DOK-1'")))
-        End Using
+        For Each meni As String In New String() {"mnuOznaciProsledjivanje", "mnuOznaciKontrola"}
+            Using frm As frmPregled = Pregled(0), d As New Dijalozi(DialogResult.OK)
+                Izaberi(frm, "BrojDokumenta", "T83-DOK-1")
+                CType(Kontrola(frm, meni), ToolStripItem).PerformClick()
+                Assert.Equal(New String() {"Upozorenje: Za EPD ne možete označavati dokument koji je već označen za NAP! Broj dokumenta: T83-DOK-1"}, d.Poruke.ToArray())
+                Assert.Equal(11, CInt(DBPristup.VratiVrednost("SELECT EPDStatus FROM Dokumentacija WHERE BrojDokumenta = 'T83-DOK-1'")))
+            End Using
+        Next
     End Sub
 
     ''' <summary>Poruka NAP razmene o promeni statusa upisuje status, kontrolni broj i poruku u red dokumenta u listi.</summary>
