@@ -296,18 +296,9 @@ Partial Public Class frmEUR
         frmSifarnik.Text = _Shared.Sifarnici.VratiNazivZaTipSifarnika(objPoljeOpis.TipSifarnika).ToUpper
 
         If (frmSifarnik.ShowDialog = DialogResult.OK) Then
-            ' Code and name targets are matched by control name among the direct children of
-            ' pnlEUR and pnlEURDrugaStrana.
-            For Each txtPom In Me.pnlEUR.Controls
-                If txtPom.Name = objPoljeOpis.Sifra Then
-                    txtPom.Text = frmSifarnik.Sifra
-                End If
-                If txtPom.Name = objPoljeOpis.Naziv Then
-                    txtPom.Text = frmSifarnik.Naziv
-                End If
-                txtPolje.SelectAll()
-            Next
-            For Each txtPom In Me.pnlEURDrugaStrana.Controls
+            ' Code and name targets are matched by control name on the field's own panel (pnlEUR
+            ' or pnlEURDrugaStrana).
+            For Each txtPom In txtPolje.Parent.Controls
                 If txtPom.Name = objPoljeOpis.Sifra Then
                     txtPom.Text = frmSifarnik.Sifra
                 End If
