@@ -164,29 +164,29 @@ Partial Public Class frmNalogCarinjenje
         Dim tBox As TextBox = e.Control
         If Not tBox Is Nothing Then
             Dim coloana As String = dtgvStavke.Columns(dtgvStavke.CurrentCell.ColumnIndex).Name
+            ' The grid reuses one editing TextBox across cells, so every handler is removed first:
+            ' only the current column's handler stays, and it fires once.
+            RemoveHandler tBox.KeyDown, AddressOf Me.SifraKeyDown
+            RemoveHandler tBox.KeyDown, AddressOf Me.TarifaKeyDown
+            RemoveHandler tBox.KeyDown, AddressOf Me.ZemljaKeyDown
+            RemoveHandler tBox.KeyDown, AddressOf Me.JMKeyDown
+            RemoveHandler tBox.KeyDown, AddressOf Me.TezinaKolicinaCenaKeyDown
             Select Case True
                 Case coloana = colSifraRobe.Name OrElse coloana = colNazivRobe.Name ' sifra robe
 
-                    ' The grid reuses one editing TextBox across cells, so removing first keeps
-                    ' each KeyDown handler from firing more than once.
-                    RemoveHandler tBox.KeyDown, AddressOf Me.SifraKeyDown
                     AddHandler tBox.KeyDown, AddressOf Me.SifraKeyDown
                 Case coloana = colTarifnaOznaka.Name
 
-                    RemoveHandler tBox.KeyDown, AddressOf Me.TarifaKeyDown
                     AddHandler tBox.KeyDown, AddressOf Me.TarifaKeyDown
                 Case coloana = colZemljaPorekla.Name
 
-                    RemoveHandler tBox.KeyDown, AddressOf Me.SifraKeyDown
-                    AddHandler tBox.KeyDown, AddressOf Me.SifraKeyDown
+                    AddHandler tBox.KeyDown, AddressOf Me.ZemljaKeyDown
                 Case coloana = colJM.Name
 
-                    RemoveHandler tBox.KeyDown, AddressOf Me.SifraKeyDown
-                    AddHandler tBox.KeyDown, AddressOf Me.SifraKeyDown
+                    AddHandler tBox.KeyDown, AddressOf Me.JMKeyDown
 
                 Case coloana = colKolicina.Name OrElse coloana = colTezina.Name OrElse coloana = colCena.Name
 
-                    RemoveHandler tBox.KeyDown, AddressOf Me.TezinaKolicinaCenaKeyDown
                     AddHandler tBox.KeyDown, AddressOf Me.TezinaKolicinaCenaKeyDown
 
             End Select

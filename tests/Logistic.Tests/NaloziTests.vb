@@ -1000,6 +1000,37 @@ Public Class NaloziTests
     End Sub
 
     <Fact>
+    Public Sub FrmNalogCarinjenje_F4UIzmeniOtvaraSifarnikSamoSvojeKolone()
+        PripremiProgram()
+        Dim ds As DSNalogCarinjenje = NovaSpecifikacija()
+        Try
+            Using frm As New frmNalogCarinjenje
+                frm.Nalog = ds
+                frm.Show()
+                Dim mreza As DataGridView = CType(Polje(frm, "dtgvStavke"), DataGridView)
+                Pozovi(frm, "DodajStavku")
+                Dim otvoreni As New List(Of String)
+                Dim zabelezi As Action(Of Form) = Sub(f)
+                                                     otvoreni.Add(f.GetType().Name)
+                                                     f.DialogResult = DialogResult.Cancel
+                                                 End Sub
+                ' Mreža (pod .NET-om) daje istu kontrolu za izmenu redom šifri robe, tarifi i zemlji porekla.
+                Dim kontrola As New DataGridViewTextBoxEditingControl
+                For Each kolona As String In New String() {"colSifraRobe", "colTarifnaOznaka", "colZemljaPorekla"}
+                    mreza.CurrentCell = mreza.Rows(0).Cells(CType(Polje(frm, kolona), DataGridViewColumn).Index)
+                    Pozovi(frm, "dtgvStavke_EditingControlShowing", mreza, New DataGridViewEditingControlShowingEventArgs(kontrola, mreza.DefaultCellStyle))
+                    Using d As New Dijalozi(zabelezi, zabelezi)
+                        Pozovi(kontrola, "OnKeyDown", New KeyEventArgs(Keys.F4))
+                    End Using
+                Next
+                Assert.Equal(New String() {"frmSifarnikRobe", "frmCarinskaTarifa", "frmSifarnik"}, otvoreni.ToArray())
+            End Using
+        Finally
+            ObrisiSpecifikaciju(ds.NalogCarinjenje(0).NalogID)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub FrmNalogSS_DugaPrimedbaSePrelamaUnutarOkvira()
         PripremiProgram()
         Dim nalog As DSNalogSS = NoviNalog()
