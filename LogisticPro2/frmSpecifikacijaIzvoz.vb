@@ -170,6 +170,15 @@ Public Class frmSpecifikacijaIzvoz
                     Dim maksFaktura As SizeF = e.Graphics.MeasureString(CStr(_TabelaIzvestaj.Rows(rbBr).Item("Fakture")), font, 200, stFormat)
                     If maksFaktura.Height > red Then red = CInt(maksFaktura.Height + 6)
                 End If
+
+                ' A row may end no lower than a 22 high row that starts 50 above the printable
+                ' height. A taller row would run over the page number and past the bottom edge, so
+                ' it starts the next page, unless it is the first row on this one.
+                If y > visTabele + 30 AndAlso (y + red + 28) > sirinaCT Then
+                    brStrane += 1
+                    e.HasMorePages = True
+                    Exit While
+                End If
                 
                 stFormat.Alignment = StringAlignment.Center
                 rec = New RectangleF(60, y + 4, 40, red)

@@ -759,6 +759,45 @@ Public Class NaloziTests
             Call New clsPregledDokumenataUser().ObrisiDokument(jci.BrojDokumenta, 1)
         End Try
     End Sub
+    <Fact>
+    Public Sub FrmSpecifikacijaIzvoz_VisokRedPrelaziNaSledecuStranu()
+        PripremiProgram()
+        Dim tabela As New DataTable
+        For Each kolona As String In New String() {"RB", "BrojVozila", "DokumentSifra", "CarinskaOznaka", "RUB6P1", "Bruto", "OpisRobe", "RUB17P1", "Fakture"}
+            tabela.Columns.Add(kolona)
+        Next
+        tabela.Columns.Add("Datum", GetType(Date))
+        For i As Integer = 1 To 8
+            tabela.Rows.Add(i, "BG-123-AA", "IM", "C1", 12, 2000, String.Join(vbCrLf, Enumerable.Repeat("MALINA SMRZNUTA", 8)), "DE", "F-33/2026", Date.Today)
+        Next
+        Using frm As New frmSpecifikacijaIzvoz
+            frm.TabelaIzvestaj = tabela
+            Dim stranice() As PreviewPageInfo = Nothing
+            Dim dno As Integer
+            Using d As New Dijalozi(Sub(f)
+                                        Dim dok As PrintDocument = CType(f, frmStampaTabele).Document
+                                        dno = dok.DefaultPageSettings.PaperSize.Width - dok.DefaultPageSettings.Margins.Left - dok.DefaultPageSettings.Margins.Right
+                                        stranice = Strane(dok)
+                                        f.DialogResult = DialogResult.Cancel
+                                    End Sub)
+                Pozovi(frm, "StampajIzvestaj")
+            End Using
+            Assert.True(stranice.Length > 1)
+            ' Od broja strane (30 iznad dna štampe) naniže, levo od njega, nema redova tabele.
+            For Each strana As PreviewPageInfo In stranice
+                Using slika As New Bitmap(strana.Image)
+                    Dim k As Double = slika.Height / strana.PhysicalSize.Height
+                    For j As Integer = CInt((dno - 20) * k) To slika.Height - 1
+                        For x As Integer = CInt(50 * k) To CInt(400 * k)
+                            Dim boja As Color = slika.GetPixel(x, j)
+                            Assert.False(boja.A > 0 AndAlso boja.GetBrightness() < 0.5, "Tačka " & x & "," & j)
+                        Next
+                    Next
+                End Using
+            Next
+        End Using
+    End Sub
+
 #End Region
 
 #Region "Dijalozi"
