@@ -206,8 +206,10 @@ Partial Public Class frmPregled
 
         Catch ex As Exception
             ' PrenosPoceo disables this button. If starting the exchange throws, re-enabling it
-            ' here keeps the button usable.
+            ' here keeps the button usable; the status window closes and the error is shown.
             cmdCarina.Enabled = True
+            frmNAPEPDStatus.CloseForm()
+            MessageBox.Show(ex.Message, "Greška", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
