@@ -171,9 +171,9 @@ Public Class frmSpecifikacijaIzvoz
                     If maksFaktura.Height > red Then red = CInt(maksFaktura.Height + 6)
                 End If
 
-                ' A row may end no lower than a 22 high row that starts 50 above the printable
-                ' height. A taller row would run over the page number and past the bottom edge, so
-                ' it starts the next page, unless it is the first row on this one.
+                ' The check runs before the row is drawn, so a row is never split. A row that would
+                ' end within 28 of the printable height (over the page number) starts the next page,
+                ' unless it is the first on this one; a 22 high row may start up to 50 above it.
                 If y > visTabele + 30 AndAlso (y + red + 28) > sirinaCT Then
                     brStrane += 1
                     e.HasMorePages = True
@@ -225,13 +225,6 @@ Public Class frmSpecifikacijaIzvoz
 
                 rbBr += 1
                 y += red
-                ' The check runs after the row is drawn, so a row is never split. A new page
-                ' starts once the next row would begin within 50 of the printable height.
-                If (y + 50) > sirinaCT Then
-                    brStrane += 1
-                    e.HasMorePages = True
-                    Exit While
-                End If
             End While
             
             ' The vertical rules run from the header line at 118 down to the last row drawn. Their

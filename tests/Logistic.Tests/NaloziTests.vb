@@ -785,15 +785,7 @@ Public Class NaloziTests
             Assert.True(stranice.Length > 1)
             ' Od broja strane (30 iznad dna štampe) naniže, levo od njega, nema redova tabele.
             For Each strana As PreviewPageInfo In stranice
-                Using slika As New Bitmap(strana.Image)
-                    Dim k As Double = slika.Height / strana.PhysicalSize.Height
-                    For j As Integer = CInt((dno - 20) * k) To slika.Height - 1
-                        For x As Integer = CInt(50 * k) To CInt(400 * k)
-                            Dim boja As Color = slika.GetPixel(x, j)
-                            Assert.False(boja.A > 0 AndAlso boja.GetBrightness() < 0.5, "Tačka " & x & "," & j)
-                        Next
-                    Next
-                End Using
+                Assert.False(StampanjeTests.ImaTeksta(strana, 50, dno - 20, 350, strana.PhysicalSize.Height))
             Next
         End Using
     End Sub

@@ -41,7 +41,7 @@ Public Class StampanjeTests
     End Function
 
     ''' <summary>Ima li tamnih tačaka u pravougaoniku zadatom u stotim delovima inča.</summary>
-    Private Shared Function ImaTeksta(ByVal strana As PreviewPageInfo, ByVal x As Integer, ByVal y As Integer, ByVal sirina As Integer, ByVal visina As Integer) As Boolean
+    Friend Shared Function ImaTeksta(ByVal strana As PreviewPageInfo, ByVal x As Integer, ByVal y As Integer, ByVal sirina As Integer, ByVal visina As Integer) As Boolean
         Using slika As New Bitmap(strana.Image)
             Dim k As Double = slika.Width / strana.PhysicalSize.Width
             For i As Integer = CInt(x * k) To Math.Min(slika.Width - 1, CInt((x + sirina) * k))
